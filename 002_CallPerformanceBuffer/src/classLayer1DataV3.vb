@@ -1,0 +1,221 @@
+''' <summary>
+''' One layer-1 data record. The header is created along with the object, so eventHeader starts out
+''' non-null.
+''' </summary>
+Public Class ClassLayer1DataV3
+    'Variables from EventHeader
+    Public eventHeader As New ClassCommEventHeaderV3
+
+    'enums
+    Enum eTdChanstIsrState
+        ISR_NULL_STATE = 0
+        SR_MTEST = 1
+        ISR_SELECT = 2
+        ISR_FULL_BCCH = 3
+        ISR_IDLE = 4
+        ISR_FULL_BCCH_CCCH = 5
+        ISR_RACH = 6
+        ISR_RESEL = 7
+        ISR_PRACH = 8
+        ISR_PBCCH = 9
+        ISR_PBCCH_PCCCH = 10
+        ISR_PLMN = 11
+        ISR_TCH_FULL_RATE = 12
+        ISR_TCH_HALF_RATE = 13
+        ISR_SDCCH4 = 14
+        ISR_SDCCH8 = 15
+        ISR_GPRS_TBF = 16
+    End Enum
+
+    ''' <summary>
+    ''' No values are assigned here, so members count up from 0 in declaration order:
+    ''' WAITING_FOR_STOP_RX_TX is 0 and IMPLEMENT_MULTIFRAME is 6.
+    ''' </summary>
+    Enum eTdL1DataDedicatedState
+        WAITING_FOR_STOP_RX_TX
+        WAITING_FOR_INIT
+        INIT_MULTIFRAME
+        SYNCH_HANDOVER
+        NON_SYNCH_HANDOVER
+        STOP_NON_SYNCH_HANDOVER
+        IMPLEMENT_MULTIFRAME
+    End Enum
+
+    Enum eTdChannelMode
+        TD_SIGNALLING_ONLY = &H0
+        TD_SPEECH_FULL_RATE = &H1
+        TD_DATA_9600 = &H3
+        ''' <summary>
+        ''' This value is derived from TD_DATA_9600, so 3 + 8 gives 11. Changing TD_DATA_9600 moves
+        ''' this member as well.
+        ''' </summary>
+        TD_DATA_4800_FULL_RATE = TD_DATA_9600 + &H8
+        TD_DATA_14400 = &HF
+        ''' <summary>
+        ''' 15 + 4 gives 19.
+        ''' </summary>
+        TD_DATA_2400_FULL_RATE = TD_DATA_14400 + &H4
+        TD_SPEECH_FULL_RATE_2 = &H21
+        TD_SPEECH_FULL_RATE_3 = &H41
+        TD_SPEECH_HALF_RATE = &H80
+        ''' <summary>
+        ''' The half-rate members are offsets from TD_SPEECH_HALF_RATE (128), giving values 129
+        ''' through 133.
+        ''' </summary>
+        TD_SPEECH_HALF_RATE_2 = TD_SPEECH_HALF_RATE + &H1
+        TD_SPEECH_HALF_RATE_3 = TD_SPEECH_HALF_RATE + &H2
+        TD_DATA_4800_HALF_RATE = TD_SPEECH_HALF_RATE + &H3
+        TD_DATA_2400_HALF_RATE = TD_SPEECH_HALF_RATE + &H4
+        TD_SIGNALLING_ONLY_HALF_RATE = TD_SPEECH_HALF_RATE + &H5
+    End Enum
+
+    'Variables from EventParams
+    Public L1ChannelNumber As String
+    Public BSIC As String
+    Public PowerLevel As String
+    Public MaxTxPowerOnCCH As String
+    Public TdChanstIsrState As eTdChanstIsrState
+    Public TdL1DataDedicatedState As eTdL1DataDedicatedState
+    Public TdChannelMode As eTdChannelMode
+    Public CellId As String
+
+    'displayed types
+    ReadOnly Property isType() As String
+        Get
+            ' The label is a constant, so the only other possible result is the empty string from
+            ' the Catch branch.
+            Try
+                isType = "Layer1Data"
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+                isType = ""
+            End Try
+        End Get
+    End Property
+
+#Region "Cell Read Codes"
+    ''' <summary>
+    ''' Maps a raw state number to its enum name. The code is passed ByRef but is only read. The
+    ''' Short widens to compare with the Integer enum values, so 0 to 16 match.
+    ''' </summary>
+    Public Function TdChanstIsrStateCode(ByRef code As Short) As String
+        Try
+            Select Case code
+                Case eTdChanstIsrState.ISR_NULL_STATE
+                    Return "ISR_NULL_STATE"
+                Case eTdChanstIsrState.SR_MTEST
+                    Return "SR_MTEST"
+                Case eTdChanstIsrState.ISR_SELECT
+                    Return "ISR_SELECT"
+                Case eTdChanstIsrState.ISR_FULL_BCCH
+                    Return "ISR_FULL_BCCH"
+                Case eTdChanstIsrState.ISR_IDLE
+                    Return "ISR_IDLE"
+                Case eTdChanstIsrState.ISR_FULL_BCCH_CCCH
+                    Return "ISR_FULL_BCCH_CCCH"
+                Case eTdChanstIsrState.ISR_RACH
+                    Return "ISR_RACH"
+                Case eTdChanstIsrState.ISR_RESEL
+                    Return "ISR_RESEL"
+                Case eTdChanstIsrState.ISR_PRACH
+                    Return "ISR_PRACH"
+                Case eTdChanstIsrState.ISR_PBCCH
+                    Return "ISR_PBCCH"
+                Case eTdChanstIsrState.ISR_PBCCH_PCCCH
+                    Return "ISR_PBCCH_PCCCH"
+                Case eTdChanstIsrState.ISR_PLMN
+                    Return "ISR_PLMN"
+                Case eTdChanstIsrState.ISR_TCH_FULL_RATE
+                    Return "ISR_TCH_FULL_RATE"
+                Case eTdChanstIsrState.ISR_TCH_HALF_RATE
+                    Return "ISR_TCH_HALF_RATE"
+                Case eTdChanstIsrState.ISR_SDCCH4
+                    Return "ISR_SDCCH4"
+                Case eTdChanstIsrState.ISR_SDCCH8
+                    Return "ISR_SDCCH8"
+                Case eTdChanstIsrState.ISR_GPRS_TBF
+                    Return "ISR_GPRS_TBF"
+                ' Values outside 0 to 16 give "UNKNOWN" without showing the number itself.
+                Case Else
+                    Return "UNKNOWN"
+            End Select
+        Catch ex As Exception
+            ' An empty string marks an exception, which keeps it distinct from "UNKNOWN" for an
+            ' unmatched code.
+            ErrorHandler(ex, "", Nothing, Nothing)
+            Return ""
+        End Try
+    End Function
+    ''' <summary>
+    ''' Codes 0 to 6 match the implicit enum values in declaration order.
+    ''' </summary>
+    Public Function TdL1DataDedicatedStateCode(ByRef code As Short) As String
+        Try
+            Select Case code
+                Case eTdL1DataDedicatedState.WAITING_FOR_STOP_RX_TX
+                    Return "WAITING_FOR_STOP_RX_TX"
+                Case eTdL1DataDedicatedState.WAITING_FOR_INIT
+                    Return "WAITING_FOR_INIT"
+                Case eTdL1DataDedicatedState.INIT_MULTIFRAME
+                    Return "INIT_MULTIFRAME"
+                Case eTdL1DataDedicatedState.SYNCH_HANDOVER
+                    Return "SYNCH_HANDOVER"
+                Case eTdL1DataDedicatedState.NON_SYNCH_HANDOVER
+                    Return "NON_SYNCH_HANDOVER"
+                Case eTdL1DataDedicatedState.STOP_NON_SYNCH_HANDOVER
+                    Return "STOP_NON_SYNCH_HANDOVER"
+                Case eTdL1DataDedicatedState.IMPLEMENT_MULTIFRAME
+                    Return "IMPLEMENT_MULTIFRAME"
+                Case Else
+                    Return "UNKNOWN"
+            End Select
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+            Return ""
+        End Try
+    End Function
+    Public Function TdChannelModeCode(ByRef code As Short) As String
+        Try
+            ' The cases are ordinals 0 to 13 following the declaration order of eTdChannelMode,
+            ' not its assigned values. For example, 2 gives TD_DATA_9600, whose enum value is 3,
+            ' and 128 falls to "UNKNOWN".
+            Select Case code
+                Case 0
+                    Return "TD_SIGNALLING_ONLY"
+                Case 1
+                    Return "TD_SPEECH_FULL_RATE"
+                Case 2
+                    Return "TD_DATA_9600 = 3"
+                Case 3
+                    Return "TD_DATA_4800_FULL_RATE = 11"
+                Case 4
+                    Return "TD_DATA_14400 = 15"
+                Case 5
+                    Return "TD_DATA_2400_FULL_RATE = 19"
+                Case 6
+                    Return "TD_SPEECH_FULL_RATE_2 = 33"
+                Case 7
+                    Return "TD_SPEECH_FULL_RATE_3 = 65"
+                Case 8
+                    Return "TD_SPEECH_HALF_RATE = 128"
+                Case 9
+                    Return "TD_SPEECH_HALF_RATE_2"
+                Case 10
+                    Return "TD_SPEECH_HALF_RATE_3"
+                Case 11
+                    Return "TD_DATA_4800_HALF_RATE"
+                Case 12
+                    Return "TD_DATA_2400_HALF_RATE"
+                Case 13
+                    Return "TD_SIGNALLING_ONLY_HALF_RATE"
+                Case Else
+                    Return "UNKNOWN"
+            End Select
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+            Return ""
+        End Try
+    End Function
+#End Region
+
+End Class

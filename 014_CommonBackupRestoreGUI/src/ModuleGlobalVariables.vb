@@ -1,0 +1,66 @@
+Option Strict On
+Option Explicit On
+
+Module ModuleGlobalVariables
+
+    'For Message Boxes
+    Public Const CRLF As String = vbCrLf
+    Public Const TAB As Char = ControlChars.Tab
+    Public Const SEPERATOR As Char = ChrW(219)
+
+    ''' <summary>
+    ''' Created when the module is first used; Main and SaveDisplayToFileRTF share this one form
+    ''' instance.
+    ''' </summary>
+    Public FormMainPtr As New FormMain
+    Public EMAILNOTIFIER As Object
+    Public ERR_HANDLER As Object
+    Public Engine As Object
+
+    Public CBRGUIAppPath As String
+    Public CBRGUIVersion As String
+
+    Public Found As Integer
+    Public VBNetDll As Boolean
+    ''' <summary>
+    ''' Read by LoadDll on the COM path: False attaches to a running object, True creates a new one.
+    ''' </summary>
+    Public NewInstance As Boolean
+    Public IntResponse As Integer
+    Public CommonBackupRestoreWorkerPtr As Object
+
+    '--Radio communication parameters
+    Public RunAs As String
+    Public CommP2KPtr As Object
+
+    '--Enumerations
+    Enum MAType
+        ''' <summary>
+        ''' Numbering starts at 1, so MA and SubMA default to 0, which matches no member until
+        ''' assigned.
+        ''' </summary>
+        CDMA = 1
+        GSM = 2
+        TDMA = 3
+        CDMA1X = 4
+        i3G = 5
+        i3GSM = 6
+    End Enum
+    Enum SubMAType
+        i510x = 1
+        i510x_iden = 2
+        i6050 = 3
+        i6100 = 4
+        i6300 = 5
+        i6500 = 6
+        i6x50 = 7
+        i60xx = 8
+        i6800 = 9
+        i4G = 10
+    End Enum
+
+    'Temporary vars
+    Public AnsGeneral As Short
+    Public MA As MAType
+    Public SubMA As SubMAType
+End Module

@@ -1,0 +1,80 @@
+Partial Friend Class Form3G_5
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code "
+
+    Public WithEvents txtBTDataToRadio As System.Windows.Forms.TextBox
+    Public WithEvents ComboBTTCIParm As System.Windows.Forms.ComboBox
+    Public WithEvents lblBTDataToRadio As System.Windows.Forms.Label
+    Public WithEvents lblBTParam As System.Windows.Forms.Label
+    Public WithEvents lblBTDataFromRadio As System.Windows.Forms.Label
+    Public WithEvents frmBT As System.Windows.Forms.GroupBox
+    Public WithEvents txtAUD_SAMP As System.Windows.Forms.TextBox
+    Public WithEvents optAUD_SAMPTime100 As System.Windows.Forms.RadioButton
+    Public WithEvents optAUD_SAMPTime80 As System.Windows.Forms.RadioButton
+    Public WithEvents optAUD_SAMPTime60 As System.Windows.Forms.RadioButton
+    Public WithEvents optAUD_SAMPTime40 As System.Windows.Forms.RadioButton
+    Public WithEvents optAUD_SAMPTime20 As System.Windows.Forms.RadioButton
+    Public WithEvents frmAUD_SAMPTime As System.Windows.Forms.GroupBox
+    Public WithEvents txtAUD_SAMPSamples As System.Windows.Forms.TextBox
+    Public WithEvents cmdAUD_SAMP As System.Windows.Forms.Button
+    Public WithEvents optAUD_SAMPRate16 As System.Windows.Forms.RadioButton
+    Public WithEvents optAUD_SAMPRate8 As System.Windows.Forms.RadioButton
+    Public WithEvents frmAUD_SAMPRate As System.Windows.Forms.GroupBox
+    Public WithEvents lblAUD_SAMPData As System.Windows.Forms.Label
+    Public WithEvents lblAUD_SAMPSamples As System.Windows.Forms.Label
+    Public WithEvents frmAud_SAMP As System.Windows.Forms.GroupBox
+    Public WithEvents txtFailIndex As System.Windows.Forms.TextBox
+    Public WithEvents optMSG_RTSelectionBoth As System.Windows.Forms.RadioButton
+    Public WithEvents optMSG_RTSelectionImmediate As System.Windows.Forms.RadioButton
+    Public WithEvents optMSG_RTSelectionPowerUp As System.Windows.Forms.RadioButton
+    Public WithEvents txtMSG_RTPortList As System.Windows.Forms.TextBox
+    Public WithEvents cmdMSG_RT As System.Windows.Forms.Button
+    Public WithEvents txtMSG_RTResult As System.Windows.Forms.TextBox
+    Public WithEvents lblMSG_RTFailIndex As System.Windows.Forms.Label
+    Public WithEvents lblMSG_RTPortList As System.Windows.Forms.Label
+    Public WithEvents lblMSG_RTResult As System.Windows.Forms.Label
+    Public WithEvents frmMSG_RT As System.Windows.Forms.GroupBox
+    Public WithEvents txtMSG_INJResponse As System.Windows.Forms.TextBox
+    Public WithEvents cmdMSG_INJ As System.Windows.Forms.Button
+    Public WithEvents txtMSG_INJData As System.Windows.Forms.TextBox
+    Public WithEvents txtMSG_INJReplyPort As System.Windows.Forms.TextBox
+    Public WithEvents txtMSG_INJDestPort As System.Windows.Forms.TextBox
+    Public WithEvents txtMSG_INJType As System.Windows.Forms.TextBox
+    Public WithEvents lblMSG_INJResponse As System.Windows.Forms.Label
+    Public WithEvents lblMSG_INJMesgData As System.Windows.Forms.Label
+    Public WithEvents lblMSG_INJReplyPort As System.Windows.Forms.Label
+    Public WithEvents lblMSG_INJDestPort As System.Windows.Forms.Label
+    Public WithEvents lblMSG_INJType As System.Windows.Forms.Label
+    Public WithEvents frmMSG_INJ As System.Windows.Forms.GroupBox
+    Public WithEvents cmdSaveDSPData As System.Windows.Forms.Button
+    Public WithEvents cmdGENERIC_DSP As System.Windows.Forms.Button
+    Public WithEvents txtGENERIC_DSPMessage As System.Windows.Forms.TextBox
+    Public WithEvents optGENERIC_DSPNoReply As System.Windows.Forms.RadioButton
+    Public WithEvents optGENERIC_DSPReply As System.Windows.Forms.RadioButton
+    Public WithEvents txtGENERIC_DSPQueSelect As System.Windows.Forms.TextBox
+    Public WithEvents lblGenericDSPResponse As System.Windows.Forms.Label
+    Public WithEvents lblGENERIC_DSPMessage As System.Windows.Forms.Label
+    Public WithEvents lblGENERIC_DSPQue As System.Windows.Forms.Label
+    Public WithEvents frmGENERIC_DSP As System.Windows.Forms.GroupBox
+    Public WithEvents txtRDWR_HARMReadData As System.Windows.Forms.TextBox
+    Public WithEvents cmdRDWR_HARM As System.Windows.Forms.Button
+    Public WithEvents txtRDWR_HARMData As System.Windows.Forms.TextBox
+    Public WithEvents txtRDWR_HARMFieldLSB As System.Windows.Forms.TextBox
+    Public WithEvents txtRDWR_HARMFieldMSB As System.Windows.Forms.TextBox
+    Public WithEvents txtRDWR_HARMRegLength As System.Windows.Forms.TextBox
+    Public WithEvents txtRDWR_HARMRegAdd As System.Windows.Forms.TextBox
+    Public WithEvents optRDWR_HARMModeRead As System.Windows.Forms.RadioButton
+    Public WithEvents optRDWR_HARMModeWrite As System.Windows.Forms.RadioButton
+    Public WithEvents optRDWR_HARMModeModify As System.Windows.Forms.RadioButton
+    Public WithEvents frmRDWR_HARMMode As System.Windows.Forms.GroupBox
+    Public WithEvents lblRDWR_HARMReturnData As System.Windows.Forms.Label
+    Public WithEvents lblRDWR_HARMData As System.Windows.Forms.Label
+    Public WithEvents lblRDWR_HARMFieldLSB As System.Windows.Forms.Label
+    Public WithEvents lblRDWR_HARMFieldMSB As System.Windows.Forms.Label
+    Public WithEvents lblRDWR_HARMRegLength As System.Windows.Forms.Label
+    Public WithEvents lblRDWR_HARMRegAdd As System.Windows.Forms.Label
+    Public WithEvents frmRDWR_HARM As System.Windows.Forms.GroupBox
+    Public WithEvents txtRDWR_UARTDataOut As System.Windows.Forms.TextBox
+#End Region
+End Class

@@ -1,0 +1,39 @@
+Partial Class FormCDMA1X_Diag1
+	Inherits System.Windows.Forms.Form
+	Public WithEvents txtTemporalAnalyzerRXAGC As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerTXADJ As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerTXVoc As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerRXVoc As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerFERBadFrames As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerFERTotalFrames As System.Windows.Forms.TextBox
+	Public WithEvents txtTemporalAnalyzerPolling As System.Windows.Forms.TextBox
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerRXAGC As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerTXADJ As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerTXVoc As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerRXVoc As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerFERBadFrames As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerFERTotalFrames As System.Windows.Forms.Label
+	Public WithEvents lblTemporalAnalyzerPolling As System.Windows.Forms.Label
+	Public WithEvents frmTemporalAnalyzer As System.Windows.Forms.GroupBox
+	Public WithEvents cmdGPSSens As System.Windows.Forms.Button
+	Public WithEvents cmdAbort As System.Windows.Forms.Button
+	Public WithEvents txtNumLoops As System.Windows.Forms.TextBox
+	Public WithEvents lblGPSSens As System.Windows.Forms.Label
+	Public WithEvents lblGPSSense As System.Windows.Forms.Label
+	Public WithEvents lblRequests As System.Windows.Forms.Label
+	Public WithEvents lblPercentage As System.Windows.Forms.Label
+	Public WithEvents frmGPSSens As System.Windows.Forms.GroupBox
+	Public WithEvents cmdDataServiceSwitch As System.Windows.Forms.Button
+	Public WithEvents cmdDataServiceSendAT As System.Windows.Forms.Button
+	Public WithEvents txtDataServiceToRadio As System.Windows.Forms.TextBox
+	Public WithEvents txtDataServiceFromRadio As System.Windows.Forms.TextBox
+	Public WithEvents Line2 As System.Windows.Forms.Label
+	Public WithEvents lblDataServiceToRadio As System.Windows.Forms.Label
+	Public WithEvents lblDataServiceFromRadio As System.Windows.Forms.Label
+	Public WithEvents frmSwitchtoDataService As System.Windows.Forms.GroupBox
+	Friend WithEvents prgGPSSens As System.Windows.Forms.ProgressBar
+	Public WithEvents frmGetTrakLoAdj As System.Windows.Forms.GroupBox
+	Public WithEvents cmdGetTrakLoAdj As System.Windows.Forms.Button
+	Public WithEvents txtTrakLoAdjValue As System.Windows.Forms.TextBox
+End Class

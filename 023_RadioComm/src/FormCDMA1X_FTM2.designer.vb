@@ -1,0 +1,64 @@
+Partial Class FormCDMA1X_FTM2
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents optGpioWrite As System.Windows.Forms.RadioButton
+	Public WithEvents optGpioRead As System.Windows.Forms.RadioButton
+	Public WithEvents lblGPIOHexData As System.Windows.Forms.Label
+	Public WithEvents LblGpioPinDirection As System.Windows.Forms.Label
+	Public WithEvents lblGpioPortData As System.Windows.Forms.Label
+	Public WithEvents lblGpioPinValues As System.Windows.Forms.Label
+	Public WithEvents lblGpioPinMask As System.Windows.Forms.Label
+	Public WithEvents lblGpioPort As System.Windows.Forms.Label
+	Public WithEvents frmGpioTest As System.Windows.Forms.GroupBox
+	Public WithEvents cmdFTM_PM_FAST_CHARGE As System.Windows.Forms.Button
+	Public WithEvents comboIMAXSEL_FC As System.Windows.Forms.ComboBox
+	Public WithEvents cmdFTM_PM_CHARGE_CONFIG As System.Windows.Forms.Button
+	Public WithEvents comboVMAXSEL As System.Windows.Forms.ComboBox
+	Public WithEvents lblChargeConfigIMAXSEL As System.Windows.Forms.Label
+	Public WithEvents lblChargeConfigVMAXSEL As System.Windows.Forms.Label
+	Public WithEvents frmFTM_PM_CHARGE_CONFIG As System.Windows.Forms.GroupBox
+	Public WithEvents cmdFTM_PM_TRICKLE_CHARGE As System.Windows.Forms.Button
+	Public WithEvents comboIMAXSEL_TR As System.Windows.Forms.ComboBox
+	Public WithEvents lblIMAXSEL_TR As System.Windows.Forms.Label
+	Public WithEvents frmFTM_PM_TRICKLE_CHARGE As System.Windows.Forms.GroupBox
+	Public WithEvents cmdFTM_PM_CHARGE_SWITCHOn As System.Windows.Forms.Button
+	Public WithEvents cmdFTM_PM_CHARGE_SWITCHOff As System.Windows.Forms.Button
+	Public WithEvents txtToRadio As System.Windows.Forms.TextBox
+	Public WithEvents txtFromRadio As System.Windows.Forms.TextBox
+	Public WithEvents cmdSendData As System.Windows.Forms.Button
+	Public WithEvents lblToRadio As System.Windows.Forms.Label
+	Public WithEvents lblFromRadio As System.Windows.Forms.Label
+	Public WithEvents frmRawData As System.Windows.Forms.GroupBox
+	Public WithEvents cmdWriteHandoverFile As System.Windows.Forms.Button
+	Public WithEvents cmdBrowseHandoverFile As System.Windows.Forms.Button
+	Public WithEvents txtHandoverFilename As System.Windows.Forms.TextBox
+	Public WithEvents frmWriteHandover As System.Windows.Forms.GroupBox
+	Public WithEvents cmdWriteNVData As System.Windows.Forms.Button
+	Public WithEvents txtNVData As System.Windows.Forms.TextBox
+	Public WithEvents cmdReadNVData As System.Windows.Forms.Button
+	Public WithEvents comboNVAccess As System.Windows.Forms.ComboBox
+	Public WithEvents lblNVWriteoptions As System.Windows.Forms.Label
+	Public WithEvents Line3 As System.Windows.Forms.Label
+	Public WithEvents lblnvwrite2 As System.Windows.Forms.Label
+	Public WithEvents lblNVData As System.Windows.Forms.Label
+	Public WithEvents frmNVWrite As System.Windows.Forms.GroupBox
+	Public WithEvents frmFTM_PM_CHARGE_SWITCH As System.Windows.Forms.GroupBox
+	Public WithEvents frmFTM_PM_CHARGE As System.Windows.Forms.GroupBox
+	Public WithEvents cmdFTM_PM_DISABLE_CHARGE As System.Windows.Forms.Button
+	Public WithEvents frmADC As System.Windows.Forms.GroupBox
+	Public WithEvents comboGetADCVal As System.Windows.Forms.ComboBox
+	Public WithEvents txtADC As System.Windows.Forms.TextBox
+	Public WithEvents cmdGetADC As System.Windows.Forms.Button
+	Public WithEvents lblGetADC As System.Windows.Forms.Label
+	Public WithEvents chkNVWriteOfflineDigital As System.Windows.Forms.CheckBox
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents frmFTMSmartBattery As System.Windows.Forms.GroupBox
+	Public WithEvents txtFTMSmartBattery As System.Windows.Forms.TextBox
+	Public WithEvents cmdFTMSmartBattery As System.Windows.Forms.Button
+	Public WithEvents lblFTMSmartBattery As System.Windows.Forms.Label
+	Public WithEvents frmRTCCheck As System.Windows.Forms.GroupBox
+	Public WithEvents cmdRTCCheck As System.Windows.Forms.Button
+	Public WithEvents txtRTCCheck As System.Windows.Forms.TextBox
+	Public WithEvents ButtonNV_FTM_MODE As System.Windows.Forms.Button
+#End Region
+End Class

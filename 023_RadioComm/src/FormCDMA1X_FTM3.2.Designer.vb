@@ -1,0 +1,4 @@
+Partial Class FormCDMA1X_FTM3
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Public Class FormCDMA1X_FTM9
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ButtonTunePLL As System.Windows.Forms.Button
+    Public WithEvents GroupBoxSynthLock As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonSynthLock As System.Windows.Forms.Button
+    Public WithEvents TextBoxSynthLock As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxGetAGCState As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonGetAGCState As System.Windows.Forms.Button
+    Public WithEvents TextBoxGetAGCStateGS As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxGetAGCStateDVGA As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxSetGainState As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonSetGainStateLNA3 As System.Windows.Forms.Button
+    Public WithEvents ButtonSetGainStateLNA2 As System.Windows.Forms.Button
+    Public WithEvents ButtonSetGainStateLNA1 As System.Windows.Forms.Button
+    Public WithEvents ButtonSetGainStateLNA0 As System.Windows.Forms.Button
+    Public WithEvents GroupBoxGetRxRSSI As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonGetRxRSSI As System.Windows.Forms.Button
+    Public WithEvents TextBoxGetRxRSSI As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxGetIM2 As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonGetIM2 As System.Windows.Forms.Button
+    Public WithEvents TextBoxGetIM2Suppression As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxGetIM2I As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxGetIM2Q As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxGetIM2Trans As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxWriteCalData As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonWriteCalData As System.Windows.Forms.Button
+    Public WithEvents frmtestgetdvgaoffset As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxGetRSSICalPointRFLevel As System.Windows.Forms.TextBox
+    Public WithEvents ButtonGetRSSICalPoint As System.Windows.Forms.Button
+    Public WithEvents TextBoxGetRSSICalPoint As System.Windows.Forms.TextBox
+    Public WithEvents LineAUDTNGEN As System.Windows.Forms.Label
+    Public WithEvents GroupBoxMBPGetRSSICalPoint As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxMBPGetRSSICalPointInputPower As System.Windows.Forms.TextBox
+    Public WithEvents ButtonMBPGetRSSICalPoint As System.Windows.Forms.Button
+    Public WithEvents TextBoxMBPGetRSSICalPoint As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxMBPGetRSSICalPointSampleCount As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxMBPGetRSSICalPointIndex As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxMBPGetRSSI As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonMBPGetRSSI As System.Windows.Forms.Button
+    Public WithEvents TextBoxMBPGetRSSI As System.Windows.Forms.TextBox
+    Public WithEvents GroupBoxMBPGetAGCState As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxMBPGetAGCStateState As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxMBPGetAGCStateDVGA As System.Windows.Forms.TextBox
+    Public WithEvents ButtonMBPGetAGCState As System.Windows.Forms.Button
+    Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxMBPWriteCalDataToNVItemData As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxMBPWriteCalDataToNVItemCode As System.Windows.Forms.TextBox
+    Public WithEvents ButtonMBPWriteCalDataToNV As System.Windows.Forms.Button
+    Public WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonMBPSetRFOnActive As System.Windows.Forms.Button
+    Public WithEvents ButtonMBPSetRFOnInactive As System.Windows.Forms.Button
+    Public WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonMBPPowerUp As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,72 @@
+Partial Class FormCommon_P2K_1
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ComboBoxAD_CONV As System.Windows.Forms.ComboBox
+    Public WithEvents ButtonAD_CONV As System.Windows.Forms.Button
+    Public WithEvents TextBoxAD_CONVData As System.Windows.Forms.TextBox
+    Public WithEvents LabelAD_CONVData As System.Windows.Forms.Label
+    Public WithEvents LabelAD_CONVParameter As System.Windows.Forms.Label
+
+    Friend WithEvents GroupBoxCall As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonEndCall As System.Windows.Forms.Button
+    Friend WithEvents ButtonAnswerCall As System.Windows.Forms.Button
+    Friend WithEvents ButtonInitiateCall As System.Windows.Forms.Button
+    Public WithEvents GroupBoxEGPM As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonEGPMDisable As System.Windows.Forms.Button
+    Public WithEvents ButtonEGPMEnable As System.Windows.Forms.Button
+    Public WithEvents LabelEGPMStatus As System.Windows.Forms.Label
+    Public WithEvents GroupBoxMisc As System.Windows.Forms.GroupBox
+    Public WithEvents ButtonPing As System.Windows.Forms.Button
+    Public WithEvents ButtonRESTART As System.Windows.Forms.Button
+    Public WithEvents ButtonPWR_OFF As System.Windows.Forms.Button
+    Public WithEvents ButtonFLASH As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonGSM_BURSTEnable As System.Windows.Forms.Button
+    Friend WithEvents ButtonGSM_BURSTDisable As System.Windows.Forms.Button
+    Public WithEvents GroupBoxPHASE As System.Windows.Forms.GroupBox
+    Public WithEvents CheckBoxPHASEFormatted As System.Windows.Forms.CheckBox
+    Public WithEvents TextBoxPHASERecordNumber As System.Windows.Forms.TextBox
+    Public WithEvents ComboBoxPHASE As System.Windows.Forms.ComboBox
+    Public WithEvents ButtonPHASE As System.Windows.Forms.Button
+    Public WithEvents RadioButtonPHASEGet As System.Windows.Forms.RadioButton
+    Public WithEvents RadioButtonPHASESet As System.Windows.Forms.RadioButton
+    Public WithEvents TextBoxPHASEData As System.Windows.Forms.TextBox
+    Public WithEvents ButtonPHASEClear As System.Windows.Forms.Button
+    Public WithEvents LabelPHASERecordNumber As System.Windows.Forms.Label
+    Public WithEvents LabelPHASEParameter As System.Windows.Forms.Label
+    Public WithEvents GroupBoxRQ As System.Windows.Forms.GroupBox
+    Public WithEvents ComboBoxRQ As System.Windows.Forms.ComboBox
+    Public WithEvents ButtonRQ As System.Windows.Forms.Button
+    Public WithEvents TextBoxRQData As System.Windows.Forms.TextBox
+    Public WithEvents LabelRQData As System.Windows.Forms.Label
+    Public WithEvents GroupBoxRQBER As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxRQBERBitsInErrorPercent As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxRQBERBitsCollected As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxRQBERFramesInErrorPercent As System.Windows.Forms.TextBox
+    Public WithEvents ButtonRQBERPollOff As System.Windows.Forms.Button
+    Public WithEvents ButtonRQBERPollOn As System.Windows.Forms.Button
+    Public WithEvents ButtonRQBER As System.Windows.Forms.Button
+    Public WithEvents TextBoxRQBERBits As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxRQBERFramesError As System.Windows.Forms.TextBox
+    Public WithEvents TextBoxRQBERFramesCollected As System.Windows.Forms.TextBox
+    Public WithEvents LabelRQBERBitsInErrorPercent As System.Windows.Forms.Label
+    Public WithEvents LabelRQBERBitsCollected As System.Windows.Forms.Label
+    Public WithEvents LabelRQBERFramesInErrorPercent As System.Windows.Forms.Label
+    Public WithEvents LabelRQBERBits As System.Windows.Forms.Label
+    Public WithEvents LabelRQBERFramesError As System.Windows.Forms.Label
+    Public WithEvents LabelRQBERFramesCollected As System.Windows.Forms.Label
+    Public WithEvents GroupBoxRSSI_RSCP As System.Windows.Forms.GroupBox
+    Public WithEvents ComboBoxRSSI_RSCP As System.Windows.Forms.ComboBox
+    Public WithEvents TextBoxRSSI_RSCP As System.Windows.Forms.TextBox
+    Public WithEvents ButtonRSSI_RSCP As System.Windows.Forms.Button
+    Public WithEvents GroupBoxSCMP As System.Windows.Forms.GroupBox
+    Public WithEvents TextBoxSCMPChannel As System.Windows.Forms.TextBox
+    Public WithEvents ButtonSCMPStop As System.Windows.Forms.Button
+    Public WithEvents ButtonSCMPInit As System.Windows.Forms.Button
+    Public WithEvents LabelSCMPChannel As System.Windows.Forms.Label
+    Public WithEvents GroupBoxSET_RF_PWR As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxSetRfPowerPALevelDBM As System.Windows.Forms.CheckBox
+    Public WithEvents TextBoxSetRFPowerPALevel As System.Windows.Forms.TextBox
+    Public WithEvents ButtonSET_RF_PWR As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,65 @@
+Partial Friend Class FormGSM_CIT
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents opt3Freqs As System.Windows.Forms.RadioButton
+	Public WithEvents opt2Freqs As System.Windows.Forms.RadioButton
+	Public WithEvents opt1Freq As System.Windows.Forms.RadioButton
+    Public WithEvents cmdStopGeneratingTone As System.Windows.Forms.Button
+    Public WithEvents cmdGenerateTone As System.Windows.Forms.Button
+    Public WithEvents lblFrequency3 As System.Windows.Forms.Label
+    Public WithEvents lblFrequency2 As System.Windows.Forms.Label
+    Public WithEvents lblFrequency1 As System.Windows.Forms.Label
+    Public WithEvents lblLevel3 As System.Windows.Forms.Label
+    Public WithEvents lblLevel2 As System.Windows.Forms.Label
+    Public WithEvents lblLevel1 As System.Windows.Forms.Label
+    Public WithEvents Line3 As System.Windows.Forms.Label
+    Public WithEvents Line2 As System.Windows.Forms.Label
+    Public WithEvents lblAUDTNGEN As System.Windows.Forms.Label
+	Public WithEvents frmAUDTNGEN As System.Windows.Forms.GroupBox
+	Public WithEvents cmdAlertDisable As System.Windows.Forms.Button
+	Public WithEvents cmdAlertEnable As System.Windows.Forms.Button
+	Public WithEvents optAlertClassic As System.Windows.Forms.RadioButton
+	Public WithEvents optAlertContinental As System.Windows.Forms.RadioButton
+	Public WithEvents optAlertAttention As System.Windows.Forms.RadioButton
+	Public WithEvents optAlertDingDong As System.Windows.Forms.RadioButton
+	Public WithEvents optAlertBeep As System.Windows.Forms.RadioButton
+	Public WithEvents frmAlert As System.Windows.Forms.GroupBox
+	Public WithEvents cmdPWROFF As System.Windows.Forms.Button
+	Public WithEvents cmdAutoCycleEnable As System.Windows.Forms.Button
+	Public WithEvents frmMisc As System.Windows.Forms.GroupBox
+	Public WithEvents cmdDisableTone As System.Windows.Forms.Button
+	Public WithEvents cmdEnableTone As System.Windows.Forms.Button
+	Public WithEvents txtTone As System.Windows.Forms.TextBox
+	Public WithEvents lblTone As System.Windows.Forms.Label
+	Public WithEvents frmAudTnLst As System.Windows.Forms.GroupBox
+	Public WithEvents cmdSetFlipClosed As System.Windows.Forms.Button
+	Public WithEvents cmdSetFlipOpen As System.Windows.Forms.Button
+	Public WithEvents cmdGetFlipState As System.Windows.Forms.Button
+	Public WithEvents Line1 As System.Windows.Forms.Label
+	Public WithEvents lblFlipState As System.Windows.Forms.Label
+	Public WithEvents frmFlip As System.Windows.Forms.GroupBox
+	Public WithEvents ComboTstDisp As System.Windows.Forms.ComboBox
+	Public WithEvents cmdTstDispPreset As System.Windows.Forms.Button
+	Public WithEvents frmTstDispPixels As System.Windows.Forms.GroupBox
+	Public WithEvents cmdSetTstDispExternal As System.Windows.Forms.Button
+	Public WithEvents cmdSetTstDispCLI As System.Windows.Forms.Button
+	Public WithEvents cmdSetTstDispMain As System.Windows.Forms.Button
+	Public WithEvents txtGetDisplayConfig As System.Windows.Forms.TextBox
+	Public WithEvents cmdGetDisplayConfig As System.Windows.Forms.Button
+	Public WithEvents lblTstDispChooseDisp As System.Windows.Forms.Label
+    Public WithEvents frmTstDisp As System.Windows.Forms.GroupBox
+    Public WithEvents chkGreenLed As System.Windows.Forms.CheckBox
+    Public WithEvents chkRedLed As System.Windows.Forms.CheckBox
+    Public WithEvents chkCLIDisplay As System.Windows.Forms.CheckBox
+    Public WithEvents chkMainDisplay As System.Windows.Forms.CheckBox
+    Public WithEvents chkKeypad As System.Windows.Forms.CheckBox
+    Public WithEvents frmLeds As System.Windows.Forms.GroupBox
+    Public WithEvents chkFunLightsBlack As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsRed As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsYellow As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsBlue As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsMagenta As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsCyan As System.Windows.Forms.CheckBox
+    Public WithEvents chkFunLightsWhite As System.Windows.Forms.CheckBox
+#End Region
+End Class
