@@ -23,6 +23,7 @@ Public Class ClassErrorHandler
             '' Changes		:
             ''==========================================================================================================
 
+            ErrorHandlerPtr = Me
             AppDefaultDrive = System.Windows.Forms.Application.StartupPath
             AppName = GetTokenValue(DataIn, "AppName")
             AppVersion = GetTokenValue(DataIn, "AppVersion")
