@@ -1,4 +1,8 @@
 Partial Module ATLAS
+    'Chipset Record Status Information
+    Private Const NumberOfRecords As Integer = 54
+    'used to set how many and how big the Records for the Chipset are
+    Friend MyChipset As New Chipset("ATLAS", NumberOfRecords)
     ''' <summary>
     ''' Builds the whole register map into MyChipset in one pass. Each AddRegister call is followed
     ''' by the elements of that register. Every Element takes seven arguments: its name, its display
@@ -6336,5 +6340,11 @@ Partial Module ATLAS
         A.AddPossibleValue(B)
         MyChipset.AddElement(A)
 
+    End Sub
+    Friend Sub Destroy()
+        MyChipset.RemoveAllElements()
+        For index As Integer = 0 To NumberOfRecords - 1
+            MyChipset.RemoveRegister(index)
+        Next
     End Sub
 End Module

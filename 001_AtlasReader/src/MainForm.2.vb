@@ -40,11 +40,11 @@ Friend Class MainForm
         End If
 
         'Load Bitmaps into Global Variables
-        ImageRed = Image.FromFile(AppPath & "\Red.gif")
-        ImageBlue = Image.FromFile(AppPath & "\Blue.gif")
-        ImageGreen = Image.FromFile(AppPath & "\Green.gif")
-        ImagePink = Image.FromFile(AppPath & "\Pink.gif")
-        ImageYellow = Image.FromFile(AppPath & "\Yellow.gif")
+        ImageRed = Image.FromFile(IO.Path.Combine(AppPath, "Red.gif"))
+        ImageBlue = Image.FromFile(IO.Path.Combine(AppPath, "Blue.gif"))
+        ImageGreen = Image.FromFile(IO.Path.Combine(AppPath, "Green.gif"))
+        ImagePink = Image.FromFile(IO.Path.Combine(AppPath, "Pink.gif"))
+        ImageYellow = Image.FromFile(IO.Path.Combine(AppPath, "Yellow.gif"))
         ' Shrinking to 20x20 matches the size of PictureBoxRadioConnection, so the icons fit
         ' without scaling.
         ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)

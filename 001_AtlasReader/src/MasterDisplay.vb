@@ -22,7 +22,7 @@ Friend Class AulDisplay
         ' of 0 gives an empty array, and the loop below does not run.
         ReDim Me._RegDisplay(Me._Chipset.NumberOfRegister - 1)
         For I = 0 To UBound(Me._RegDisplay)
-            Me._RegDisplay(I) = New RegisterDisplay(Me._Chipset, Me._Chipset.Item(I).RegNumber, Me._Chipset.Item(I).Name)
+            Me._RegDisplay(I) = New RegisterDisplay(Me._Chipset, Me._Chipset(I).RegNumber, Me._Chipset(I).Name)
         Next I
 
         For Index = 0 To Me._Chipset.ElementsTbl.Count - 1
@@ -252,7 +252,7 @@ Friend Class Pcap2Display
         ' loop below does not run.
         ReDim Me._RegDisplay(Me._Chipset.NumberOfRegister - 1)
         For I = 0 To UBound(Me._RegDisplay)
-            Me._RegDisplay(I) = New RegisterDisplay(Me._Chipset, Me._Chipset.Item(I).RegNumber, Me._Chipset.Item(I).Name)
+            Me._RegDisplay(I) = New RegisterDisplay(Me._Chipset, Me._Chipset(I).RegNumber, Me._Chipset(I).Name)
         Next I
 
         For Index = 0 To Me._Chipset.ElementsTbl.Count - 1

@@ -125,8 +125,9 @@ Public Class ClassCallPerformanceMain
             'close the file
             HexIn = String.Format("{0}0004", PreOption)
             CommP2K("OPCODE=004A", AnsP2K, HexIn, HexOut, True)
-            ' Uses the same success rule as the open.
+            ' Uses the same success rule as the open. Once closed, Finally needs no second close.
             If AnsP2K = 6 Or (AnsP2K = 8 And HexOut = "00") Then
+                ExitClean = False
             Else
                 ReturnString = "FSAC command to Close File failed."
                 GoTo ExitWithError
@@ -149,6 +150,9 @@ Public Class ClassCallPerformanceMain
                     ' get the file path and name from the user
                     Dim fsd As New SaveFileDialog
                     fsd.DefaultExt = ".cpb"
+                    ' The phone file's name is offered, as the LJ parser tells 2G_CALL and 3G_CALL
+                    ' files apart by the name they are saved under.
+                    fsd.FileName = IO.Path.GetFileNameWithoutExtension(Filename)
                     If fsd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         'if the user has selected a file name, then go ahead and take that path/name
                         FileLength = fsd.FileName

@@ -42,12 +42,12 @@ Partial Module ModuleGeneral
 
             PrintLine(1, "")
 
-            ' The counter table is read from slot 1 to slot 32. A CallDropEventId of -1 marks an
-            ' unused slot, which is left out of the report.
+            ' The counter table is read from slot 1 to slot 32. An id of FFFF (65535, as the 2-byte
+            ' id is read unsigned) marks an unused slot, which is left out of the report.
             Dim index As Short = 1
             While index <= 32
                 logEvntCounter = tf.Header.LoggedEventCounts(index)
-                If logEvntCounter.CallDropEventId <> -1 Then
+                If logEvntCounter.CallDropEventId <> &HFFFF Then
                     PrintLine(1, "---------------------------------------------------------------")
                     ' The id is printed as a number and also used as the index into its code-text
                     ' table.

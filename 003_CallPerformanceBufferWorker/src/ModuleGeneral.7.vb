@@ -67,6 +67,86 @@ Partial Module ModuleGeneral
             FileClose(1)
         End Try
     End Sub
+    ''' <summary>
+    ''' Appends the rows of one parsed P2K file to the CSV that printCsvHeader wrote, in its column
+    ''' order: one row per logged event, each starting with the file's header values. A file
+    ''' without events gives one row of header values only.
+    ''' </summary>
+    Public Sub PutInCsvFile(ByRef FileData As Object, ByRef OutFile As String)
+        Call PutRowsInCsvFile(FileData, OutFile, False)
+    End Sub
+    ''' <summary>
+    ''' Same as PutInCsvFile for an LJ or Android file, under the same header. Its events hold the
+    ''' id, area and duration themselves, and the time as DlTimeStamp.
+    ''' </summary>
+    Public Sub PutInCsvFile_LJ(ByRef FileData As Object, ByRef OutFile As String)
+        Call PutRowsInCsvFile(FileData, OutFile, True)
+    End Sub
+    Private Sub PutRowsInCsvFile(ByVal FileData As Object, ByVal OutFile As String, ByVal IsLJ As Boolean)
+        Try
+            Dim hdrMsg As String
+            Dim debugMsg As String
+            Dim counter As Object
+            Dim e As Object
+            hdrMsg = CsvValue(FileData.Header, "MagicHeader") & "," & CsvValue(FileData.Header, "SoftwareVersion")
+            ' Same rule as printCsvHeader, so the rows keep its columns.
+            Select Case FileVersion
+                Case 3
+                    For Each field As String In New String() {"HWVersion", "SerialNumber", "LifetimeDurationStart", "LifetimeDurationEnd"}
+                        hdrMsg = hdrMsg & "," & CsvValue(FileData.Header, field)
+                    Next
+            End Select
+            For indx As Short = 1 To 32
+                counter = Nothing
+                If indx <= FileData.Header.LoggedEventCounts.Count Then counter = FileData.Header.LoggedEventCounts(indx)
+                hdrMsg = hdrMsg & "," & CsvValue(counter, "CallDropEventId") & "," & CsvValue(counter, "RunningCount")
+            Next indx
+            For Each field As String In New String() {"CurrentIndex", "TotalDroppedCalls", "MOAttempts", "MTAttempts", "MOConnects", "MTConnects"}
+                hdrMsg = hdrMsg & "," & CsvValue(FileData.Header, field)
+            Next
+            ' printCsvHeader wrote and closed the header, so each file adds to its end.
+            FileOpen(1, OutFile, OpenMode.Append)
+            If FileData.LoggedEvents.Count = 0 Then PrintLine(1, hdrMsg)
+            For Each e In FileData.LoggedEvents
+                debugMsg = hdrMsg
+                For Each field As String In New String() {"CallDropEventId", "MCC", "MNC", "LAC", If(IsLJ, "DlTimeStamp", "SecsSince1970"), "CallDuration"}
+                    debugMsg = debugMsg & "," & CsvValue(If(IsLJ, e, e.eventHeader), field)
+                Next
+                For Each field As String In New String() {"L1ChannelNumber", "BSIC", "PowerLevel", "MaxTxPowerOnCCH", "TdChanstIsrState", "TdL1DataDedicatedState", "TdChannelMode", "CellId", "DlSigRegState", "DlSigRegSignalStrength", "DlSigRegCellIdT", "TdReferenceTransationId", "DlSigCallType", "DlCcGsmSmState", "DlSigCallDropCause"}
+                    debugMsg = debugMsg & "," & CsvValue(e, field)
+                Next
+                PrintLine(1, debugMsg)
+            Next
+        Catch ex As Exception
+            Dim errString As String
+            errString = ""
+        Finally
+            FileClose(1)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' One CSV cell: the named field of a parsed record, with commas blanked. A field that the
+    ''' record's layout lacks gives an empty cell.
+    ''' </summary>
+    Private Function CsvValue(ByVal Record As Object, ByVal Field As String) As String
+        Try
+            CsvValue = Replace(CStr(CallByName(Record, Field, CallType.Get)), ",", " ")
+        Catch ex As Exception
+            CsvValue = ""
+        End Try
+    End Function
+    ''' <summary>
+    ''' Opens a finished report (.txt or .csv) in the program the system has for its type. Where
+    ''' there is none the report stays on disk unopened.
+    ''' </summary>
+    Public Sub OpenFileForUser(ByVal FileName As String)
+        Try
+            System.Diagnostics.Process.Start(Replace(FileName, "\", IO.Path.DirectorySeparatorChar))
+        Catch ex As Exception
+            Dim errString As String
+            errString = ""
+        End Try
+    End Sub
     Function GetTokenValue(ByVal cString As String, ByVal field As String, Optional ByVal Delimiter As String = "|", Optional ByVal DefaultReturn As String = "", Optional ByVal Equals As String = "=") As String
         Dim a As Integer, b As Integer
         Dim Tokens() As String

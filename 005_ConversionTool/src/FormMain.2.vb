@@ -124,7 +124,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub rbFreq2MFChanDec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbFreq2MFChanDec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbFreq2MFChanDec.CheckedChanged
         If rbFreq2MFChanDec.Checked = True Then
             rbFreq2MFChanHex.Checked = False
             lblFreq2MFChanResult.Text = "Chan (Dec):"
@@ -148,6 +148,280 @@ Partial Public Class FormMain
         ' Runs the conversion again so the channel is shown in the new base. An empty frequency
         ' exits without change.
         cmdFreq2MFChan.PerformClick()
+    End Sub
+
+    Private Sub cmdExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExecute.Click
+        Try
+
+            ' The items of cmboFunction, in their order.
+            Select Case cmboFunction.SelectedIndex
+                Case 0 : ClearFields()
+                Case 1 : ConvertString1DecimalToASCII()
+                Case 2 : ConvertString1HexToASCII()
+                Case 3 : ConvertString1ASCIIToDecimal()
+                Case 4 : ConvertString1ASCIIToHex(0)
+                Case 5 : ConvertString1ASCIIToHex(1)
+                Case 6 : ConvertBitToByte()
+                Case 7 : ConvertString1StartBitToByte()
+                Case 8 : ConvertString1OffsetToStartBit()
+                Case 9 : ConvertString1ToSeemGlobalFlexTable()
+                Case 10 : ConvertString1FlexToASCII()
+                Case 11 : ConvertHex2Flex()
+                Case 12 : ConvertSeemGlobalFlexTableToString2()
+                Case 13 : CompareStringsByByte()
+                Case 14 : CompareStringsByBit()
+                Case 15 : DisplayASCIITable()
+            End Select
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdChan2Freq_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdChan2Freq.Click
+        Dim Band As String
+        Dim Channel As Short
+        Dim FreqRX, FreqTX As Single
+        Try
+
+            Band = cmboBandSelect.Text
+            Channel = CShort(Val(txtChan2FreqChan.Text))
+
+            If Band Like "GSM *" Then
+                GSMChan2Freq(Band, Channel, FreqRX, FreqTX)
+            ElseIf Band Like "CDMA *" Or Band = "AMPS" Then
+                CDMAChan2Freq(Band, Channel, FreqRX, FreqTX)
+            ElseIf Band Like "TDMA *" Then
+                TDMAChan2Freq(Band, Channel, FreqRX, FreqTX)
+            ElseIf Band = "iDEN" Then
+                iDENChan2Freq(Channel, FreqRX, FreqTX)
+            ElseIf Band Like "W* Band #" Then
+                WCDMAChan2Freq(Band, Channel, FreqRX, FreqTX)
+            Else
+                Exit Sub
+            End If
+
+            txtChan2FreqRx.Text = Str(FreqRX)
+            txtChan2FreqTx.Text = Str(FreqTX)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdFreq2Chan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFreq2Chan.Click
+        Dim Band, TxRx As String
+        Dim Freq As Single
+        Dim Channel As Short
+        Try
+
+            Band = cmboBandSelect.Text
+            Freq = CSng(Val(txtFreq2ChanFreq.Text))
+            If optRx.Checked = True Then TxRx = "RX" Else TxRx = "TX"
+
+            If Band Like "GSM *" Then
+                GSMFreq2Chan(Band, TxRx, Freq, Channel)
+            ElseIf Band Like "CDMA *" Or Band = "AMPS" Then
+                CDMAFreq2Chan(Band, TxRx, Freq, Channel)
+            ElseIf Band Like "TDMA *" Then
+                TDMAFreq2Chan(Band, TxRx, Freq, Channel)
+            ElseIf Band = "iDEN" Then
+                iDENfreq2Chan(TxRx, Freq, Channel)
+            ElseIf Band Like "W* Band #" Then
+                WCDMAFreq2Chan(Band, TxRx, Freq, Channel)
+            Else
+                Exit Sub
+            End If
+
+            txtFreq2ChanResult.Text = Str(Channel)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
+        Try
+
+            txtChan2FreqChan.Text = ""
+            txtChan2FreqRx.Text = ""
+            txtChan2FreqTx.Text = ""
+            txtFreq2ChanFreq.Text = ""
+            txtFreq2ChanResult.Text = ""
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo5_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo5_2.Click
+        Dim DecimalNum As Integer
+        Try
+
+            DecimalNum = Val(txtDec5_2.Text)
+            txtResult5_2.Text = ConvertTo5_2(DecimalNum)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo5_2Dec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo5_2Dec.Click
+        Try
+
+            txtResult5_2Dec.Text = CStr(ConvertFrom5_2(txt5_2Dec.Text))
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdClear5_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear5_2.Click
+        Try
+
+            txtDec5_2.Text = ""
+            txtResult5_2.Text = ""
+            txt5_2Dec.Text = ""
+            txtResult5_2Dec.Text = ""
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo6_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo6_9.Click
+        Dim DecimalNum As Integer
+        Try
+
+            DecimalNum = Val(txtDec6_9.Text)
+            txtResult6_9.Text = ConvertTo6_9(DecimalNum)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo6_9Dec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo6_9Dec.Click
+        Try
+
+            txtResult6_9Dec.Text = CStr(ConvertFrom6_9(txt6_9Dec.Text))
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdClear6_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear6_9.Click
+        Try
+
+            txtDec6_9.Text = ""
+            txtResult6_9.Text = ""
+            txt6_9Dec.Text = ""
+            txtResult6_9Dec.Text = ""
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo11_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo11_4.Click
+        Dim DecimalNum As Integer
+        Try
+
+            DecimalNum = Val(txtDec11_4.Text)
+            txtResult11_4.Text = ConvertTo11_4(DecimalNum)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo11_4Dec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo11_4Dec.Click
+        Try
+
+            txtResult11_4Dec.Text = CStr(ConvertFrom11_4(txt11_4Dec.Text))
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdClear11_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear11_4.Click
+        Try
+
+            txtDec11_4.Text = ""
+            txtResult11_4.Text = ""
+            txt11_4Dec.Text = ""
+            txtResult11_4Dec.Text = ""
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo4_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo4_11.Click
+        Dim DecimalNum As Integer
+        Try
+
+            DecimalNum = Val(txtDec4_11.Text)
+            txtResult4_11.Text = ConvertTo4_11(DecimalNum)
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGo4_11Dec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo4_11Dec.Click
+        Try
+
+            txtResult4_11Dec.Text = CStr(ConvertFrom4_11(txt4_11Dec.Text))
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdClear4_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear4_11.Click
+        Try
+
+            txtDec4_11.Text = ""
+            txtResult4_11.Text = ""
+            txt4_11Dec.Text = ""
+            txtResult4_11Dec.Text = ""
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub optBase_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optBaseDec.CheckedChanged, optBaseHex.CheckedChanged, optBaseBin.CheckedChanged
+        Dim Value As Long
+        Dim TempStr As String
+        Try
+
+            ' The button being cleared names the base the box holds; the one now checked names
+            ' the base to show.
+            If sender.Checked = True Then Exit Sub
+            TempStr = txtBaseConv.Text
+            If sender Is optBaseHex Then
+                Value = Hex2Dec(TempStr)
+            ElseIf sender Is optBaseBin Then
+                Value = Bin2Dec(TempStr)
+            Else
+                Value = Val(TempStr)
+            End If
+
+            If optBaseHex.Checked = True Then
+                txtBaseConv.Text = Dec2Hex(Value, -1)
+            ElseIf optBaseBin.Checked = True Then
+                txtBaseConv.Text = Dec2Bin(Value)
+            ElseIf optBaseDec.Checked = True Then
+                txtBaseConv.Text = CStr(Value)
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
     End Sub
 
 End Class

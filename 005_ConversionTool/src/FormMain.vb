@@ -86,4 +86,46 @@ Partial Public Class FormMain
     Friend WithEvents rbMFChan2FreqDec As System.Windows.Forms.RadioButton
     Friend WithEvents rbFreq2MFChanHex As System.Windows.Forms.RadioButton
 
+    Public WithEvents TabControl As System.Windows.Forms.TabControl
+    Public WithEvents TabPageStrings As System.Windows.Forms.TabPage
+    Public WithEvents TabPageChanFreq As System.Windows.Forms.TabPage
+    Public WithEvents TabPageGeneral As System.Windows.Forms.TabPage
+    Public WithEvents lblFunction As System.Windows.Forms.Label
+    Public WithEvents cmdExecute As System.Windows.Forms.Button
+    Public WithEvents cmboFunction As System.Windows.Forms.ComboBox
+    Public WithEvents txtDisplay As System.Windows.Forms.TextBox
+    Public WithEvents frmString1 As System.Windows.Forms.GroupBox
+    Public WithEvents txtString1 As System.Windows.Forms.TextBox
+    Public WithEvents frmString2 As System.Windows.Forms.GroupBox
+    Public WithEvents txtString2 As System.Windows.Forms.TextBox
+    Public WithEvents frmString1Length As System.Windows.Forms.GroupBox
+    Public WithEvents txtString1Length As System.Windows.Forms.TextBox
+    Public WithEvents frmString2Length As System.Windows.Forms.GroupBox
+    Public WithEvents txtString2Length As System.Windows.Forms.TextBox
+    Public WithEvents cmboBandSelect As System.Windows.Forms.ComboBox
+    Public WithEvents frmDecTo6_9 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdGo6_9 As System.Windows.Forms.Button
+    Public WithEvents txtResult6_9 As System.Windows.Forms.TextBox
+    Public WithEvents txtDec6_9 As System.Windows.Forms.TextBox
+    Public WithEvents lblResult6_9 As System.Windows.Forms.Label
+    Public WithEvents lblDec6_9 As System.Windows.Forms.Label
+    Public WithEvents frm6_9toDec As System.Windows.Forms.GroupBox
+    Public WithEvents txt6_9Dec As System.Windows.Forms.TextBox
+    Public WithEvents txtResult6_9Dec As System.Windows.Forms.TextBox
+    Public WithEvents cmdGo6_9Dec As System.Windows.Forms.Button
+    Public WithEvents lbl6_9Dec As System.Windows.Forms.Label
+    Public WithEvents lblResult6_9Dec As System.Windows.Forms.Label
+    Public WithEvents cmdClear6_9 As System.Windows.Forms.Button
+    Public WithEvents frmDecTo5_2 As System.Windows.Forms.GroupBox
+    Public WithEvents frmBaseConv As System.Windows.Forms.GroupBox
+    Public WithEvents txtBaseConv As System.Windows.Forms.TextBox
+    Public WithEvents optBaseDec As System.Windows.Forms.RadioButton
+    Public WithEvents optBaseHex As System.Windows.Forms.RadioButton
+    Public WithEvents optBaseBin As System.Windows.Forms.RadioButton
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
 End Class

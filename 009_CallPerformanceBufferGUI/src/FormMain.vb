@@ -3,6 +3,16 @@ Public Class FormMain
 
 #Region "Form - Event"
 
+    ''' <summary>
+    ''' The worker's status log (its PrintStatus) writes to txtStatus of the form it is handed: here
+    ''' the phone section's status box.
+    ''' </summary>
+    Public ReadOnly Property txtStatus() As System.Windows.Forms.TextBox
+        Get
+            Return TextBoxStatusDC
+        End Get
+    End Property
+
     Private Sub optBatch_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBatch.CheckedChanged
         Try
             ' if not called from here, leave sub
@@ -324,6 +334,7 @@ Public Class FormMain
 
             ' The destination is left to the worker to ask for.
             Parameters = Parameters & "|DESTINATION=PROMPT"
+            Parameters = Parameters & "|DISPLAY_FILE=YES"
 
             ConvertResponse = CallPerformanceBufferWorkerPtr.Download_Convert(Parameters, CommP2KPtr, FormMainPtr)
 

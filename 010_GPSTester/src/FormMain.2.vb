@@ -46,11 +46,11 @@ Partial Public Class FormMain
 
             ' Image.FromFile throws if any of these files is missing from GPSTAppPath. The Catch
             ' below then reports it, and the status images stay unset.
-            ImageRed = Image.FromFile(GPSTAppPath & "\Red.gif")
-            ImageBlue = Image.FromFile(GPSTAppPath & "\Blue.gif")
-            ImageGreen = Image.FromFile(GPSTAppPath & "\Green.gif")
-            ImagePink = Image.FromFile(GPSTAppPath & "\Pink.gif")
-            ImageYellow = Image.FromFile(GPSTAppPath & "\Yellow.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Red.gif"))
+            ImageBlue = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Yellow.gif"))
             ' The .gif files are scaled to 20x20 so they fit the connection status box, whatever
             ' their size on disk.
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
@@ -342,7 +342,7 @@ Partial Public Class FormMain
     ''' colored. HexOut "00" turns the pressed button green, and "01" turns it red. Any other reply
     ''' leaves it at the original color.
     ''' </summary>
-    Private Sub cmdGPSNormalPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSNormalPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSNormalPowerControl.Click
         cmdGPSNormalPowerControl.BackColor = ButtonColorOrig
         cmdGPSExternalPowerControl.BackColor = ButtonColorOrig
         cmdGPSBatteryPowerControl.BackColor = ButtonColorOrig
@@ -360,7 +360,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub cmdGPSExternalPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSExternalPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSExternalPowerControl.Click
         cmdGPSNormalPowerControl.BackColor = ButtonColorOrig
         cmdGPSExternalPowerControl.BackColor = ButtonColorOrig
         cmdGPSBatteryPowerControl.BackColor = ButtonColorOrig
@@ -376,7 +376,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub cmdGPSBatteryPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSBatteryPowerControl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSBatteryPowerControl.Click
         cmdGPSNormalPowerControl.BackColor = ButtonColorOrig
         cmdGPSExternalPowerControl.BackColor = ButtonColorOrig
         cmdGPSBatteryPowerControl.BackColor = ButtonColorOrig
@@ -396,7 +396,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Enter and Exit share this reset, so only one test-mode button shows a result at a time.
     ''' </summary>
-    Private Sub cmdGPSTestModeEnter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSTestModeEnter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSTestModeEnter.Click
         cmdGPSTestModeEnter.BackColor = ButtonColorOrig
         cmdGPSTestModeExit.BackColor = ButtonColorOrig
 
@@ -412,7 +412,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub cmdGPSTestModeExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSTestModeExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSTestModeExit.Click
         cmdGPSTestModeEnter.BackColor = ButtonColorOrig
         cmdGPSTestModeExit.BackColor = ButtonColorOrig
 
@@ -431,7 +431,7 @@ Partial Public Class FormMain
     ''' Both logging buttons are reset first. Any input error exits before anything is sent, so no
     ''' button changes color in that case.
     ''' </summary>
-    Private Sub cmdGPSLoggingModeSEEM_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGPSLoggingModeSEEM_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGPSLoggingModeSEEM.Click
         Dim HexUpdateRate As String
         Dim HexUpdates As String
         cmdGPSLoggingModeSEEM.BackColor = ButtonColorOrig

@@ -11,7 +11,7 @@ Partial Public Class FormMain
     ''' Sends the logging-mode frame 02 01, followed by one byte of update rate and two bytes of
     ''' update count.
     ''' </summary>
-    Private Sub cmdGPSLoggingModeMMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGPSLoggingModeMMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSLoggingModeMMC.Click
         ' Both mode buttons are reset before validation, so a rejected input leaves neither
         ' coloured.
         cmdGPSLoggingModeSEEM.BackColor = ButtonColorOrig
@@ -44,7 +44,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Reset takes no parameters, so the frame is the single command byte 0A.
     ''' </summary>
-    Private Sub cmdGAMGPSReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGAMGPSReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGAMGPSReset.Click
         cmdGAMGPSReset.BackColor = ButtonColorOrig
         ModuleGeneral.CommP2K("GPS", AnsP2K, "0A", HexOut, True)
         If (HexOut = "00") Then cmdGAMGPSReset.BackColor = ButtonColorGreen
@@ -55,7 +55,7 @@ Partial Public Class FormMain
     ''' Requests a minimal fix (level 00). The frame is 01, the level, one accuracy byte and one
     ''' response-time byte.
     ''' </summary>
-    Private Sub cmdGPSGeolocationMinimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGPSGeolocationMinimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSGeolocationMinimal.Click
         Dim StrAccuracy As String = ""
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
@@ -133,7 +133,7 @@ Partial Public Class FormMain
     ''' Same request as the minimal fix but with level 01, whose reply adds altitude, uncertainty,
     ''' speed, bearing and time fields.
     ''' </summary>
-    Private Sub cmdGPSGeolocationBasic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGPSGeolocationBasic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSGeolocationBasic.Click
         Dim StrAccuracy As String = ""
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
@@ -201,7 +201,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Level 02 request, and its reply is decoded with the minimal layout.
     ''' </summary>
-    Private Sub cmdGPSGeolocationMinimalCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGPSGeolocationMinimalCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSGeolocationMinimalCS.Click
         Dim StrAccuracy As String = ""
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
@@ -265,7 +265,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Level 03 request, and its reply is decoded with the Basic layout.
     ''' </summary>
-    Private Sub cmdGPSGeolocationBasicCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGPSGeolocationBasicCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSGeolocationBasicCS.Click
         Dim StrAccuracy As String = ""
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""

@@ -82,7 +82,7 @@ Partial Public Class FormMain
 
 	End Sub
 
-	Private Sub cmdGAMStopGeolocation_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMStopGeolocation_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMStopGeolocation.Click
 
 		cmdGAMStopGeolocation.BackColor = ButtonColorOrig
 
@@ -93,7 +93,7 @@ Partial Public Class FormMain
 	End Sub
 
 	' The following subroutine triggers a GAM geolocation session
-	Private Sub cmdGAMStartGEolocation_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMStartGEolocation_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMStartGEolocation.Click
 
 		' Every field starts empty, so a branch that is not taken adds nothing to the command.
 		Dim Sessiontype, PriorityType, HorizAcc, Interval, ChangeThreshold, ReportingIntv As String
@@ -171,7 +171,7 @@ Partial Public Class FormMain
 
 	End Sub
 
-	Private Sub cmdGAMGPSAssistData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMGPSAssistData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMGPSAssistData.Click
 
 		Dim AmountOfSupportingData As Integer
 
@@ -207,7 +207,7 @@ Partial Public Class FormMain
 
 	End Sub
 
-	Private Sub cmdGAMReadTCXO_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMReadTCXO_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMReadTCXO.Click
 
 		cmdGAMReadTCXO.BackColor = ButtonColorOrig
 		cmdGAMStoreTCXO.BackColor = ButtonColorOrig
@@ -227,7 +227,7 @@ Partial Public Class FormMain
 
 	End Sub
 
-	Private Sub cmdGAMStoreTCXO_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMStoreTCXO_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMStoreTCXO.Click
 
 		cmdGAMReadTCXO.BackColor = ButtonColorOrig
 		cmdGAMStoreTCXO.BackColor = ButtonColorOrig
@@ -239,7 +239,7 @@ Partial Public Class FormMain
 
 	End Sub
 
-	Private Sub cmdGAMColdStartEnable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdGAMColdStartEnable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMColdStartEnable.Click
 		cmdGAMColdStartEnable.BackColor = ButtonColorOrig
 		cmdGAMColdStartDisable.BackColor = ButtonColorOrig
 		cmdGAMColdStartOneShot.BackColor = ButtonColorOrig
@@ -251,7 +251,7 @@ Partial Public Class FormMain
         If HexOut = "01" Then cmdGAMColdStartEnable.BackColor = ButtonColorRed
 	End Sub
 
-    Private Sub cmdGAMColdStartDisable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGAMColdStartDisable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMColdStartDisable.Click
 		cmdGAMColdStartEnable.BackColor = ButtonColorOrig
 		cmdGAMColdStartDisable.BackColor = ButtonColorOrig
 		cmdGAMColdStartOneShot.BackColor = ButtonColorOrig
@@ -261,7 +261,7 @@ Partial Public Class FormMain
         If HexOut = "01" Then cmdGAMColdStartDisable.BackColor = ButtonColorRed
     End Sub
 
-    Private Sub cmdGAMColdStartOneShot_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGAMColdStartOneShot_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGAMColdStartOneShot.Click
 		cmdGAMColdStartEnable.BackColor = ButtonColorOrig
 		cmdGAMColdStartDisable.BackColor = ButtonColorOrig
 		cmdGAMColdStartOneShot.BackColor = ButtonColorOrig
@@ -403,7 +403,7 @@ Partial Public Class FormMain
 	''' Nothing happens on uncheck. The periodic handler switches the fields back when its box is
 	''' checked.
 	''' </summary>
-	Private Sub chkMotionProtection_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub chkMotionProtection_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMotionProtection.CheckedChanged
         If chkMotionProtection.Checked Then 'Disabling Periodic Location Update Session Parameters
             lblReportingInterval.Enabled = False
             txtReportingInterval.Enabled = False
@@ -419,7 +419,7 @@ Partial Public Class FormMain
     ''' Nothing happens on uncheck. The motion protection handler switches the fields back when its
     ''' box is checked.
     ''' </summary>
-    Private Sub chkPeriodic_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub chkPeriodic_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPeriodic.CheckedChanged
         If chkPeriodic.Checked Then 'Disabling Motion Protection session Parameters
             lblReportingInterval.Enabled = True
             txtReportingInterval.Enabled = True

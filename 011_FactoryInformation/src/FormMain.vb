@@ -56,13 +56,13 @@ Public Class FormMain
             '* Load icon images to be used later.                                                                   *
             '*                                                                                                      *
             '********************************************************************************************************
-            ImageRed = Image.FromFile(FIAppPath & "\Red.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(FIAppPath, "Red.gif"))
             ' Image.FromFile throws if any of these files is missing. The Catch below then skips
             ' everything after it in this method, including the saved settings.
-            ImageBlue = Image.FromFile(FIAppPath & "\Blue.gif")
-            ImageGreen = Image.FromFile(FIAppPath & "\Green.gif")
-            ImagePink = Image.FromFile(FIAppPath & "\Pink.gif")
-            ImageYellow = Image.FromFile(FIAppPath & "\Yellow.gif")
+            ImageBlue = Image.FromFile(IO.Path.Combine(FIAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(FIAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(FIAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(FIAppPath, "Yellow.gif"))
 
             'set height and width of the above images.
             'do this because the default size of the images is too large.

@@ -42,13 +42,13 @@ Public Class FormMain
             End If
 
             ' Load the stock images and resize them
-            ImageRed = Image.FromFile(TSSAppPath & "\Red.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(TSSAppPath, "Red.gif"))
             ' If any file is missing, Image.FromFile throws. The remaining loads and resizes are
             ' then skipped, but the form stays open.
-            ImageBlue = Image.FromFile(TSSAppPath & "\Blue.gif")
-            ImageGreen = Image.FromFile(TSSAppPath & "\Green.gif")
-            ImagePink = Image.FromFile(TSSAppPath & "\Pink.gif")
-            ImageYellow = Image.FromFile(TSSAppPath & "\Yellow.gif")
+            ImageBlue = Image.FromFile(IO.Path.Combine(TSSAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(TSSAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(TSSAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(TSSAppPath, "Yellow.gif"))
 
             ' Resize the images
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)

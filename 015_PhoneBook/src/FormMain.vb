@@ -97,6 +97,7 @@ Partial Public Class FormMain
                 AnsGeneral = CType(CommP2KPtr.CloseComPort(), Short)
                 AnsGeneral = CType(CommP2KPtr.USB_Shutdown(), Short)
                 AnsGeneral = CType(CommP2KPtr.SetCommMode("PSTUSBMODEM"), Short)
+                CommMode = CommModeType.PSTUSB
                 'Restore P2K settings
             End If
             ' The saved timeout is restored in every mode, including modem modes.

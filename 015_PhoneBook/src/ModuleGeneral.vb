@@ -20,7 +20,7 @@ Module ModuleGeneral
 
     End Sub
     'Error Handler Function
-    Public Function ErrorHandler(ByVal ex As System.Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
+    Public Function ErrorHandler(ByVal ex As System.Exception, Optional ByVal DataIn As Object = Nothing, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
         ' Forwards the exception to the external handler and returns its result. Returns 0 when
         ' the handler cannot be obtained or itself throws. The handler is fetched on first use,
         ' and the app details and email state are sent again on every call.
@@ -2660,5 +2660,51 @@ RestoreCursor:
         End Try
 
     End Sub
+
+    Public Function Hex2Ascii(ByRef HexIn As String, Optional ByVal ZeroasNull As Boolean = False) As String
+        ' Two hex digits per character; a 00 byte gives a space, or nothing when ZeroasNull.
+        Dim Asc As Integer
+        Try
+            If Len(HexIn) Mod 2 = 1 Then HexIn = "0" & HexIn
+            Hex2Ascii = ""
+            For k As Integer = 1 To Len(HexIn) \ 2
+                Asc = CInt(Val("&H" & Mid(HexIn, k * 2 - 1, 2) & "&"))
+                If Asc <> 0 Then
+                    Hex2Ascii = Hex2Ascii & Chr(Asc)
+                ElseIf Not ZeroasNull Then
+                    Hex2Ascii = Hex2Ascii & " "
+                End If
+            Next
+        Catch
+            Hex2Ascii = "Error during Hex2Ascii conversion"
+        End Try
+    End Function
+
+    Public Function Ascii2Hex(ByRef AsciiIn As String) As String
+        ' Two hex digits per character, so "AB" gives "4142".
+        Ascii2Hex = ""
+        For i As Integer = 1 To Len(AsciiIn)
+            Ascii2Hex = Ascii2Hex & Microsoft.VisualBasic.Right("0" & Hex(Asc(Mid(AsciiIn, i, 1))), 2)
+        Next
+    End Function
+
+    Public Sub Wait_Monitor(ByVal Seconds As Double)
+        'Code to Wait a number of seconds
+        Dim Wait_Start As Double = DateAndTime.Timer
+        Do
+            Application.DoEvents()
+        Loop While DateAndTime.Timer - Wait_Start < Seconds
+    End Sub
+
+    Public Function StripVersion() As String
+        ' File version of the applet cut to three parts. No ErrorHandler here: ErrorHandler calls
+        ' this function.
+        Try
+            Dim StrVersion As String = System.Diagnostics.FileVersionInfo.GetVersionInfo(PBAppPath + "\Applications\PhoneBook.dll").FileVersion
+            Return String.Join(".", Split(StrVersion, "."), 0, Math.Min(3, Split(StrVersion, ".").Length))
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
 
 End Module

@@ -43,13 +43,13 @@ Public Class FormMain
             End If
 
             'Load GIF data into variables to show connection status on the screen.
-            ImageRed = Image.FromFile(CTAppPath + "\Red.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(CTAppPath, "Red.gif"))
             ' If any GIF is missing, FromFile throws and the Catch skips everything below,
             ' including the comm mode and command format.
-            ImageBlue = Image.FromFile(CTAppPath + "\Blue.gif")
-            ImageGreen = Image.FromFile(CTAppPath + "\Green.gif")
-            ImagePink = Image.FromFile(CTAppPath + "\Pink.gif")
-            ImageYellow = Image.FromFile(CTAppPath + "\Yellow.gif")
+            ImageBlue = Image.FromFile(IO.Path.Combine(CTAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(CTAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(CTAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(CTAppPath, "Yellow.gif"))
 
             'Make the GIF icons the right size.
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
@@ -946,7 +946,7 @@ Public Class FormMain
         Try
             ' Image.FromFile keeps temp.jpg open until the image is disposed. That is why the
             ' previous image must be disposed before temp.jpg is recreated.
-            CameraPicture.Image = System.Drawing.Image.FromFile(CTAppPath + "\temp.jpg")
+            CameraPicture.Image = System.Drawing.Image.FromFile(IO.Path.Combine(CTAppPath, "temp.jpg"))
         Catch
             ErrorString = "Error while attempting to load picture from file on hard drive."
             GoTo ERRHandler
@@ -1251,7 +1251,7 @@ ERRHandler:
 
         Try
             ' FromFile keeps temp.jpg open until this image is disposed at the next run.
-            CameraPicture.Image = System.Drawing.Image.FromFile(CTAppPath + "\temp.jpg")
+            CameraPicture.Image = System.Drawing.Image.FromFile(IO.Path.Combine(CTAppPath, "temp.jpg"))
         Catch
             ErrorString = "Error while attempting to load picture from file on hard drive."
             GoTo ERRHandler

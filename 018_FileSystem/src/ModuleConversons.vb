@@ -63,12 +63,11 @@ Module ModuleConversons
     Public Function StripVersion() As String
         Try
             Dim reqVer As FileVersionInfo
-            ' With RunAs "RADIOCOMM" the version comes from the batch DLL; any other RunAs reads
-            ' it from the executable.
+            ' The version is this library's own, FileSystem.dll in the application folder.
             If RunAs = "RADIOCOMM" Then
-                reqVer = FileVersionInfo.GetVersionInfo(FileSystem_Application_ToolAppPath & "\Applications\TCMD_Batch_App_Tool.dll")
+                reqVer = FileVersionInfo.GetVersionInfo(FileSystem_Application_ToolAppPath & "\FileSystem.dll")
             Else
-                reqVer = FileVersionInfo.GetVersionInfo(FileSystem_Application_ToolAppPath & "\FileSystem.exe")
+                reqVer = FileVersionInfo.GetVersionInfo(FileSystem_Application_ToolAppPath & "\FileSystem.dll")
             End If
             Dim Ver1 As String = reqVer.FileVersion
             Dim period1 As Integer = InStr(1, Ver1, ".")

@@ -26,6 +26,12 @@ Module ModuleGeneral
             ' Collect model number from selection form. Model info is carried in the combo box control.
 
             Model = FormProductSelectionPtr.ComboBoxProductSelection.Text
+            ' The chosen model's FileSystem_Models.xml values go with every FSAC command.
+            If ModelsArray IsNot Nothing Then
+                For Each Item As Models In ModelsArray
+                    If Item.ModelName = Model Then PreOption = Item.ModelPreOption : ExtraBytes = Item.ModelExtraBytes
+                Next
+            End If
             Return Model
 
         Catch ex As Exception
@@ -63,7 +69,7 @@ Module ModuleGeneral
     ''' STANDALONE mode, when the plug-in cannot be loaded, or when this handler itself fails.
     ''' </summary>
     Public Function ErrorHandler(ByVal ex As Exception, _
-                                    ByVal DataIn As Object, _
+                                    Optional ByVal DataIn As Object = Nothing, _
                                     Optional ByVal DataIn_2 As Object = Nothing, _
                                     Optional ByVal Datain_3 As Object = Nothing) As Integer
         Dim RetState As DialogResult

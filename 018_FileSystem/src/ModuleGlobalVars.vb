@@ -93,6 +93,7 @@ Module ModuleGlobalVars
     ''' member.
     ''' </summary>
     Public Enum CommModeType
+        Unknown = 0
         RS232 = 1
         GNPOUSB
         TCPIPUSB

@@ -112,7 +112,7 @@ Module ModuleXMLFunctions
                 PrintStatus("'FileSystem_Models.xml' file missing from Application directory.", 0)
                 Return ""
             End Try
-            oWriter = New StringWriter()
+            oWriter = New StringWriter() With {.NewLine = vbCrLf} ' the readers split on vbCrLf
             With oWriter
                 xmlNodeList = xmlDoc.SelectNodes("//Item")
                 If xmlNodeList IsNot Nothing Then
@@ -171,7 +171,7 @@ Module ModuleXMLFunctions
                 PrintStatus("'TestCommands.xml' file missing from Application directory.", 0)
                 Return ""
             End Try
-            oWriter = New StringWriter()
+            oWriter = New StringWriter() With {.NewLine = vbCrLf} ' the readers split on vbCrLf
             With oWriter
                 xmlNodeList = xmlDoc.SelectNodes("//Item")
                 If xmlNodeList IsNot Nothing Then

@@ -91,6 +91,7 @@ Partial Public Class FormFSE
 
             ' The radio button handlers are called directly so startup reaches the same state as a
             ' user click. A value other than these three selects no mode.
+            FileReadMode = GetSetting("FSE", "Settings", "FileMode", "")
             Select Case FileReadMode
                 Case "P2K"
                     FormFSEPtr.RadioButtonP2k_Click(FormFSEPtr, New System.EventArgs)

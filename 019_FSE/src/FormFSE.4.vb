@@ -482,7 +482,7 @@ Partial Public Class FormFSE
 
                 ' TreeView.FullPath joins node texts with "\". These are rejoined with
                 ' PhoneDelimiter, e.g. "a\b\c" becomes "a/b/c" if the delimiter is "/".
-                SelectedPath = Join(Split(SelectedPath, "\"), PhoneDelimiter)
+                SelectedPath = Strings.Join(Split(SelectedPath, "\"), PhoneDelimiter)
                 ModuleGlobalVariables.SelectedPath = SelectedPath
                 ' Mid from position 1 returns the whole path.
                 TV.Tag = Mid(SelectedPath, 1)

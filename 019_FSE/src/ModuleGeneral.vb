@@ -838,7 +838,7 @@ EndPrintLine:
             Return Mid(Temp, 1, Len(Temp) - Len(Mid(Temp, V3)))
 
         Catch ex As Exception
-            ErrorHandler(ex, "")
+            ' Not reported: ErrorHandler itself calls this function.
             Return ""
         End Try
     End Function

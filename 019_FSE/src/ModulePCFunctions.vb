@@ -56,8 +56,6 @@ Module ModulePCFunctions
        Function PC_Copy(ByVal FromName As String, ByVal ToName As String) As Short
            
            Try
-               Dim sw As FileStream = File.Create(FromName)
-               sw.Close()
                Try
                    File.Copy(FromName, ToName)
                Catch ex As IOException

@@ -36,11 +36,11 @@ Public Class FormMain
 
             ' FromFile throws if a .gif is missing from SBCMAppPath. The Catch then skips the rest
             ' of Load, including the saved mode and format.
-            ImageRed = System.Drawing.Image.FromFile(SBCMAppPath & "\Red.gif")
-            ImageBlue = System.Drawing.Image.FromFile(SBCMAppPath & "\Blue.gif")
-            ImageGreen = System.Drawing.Image.FromFile(SBCMAppPath & "\Green.gif")
-            ImagePink = System.Drawing.Image.FromFile(SBCMAppPath & "\Pink.gif")
-            ImageYellow = System.Drawing.Image.FromFile(SBCMAppPath & "\Yellow.gif")
+            ImageRed = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Red.gif"))
+            ImageBlue = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Blue.gif"))
+            ImageGreen = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Green.gif"))
+            ImagePink = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Pink.gif"))
+            ImageYellow = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Yellow.gif"))
 
             ' Need to set the size of the images the same
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)

@@ -35,7 +35,7 @@ Module ModuleGeneral
                 ' A single lookup is tried. If the object is still missing, the user is told
                 ' directly because there is nowhere else to report the error.
                 If ERR_HANDLER Is Nothing Then
-                    MsgBox("Missing pointer to ERRORHANDLER object" & vbNewLine & " in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & ex.InnerException.Message, MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
+                    MsgBox("Missing pointer to ERRORHANDLER object" & vbNewLine & " in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message), MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
                     Return 0 'can't do anything else
 
                 End If
@@ -52,7 +52,7 @@ Module ModuleGeneral
             Ret = ERR_HANDLER.ErrorHandler(ex, DataIn, DataIn_2, Datain_3)
             Return Ret
         Catch exx As Exception
-            MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & exx.InnerException.Message, MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
+            MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & If(exx.InnerException IsNot Nothing, exx.InnerException.Message, exx.Message), MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
         End Try
     End Function
 
@@ -1598,8 +1598,10 @@ ExitRerun7:
                             'SBCM_DIAG_RECORD_LOG_BUFFER_OVERFLOW
 
                             Call AddDatatoOutput("-------------") 'add divider before start of new record
+                            thefilecontents = Mid(thefilecontents, 5) 'chop the string up so that we don't parse this string again
                             Call AddDatatoOutput("SBCM_DIAG_RECORD_LOG_BUFFER_OVERFLOW")
                             Call AddDatatoOutput("-------------") 'add divider at end
+                            NumberofBytesProcessed = NumberofBytesProcessed + 2
 
                         ' An unknown type code ends the parse. The code, the byte position and the
                         ' unread hex are written to a separate error file, and Answer is set to

@@ -37,11 +37,11 @@ Partial Public Class FormMain
 
 
             'Load images
-            ImageRed = Image.FromFile(WLANTAppPath & "\Red.gif")
-            ImageBlue = Image.FromFile(WLANTAppPath & "\Blue.gif")
-            ImageGreen = Image.FromFile(WLANTAppPath & "\Green.gif")
-            ImagePink = Image.FromFile(WLANTAppPath & "\Pink.gif")
-            ImageYellow = Image.FromFile(WLANTAppPath & "\Yellow.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Red.gif"))
+            ImageBlue = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Yellow.gif"))
 
             'resize them to thumbnails
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, _

@@ -25,12 +25,12 @@ Partial Public Class FormMain
                 ' other value is red whatever HexOut holds.
                 If AnsP2K = 6 Then
                     If HexOut = "00" Then
-                        ButtonFWDLTest.BackColor = ButtonColorGreen
+                        ButtonFWDLNormal.BackColor = ButtonColorGreen
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLNormal.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormal.BackColor = ButtonColorRed
                 End If
             ElseIf CheckBoxFWDownloadPoll.Checked = True Then
                 ' This flag must be cleared on every path out, as it is below and in the Catch, or
@@ -62,15 +62,15 @@ Partial Public Class FormMain
                     ' rather than raising an error.
                     If Len(PollingHexData) >= 38 Then
                         If Mid(PollingHexData, 37, 2) = "00" Then
-                            ButtonFWDLTest.BackColor = ButtonColorGreen
+                            ButtonFWDLNormal.BackColor = ButtonColorGreen
                         Else
-                            ButtonFWDLTest.BackColor = ButtonColorRed
+                            ButtonFWDLNormal.BackColor = ButtonColorRed
                         End If
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLNormal.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormal.BackColor = ButtonColorRed
                 End If
                 Poll_After_Command = False
                 CmdTimeout = Timeout_save
@@ -78,9 +78,9 @@ Partial Public Class FormMain
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010001", HexOut, True)
                 If AnsP2K = 6 Then
-                    ButtonFWDLTest.BackColor = ButtonColorGreen
+                    ButtonFWDLNormal.BackColor = ButtonColorGreen
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormal.BackColor = ButtonColorRed
                 End If
                 CmdTimeout = Timeout_save
             End If
@@ -111,12 +111,12 @@ Partial Public Class FormMain
                 CommP2K("WLAN", AnsP2K, "00010002" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
                 If AnsP2K = 6 Then
                     If HexOut = "00" Then
-                        ButtonFWDLTest.BackColor = ButtonColorGreen
+                        ButtonFWDLTestFile.BackColor = ButtonColorGreen
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLTestFile.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLTestFile.BackColor = ButtonColorRed
                 End If
             ElseIf CheckBoxFWDownloadPoll.Checked = True Then
                 Poll_After_Command = True
@@ -141,15 +141,15 @@ Partial Public Class FormMain
                     ' polled hex must be 00.
                     If Len(PollingHexData) >= 38 Then
                         If Mid(PollingHexData, 37, 2) = "00" Then
-                            ButtonFWDLTest.BackColor = ButtonColorGreen
+                            ButtonFWDLTestFile.BackColor = ButtonColorGreen
                         Else
-                            ButtonFWDLTest.BackColor = ButtonColorRed
+                            ButtonFWDLTestFile.BackColor = ButtonColorRed
                         End If
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLTestFile.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLTestFile.BackColor = ButtonColorRed
                 End If
                 Poll_After_Command = False
                 CmdTimeout = Timeout_save
@@ -157,9 +157,9 @@ Partial Public Class FormMain
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010002" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
                 If AnsP2K = 6 Then
-                    ButtonFWDLTest.BackColor = ButtonColorGreen
+                    ButtonFWDLTestFile.BackColor = ButtonColorGreen
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLTestFile.BackColor = ButtonColorRed
                 End If
                 CmdTimeout = Timeout_save
             End If
@@ -187,12 +187,12 @@ Partial Public Class FormMain
                 CommP2K("WLAN", AnsP2K, "00010003" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
                 If AnsP2K = 6 Then
                     If HexOut = "00" Then
-                        ButtonFWDLTest.BackColor = ButtonColorGreen
+                        ButtonFWDLNormalFile.BackColor = ButtonColorGreen
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLNormalFile.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormalFile.BackColor = ButtonColorRed
                 End If
             ElseIf CheckBoxFWDownloadPoll.Checked = True Then
                 Poll_After_Command = True
@@ -215,15 +215,15 @@ Partial Public Class FormMain
                 If AnsP2K = 6 Then
                     If Len(PollingHexData) >= 38 Then
                         If Mid(PollingHexData, 37, 2) = "00" Then
-                            ButtonFWDLTest.BackColor = ButtonColorGreen
+                            ButtonFWDLNormalFile.BackColor = ButtonColorGreen
                         Else
-                            ButtonFWDLTest.BackColor = ButtonColorRed
+                            ButtonFWDLNormalFile.BackColor = ButtonColorRed
                         End If
                     Else
-                        ButtonFWDLTest.BackColor = ButtonColorRed
+                        ButtonFWDLNormalFile.BackColor = ButtonColorRed
                     End If
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormalFile.BackColor = ButtonColorRed
                 End If
                 Poll_After_Command = False
                 CmdTimeout = Timeout_save
@@ -231,9 +231,9 @@ Partial Public Class FormMain
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010003" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
                 If AnsP2K = 6 Then
-                    ButtonFWDLTest.BackColor = ButtonColorGreen
+                    ButtonFWDLNormalFile.BackColor = ButtonColorGreen
                 Else
-                    ButtonFWDLTest.BackColor = ButtonColorRed
+                    ButtonFWDLNormalFile.BackColor = ButtonColorRed
                 End If
                 CmdTimeout = Timeout_save
             End If
