@@ -326,7 +326,7 @@ Module ModuleGeneral
             'Waits a total of t seconds before proceeding.
             'Timer end = System time in seconds when command excecutes.
             Dim TimeEnd As Double
-            TimeEnd = Timer
+            TimeEnd = DateAndTime.Timer
 
             Do
 
@@ -334,7 +334,7 @@ Module ModuleGeneral
                 ' re-entered.
                 System.Windows.Forms.Application.DoEvents()
 
-            Loop While Timer - TimeEnd < Seconds
+            Loop While DateAndTime.Timer - TimeEnd < Seconds
 
         Catch ex As Exception
 

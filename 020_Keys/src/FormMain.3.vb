@@ -63,11 +63,11 @@ Partial Public Class FormMain
                 ' This covers 256 entries, indexes 0 to 255. All of them start as "NotPressed".
                 ButtonArray(m) = "NotPressed"
             Next
-            ImageRed = Image.FromFile(KSAppPath & "\Red.gif")
-            ImageBlue = Image.FromFile(KSAppPath & "\Blue.gif")
-            ImageGreen = Image.FromFile(KSAppPath & "\Green.gif")
-            ImagePink = Image.FromFile(KSAppPath & "\Pink.gif")
-            ImageYellow = Image.FromFile(KSAppPath & "\Yellow.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(KSAppPath, "Red.gif"))
+            ImageBlue = Image.FromFile(IO.Path.Combine(KSAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(KSAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(KSAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(KSAppPath, "Yellow.gif"))
             ' Each image is shrunk to 20 by 20 to fit the indicator box. The full-size image is
             ' replaced by its thumbnail.
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)

@@ -13,6 +13,21 @@ Partial Public Class FormMain
         KeyPolling = 0
     End Sub
     '-------------------------------------------------
+    Private Sub cmdKeyTestStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKeyTestStart.Click
+        ' Polls the radio for pressed keys until Stop clears KeyPolling; DoEvents lets Stop run.
+        Try
+            KeyPolling = 1
+            txtKEY_TEST.Text = ""
+            Do While KeyPolling = 1
+                CommP2K("KEY_TEST", AnsP2K, "01", HexOut, True)
+                If HexOut <> "" Then txtKEY_TEST.Text = txtKEY_TEST.Text & HexOut & vbCrLf
+                Application.DoEvents()
+            Loop
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+    '-------------------------------------------------
     Private Sub cmdKeysSoftkeyLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKeysSoftkeyLeft.Click
         ' The protocol is checked first and the mode second. Under the Motorola commands a key
         ' goes out as one KEYS code in press-release mode, or as a KEY_PRESS press or release in

@@ -43,6 +43,9 @@ Public Class ClassEngine
 				' Initialize runs on every ERRORHANDLER request, not only after the first load.
 				AnsGeneral = ErrorHandlerPtr.Initialize("AppName=" & "RadioComm " & Compile.ToString & "|RecipientList=testuser01", "")
 				Found = 1
+			Case "UTILITIES"
+				GetObjectReference = UtilitiesPtr
+				Found = 1
 			Case Else
 				GetObjectReference = Nothing
 				Found = 0

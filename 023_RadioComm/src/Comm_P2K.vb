@@ -5,7 +5,7 @@ Module Comm_P2K
     ''' All parameters are ByRef. HexIn comes back uppercased, and Cans is left as the caller passed
     ''' it on every exit that happens before a command reaches the driver.
     ''' </summary>
-    Sub CommP2K(ByRef Cmd As String, ByRef Cans As Integer, ByRef HexIn As String, ByRef HexOut As String, _
+    Sub CommP2K(ByRef Cmd As String, ByRef Cans As Integer, Optional ByRef HexIn As String = "", Optional ByRef HexOut As String = "", _
                 Optional ByRef WritePort As Boolean = True)
 
         Try
@@ -122,6 +122,7 @@ Module Comm_P2K
                     ' If the driver throws, the remaining retries and the auto-wait step are
                     ' skipped. Cans gets whatever TCStatus held before this attempt.
                     TCStatus = CommP2KPtr.TESTCMD(Cmd, HexIn, HexOut, FullSendData, FullReturnData, True)
+                    If FormMDIMainPtr.MenuTestCommandLogging.Checked Then IO.File.AppendAllText(IO.Path.Combine(RCAppPath, "TestCommandLog.txt"), Now & ",P2K," & Cmd & "," & HexIn & "," & TCStatus & "," & FullSendData & "," & FullReturnData & vbCrLf)
                 Catch Exception As Exception
                     Call PrintStatus("Error occured while sending '" & Cmd & "' with data '" & HexIn & "'.", 2)
                     Call PrintStatus("Error number is: " & Err.Number, 2)

@@ -84,6 +84,7 @@ Module Comm_QC
                     AnswerQC = CommQCPtr.TESTCMD(Cmd, HexIn, HexOut, FullSendData, FullReturnData, True)
                     CommQCPtr.Convert_From_Escape(FullSendData, FullSendData)
                     CommQCPtr.Convert_From_Escape(FullReturnData, FullReturnData)
+                    If FormMDIMainPtr.MenuTestCommandLogging.Checked Then IO.File.AppendAllText(IO.Path.Combine(RCAppPath, "TestCommandLog.txt"), Now & ",QC," & Cmd & "," & HexIn & "," & AnswerQC & "," & FullSendData & "," & FullReturnData & vbCrLf)
                 Catch
                     PrintStatus("Error occured while sending '" & Cmd & "' with data '" & HexIn & "'.", 2)
                     PrintStatus("Error number is: " & Err.Number, 2)

@@ -336,4 +336,667 @@ Module Conversions
         End Try
 
     End Function
+
+    'Channel/frequency and fixed-point conversions, as in 005_ConversionTool's ModuleGeneral
+    Public Function ConvertFrom11_4(ByRef HexNum As String) As Integer
+        '   Converts a 16 bit value into a decimal equivalent
+        Dim Temp As Integer
+
+        ' Val reads four hex digits as a signed 16-bit number, so "FFF0" gives -16 and the result
+        ' is -1. The Integer return rounds the quotient, halves to even: "0018" is 24 / 16 = 1.5
+        ' and returns 2.
+        Try
+
+
+            Temp = Val("&H" + HexNum)
+            ConvertFrom11_4 = Temp / 16
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("HexNum= {1}{0}", "Û"c, HexNum)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Function
+
+    'Performs 5_2 Signed Fixed decimal conversion to DB format 1
+    Public Function ConvertFrom5_2(ByRef HexNum As String) As Integer
+        '   Converts an 8 bit value into a signed decimal equivalent
+        Dim Temp As Integer
+
+        Try
+
+
+            Temp = Val("&H" + HexNum)
+            ' Two hex digits are read as 0-255 and values above 127 fold to negative. For example,
+            ' "F8" gives -8 and returns -2, while "FE" gives -2 / 4 = -0.5, which rounds to 0.
+            If Temp > 127 Then Temp = 0 - (256 - Temp)
+            ConvertFrom5_2 = Temp / 4
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("HexNum= {1}{0}", "Û"c, HexNum)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Function
+
+    'Performs 6_9 Fixed decimal conversion to DB format 1
+    Public Function ConvertFrom6_9(ByRef HexNum As String) As Integer
+        '   Converts a 16 bit value into a decimal equivalent
+
+        Try
+
+
+            Dim Temp As Integer
+            Temp = Val("&H" + HexNum)
+            ' One unit is 512, so "0200" returns 1 and "0300" is 768 / 512 = 1.5, which rounds to
+            ' 2. As with ConvertFrom11_4, four digits with the top bit set read as negative.
+            ConvertFrom6_9 = Temp / 512
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("HexNum= {1}{0}", "Û"c, HexNum)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Scales by 16, clamps to the signed 16-bit range and returns four hex digits. For example, 3
+    ''' gives 48 = "0030", -1 gives -16 = "FFF0", and 3000 gives 48000, which clamps to "7FFF".
+    ''' </summary>
+    Public Function ConvertTo11_4(ByRef DecimalNum As Integer) As String
+        '   Take integer value Decimal and convert to a 16 bit Hex Value
+        Try
+
+
+            ' DecimalNum is ByRef, so the caller's variable keeps the scaled and clamped value.
+            ' Inputs above 134217727 overflow Integer here, and the function returns an empty
+            ' string.
+            DecimalNum = DecimalNum * 16
+            If DecimalNum > 32767 Then DecimalNum = 32767
+            If DecimalNum < -32768 Then DecimalNum = -32768
+            Dim DummyStr As String
+            DummyStr = Hex(DecimalNum)
+            If Len(DummyStr) < 4 Then DummyStr = New String("0", 4 - Len(DummyStr)) + DummyStr
+            ' Hex of a negative Integer has eight digits; the last four are its 16-bit two's
+            ' complement.
+            If Len(DummyStr) > 4 Then DummyStr = Mid(DummyStr, Len(DummyStr) - 3, 4)
+            ConvertTo11_4 = DummyStr
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("DecimalNum= {1}{0}", "Û"c, DecimalNum)
+
+            ErrorHandler(ex, strErrorString)
+            Return ""
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Scales by 4, clamps to -128..127 and returns two hex digits. For example, 3 gives "0C", -1
+    ''' gives -4 = "FC", and 40 gives 160, which clamps to "7F". The caller's variable keeps the
+    ''' scaled value.
+    ''' </summary>
+    Public Function ConvertTo5_2(ByRef DecimalNum As Integer) As String
+        '   Take integer value Decimal and convert to an 8 bit Hex Value
+
+
+        Try
+
+
+            DecimalNum = DecimalNum * 4
+            If DecimalNum > 127 Then DecimalNum = 127
+            If DecimalNum < -128 Then DecimalNum = -128
+            Dim DummyStr As String
+            DummyStr = Hex(DecimalNum)
+            If Len(DummyStr) < 2 Then DummyStr = New String("0", 2 - Len(DummyStr)) + DummyStr
+            ' Always keeping the last two digits turns the eight-digit Hex of a negative value
+            ' into one byte.
+            DummyStr = Mid(DummyStr, Len(DummyStr) - 1, 2)
+            ConvertTo5_2 = DummyStr
+        Catch ex As Exception
+
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("DecimalNum= {1}{0}", "Û"c, DecimalNum)
+
+            ErrorHandler(ex, strErrorString)
+            Return ""
+
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Scales by 512, so 1 gives "0200". Any input of 64 or more clamps to "7FFF", and -64 or less
+    ''' gives "8000". The caller's variable keeps the scaled value.
+    ''' </summary>
+    Public Function ConvertTo6_9(ByRef DecimalNum As Integer) As String
+        '   Take integer value Decimal and convert to a 16 bit Hex Value
+
+
+        Try
+
+
+            DecimalNum = DecimalNum * 512
+            If DecimalNum > 32767 Then DecimalNum = 32767
+            If DecimalNum < -32768 Then DecimalNum = -32768
+            Dim DummyStr As String
+            DummyStr = Hex(DecimalNum)
+            If Len(DummyStr) < 4 Then DummyStr = New String("0", 4 - Len(DummyStr)) + DummyStr
+            If Len(DummyStr) > 4 Then DummyStr = Mid(DummyStr, Len(DummyStr) - 3, 4)
+            ConvertTo6_9 = DummyStr
+        Catch ex As Exception
+
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("DecimalNum= {1}{0}", "Û"c, DecimalNum)
+
+            ErrorHandler(ex, strErrorString)
+            Return ""
+
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Scales by 2048, so 1 gives "0800". Any input of 16 or more clamps to "7FFF", and -16 or less
+    ''' gives "8000". The caller's variable keeps the scaled value.
+    ''' </summary>
+    Public Function ConvertTo4_11(ByRef DecimalNum As Integer) As String
+        '   Take integer value Decimal and convert to a 16 bit Hex Value
+
+        Try
+
+
+            DecimalNum = DecimalNum * 2048
+            If DecimalNum > 32767 Then DecimalNum = 32767
+            If DecimalNum < -32768 Then DecimalNum = -32768
+            Dim DummyStr As String
+            DummyStr = Hex(DecimalNum)
+            If Len(DummyStr) < 4 Then DummyStr = New String("0", 4 - Len(DummyStr)) + DummyStr
+            If Len(DummyStr) > 4 Then DummyStr = Mid(DummyStr, Len(DummyStr) - 3, 4)
+            ConvertTo4_11 = DummyStr
+        Catch ex As Exception
+
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("DecimalNum= {1}{0}", "Û"c, DecimalNum)
+
+            ErrorHandler(ex, strErrorString)
+            Return ""
+
+        End Try
+
+    End Function
+
+    'Convert 4_11 Fixed decimal to DB format 1
+    Public Function ConvertFrom4_11(ByRef HexNum As String) As Integer
+        '   Converts a 16 bit value into a decimal equivalent
+        Dim Temp As Integer
+
+        Try
+
+
+            Temp = Val("&H" + HexNum)
+            ' One unit is 2048, so "0800" returns 1 and "1000" returns 2.
+            ConvertFrom4_11 = Temp / 2048
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("HexNum= {1}{0}", "Û"c, HexNum)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' GSM channels are 200 kHz apart. RX is 45 MHz above TX for 850 and 900, 95 MHz for 1800 and
+    ''' 80 MHz for 1900. For example, GSM 850 channel 128 gives 869.2 RX and 824.2 TX. An invalid
+    ''' channel sets both to -1, with a message unless NoError is nonzero.
+    ''' </summary>
+    Public Sub GSMChan2Freq(ByRef Band As String, ByRef Channel As Short, ByRef FreqRX As Single, ByRef FreqTX As Single, Optional ByRef NoError As Short = 0)
+
+        Try
+
+            If IsNothing(NoError) Then NoError = 0
+
+            Select Case Band
+
+                Case "GSM 850"
+
+                    Select Case Channel
+                        Case 128 To 251
+                            FreqRX = 0.2 * (Channel - 128) + 869.2
+                            FreqTX = 0.2 * (Channel - 128) + 824.2
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "GSM 900"
+                    Select Case Channel
+                        Case 0 To 124
+                            FreqRX = (0.2 * Channel) + 935
+                            FreqTX = (0.2 * Channel) + 890
+                        ' Channels 975-1023 sit below channel 0. For example, 975 gives 0.2 × (975
+                        ' - 1024) + 935 = 925.2 RX and 880.2 TX.
+                        Case 975 To 1023
+                            FreqRX = (0.2 * (Channel - 1024)) + 935
+                            FreqTX = (0.2 * (Channel - 1024)) + 890
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "GSM 1800"
+
+                    Select Case Channel
+                        Case 512 To 885
+                            FreqRX = 0.2 * (Channel - 512) + 1805.2
+                            FreqTX = 0.2 * (Channel - 512) + 1710.2
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "GSM 1900"
+
+                    Select Case Channel
+                        Case 512 To 810
+                            FreqRX = 0.2 * (Channel - 512) + 1930.2
+                            FreqTX = 0.2 * (Channel - 512) + 1850.2
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+            End Select
+
+        Catch ex As Exception
+            ErrorHandler(ex, "")
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Reverses GSMChan2Freq. TxRx must be exactly "RX" or "TX". The Short assignment rounds to the
+    ''' nearest channel, and an invalid result shows a message and sets Channel to -1.
+    ''' </summary>
+    Public Sub GSMFreq2Chan(ByRef Band As String, ByRef TxRx As String, ByRef Freq As Single, ByRef Channel As Short)
+
+        Try
+            Dim FreqOffset As Single
+
+
+            Select Case Band
+                Case "GSM 850"
+                    If TxRx = "RX" Then FreqOffset = 869.2
+                    If TxRx = "TX" Then FreqOffset = 824.2
+                    Channel = ((Freq - FreqOffset) / 0.2) + 128
+                    Select Case Channel
+                        Case 128 To 251
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "GSM 900"
+                    If TxRx = "RX" Then FreqOffset = 935
+                    If TxRx = "TX" Then FreqOffset = 890
+                    Channel = ((Freq - FreqOffset) / 0.2)
+                    ' A negative result is one of the 975-1023 channels. For example, 925.2 RX
+                    ' gives -49, and adding 1024 gives 975.
+                    If Channel < 0 Then Channel = Channel + 1024
+                    Select Case Channel
+                        Case 0 To 124
+                        Case 975 To 1023
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "GSM 1800"
+                    If TxRx = "RX" Then FreqOffset = 1805
+                    If TxRx = "TX" Then FreqOffset = 1710
+                    Channel = ((Freq - FreqOffset) / 0.2) + 512
+                    Select Case Channel
+                        Case 512 To 885
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "GSM 1900"
+                    If TxRx = "RX" Then FreqOffset = 1930.2
+                    If TxRx = "TX" Then FreqOffset = 1850.2
+                    Channel = ((Freq - FreqOffset) / 0.2) + 512
+                    Select Case Channel
+                        Case 512 To 810
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+            End Select
+
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("Band= {1}{0}Channel= {2}", "Û"c, Band, Channel)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reverses WCDMAChan2Freq. Assigning to the Short Channel rounds to the nearest whole number,
+    ''' which absorbs Single error: 1932.4 × 5 gives 9662. An invalid frequency always shows a
+    ''' message and sets Channel to -1.
+    ''' </summary>
+
+    Public Sub CDMAChan2Freq(ByRef Band As String, ByRef Channel As Short, ByRef FreqRX As Single, ByRef FreqTX As Single, Optional ByRef NoError As Short = 0)
+
+        Try
+
+            If IsNothing(NoError) Then NoError = 0
+
+            Select Case Band
+
+                Case "CDMA 800", "AMPS"
+
+                    Select Case Channel
+                        Case 1 To 799
+                            FreqRX = (0.03 * Channel) + 870
+                            FreqTX = (0.03 * Channel) + 825
+                        ' These channels sit at or below 870 MHz RX. For example, 991 gives 0.03 ×
+                        ' -32 + 870 = 869.04, and 1023 gives exactly 870.
+                        Case 991 To 1023
+                            FreqRX = (0.03 * (Channel - 1023)) + 870
+                            FreqTX = (0.03 * (Channel - 1023)) + 825
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "CDMA 1800"
+
+                    Select Case Channel
+                        Case 25 To 575
+                            FreqRX = 0.05 * Channel + 1840
+                            FreqTX = 0.05 * Channel + 1750
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "CDMA 1900"
+
+                    Select Case Channel
+                        Case 25 To 1175
+                            FreqRX = (0.05 * Channel) + 1930
+                            FreqTX = (0.05 * Channel) + 1850
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+                Case "CDMA GBAND"
+
+                    Select Case Channel
+                        Case 25 To 1275
+                            FreqRX = (0.05 * Channel) + 1930
+                            FreqTX = (0.05 * Channel) + 1850
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+
+                Case "CDMA AWS"
+
+                    Select Case Channel
+                        Case 0 To 899
+                            FreqRX = 0.05 * Channel + 2110
+                            FreqTX = 0.05 * Channel + 1710
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            FreqRX = -1
+                            FreqTX = -1
+                            Exit Sub
+                    End Select
+            End Select
+
+        Catch ex As Exception
+            ErrorHandler(ex, "")
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Reverses CDMAChan2Freq. TxRx must be exactly "RX" or "TX". All offsets are whole MHz, so a
+    ''' Short holds them. The Short assignment rounds to the nearest channel.
+    ''' </summary>
+    Public Sub CDMAFreq2Chan(ByRef Band As String, ByRef TxRx As String, ByRef Freq As Single, ByRef Channel As Short)
+
+        Try
+            Dim FreqOffset As Short
+            Select Case Band
+                Case "CDMA 800", "AMPS"
+                    If TxRx = "RX" Then FreqOffset = 870
+                    If TxRx = "TX" Then FreqOffset = 825
+                    Channel = ((Freq - FreqOffset) / 0.03)
+                    ' For example, 870 RX gives 0, which becomes 1023, and 869.04 gives -32, which
+                    ' becomes 991.
+                    If Channel < 1 Then Channel = Channel + 1023
+                    Select Case Channel
+                        Case 991 To 1023
+                        Case 1 To 799
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "CDMA 1800"
+                    If TxRx = "RX" Then FreqOffset = 1840
+                    If TxRx = "TX" Then FreqOffset = 1750
+                    ' For example, (1841.25 - 1840) / 0.05 = 25.
+                    Channel = ((Freq - FreqOffset) / 0.05)
+                    Select Case Channel
+                        Case 25 To 575
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "CDMA 1900"
+                    If TxRx = "RX" Then FreqOffset = 1930
+                    If TxRx = "TX" Then FreqOffset = 1850
+                    Channel = ((Freq - FreqOffset) / 0.05)
+                    Select Case Channel
+                        Case 25 To 1175
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "CDMA GBAND"
+                    If TxRx = "RX" Then FreqOffset = 1930
+                    If TxRx = "TX" Then FreqOffset = 1850
+                    Channel = ((Freq - FreqOffset) / 0.05)
+                    Select Case Channel
+                        Case 25 To 1275
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+
+                Case "CDMA AWS"
+                    If TxRx = "RX" Then FreqOffset = 2110
+                    If TxRx = "TX" Then FreqOffset = 1710
+                    Channel = ((Freq - FreqOffset) / 0.05)
+                    Select Case Channel
+                        Case 0 To 899
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+                    End Select
+            End Select
+
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("Band= {1}{0}Channel= {2}", "Û"c, Band, Channel)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Only even channels 2 to 1198 are valid, 12.5 kHz apart. Channel 2 gives 851.025 RX and
+    ''' 806.025 TX, and 1198 gives 865.975 and 820.975. An invalid channel sets both to -1, with a
+    ''' message unless NoError is nonzero.
+    ''' </summary>
+    Public Sub iDENChan2Freq(ByRef Channel As Short, ByRef FreqRX As Single, ByRef FreqTX As Single, Optional ByRef NoError As Short = 0)
+        Dim Modulus As Integer
+        Try
+
+            If IsNothing(NoError) Then NoError = 0
+
+            Modulus = Channel Mod 2
+            If Modulus = 0 And Channel >= 2 And Channel <= 1198 Then
+                FreqRX = (0.0125 * Channel) + 851
+                FreqTX = (0.0125 * Channel) + 806
+            Else
+                If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                FreqRX = -1
+                FreqTX = -1
+                Exit Sub
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "")
+        End Try
+
+    End Sub
+
+    Public Sub iDENfreq2Chan(ByRef TxRx As String, ByRef Freq As Single, ByRef Channel As Short)
+
+        Try
+            Dim FreqOffset As Short
+            Dim Modulus As Integer
+            If TxRx = "RX" Then FreqOffset = 851
+            If TxRx = "TX" Then FreqOffset = 806
+            ' For example, (851.025 - 851) / 0.0125 = 2. A result that rounds to an odd channel is
+            ' rejected.
+            Channel = ((Freq - FreqOffset) / 0.0125)
+            Modulus = Channel Mod 2
+            If Modulus = 0 And Channel >= 2 And Channel <= 1198 Then
+            Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency") : Channel = -1 : Exit Sub
+            End If
+
+        Catch ex As Exception
+
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("TxRx= {1}{0}Channel= {2}", "Û"c, TxRx, Channel)
+
+            ErrorHandler(ex, strErrorString)
+
+        End Try
+    End Sub
+    ''' <summary>
+    ''' TDMA 800 uses the CDMA 800 formulas. TDMA 1900 channel 2 gives 1930.08 RX and 1850.04 TX. An
+    ''' invalid channel only shows a message: FreqRX and FreqTX are left as passed, not set to -1.
+    ''' </summary>
+    Public Sub TDMAChan2Freq(ByRef Band As String, ByRef Channel As Short, ByRef FreqRX As Single, ByRef FreqTX As Single, Optional ByRef NoError As Short = 0)
+
+        Try
+
+            If IsNothing(NoError) Then NoError = 0
+
+            Select Case Band
+
+                Case "TDMA 800"
+                    Select Case Channel
+                        Case 1 To 799
+                            FreqRX = (0.03 * Channel) + 870
+                            FreqTX = (0.03 * Channel) + 825
+                        Case 991 To 1023
+                            FreqRX = (0.03 * (Channel - 1023)) + 870
+                            FreqTX = (0.03 * (Channel - 1023)) + 825
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            Exit Sub
+                    End Select
+
+                Case "TDMA 1900"
+                    Select Case Channel
+                        Case 2 To 1998
+                            FreqRX = (0.03 * Channel) + 1930.02
+                            FreqTX = (0.03 * Channel) + 1849.98
+                        Case Else
+                            If NoError = 0 Then IntResponse = MsgBox("Not a Valid Channel", MsgBoxStyle.Critical, "Invalid Channel")
+                            Exit Sub
+                    End Select
+
+            End Select
+
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("Band= {1}{0}Channel= {2}", "Û"c, Band, Channel)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Sub
+    Public Sub TDMAFreq2Chan(ByRef Band As String, ByRef TxRx As String, ByRef Freq As Single, ByRef Channel As Short)
+        Dim FreqOffset As Single
+        Dim T As Integer
+
+        Try
+
+            Select Case Band
+                Case "TDMA 800"
+                    If TxRx = "RX" Then FreqOffset = 870
+                    If TxRx = "TX" Then FreqOffset = 825
+                    ' For TDMA 800, an invalid frequency shows a message but leaves Channel at the
+                    ' computed value.
+                    Channel = ((Freq - FreqOffset) / 0.03)
+                    If Channel < 1 Then Channel = Channel + 1023
+                    Select Case Channel
+                        Case 991 To 1023
+                        Case 1 To 799
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency")
+                    End Select
+
+                Case "TDMA 1900"
+
+                    If TxRx = "RX" Then FreqOffset = 1930.02
+                    If TxRx = "TX" Then FreqOffset = 1849.98
+                    ' T takes the result first, so Channel is only written when it is in range and
+                    ' otherwise keeps what the caller passed. For example, 1930.08 RX gives 2.
+                    T = (Freq - FreqOffset) / 0.03
+                    Select Case T
+                        Case 2 To 1998
+                            Channel = T
+                        Case Else : IntResponse = MsgBox("Not a Valid Frequency", MsgBoxStyle.Critical, "Invalid Frequency")
+                    End Select
+
+            End Select
+
+        Catch ex As Exception
+            Dim strErrorString As String = ""
+
+            strErrorString = String.Format("Band= {1}{0}Channel= {2}", "Û"c, Band, Channel)
+
+            ErrorHandler(ex, strErrorString)
+        End Try
+
+    End Sub
+
 End Module

@@ -29,4 +29,97 @@ Partial Class Form3GSM_GSM_3
     Friend WithEvents cmdSaveRFToHOB As System.Windows.Forms.Button
     Public WithEvents chkRawPortPolling As System.Windows.Forms.CheckBox
     Public WithEvents lblPKIResponse As System.Windows.Forms.Label
+
+    Friend WithEvents GroupBoxSWT_RF As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonSWT_RFOn As System.Windows.Forms.Button
+    Friend WithEvents ButtonSWT_RFOff As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxBT As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxBTPollData As System.Windows.Forms.TextBox
+    Friend WithEvents LabelBTPollData As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxBTParam As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxBTDataToRadio As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxBTDataFromRadio As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonBT As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxBTPoll As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelBTDataFromRadio As System.Windows.Forms.Label
+    Friend WithEvents LabelBTParam As System.Windows.Forms.Label
+    Friend WithEvents LabelBTDataToRadio As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxTST_CAMERA As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxTST_CAMERA As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxTST_CAMERAResponse As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonTST_CAMERA As System.Windows.Forms.Button
+    Friend WithEvents TextBoxTST_CAMERASupportingData As System.Windows.Forms.TextBox
+    Friend WithEvents LabelTST_CAMERAResponse As System.Windows.Forms.Label
+    Friend WithEvents LabelTST_CAMERASupportingData As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxSBSDY_LCK As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxSBSDY_LCKCode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSBSDY_LCKStatus As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonSBSDY_LCK As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxSBSDY_LCK As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelSBSDY_LCKCode As System.Windows.Forms.Label
+    Friend WithEvents LabelSBSDY_LCKStatus As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxPRG_OTP As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxPRG_OTPResults As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPRG_OTPResults As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPRG_OTPKeyContents As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxPRG_OTPFieldParameter As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonPRG_OTP As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxPRG_OTPAction As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPRG_OTPKeyContents As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxWLAN As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxWLANPollData As System.Windows.Forms.TextBox
+    Friend WithEvents LabelWLANPollData As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxWLANPollAfterCommand As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxWLAN As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonWLAN As System.Windows.Forms.Button
+    Friend WithEvents TextBoxWLANDatafromRadio As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxWLANDatatoRadio As System.Windows.Forms.TextBox
+    Friend WithEvents LabelWLANDatatoRadio As System.Windows.Forms.Label
+    Friend WithEvents LabelWLANDatafromRadio As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxRQBER As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxRQBERBitsInErrorPercent As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRQBERBitsCollected As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRQBERFramesInErrorPercent As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonRQBERPollOff As System.Windows.Forms.Button
+    Friend WithEvents ButtonRQBERPollOn As System.Windows.Forms.Button
+    Friend WithEvents ButtonRQBER As System.Windows.Forms.Button
+    Friend WithEvents TextBoxRQBERBits As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRQBERFramesError As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRQBERFramesCollected As System.Windows.Forms.TextBox
+    Friend WithEvents LabelRQBERBitsInErrorPercent As System.Windows.Forms.Label
+    Friend WithEvents LabelRQBERBitsCollected As System.Windows.Forms.Label
+    Friend WithEvents LabelRQBERFramesInErrorPercent As System.Windows.Forms.Label
+    Friend WithEvents LabelRQBERBits As System.Windows.Forms.Label
+    Friend WithEvents LabelRQBERFramesError As System.Windows.Forms.Label
+    Friend WithEvents LabelRQBERFramesCollected As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxVERIFY_EFUSE As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonVERIFY_EFUSEPartSecure As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxVERIFY_PHASE As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxVERIFY_PHASEStoredCRC As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVERIFY_PHASECalcCRC As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVERIFY_PHASEStoredCRC As System.Windows.Forms.Label
+    Friend WithEvents LabelVERIFY_PHASECalcCRC As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonVERIFY_PHASECalc As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVERIFY_PHASEVerify As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonVERIFY_PHASE As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxRD_ID_3G As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonRD_ID_3G As System.Windows.Forms.Button
+    Friend WithEvents frmRawTestCommand As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdExecuteRawCommand As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonATCommand As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTestCommand As System.Windows.Forms.RadioButton
+    Friend WithEvents txtRawOut As System.Windows.Forms.TextBox
+    Friend WithEvents LblRawInput As System.Windows.Forms.Label
+    Friend WithEvents frmPKI_DATA_PROVISION As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxPKI_DATA_PROVISIONPKIDataType As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdInternalTestMode As System.Windows.Forms.Button
+    Friend WithEvents cmdVerifyKeyPairsNormal As System.Windows.Forms.Button
+    Friend WithEvents cmdVerifyKeyPairsInternal As System.Windows.Forms.Button
+    Friend WithEvents txtPKIResponse As System.Windows.Forms.TextBox
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
 End Class

@@ -50,7 +50,7 @@ Partial Friend Class Form3G_2
 	''' Builds a MEMACS request either from separate fields (binary mode) or from a raw hex string
 	''' (hex mode), sends it, and for reads shows the reply in the data box.
 	''' </summary>
-	Private Sub cmdMemacsExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdMemacsExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMemacsExecute.Click
         Dim ElementID, Temp, Data As String
         Dim BinDevice, BinRecordAddress, BinOut1 As String
         Dim HexOut1 As Integer
@@ -185,7 +185,7 @@ Partial Friend Class Form3G_2
 	''' Sends RDELEM with element ID, record number, record offset and length, then splits the reply
 	''' into a two-character status and the returned data.
 	''' </summary>
-	Private Sub cmdRdelemExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdRdelemExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRdelemExecute.Click
         Dim ElementID, RecordOffset, RecordNumber, Length As String
 
         Try
@@ -311,7 +311,7 @@ Partial Friend Class Form3G_2
 	''' Sends RDWR_SPI as bit count, device byte, then the outgoing hex data. The reply goes to
 	''' txtSPIDataFromRadio.
 	''' </summary>
-	Private Sub cmdSPIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdSPIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSPIExecute.Click
         Dim TxLength As String
         Dim Data As String
 
@@ -362,7 +362,7 @@ Partial Friend Class Form3G_2
 	''' Sends STELEM with the four element fields followed by the data from txtElemData. The data
 	''' box is not cleared first because it holds the payload.
 	''' </summary>
-	Private Sub cmdStelemExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdStelemExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStelemExecute.Click
         Dim ElementID, RecordOffset, RecordNumber, Length, TxData As String
 
         Try
@@ -425,7 +425,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-	Private Sub optDSPSPIChipBB2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub optDSPSPIChipBB2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optDSPSPIChipBB2.CheckedChanged
         Try
             ' No controls change while Form3G_2Ptr is Nothing.
             If Form3G_2Ptr Is Nothing Then Exit Sub
@@ -450,7 +450,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-	Private Sub optDSPSPIRainbow_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub optDSPSPIRainbow_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optDSPSPIRainbow.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             If eventSender.Checked Then
@@ -474,7 +474,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optGpioRead_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optGpioRead_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optGpioRead.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             ' A read takes no inputs, so mask, values and I/O selection are all disabled.
@@ -491,7 +491,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optGpioConfigure_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optGpioConfigure_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optGpioConfigure.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             If eventSender.Checked Then
@@ -508,7 +508,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optGpioWrite_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optGpioWrite_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optGpioWrite.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             If eventSender.Checked Then
@@ -525,7 +525,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optMEMACSBinary_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optMEMACSBinary_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optMEMACSBinary.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             ' Binary mode uses the separate fields and disables the raw hex box. Hex mode reverses
@@ -549,7 +549,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optMEMACSHex_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optMEMACSHex_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optMEMACSHex.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             If eventSender.Checked Then
@@ -571,7 +571,7 @@ Partial Friend Class Form3G_2
         End Try
     End Sub
 
-    Private Sub optELEMDec_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub optELEMDec_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optELEMDec.CheckedChanged
         Try
             If Form3G_2Ptr Is Nothing Then Exit Sub
             If eventSender.Checked Then

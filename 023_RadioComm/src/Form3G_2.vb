@@ -7,7 +7,7 @@ Partial Friend Class Form3G_2
 	'***************************************************************************************************************
 	'***************************************************************************************************************
 	
-	Private Sub cmdDSP_SPI_TRIG_CONFIG_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdDSP_SPI_TRIG_CONFIG_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDSP_SPI_TRIG_CONFIG.Click
 		
 		Try
 			Dim BinData As String
@@ -86,7 +86,7 @@ Partial Friend Class Form3G_2
 			ErrorHandler(excep, "", Nothing, Nothing)
 		End Try
 	End Sub
-	Private Sub cmdDSPSPIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdDSPSPIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDSPSPIExecute.Click
 		
 		Try
 			Dim HexData As String
@@ -191,7 +191,7 @@ InputAnswerStart:
 			ErrorHandler(excep, "", Nothing, Nothing)
 		End Try
 	End Sub
-	Private Sub cmdFSACExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdFSACExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFSACExecute.Click
 		Try
 			' Cleared before the command so an earlier result is not left showing if this one
 			' fails.

@@ -124,8 +124,8 @@ GETDEVICE:
     Private Sub optMEMACSBinary_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optMEMACSBinary.CheckedChanged
         'Handle MEMACS Enabling
         Try
-            ' Does nothing while FormCDMA1X_4G_P2K2Ptr is Nothing.
-            If FormCDMA1X_4G_P2K2Ptr Is Nothing Then Exit Sub
+            ' Does nothing while FormCDMA1X_4G_P2K3Ptr is Nothing.
+            If FormCDMA1X_4G_P2K3Ptr Is Nothing Then Exit Sub
             ' Acts only on the button that becomes checked. The paired handler covers the other
             ' state, so each change is handled once.
             If sender.Checked Then
@@ -151,8 +151,8 @@ GETDEVICE:
     Private Sub optMEMACSHex_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optMEMACSHex.CheckedChanged
         'Handle MEMACS Enabling
         Try
-            ' Does nothing while FormCDMA1X_4G_P2K2Ptr is Nothing.
-            If FormCDMA1X_4G_P2K2Ptr Is Nothing Then Exit Sub
+            ' Does nothing while FormCDMA1X_4G_P2K3Ptr is Nothing.
+            If FormCDMA1X_4G_P2K3Ptr Is Nothing Then Exit Sub
             If sender.Checked Then
                 optMemacsRead.Enabled = False
                 optMemacsWrite.Enabled = False
@@ -628,4 +628,75 @@ GETDEVICE:
     End Sub
 #End Region
 
+    Private Sub ComboSBSDY_LCK_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComboSBSDY_LCK.SelectedIndexChanged
+		Dim SBFeature As String
+		
+		' SelectedIndex is -1 when the selection is cleared, so the field states are left as they
+		' were.
+		If ComboSBSDY_LCK.SelectedIndex = -1 Then Exit Sub
+		' The first two characters of the item text give the lock type. Any code other than 00,
+		' 01, 02 or 04 leaves both controls unchanged.
+		SBFeature = Mid(ComboSBSDY_LCK.Text, 1, 2)
+		If SBFeature = "00" Then
+			lblSBSDY_LCK.Enabled = FALSE
+			txtSBSDYData.Enabled = FALSE
+		ElseIf SBFeature = "01" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		ElseIf SBFeature = "02" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		ElseIf SBFeature = "04" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		End If
+	End Sub
+
+    Private Sub RadioButtonATCommand_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonATCommand.CheckedChanged
+        Try
+            'Exit if the form is destroyed
+            If FormCDMA1X_4G_P2K3Ptr Is Nothing Then Exit Sub
+
+            ' Only the USB link types need the radio restarted in modem mode; with any other link,
+            ' choosing AT mode changes nothing here.
+            If RadioButtonATCommand.Checked And (CommMode = CommModeType.GNPOUSB Or CommMode = CommModeType.PSTUSB Or CommMode = CommModeType.MLINKUSB) Then
+
+                ' The short timeout and the hidden results apply only while the radio restarts.
+                ' Both are put back after the modem setup.
+                DisableResultsDisplay = True
+                AnsGeneral = CommP2KPtr.SetCmdTimeout(1)
+                Comm_P2K.CommP2K("RESTART", AnsP2K, "", "", True)
+
+                'Note: This will mount the filesystem and arrange the USB in "SERIAL PORT" mode
+                If CommMode = CommModeType.GNPOUSB Then
+                    SetupUSBMode("USBMODEM")
+                ElseIf CommMode = CommModeType.PSTUSB Then
+                    SetupUSBMode("PSTUSBMODEM")
+                ElseIf CommMode = CommModeType.MLINKUSB Then
+                    SetupUSBMode("MLINKUSBMODEM")
+                End If
+
+                AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
+                DisableResultsDisplay = False
+            End If
+        Catch ex As System.Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdSBSDY_LCK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSBSDY_LCK.Click
+        Try
+            If ComboSBSDY_LCK.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for SBSDY_LCK", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            ' The lock type, then (when the code box is enabled) the decimal code as ASCII.
+            HexIn = Mid(ComboSBSDY_LCK.Text, 1, 2)
+            If txtSBSDYData.Enabled Then HexIn &= Ascii2Hex(txtSBSDYData.Text)
+            CommP2K("SBSDY_LCK", AnsP2K, HexIn, HexOut, True)
+            txtSBSDYStatus.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
 End Class

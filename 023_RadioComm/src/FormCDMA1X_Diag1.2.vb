@@ -264,4 +264,209 @@ Partial Friend Class FormCDMA1X_Diag1
 
 #End Region
 
+
+#Region "Status, State, Temporal Analyzer, Trak Lo Adj, Poke, DIP Switch"
+
+    ''' <summary>
+    ''' Fills the Status boxes from the status reply, field by field in the order of the boxes
+    ''' (multi-byte values low byte first).
+    ''' </summary>
+    Private Sub cmdStatus_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStatus.Click
+        Try
+            Call CommQC("Status", AnsQC, "", HexOut, True)
+            If AnsQC Then
+                txtStatusData.Text = HexOut
+                txtStatusReserved.Text = Mid(HexOut, 1, 6)
+                txtStatusESN.Text = Conversions.ByteSwap(Mid(HexOut, 7, 8))
+                txtStatusRFMode.Text = StatusField(HexOut, 15, 2)
+                txtStatusMin1Anlg.Text = Conversions.ByteSwap(Mid(HexOut, 19, 8))
+                txtStatusMin1CDMA.Text = Conversions.ByteSwap(Mid(HexOut, 27, 8))
+                txtStatusMin2Anlg.Text = Conversions.ByteSwap(Mid(HexOut, 35, 4))
+                txtStatusMin2CDMA.Text = Conversions.ByteSwap(Mid(HexOut, 39, 4))
+                txtStatusReserved2.Text = Mid(HexOut, 43, 4)
+                txtStatusCDMARxState.Text = StatusField(HexOut, 47, 2)
+                txtStatusCDMAGoodFrames.Text = StatusField(HexOut, 51, 1)
+                txtStatusAnlgCorrFrames.Text = StatusField(HexOut, 53, 2)
+                txtStatusAnlgBadFrames.Text = StatusField(HexOut, 57, 2)
+                txtStatusAnlgWordSyncs.Text = StatusField(HexOut, 61, 2)
+                txtStatusEntryReason.Text = StatusField(HexOut, 65, 2)
+                txtStatusCurrentChan.Text = StatusField(HexOut, 69, 2)
+                txtStatusCDMACodeChan.Text = StatusField(HexOut, 73, 1)
+                txtStatusPilotBase.Text = StatusField(HexOut, 75, 2)
+                txtStatusSid.Text = StatusField(HexOut, 79, 2)
+                txtStatusNid.Text = StatusField(HexOut, 83, 2)
+                txtStatusLOCAID.Text = StatusField(HexOut, 87, 2)
+                txtStatusRSSI.Text = StatusField(HexOut, 91, 2)
+                txtStatusPower.Text = StatusField(HexOut, 95, 1)
+            Else
+                cmdClearStatus_Click(cmdClearStatus, New System.EventArgs())
+            End If
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Function StatusField(ByVal Data As String, ByVal Start As Integer, ByVal Bytes As Integer) As String
+        If Len(Data) < Start + Bytes * 2 - 1 Then Return ""
+        Return CStr(Conversions.Hex2Dec(Conversions.ByteSwap(Mid(Data, Start, Bytes * 2)), False))
+    End Function
+
+    Private Sub cmdPollStatus_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPollStatus.Click
+        Try
+            PollingStatus = True
+            txtStatusPolling.BackColor = ButtonColorGreen
+            Do While PollingStatus
+                cmdStatus_Click(cmdStatus, New System.EventArgs())
+                If AnsQC = False Then PollingStatus = False
+                Wait_Monitor(1)
+            Loop
+            txtStatusPolling.BackColor = ButtonColorOrig
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdPollOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPollOff.Click
+        PollingStatus = False
+    End Sub
+
+    Private Sub cmdPhoneState_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPhoneState.Click
+        Try
+            Call CommQC("PhoneState", AnsQC, "", HexOut, True)
+            If AnsQC Then
+                txtPhoneState.Text = StatusField(HexOut, 1, 1)
+                txtPhoneStateEventCount.Text = StatusField(HexOut, 3, 2)
+            Else
+                txtPhoneState.Text = ""
+                txtPhoneStateEventCount.Text = ""
+            End If
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdPhoneStatePollOn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPhoneStatePollOn.Click
+        Try
+            PollingState = True
+            txtPhoneStatePolling.BackColor = ButtonColorGreen
+            Do While PollingState
+                cmdPhoneState_Click(cmdPhoneState, New System.EventArgs())
+                If AnsQC = False Then PollingState = False
+                Wait_Monitor(1)
+            Loop
+            txtPhoneStatePolling.BackColor = ButtonColorOrig
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdPhoneStatePollOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPhoneStatePollOff.Click
+        PollingState = False
+    End Sub
+
+    Private Sub cmdTemporalAnalyzer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTemporalAnalyzer.Click
+        Try
+            Call CommQC("TemporalAnalyzer", AnsQC, "", HexOut, True)
+            If AnsQC Then
+                txtTemporalAnalyzerRXAGC.Text = StatusField(HexOut, 1, 1)
+                txtTemporalAnalyzerTXADJ.Text = StatusField(HexOut, 3, 1)
+                txtTemporalAnalyzerTXVoc.Text = Conversions.ByteSwap(Mid(HexOut, 5, 8))
+                txtTemporalAnalyzerRXVoc.Text = Conversions.ByteSwap(Mid(HexOut, 13, 8))
+                txtTemporalAnalyzerFERBadFrames.Text = StatusField(HexOut, 21, 4)
+                txtTemporalAnalyzerFERTotalFrames.Text = StatusField(HexOut, 29, 4)
+            Else
+                txtTemporalAnalyzerRXAGC.Text = ""
+                txtTemporalAnalyzerTXADJ.Text = ""
+                txtTemporalAnalyzerTXVoc.Text = ""
+                txtTemporalAnalyzerRXVoc.Text = ""
+                txtTemporalAnalyzerFERBadFrames.Text = ""
+                txtTemporalAnalyzerFERTotalFrames.Text = ""
+            End If
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdTemporalAnalyzerPollOn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTemporalAnalyzerPollOn.Click
+        Try
+            PollingTemporalAnalyzer = True
+            txtTemporalAnalyzerPolling.BackColor = ButtonColorGreen
+            Do While PollingTemporalAnalyzer
+                cmdTemporalAnalyzer_Click(cmdTemporalAnalyzer, New System.EventArgs())
+                If AnsQC = False Then PollingTemporalAnalyzer = False
+                Wait_Monitor(1)
+            Loop
+            txtTemporalAnalyzerPolling.BackColor = ButtonColorOrig
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdTemporalAnalyzerPollOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTemporalAnalyzerPollOff.Click
+        PollingTemporalAnalyzer = False
+    End Sub
+
+    Private Sub cmdGetTrakLoAdj_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetTrakLoAdj.Click
+        Try
+            Call CommQC("GetTrakLoAdj", AnsQC, "0000", HexOut, True)
+            If AnsQC Then
+                txtTrakLoAdjValue.Text = StatusField(HexOut, 1, 2)
+            Else
+                txtTrakLoAdjValue.Text = ""
+            End If
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdSetDipSwitch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetDipSwitch.Click
+        Try
+            Call CommQC("SetDipSwitch", AnsQC, Conversions.ByteSwap(txtSetDipSwitchData.Text), HexOut, True)
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdPoke_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPoke.Click
+        Dim PeekAddress, PeekLen, PeekData As String
+        Try
+            PeekAddress = Trim(UCase(txtPeekAddress.Text))
+            PeekAddress = New String("0"c, 8 - Len(PeekAddress)) & PeekAddress
+
+            PeekLen = Hex(CInt(txtPeekLen.Text))
+            PeekLen = New String("0"c, 2 - Len(PeekLen)) & PeekLen
+
+            PeekData = Trim(UCase(txtPeekData.Text))
+            PeekData = New String("0"c, 8 - Len(PeekData)) & PeekData
+
+            HexIn = Mid(PeekAddress, 7, 2) & Mid(PeekAddress, 5, 2) & Mid(PeekAddress, 3, 2) & Mid(PeekAddress, 1, 2) & PeekLen & Mid(PeekData, 7, 2) & Mid(PeekData, 5, 2) & Mid(PeekData, 3, 2) & Mid(PeekData, 1, 2)
+            Call CommQC("Poke", AnsQC, HexIn, "", True)
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets how many parameter bytes the chosen directed test takes (read by Test): Load Synth
+    ''' a channel (2), Set ATTN a level (1), DTMF On a digit (1), CDATA 6 bytes of hex; the
+    ''' others none.
+    ''' </summary>
+    Private Sub comboDirectedTestCode_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles comboDirectedTestCode.SelectedIndexChanged
+        Try
+            Select Case Mid(comboDirectedTestCode.Text, 1, 2)
+                Case "02" : NumberOfParameterBytesNeeded = 2
+                Case "03", "15" : NumberOfParameterBytesNeeded = 1
+                Case "14" : NumberOfParameterBytesNeeded = 6
+                Case Else : NumberOfParameterBytesNeeded = 0
+            End Select
+            txtDirectedTestParameters.Enabled = (NumberOfParameterBytesNeeded <> 0)
+            lblDirectedTestParameters.Enabled = (NumberOfParameterBytesNeeded <> 0)
+            txtDirectedTestResults.Text = ""
+        Catch ex As System.Exception
+            Call General.ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+#End Region
+
 End Class

@@ -669,4 +669,379 @@ Partial Friend Class FormCDMA1X_FTM1
 
 #End Region
 
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+        Me.Controls.Add(Me.frmGetSynthLockState)
+        Me.Controls.Add(Me.frmTEST_FM_IQ)
+        Me.Controls.Add(Me.frmCAGCRX)
+        Me.Controls.Add(Me.frmtestgetdvgaoffset)
+        Me.Controls.Add(Me.frmtestsetdvgaoffset)
+        Me.Controls.Add(Me.frmTestGetCDMAIM2)
+        Me.Controls.Add(Me.frmtestgetlnaoffset)
+        Me.Controls.Add(Me.frmtestsetlnaoffset)
+        Me.Controls.Add(Me.frmPDM)
+        Me.Controls.Add(Me.frmLNARange)
+        Me.Controls.Add(Me.frmPARange)
+        Me.Controls.Add(Me.frmTxOnOff)
+        Me.Controls.Add(Me.frmADC)
+        Me.Controls.Add(Me.frmTXWaveform)
+        Me.Controls.Add(Me.frmGetCTON)
+        Me.Controls.Add(Me.frmWriteTxGainAccum)
+        Me.Controls.Add(Me.frmTestMode)
+        Me.Controls.Add(Me.frmTXSweepCal)
+        Me.Controls.Add(Me.frmGetHDETSweepTorlalio)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.lblNumberReadings)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.txtNumberReadings)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.lblHDETSweepParsedData)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.txtHDETSweepParsedData)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.lblHDETSweepRawData)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.txtHDETSweepRawData)
+        Me.frmGetHDETSweepTorlalio.Controls.Add(Me.cmdGetAllHDETFromSweepTorlalio)
+        Me.Controls.Add(Me.frmGetHDETSweep)
+        Me.frmGetHDETSweep.Controls.Add(Me.lblHDETValue)
+        Me.frmGetHDETSweep.Controls.Add(Me.txtHDETValue)
+        Me.frmGetHDETSweep.Controls.Add(Me.lblHDETIndex)
+        Me.frmGetHDETSweep.Controls.Add(Me.txtHDETIndex)
+        Me.frmGetHDETSweep.Controls.Add(Me.cmdGetHDETFromSweep)
+        Me.Controls.Add(Me.frmHDETTracking)
+        Me.frmHDETTracking.Controls.Add(Me.cmdDisableHDETTracking)
+        Me.frmHDETTracking.Controls.Add(Me.txtHDETTracking)
+        Me.frmHDETTracking.Controls.Add(Me.cmdSetHDETTracking)
+        Me.Controls.Add(Me.frmMisc)
+        Me.frmMisc.Controls.Add(Me.cmdPWROFF)
+        Me.Controls.Add(Me.GroupBoxFTM_SET_SECONDARY_CHAIN)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Controls.Add(Me.ButtonFTM_SET_SECONDARY_CHAINDisabled)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Controls.Add(Me.ButtonFTM_SET_SECONDARY_CHAINDiversity)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Controls.Add(Me.ButtonFTM_SET_SECONDARY_CHAINOffset)
+        Me.Controls.Add(Me.RadioButtonSecondaryReceiver)
+        Me.Controls.Add(Me.LabelDiversity)
+        Me.Controls.Add(Me.frmtestgetdvgaoffsetEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.txtDVGARFLevelEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.lblDVGARFLevelEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.cmdTestGetDVGAOffsetEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.txtTestGetDVGAOffsetEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.txtDVGADeltaEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.lblDVGADeltaEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.txtDVGAWindowSizeEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.lblDVGAWindowSizeEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.txtDVGAMaxSamplesEnhanced)
+        Me.frmtestgetdvgaoffsetEnhanced.Controls.Add(Me.lblDVGAMaxSamplesEnhanced)
+        Me.Controls.Add(Me.frmtestgetlnaoffsetEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtLNARFLevelEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.lblLNARFLevelEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtTestGetLNAOffsetValueEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtTestGetLNAOffsetIndexEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.cmdTestGetLNAOffsetEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.lblTestGetLNAOffsetIndexEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtTestGetLNAOffsetMaxSamplesEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.lblTestGetLNAOffsetMaxSamplesEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtTestGetLNAOffsetWindowSizeEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.lblTestGetLNAOffsetWindowSizeEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.txtTestGetLNAOffsetDeltaEnhanced)
+        Me.frmtestgetlnaoffsetEnhanced.Controls.Add(Me.lblTestGetLNAOffsetDeltaEnhanced)
+        Me.Controls.Add(Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.Controls.Add(Me.ButtonFTM_SET_SECONDARY_CHAINCallModeEnabled)
+        Me.Controls.Add(Me.GroupBoxAP_BP_SW)
+        Me.GroupBoxAP_BP_SW.Controls.Add(Me.ButtonAP_BP_SW_AP)
+        Me.GroupBoxAP_BP_SW.Controls.Add(Me.ButtonAP_BP_SW_BP)
+        Me.Controls.Add(Me.GroupBoxGetRawHDET)
+        Me.GroupBoxGetRawHDET.Controls.Add(Me.TextBoxGetRawHDET)
+        Me.GroupBoxGetRawHDET.Controls.Add(Me.ButtonGetRawHDET)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.GroupBox1.Controls.Add(Me.RadioButtonSetTxWaveform192khz)
+        Me.GroupBox1.Controls.Add(Me.RadioButtonSetTxWaveform0khz)
+        Me.GroupBox1.Controls.Add(Me.ButtonSetTxWaveformCW)
+        Me.GroupBox1.Controls.Add(Me.ButtonSetTxWaveformCDMA)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.GroupBox2.Controls.Add(Me.ButtonSetCalStateActive)
+        Me.GroupBox2.Controls.Add(Me.ButtonSetCalStateInactive)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.GroupBox3.Controls.Add(Me.ButtonSelectRxAntennaSecondary)
+        Me.GroupBox3.Controls.Add(Me.ButtonSelectRxAntennaPrimary)
+        Me.frmGetHDETSweep.Controls.Add(Me.cmdGetAllHDETFromSweep)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.Controls.Add(Me.ButtonFTM_SET_SECONDARY_CHAINCallModeDisabled)
+        Me.Controls.Add(Me.RadioButtonPrimaryReceiver)
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart4()
+        Me.frmTXSweepCal.Location = New System.Drawing.Point(4, 507)
+        Me.frmTXSweepCal.Size = New System.Drawing.Size(282, 214)
+        Me.cmdTxSweepCalOn.Location = New System.Drawing.Point(8, 18)
+        Me.cmdTxSweepCalOn.Size = New System.Drawing.Size(100, 23)
+        Me.cmdTxSweepCalOn.Text = "On"
+        Me.txtPDMStep.Location = New System.Drawing.Point(114, 18)
+        Me.txtPDMStep.Size = New System.Drawing.Size(100, 20)
+        Me.lblPDMStep.Location = New System.Drawing.Point(8, 47)
+        Me.lblPDMStep.Size = New System.Drawing.Size(100, 17)
+        Me.lblPDMStep.Text = "PDMStep:"
+        Me.txtPDMEnd.Location = New System.Drawing.Point(114, 47)
+        Me.txtPDMEnd.Size = New System.Drawing.Size(100, 20)
+        Me.lblPDMEnd.Location = New System.Drawing.Point(8, 73)
+        Me.lblPDMEnd.Size = New System.Drawing.Size(100, 17)
+        Me.lblPDMEnd.Text = "PDMEnd:"
+        Me.txtNumberHDET.Location = New System.Drawing.Point(114, 73)
+        Me.txtNumberHDET.Size = New System.Drawing.Size(100, 20)
+        Me.lblNumberHDET.Location = New System.Drawing.Point(8, 99)
+        Me.lblNumberHDET.Size = New System.Drawing.Size(100, 17)
+        Me.lblNumberHDET.Text = "Number HDET:"
+        Me.txtStepInterval.Location = New System.Drawing.Point(114, 99)
+        Me.txtStepInterval.Size = New System.Drawing.Size(100, 20)
+        Me.lblStepInterval.Location = New System.Drawing.Point(8, 125)
+        Me.lblStepInterval.Size = New System.Drawing.Size(100, 17)
+        Me.lblStepInterval.Text = "Step Interval:"
+        Me.cmdTxSweepCalUserInput.Location = New System.Drawing.Point(114, 125)
+        Me.cmdTxSweepCalUserInput.Size = New System.Drawing.Size(100, 23)
+        Me.cmdTxSweepCalUserInput.Text = "User Input"
+        Me.cmdTxSweepCalQCDefaults.Location = New System.Drawing.Point(8, 154)
+        Me.cmdTxSweepCalQCDefaults.Size = New System.Drawing.Size(100, 23)
+        Me.cmdTxSweepCalQCDefaults.Text = "QCDefaults"
+        Me.frmGetHDETSweepTorlalio.Location = New System.Drawing.Point(284, 507)
+        Me.frmGetHDETSweepTorlalio.Size = New System.Drawing.Size(270, 127)
+        Me.frmGetHDETSweepTorlalio.Text = "Get HDETSweep Torlalio"
+        Me.lblNumberReadings.Location = New System.Drawing.Point(8, 18)
+        Me.lblNumberReadings.Size = New System.Drawing.Size(100, 17)
+        Me.lblNumberReadings.Text = "Number Readings:"
+        Me.txtNumberReadings.Location = New System.Drawing.Point(114, 18)
+        Me.txtNumberReadings.Size = New System.Drawing.Size(100, 20)
+        Me.lblHDETSweepParsedData.Location = New System.Drawing.Point(8, 44)
+        Me.lblHDETSweepParsedData.Size = New System.Drawing.Size(100, 17)
+        Me.lblHDETSweepParsedData.Text = "HDETSweep Parsed Data:"
+        Me.txtHDETSweepParsedData.Location = New System.Drawing.Point(114, 44)
+        Me.txtHDETSweepParsedData.Size = New System.Drawing.Size(100, 20)
+        Me.lblHDETSweepRawData.Location = New System.Drawing.Point(8, 70)
+        Me.lblHDETSweepRawData.Size = New System.Drawing.Size(100, 17)
+        Me.lblHDETSweepRawData.Text = "HDETSweep Raw Data:"
+        Me.txtHDETSweepRawData.Location = New System.Drawing.Point(114, 70)
+        Me.txtHDETSweepRawData.Size = New System.Drawing.Size(100, 20)
+        Me.cmdGetAllHDETFromSweepTorlalio.Location = New System.Drawing.Point(8, 96)
+        Me.cmdGetAllHDETFromSweepTorlalio.Size = New System.Drawing.Size(100, 23)
+        Me.cmdGetAllHDETFromSweepTorlalio.Text = "Get All HDETFrom Sweep Torlalio"
+        Me.frmGetHDETSweep.Location = New System.Drawing.Point(564, 507)
+        Me.frmGetHDETSweep.Size = New System.Drawing.Size(270, 101)
+        Me.frmGetHDETSweep.Text = "Get HDETSweep"
+        Me.lblHDETValue.Location = New System.Drawing.Point(8, 18)
+        Me.lblHDETValue.Size = New System.Drawing.Size(100, 17)
+        Me.lblHDETValue.Text = "HDETValue:"
+        Me.txtHDETValue.Location = New System.Drawing.Point(114, 18)
+        Me.txtHDETValue.Size = New System.Drawing.Size(100, 20)
+        Me.lblHDETIndex.Location = New System.Drawing.Point(8, 44)
+        Me.lblHDETIndex.Size = New System.Drawing.Size(100, 17)
+        Me.lblHDETIndex.Text = "HDETIndex:"
+        Me.txtHDETIndex.Location = New System.Drawing.Point(114, 44)
+        Me.txtHDETIndex.Size = New System.Drawing.Size(100, 20)
+        Me.cmdGetHDETFromSweep.Location = New System.Drawing.Point(8, 70)
+        Me.cmdGetHDETFromSweep.Size = New System.Drawing.Size(100, 23)
+        Me.cmdGetHDETFromSweep.Text = "Get HDETFrom Sweep"
+        Me.frmHDETTracking.Location = New System.Drawing.Point(844, 507)
+        Me.frmHDETTracking.Size = New System.Drawing.Size(270, 78)
+        Me.frmHDETTracking.Text = "HDETTracking"
+        Me.cmdDisableHDETTracking.Location = New System.Drawing.Point(8, 18)
+        Me.cmdDisableHDETTracking.Size = New System.Drawing.Size(100, 23)
+        Me.cmdDisableHDETTracking.Text = "Disable HDETTracking"
+        Me.txtHDETTracking.Location = New System.Drawing.Point(114, 18)
+        Me.txtHDETTracking.Size = New System.Drawing.Size(100, 20)
+        Me.cmdSetHDETTracking.Location = New System.Drawing.Point(8, 47)
+        Me.cmdSetHDETTracking.Size = New System.Drawing.Size(100, 23)
+        Me.cmdSetHDETTracking.Text = "Set HDETTracking"
+        Me.frmMisc.Location = New System.Drawing.Point(844, 591)
+        Me.frmMisc.Size = New System.Drawing.Size(270, 49)
+        Me.frmMisc.Text = "Misc"
+        Me.cmdPWROFF.Location = New System.Drawing.Point(8, 18)
+        Me.cmdPWROFF.Size = New System.Drawing.Size(100, 23)
+        Me.cmdPWROFF.Text = "PWROFF"
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Location = New System.Drawing.Point(564, 614)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Size = New System.Drawing.Size(270, 78)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.Text = "FTM_SET_SECONDARY_CHAIN"
+        Me.ButtonFTM_SET_SECONDARY_CHAINDisabled.Location = New System.Drawing.Point(8, 18)
+        Me.ButtonFTM_SET_SECONDARY_CHAINDisabled.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonFTM_SET_SECONDARY_CHAINDisabled.Text = "Disabled"
+        Me.ButtonFTM_SET_SECONDARY_CHAINDiversity.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonFTM_SET_SECONDARY_CHAINDiversity.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonFTM_SET_SECONDARY_CHAINDiversity.Text = "Diversity"
+        Me.ButtonFTM_SET_SECONDARY_CHAINOffset.Location = New System.Drawing.Point(8, 47)
+        Me.ButtonFTM_SET_SECONDARY_CHAINOffset.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonFTM_SET_SECONDARY_CHAINOffset.Text = "Offset"
+        Me.RadioButtonSecondaryReceiver.Location = New System.Drawing.Point(4, 867)
+        Me.RadioButtonSecondaryReceiver.Size = New System.Drawing.Size(120, 20)
+        Me.RadioButtonSecondaryReceiver.Text = "Secondary Receiver"
+        Me.LabelDiversity.Location = New System.Drawing.Point(130, 867)
+        Me.LabelDiversity.Size = New System.Drawing.Size(100, 17)
+        Me.LabelDiversity.Text = "Diversity:"
+        Me.frmtestgetdvgaoffsetEnhanced.Location = New System.Drawing.Point(284, 640)
+        Me.frmtestgetdvgaoffsetEnhanced.Size = New System.Drawing.Size(270, 153)
+        Me.frmtestgetdvgaoffsetEnhanced.Text = "testgetdvgaoffset Enhanced"
+        Me.txtDVGARFLevelEnhanced.Location = New System.Drawing.Point(8, 18)
+        Me.txtDVGARFLevelEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblDVGARFLevelEnhanced.Location = New System.Drawing.Point(114, 18)
+        Me.lblDVGARFLevelEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblDVGARFLevelEnhanced.Text = "DVGARFLevel Enhanced:"
+        Me.cmdTestGetDVGAOffsetEnhanced.Location = New System.Drawing.Point(8, 44)
+        Me.cmdTestGetDVGAOffsetEnhanced.Size = New System.Drawing.Size(100, 23)
+        Me.cmdTestGetDVGAOffsetEnhanced.Text = "Test Get DVGAOffset Enhanced"
+        Me.txtTestGetDVGAOffsetEnhanced.Location = New System.Drawing.Point(114, 44)
+        Me.txtTestGetDVGAOffsetEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.txtDVGADeltaEnhanced.Location = New System.Drawing.Point(8, 73)
+        Me.txtDVGADeltaEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblDVGADeltaEnhanced.Location = New System.Drawing.Point(114, 73)
+        Me.lblDVGADeltaEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblDVGADeltaEnhanced.Text = "DVGADelta Enhanced:"
+        Me.txtDVGAWindowSizeEnhanced.Location = New System.Drawing.Point(8, 99)
+        Me.txtDVGAWindowSizeEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblDVGAWindowSizeEnhanced.Location = New System.Drawing.Point(114, 99)
+        Me.lblDVGAWindowSizeEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblDVGAWindowSizeEnhanced.Text = "DVGAWindow Size Enhanced:"
+        Me.txtDVGAMaxSamplesEnhanced.Location = New System.Drawing.Point(8, 125)
+        Me.txtDVGAMaxSamplesEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblDVGAMaxSamplesEnhanced.Location = New System.Drawing.Point(114, 125)
+        Me.lblDVGAMaxSamplesEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblDVGAMaxSamplesEnhanced.Text = "DVGAMax Samples Enhanced:"
+        Me.frmtestgetlnaoffsetEnhanced.Location = New System.Drawing.Point(844, 646)
+        Me.frmtestgetlnaoffsetEnhanced.Size = New System.Drawing.Size(270, 179)
+        Me.frmtestgetlnaoffsetEnhanced.Text = "testgetlnaoffset Enhanced"
+        Me.txtLNARFLevelEnhanced.Location = New System.Drawing.Point(8, 18)
+        Me.txtLNARFLevelEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblLNARFLevelEnhanced.Location = New System.Drawing.Point(114, 18)
+        Me.lblLNARFLevelEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblLNARFLevelEnhanced.Text = "LNARFLevel Enhanced:"
+        Me.txtTestGetLNAOffsetValueEnhanced.Location = New System.Drawing.Point(8, 44)
+        Me.txtTestGetLNAOffsetValueEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.txtTestGetLNAOffsetIndexEnhanced.Location = New System.Drawing.Point(114, 44)
+        Me.txtTestGetLNAOffsetIndexEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.cmdTestGetLNAOffsetEnhanced.Location = New System.Drawing.Point(8, 70)
+        Me.cmdTestGetLNAOffsetEnhanced.Size = New System.Drawing.Size(100, 23)
+        Me.cmdTestGetLNAOffsetEnhanced.Text = "Test Get LNAOffset Enhanced"
+        Me.lblTestGetLNAOffsetIndexEnhanced.Location = New System.Drawing.Point(114, 70)
+        Me.lblTestGetLNAOffsetIndexEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblTestGetLNAOffsetIndexEnhanced.Text = "Test Get LNAOffset Index Enhanced:"
+        Me.txtTestGetLNAOffsetMaxSamplesEnhanced.Location = New System.Drawing.Point(8, 99)
+        Me.txtTestGetLNAOffsetMaxSamplesEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblTestGetLNAOffsetMaxSamplesEnhanced.Location = New System.Drawing.Point(114, 99)
+        Me.lblTestGetLNAOffsetMaxSamplesEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblTestGetLNAOffsetMaxSamplesEnhanced.Text = "Test Get LNAOffset Max Samples Enhanced:"
+        Me.txtTestGetLNAOffsetWindowSizeEnhanced.Location = New System.Drawing.Point(8, 125)
+        Me.txtTestGetLNAOffsetWindowSizeEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblTestGetLNAOffsetWindowSizeEnhanced.Location = New System.Drawing.Point(114, 125)
+        Me.lblTestGetLNAOffsetWindowSizeEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblTestGetLNAOffsetWindowSizeEnhanced.Text = "Test Get LNAOffset Window Size Enhanced:"
+        Me.txtTestGetLNAOffsetDeltaEnhanced.Location = New System.Drawing.Point(8, 151)
+        Me.txtTestGetLNAOffsetDeltaEnhanced.Size = New System.Drawing.Size(100, 20)
+        Me.lblTestGetLNAOffsetDeltaEnhanced.Location = New System.Drawing.Point(114, 151)
+        Me.lblTestGetLNAOffsetDeltaEnhanced.Size = New System.Drawing.Size(100, 17)
+        Me.lblTestGetLNAOffsetDeltaEnhanced.Text = "Test Get LNAOffset Delta Enhanced:"
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.Location = New System.Drawing.Point(564, 698)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.Size = New System.Drawing.Size(270, 49)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.Text = "FTM_SET_SECONDARY_CHAINCallMode"
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeEnabled.Location = New System.Drawing.Point(8, 18)
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeEnabled.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeEnabled.Text = "Enabled"
+        Me.GroupBoxAP_BP_SW.Location = New System.Drawing.Point(4, 727)
+        Me.GroupBoxAP_BP_SW.Size = New System.Drawing.Size(270, 49)
+        Me.GroupBoxAP_BP_SW.Text = "AP_BP_SW"
+        Me.ButtonAP_BP_SW_AP.Location = New System.Drawing.Point(8, 18)
+        Me.ButtonAP_BP_SW_AP.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonAP_BP_SW_AP.Text = "AP"
+        Me.ButtonAP_BP_SW_BP.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonAP_BP_SW_BP.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonAP_BP_SW_BP.Text = "BP"
+        Me.GroupBoxGetRawHDET.Location = New System.Drawing.Point(564, 753)
+        Me.GroupBoxGetRawHDET.Size = New System.Drawing.Size(270, 49)
+        Me.GroupBoxGetRawHDET.Text = "Get Raw HDET"
+        Me.TextBoxGetRawHDET.Location = New System.Drawing.Point(8, 18)
+        Me.TextBoxGetRawHDET.Size = New System.Drawing.Size(100, 20)
+        Me.ButtonGetRawHDET.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonGetRawHDET.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonGetRawHDET.Text = "Get Raw HDET"
+        Me.GroupBox1.Location = New System.Drawing.Point(4, 782)
+        Me.GroupBox1.Size = New System.Drawing.Size(270, 75)
+        Me.GroupBox1.Text = "SET_TX_WAVEFORM"
+        Me.RadioButtonSetTxWaveform192khz.Location = New System.Drawing.Point(8, 18)
+        Me.RadioButtonSetTxWaveform192khz.Size = New System.Drawing.Size(120, 20)
+        Me.RadioButtonSetTxWaveform192khz.Text = "19.2 kHz"
+        Me.RadioButtonSetTxWaveform0khz.Location = New System.Drawing.Point(134, 18)
+        Me.RadioButtonSetTxWaveform0khz.Size = New System.Drawing.Size(120, 20)
+        Me.RadioButtonSetTxWaveform0khz.Text = "0 kHz"
+        Me.ButtonSetTxWaveformCW.Location = New System.Drawing.Point(8, 44)
+        Me.ButtonSetTxWaveformCW.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSetTxWaveformCW.Text = "CW"
+        Me.ButtonSetTxWaveformCDMA.Location = New System.Drawing.Point(114, 44)
+        Me.ButtonSetTxWaveformCDMA.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSetTxWaveformCDMA.Text = "CDMA"
+        Me.GroupBox2.Location = New System.Drawing.Point(284, 799)
+        Me.GroupBox2.Size = New System.Drawing.Size(270, 49)
+        Me.GroupBox2.Text = "SET_CALIBRATION_STATE"
+        Me.ButtonSetCalStateActive.Location = New System.Drawing.Point(8, 18)
+        Me.ButtonSetCalStateActive.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSetCalStateActive.Text = "Active"
+        Me.ButtonSetCalStateInactive.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonSetCalStateInactive.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSetCalStateInactive.Text = "Inactive"
+        Me.GroupBox3.Location = New System.Drawing.Point(564, 808)
+        Me.GroupBox3.Size = New System.Drawing.Size(270, 49)
+        Me.GroupBox3.Text = "SELECT_RX_ANTENNA"
+        Me.ButtonSelectRxAntennaSecondary.Location = New System.Drawing.Point(8, 18)
+        Me.ButtonSelectRxAntennaSecondary.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSelectRxAntennaSecondary.Text = "Secondary"
+        Me.ButtonSelectRxAntennaPrimary.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonSelectRxAntennaPrimary.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSelectRxAntennaPrimary.Text = "Primary"
+        Me.cmdGetAllHDETFromSweep.Location = New System.Drawing.Point(114, 70)
+        Me.cmdGetAllHDETFromSweep.Size = New System.Drawing.Size(100, 23)
+        Me.cmdGetAllHDETFromSweep.Text = "Get All HDETFrom Sweep"
+        Me.Label1.Location = New System.Drawing.Point(114, 154)
+        Me.Label1.Size = New System.Drawing.Size(100, 17)
+        Me.Label1.Text = "1:"
+        Me.Label2.Location = New System.Drawing.Point(8, 183)
+        Me.Label2.Size = New System.Drawing.Size(100, 17)
+        Me.Label2.Text = "2:"
+        Me.ButtonSetTxSweepCal.Location = New System.Drawing.Point(114, 183)
+        Me.ButtonSetTxSweepCal.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonSetTxSweepCal.Text = "Set Tx Sweep Cal"
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeDisabled.Location = New System.Drawing.Point(114, 18)
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeDisabled.Size = New System.Drawing.Size(100, 23)
+        Me.ButtonFTM_SET_SECONDARY_CHAINCallModeDisabled.Text = "Disabled"
+        Me.RadioButtonPrimaryReceiver.Location = New System.Drawing.Point(236, 867)
+        Me.RadioButtonPrimaryReceiver.Size = New System.Drawing.Size(120, 20)
+        Me.RadioButtonPrimaryReceiver.Text = "Primary Receiver"
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1128, 895)
+        Me.Name = "FormCDMA1X_FTM1"
+        Me.Text = "FTM CDMA"
+        Me.frmGetSynthLockState.ResumeLayout(False)
+        Me.frmTEST_FM_IQ.ResumeLayout(False)
+        Me.frmCAGCRX.ResumeLayout(False)
+        Me.frmtestgetdvgaoffset.ResumeLayout(False)
+        Me.frmtestsetdvgaoffset.ResumeLayout(False)
+        Me.frmTestGetCDMAIM2.ResumeLayout(False)
+        Me.frmtestgetlnaoffset.ResumeLayout(False)
+        Me.frmtestsetlnaoffset.ResumeLayout(False)
+        Me.frmPDM.ResumeLayout(False)
+        Me.frmTxAGC.ResumeLayout(False)
+        Me.frmTRKLo.ResumeLayout(False)
+        Me.frmLNARange.ResumeLayout(False)
+        Me.frmPARange.ResumeLayout(False)
+        Me.frmTxOnOff.ResumeLayout(False)
+        Me.frmTXWaveform.ResumeLayout(False)
+        Me.frmADC.ResumeLayout(False)
+        Me.frmGetCTON.ResumeLayout(False)
+        Me.frmWriteTxGainAccum.ResumeLayout(False)
+        Me.frmTestMode.ResumeLayout(False)
+        Me.frmTXSweepCal.ResumeLayout(False)
+        Me.frmGetHDETSweepTorlalio.ResumeLayout(False)
+        Me.frmGetHDETSweep.ResumeLayout(False)
+        Me.frmHDETTracking.ResumeLayout(False)
+        Me.frmMisc.ResumeLayout(False)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAIN.ResumeLayout(False)
+        Me.frmtestgetdvgaoffsetEnhanced.ResumeLayout(False)
+        Me.frmtestgetlnaoffsetEnhanced.ResumeLayout(False)
+        Me.GroupBoxFTM_SET_SECONDARY_CHAINCallMode.ResumeLayout(False)
+        Me.GroupBoxAP_BP_SW.ResumeLayout(False)
+        Me.GroupBoxGetRawHDET.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox3.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class

@@ -1568,4 +1568,106 @@ Partial Friend Class FormCDMA1X_FTM1_6050
         Me.ResumeLayout(False)
 
     End Sub
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Friend WithEvents frmRawData As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSendData As System.Windows.Forms.Button
+    Friend WithEvents txtFromRadio As System.Windows.Forms.TextBox
+    Friend WithEvents txtToRadio As System.Windows.Forms.TextBox
+    Friend WithEvents lblFromRadio As System.Windows.Forms.Label
+    Friend WithEvents lblToRadio As System.Windows.Forms.Label
+    Friend WithEvents frmNVWrite As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdWriteNVData As System.Windows.Forms.Button
+    Friend WithEvents comboNVAccess As System.Windows.Forms.ComboBox
+    Friend WithEvents chkNVWriteRestart As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNVWriteOfflineDigital As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdReadNVData As System.Windows.Forms.Button
+    Friend WithEvents txtNVData As System.Windows.Forms.TextBox
+    Friend WithEvents lblNVData As System.Windows.Forms.Label
+    Friend WithEvents lblnvwrite2 As System.Windows.Forms.Label
+    Friend WithEvents Line3 As System.Windows.Forms.Label
+    Friend WithEvents lblNVWriteoptions As System.Windows.Forms.Label
+    Friend WithEvents frmGetSynthLockState As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdGetSynthLockState As System.Windows.Forms.Button
+    Friend WithEvents txtGetSynthLockState As System.Windows.Forms.TextBox
+    Friend WithEvents frmTEST_FM_IQ As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFMIQB As System.Windows.Forms.TextBox
+    Friend WithEvents cmdTestGetFMIQ As System.Windows.Forms.Button
+    Friend WithEvents txtFMIQA As System.Windows.Forms.TextBox
+    Friend WithEvents lblFMIQB As System.Windows.Forms.Label
+    Friend WithEvents lblFMIQA As System.Windows.Forms.Label
+    Friend WithEvents frmCAGCRX As System.Windows.Forms.GroupBox
+    Friend WithEvents txtRxAGCNrmlzd As System.Windows.Forms.TextBox
+    Friend WithEvents txtCAGCRX As System.Windows.Forms.TextBox
+    Friend WithEvents cmdGetCAGCRX As System.Windows.Forms.Button
+    Friend WithEvents lblRxAGCNrmlized As System.Windows.Forms.Label
+    Friend WithEvents lblRxAGCRaw As System.Windows.Forms.Label
+    Friend WithEvents frmtestgetdvgaoffset As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTestGetDVGAOffset As System.Windows.Forms.Button
+    Friend WithEvents txtTestGetDVGAOffset As System.Windows.Forms.TextBox
+    Friend WithEvents frmtestsetdvgaoffset As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTestSetDVGAOffset As System.Windows.Forms.TextBox
+    Friend WithEvents cmdTestSetDVGAOffset As System.Windows.Forms.Button
+    Friend WithEvents frmTestGetCDMAIM2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTestGetCDMAIM2G As System.Windows.Forms.TextBox
+    Friend WithEvents txtTestGetCDMAIM2I As System.Windows.Forms.TextBox
+    Friend WithEvents cmdTestGetCDMAIM2 As System.Windows.Forms.Button
+    Friend WithEvents txtTestGetCDMAIM2Q As System.Windows.Forms.TextBox
+    Friend WithEvents lblTestGetCDMAIM2G As System.Windows.Forms.Label
+    Friend WithEvents lblTestGetCDMAIM2I As System.Windows.Forms.Label
+    Friend WithEvents lblTestGetCDMAIM2Q As System.Windows.Forms.Label
+    Friend WithEvents frmtestgetlnaoffset As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTestGetLNAOffsetValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtTestGetLNAOffsetIndex As System.Windows.Forms.TextBox
+    Friend WithEvents cmdTestGetLNAOffset As System.Windows.Forms.Button
+    Friend WithEvents lblTestGetLNAOffsetValue As System.Windows.Forms.Label
+    Friend WithEvents Line1 As System.Windows.Forms.Label
+    Friend WithEvents lblTestGetLNAOffsetIndex As System.Windows.Forms.Label
+    Friend WithEvents frmtestsetlnaoffset As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTestSetLNAOffset As System.Windows.Forms.Button
+    Friend WithEvents txtTestSetLNAOffsetIndex As System.Windows.Forms.TextBox
+    Friend WithEvents txtTestSetLNAOffsetValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblTestSetLNAOffsetIndex As System.Windows.Forms.Label
+    Friend WithEvents lblTestSetLNAOffsetValue As System.Windows.Forms.Label
+    Friend WithEvents frmPDM As System.Windows.Forms.GroupBox
+    Friend WithEvents frmTxAGC As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTxAGCMax As System.Windows.Forms.Label
+    Friend WithEvents lblTxAGCMin As System.Windows.Forms.Label
+    Friend WithEvents TrackBarTxAGC As System.Windows.Forms.TrackBar
+    Friend WithEvents UpDownSetTxAGC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetTxAGC As System.Windows.Forms.Button
+    Friend WithEvents frmTRKLo As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTRKLoMax As System.Windows.Forms.Label
+    Friend WithEvents lblTRKLoMin As System.Windows.Forms.Label
+    Friend WithEvents TrackBarTRKLo As System.Windows.Forms.TrackBar
+    Friend WithEvents UpDownSetTRKLo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetTRKLo As System.Windows.Forms.Button
+    Friend WithEvents frmLNARange As System.Windows.Forms.GroupBox
+    Friend WithEvents comboLNARange As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdSetLNARange As System.Windows.Forms.Button
+    Friend WithEvents frmPARange As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSetPARange As System.Windows.Forms.Button
+    Friend WithEvents comboPARange As System.Windows.Forms.ComboBox
+    Friend WithEvents frmTxOnOff As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTXOff As System.Windows.Forms.Button
+    Friend WithEvents cmdTXOn As System.Windows.Forms.Button
+    Friend WithEvents frmTXWaveform As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdWaveformCW As System.Windows.Forms.Button
+    Friend WithEvents cmdWaveformCDMA As System.Windows.Forms.Button
+    Friend WithEvents frmTEST_FREQ_SENSE_GAIN As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFreqSenseGain As System.Windows.Forms.TextBox
+    Friend WithEvents cmdFreqSenseGain As System.Windows.Forms.Button
+    Friend WithEvents frmTxST As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTxSTOFF As System.Windows.Forms.Button
+    Friend WithEvents cmdTxSTON As System.Windows.Forms.Button
+    Friend WithEvents frmADC As System.Windows.Forms.GroupBox
+    Friend WithEvents comboGetADCVal As System.Windows.Forms.ComboBox
+    Friend WithEvents txtADC As System.Windows.Forms.TextBox
+    Friend WithEvents cmdGetADC As System.Windows.Forms.Button
+    Friend WithEvents lblGetADC As System.Windows.Forms.Label
+
 End Class

@@ -369,4 +369,453 @@ CheckADCChannel:    InputAnswer = InputBox("Enter the ADC Channel (In Hex, Ex: 0
 
         End Sub
 
-    End Class
+        Private Sub cmdGpioExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGpioExecute.Click
+        Try
+            Dim GpioOperation As String = ""
+            Dim GpioPort As String = ""
+            Dim GpioPinMaskBin As String = ""
+            Dim GpioPinMaskHex As String = ""
+            Dim GpioPinValueHex As String = ""
+            Dim GpioPinDirectionHex As String = ""
+            Dim Temp As String
+
+            If optGPIOHex.Checked = True Then
+                HexIn = txtGPIOHexData.Text
+            Else
+
+                If comboGpioPort.SelectedIndex = -1 Then
+                    IntResponse = MsgBox("Not a Valid Port", MsgBoxStyle.Critical, "Error")
+                    Exit Try
+                End If
+
+                Temp = Mid(comboGpioPort.Text, 1, 2)
+
+                If Temp = "99" Then
+GpioEntryPort:
+
+                    InputAnswer = InputBox("Enter the Port (In Hex, Ex: 01)", "GPIO Port Manual Entry", "00")
+                    If InputAnswer = "" Then Exit Try
+
+                    Select Case Len(InputAnswer)
+                        Case < 2
+                            GpioPort = New String("0"c, 2 - Len(InputAnswer)) & InputAnswer
+                        Case 2
+                            GpioPort = InputAnswer
+                        Case Else
+                            IntResponse = MsgBox("Incorrect Length", MsgBoxStyle.Critical, "Error")
+                            GoTo GpioEntryPort
+                    End Select
+
+                Else
+                    GpioPort = Mid(comboGpioPort.Text, 1, 2)
+
+                    GpioPort = New String("0"c, 2 - Len(GpioPort)) & GpioPort
+                End If
+
+                If optGpioRead.Checked = True Then
+
+                    GpioOperation = "00"
+
+                    GpioPinMaskBin = Trim(txtGpioPinMask.Text)
+                    If Len(GpioPinMaskBin) <> 32 Then
+                        IntResponse = MsgBox("Incorrect Number of Pin Mask Bits. 32 are Required", MsgBoxStyle.Critical, "Error")
+                        Exit Try
+                    End If
+                    GpioPinMaskHex = Hex(Bin2Dec(GpioPinMaskBin))
+                    GpioPinMaskHex = New String("0"c, 8 - Len(GpioPinMaskHex)) & GpioPinMaskHex
+
+                    GpioPinValueHex = "00000000"
+                    GpioPinDirectionHex = "00000000"
+
+                End If
+
+                If optGpioWrite.Checked = True Then
+
+                    GpioOperation = "01"
+
+                    GpioPinMaskBin = Trim(txtGpioPinMask.Text)
+                    If Len(GpioPinMaskBin) <> 32 Then
+                        IntResponse = MsgBox("Incorrect Number of Pin Mask Bits. 32 are Required", MsgBoxStyle.Critical, "Error")
+                        Exit Try
+                    End If
+                    GpioPinMaskHex = Hex(Bin2Dec(GpioPinMaskBin))
+                    GpioPinMaskHex = New String("0"c, 8 - Len(GpioPinMaskHex)) & GpioPinMaskHex
+
+                    GpioPinMaskBin = Trim(txtGpioPinValues.Text)
+                    If Len(GpioPinMaskBin) <> 32 Then
+                        IntResponse = MsgBox("Incorrect Number of Pin Values Bits. 32 are Required", MsgBoxStyle.Critical, "Error")
+                        Exit Try
+                    End If
+                    GpioPinValueHex = Hex(Bin2Dec(GpioPinMaskBin))
+                    GpioPinValueHex = New String("0"c, 8 - Len(GpioPinValueHex)) & GpioPinValueHex
+
+                    GpioPinDirectionHex = "00000000"
+
+                End If
+
+                If optGpioConfigure.Checked = True Then
+
+                    GpioOperation = "02"
+
+                    GpioPinMaskBin = Trim(txtGpioPinMask.Text)
+                    If Len(GpioPinMaskBin) <> 32 Then
+                        IntResponse = MsgBox("Incorrect Number of Pin Mask Bits. 32 are required.", MsgBoxStyle.Critical, "Error")
+                        Exit Try
+                    End If
+                    GpioPinMaskHex = Hex(Bin2Dec(GpioPinMaskBin))
+                    GpioPinMaskHex = New String("0"c, 8 - Len(GpioPinMaskHex)) & GpioPinMaskHex
+
+                    GpioPinValueHex = "00000000"
+
+                    GpioPinMaskBin = Trim(txtGpioPinDirection.Text)
+                    If Len(GpioPinMaskBin) <> 32 Then
+                        IntResponse = MsgBox("Incorrect Number of Pin Direction Bits. 32 are required.", MsgBoxStyle.Critical, "Error")
+                        Exit Try
+                    End If
+                    GpioPinDirectionHex = Hex(Bin2Dec(GpioPinMaskBin))
+                    GpioPinDirectionHex = New String("0"c, 8 - Len(GpioPinDirectionHex)) & GpioPinDirectionHex
+
+                End If
+
+                HexIn = GpioOperation & GpioPort & GpioPinMaskHex & GpioPinValueHex & GpioPinDirectionHex
+
+            End If
+
+            If Mid(HexIn, 1, 2) = "00" Then
+                lblGpioPortData.Enabled = True
+            Else
+                lblGpioPortData.Enabled = False
+            End If
+
+            CommQC("FTM_GPIO_TEST", AnsQC, HexIn, HexOut, True)
+
+            If optGPIOHex.Checked = True Then
+                txtGpioPortData.Text = HexOut
+            Else
+                GpioPinMaskBin = Dec2Bin(Hex2Dec(HexOut, False))
+
+                If Len(GpioPinMaskBin) > 32 Then
+                    GpioPinMaskBin = Mid(GpioPinMaskBin, Len(GpioPinMaskBin) - 31)
+                ElseIf Len(GpioPinMaskBin) < 32 Then
+                    GpioPinMaskBin = New String("0"c, 32 - Len(GpioPinMaskBin)) & GpioPinMaskBin
+                End If
+                txtGpioPortData.Text = GpioPinMaskBin
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+
+        End Try
+    End Sub
+
+	Private Sub cmdReadNVData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReadNVData.Click
+        Dim I As Integer
+        Dim intLen As Short
+        Dim strNVNum, strOSH As String
+        Dim II As Short
+
+        Try
+
+            cmdReadNVData.BackColor = ButtonColorOrig
+
+            If comboNVAccess.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for the NV item you wish to work with.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+
+
+            I = InStr(1, comboNVAccess.Text, ",")
+
+            Select Case Mid(comboNVAccess.Text, 1, I - 1)
+                Case "FFFF"
+                    InputAnswer = InputBox("Enter Decimal value of NV location desired to Read.", "NV Read Location Manual Entry")
+
+                    If InputAnswer = "" Then Exit Sub
+
+                    strNVNum = Hex(InputAnswer)
+                    strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+                    strNVNum = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2)
+
+                    InputAnswer = InputBox("Enter the number of bytes for this location. (128 bytes Max)", "NV Read Number of Bytes Manual Entry")
+
+                    If InputAnswer = "" Then Exit Sub
+
+                    intLen = Val(InputAnswer) : If intLen > 128 Then intLen = 128
+
+                Case Else
+                    strNVNum = Hex(Mid(comboNVAccess.Text, 1, I - 1))
+                    strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+                    strNVNum = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2)
+                    intLen = 128
+            End Select
+
+
+            HexIn = ""
+            HexIn = strNVNum
+
+            For II = 1 To 128
+                HexIn = HexIn & "00"
+            Next II
+
+            HexIn = HexIn & "0000"
+
+
+            Call CommQC("NVRead", AnsQC, HexIn, HexOut, True)
+
+            If Not AnsQC Then Exit Sub
+
+            HexOut = Mid(HexOut, 5)
+
+            txtNVData.Text = ""
+            For II = 1 To intLen
+                strOSH = CStr(Mid(HexOut, (II * 2) - 1, 2))
+                txtNVData.Text = txtNVData.Text & strOSH
+            Next II
+
+            If HexOut.EndsWith("0000") Then
+                cmdReadNVData.BackColor = ButtonColorGreen
+            Else
+                cmdReadNVData.BackColor = ButtonColorRed
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdSendData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSendData.Click
+        Try
+            HexIn = txtToRadio.Text
+            Call CommQC("RawData", AnsQC, HexIn, HexOut, True)
+            txtFromRadio.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+	Private Sub cmdBrowseHandoverFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseHandoverFile.Click
+		
+		Dim sPath As String
+		
+		Dim A, B As Integer
+		
+		Try
+			
+			FormGeneralPtr.OpenFileDialog1.Filter = "All Files (*.*)|*.*|RF_CAL DAT Files (*.dat)|*.dat|Text Files (*.txt)|*.txt"
+			FormGeneralPtr.OpenFileDialog1.FilterIndex = 3
+			FormGeneralPtr.OpenFileDialog1.FileName = ""
+			FormGeneralPtr.OpenFileDialog1.Title = "Browse for File"
+			FormGeneralPtr.OpenFileDialog1.ShowDialog()
+			
+			sPath = FormGeneralPtr.OpenFileDialog1.FileName
+			If sPath = "" Then
+				Exit Sub
+			End If
+			
+            HandoverFilePath = sPath
+
+            Dim intStart As Integer = 0
+
+            B = 0
+            Do 
+                B = A
+                intStart = intStart + 1
+                A = InStr(intStart, HandoverFilePath, "\")
+            Loop Until A = 0
+            If B <> 0 Then
+                sPath = Mid(HandoverFilePath, B + 1, Len(HandoverFilePath) - B)
+            Else
+                sPath = HandoverFilePath
+            End If
+            txtHandoverFilename.Text = sPath
+
+            cmdWriteHandoverFile.Enabled = True
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+        ''' <summary>
+        ''' The "List n" rows of the PM drop-downs only head a list of values and are no selection.
+        ''' </summary>
+        Private Function PMSelection(ByVal Combo As System.Windows.Forms.ComboBox, ByVal What As String) As String
+            If Combo.SelectedIndex = -1 Or Mid(Combo.Text, 1, 4) = "List" Then
+                IntResponse = MsgBox("Not a Valid Selection for " & What, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
+                Return ""
+            End If
+            Return Mid(Combo.Text, 1, 2)
+        End Function
+
+        Private Sub cmdFTM_PM_CHARGE_CONFIG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFTM_PM_CHARGE_CONFIG.Click
+            Try
+                Dim IMaxSel As String = PMSelection(comboIMAXSEL_FC, "IMAXSEL_FC")
+                If IMaxSel = "" Then Exit Sub
+                Dim VMaxSel As String = PMSelection(comboVMAXSEL, "VMAXSEL")
+                If VMaxSel = "" Then Exit Sub
+                CommQC("FTM_PM_CHARGE_CONFIG", AnsQC, IMaxSel & VMaxSel, "", True)
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        Private Sub cmdFTM_PM_CHARGE_SWITCHOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFTM_PM_CHARGE_SWITCHOn.Click
+            CommQC("FTM_PM_CHARGE_SWITCH", AnsQC, "01", "", True)
+        End Sub
+
+        Private Sub cmdFTM_PM_CHARGE_SWITCHOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFTM_PM_CHARGE_SWITCHOff.Click
+            CommQC("FTM_PM_CHARGE_SWITCH", AnsQC, "00", "", True)
+        End Sub
+
+        Private Sub cmdFTM_PM_FAST_CHARGE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFTM_PM_FAST_CHARGE.Click
+            CommQC("FTM_PM_FAST_CHARGE", AnsQC, "", "", True)
+        End Sub
+
+        Private Sub cmdFTM_PM_TRICKLE_CHARGE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFTM_PM_TRICKLE_CHARGE.Click
+            Try
+                Dim IMaxSel As String = PMSelection(comboIMAXSEL_TR, "IMAXSEL_TR")
+                If IMaxSel = "" Then Exit Sub
+                CommQC("FTM_PM_TRICKLE_CHARGE", AnsQC, IMaxSel, "", True)
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        Private Sub cmdLDOControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLDOControl.Click
+            Try
+                Dim LDO As String = PMSelection(comboLDOControl, "LDO")
+                If LDO = "" Then Exit Sub
+                If optLDOControlOn.Checked Then HexIn = LDO & "01" Else HexIn = LDO & "00"
+                CommQC("FTM_PM_LDO_CONTROL", AnsQC, HexIn, "", True)
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        Private Sub cmdLDOLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLDOLevel.Click
+            Try
+                Dim LDO As String = PMSelection(comboLDOLevel, "LDO")
+                If LDO = "" Then Exit Sub
+                Dim Level As String = PMSelection(comboLDOLevelSelection, "LDO Level")
+                If Level = "" Then Exit Sub
+                CommQC("FTM_PM_LDO_LEVEL", AnsQC, LDO & Level, "", True)
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Read sends 00, write 01, then slave address, register, options and length (two bytes,
+        ''' low first) and, for a write, the data; a read shows the data that comes back.
+        ''' </summary>
+        Private Sub cmdI2C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdI2C.Click
+            Try
+                If optRead.Checked Then HexIn = "00" Else HexIn = "01"
+                HexIn = HexIn & Dec2Hex(Hex2Dec(txtSlaveAddress.Text, False), 1) & Dec2Hex(Hex2Dec(txtRegister.Text, False), 1) & ByteSwap(Dec2Hex(Hex2Dec(txtOptions.Text, False), 2)) & ByteSwap(Dec2Hex(Hex2Dec(txtLength.Text, False), 2))
+                If optWrite.Checked Then HexIn = HexIn & Trim(txtData.Text)
+                CommQC("FTM_I2C", AnsQC, HexIn, HexOut, True)
+                If optRead.Checked Then
+                    If AnsQC Then txtData.Text = HexOut Else txtData.Text = ""
+                End If
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Writes txtNVData (hex) to the NV item chosen, padded to the 128 data bytes NVWrite
+        ''' carries; with the box ticked the phone is first put offline digital.
+        ''' </summary>
+        Private Sub cmdWriteNVData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWriteNVData.Click
+            Dim I As Integer
+            Dim strNVNum, strData As String
+            Dim Ans As Boolean
+            Try
+                cmdWriteNVData.BackColor = ButtonColorOrig
+
+                If comboNVAccess.SelectedIndex = -1 Then
+                    IntResponse = MsgBox("Not a Valid Selection for the NV item you wish to work with.", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                End If
+
+                strData = Trim(txtNVData.Text)
+                I = InStr(1, comboNVAccess.Text, ",")
+
+                If Mid(comboNVAccess.Text, 1, I - 1) = "FFFF" Then
+                    InputAnswer = InputBox("Enter Decimal value of NV location desired to Write.", "NV Write Location Manual Entry")
+                    If InputAnswer = "" Then Exit Sub
+                    strNVNum = Hex(InputAnswer)
+                    InputAnswer = InputBox("Enter the number of bytes for this location. (128 bytes Max)", "NV Write Number of Bytes Manual Entry")
+                    If InputAnswer = "" Then Exit Sub
+                    NVDataCheck(strData, CShort(Val(InputAnswer)), Ans)
+                    If Not Ans Then Exit Sub
+                Else
+                    strNVNum = Hex(Mid(comboNVAccess.Text, 1, I - 1))
+                End If
+
+                If Len(strData) > 256 Or Len(strData) Mod 2 <> 0 Then
+                    IntResponse = MsgBox("Incorrect amount of data entered to perform the desired command.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                End If
+
+                strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+                HexIn = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2) & strData & New String("0", 256 - Len(strData)) & "0000"
+
+                If chkNVWriteOfflineDigital.Checked Then
+                    Call CommQC("ChangeMode", AnsQC, "0100", "", True)
+                    If Not AnsQC Then Exit Sub
+                End If
+
+                Call CommQC("NVWrite", AnsQC, HexIn, HexOut, True)
+
+                If AnsQC Then
+                    cmdWriteNVData.BackColor = ButtonColorGreen
+                Else
+                    cmdWriteNVData.BackColor = ButtonColorRed
+                End If
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Writes each NV section of the cal file chosen with Browse: the number in the section's
+        ''' lead line is the NV item, the lines after it are its data in hex. MO sections are left.
+        ''' </summary>
+        Private Sub cmdWriteHandoverFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWriteHandoverFile.Click
+            Dim DataArray(,) As String = Nothing
+            Dim Err As Short
+            Dim n, i As Integer
+            Dim strNVNum, strData As String
+            Try
+                cmdWriteHandoverFile.BackColor = ButtonColorOrig
+                Read_Cal_File(HandoverFilePath, DataArray, Err)
+                If Err > 0 Or DataArray Is Nothing Then Exit Sub
+
+                AnsQC = True
+                For n = 1 To NumberofColumns - 1
+                    If Mid(DataArray(1, n), 1, 2) <> "NV" Then Continue For
+                    strNVNum = System.Text.RegularExpressions.Regex.Match(DataArray(1, n), "\d+").Value
+                    If strNVNum = "" Then Continue For
+                    strNVNum = Hex(strNVNum)
+                    strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+                    strData = ""
+                    For i = 2 To UBound(DataArray, 1)
+                        strData = strData & Replace(Trim(DataArray(i, n)), " ", "")
+                    Next i
+                    If Len(strData) > 256 Then strData = Mid(strData, 1, 256)
+                    HexIn = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2) & strData & New String("0", 256 - Len(strData)) & "0000"
+                    Call CommQC("NVWrite", AnsQC, HexIn, HexOut, True)
+                    If Not AnsQC Then Exit For
+                Next n
+
+                If AnsQC Then
+                    cmdWriteHandoverFile.BackColor = ButtonColorGreen
+                Else
+                    cmdWriteHandoverFile.BackColor = ButtonColorRed
+                End If
+            Catch ex As Exception
+                ErrorHandler(ex, "", Nothing, Nothing)
+            End Try
+        End Sub
+
+End Class

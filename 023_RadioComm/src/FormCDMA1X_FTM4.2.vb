@@ -43,7 +43,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetTxDTMFLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetTxDTMFLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetTxDTMFLevel.Click
         Try
             HexIn = Hex(CInt(txtTxDTMFLevel.Text))
             ' A value above 65535 would need more than four hex digits. The padding below would
@@ -61,7 +61,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetTxDTMFToneDuration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetTxDTMFToneDuration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetTxDTMFToneDuration.Click
         Try
             HexIn = Hex(CInt(txtTxDTMFToneDuration.Text))
             If Hex2Dec(HexIn, False) > 65535 Then Exit Sub
@@ -74,7 +74,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetDTMF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetDTMF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetDTMF.Click
         Try
             ' With no item selected, the combo text is not a valid code, so nothing is sent.
             If comboSetDTMF.SelectedIndex = -1 Then
@@ -93,7 +93,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetFMDevLimiter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetFMDevLimiter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetFMDevLimiter.Click
         Try
             HexIn = Hex(CInt(txtFMDevLimiter.Text))
             If Hex2Dec(HexIn, False) > 65535 Then Exit Sub
@@ -106,7 +106,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetSATLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetSATLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetSATLevel.Click
         Try
             HexIn = Hex(CInt(txtSATLevel.Text))
             If Hex2Dec(HexIn, False) > 65535 Then Exit Sub
@@ -119,7 +119,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetTxAudLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetTxAudLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetTxAudLevel.Click
         Try
             HexIn = Hex(CInt(txtTxAudLevel.Text))
             If Hex2Dec(HexIn, False) > 65535 Then Exit Sub
@@ -132,7 +132,7 @@ Partial Public Class FormCDMA1X_FTM4
         End Try
     End Sub
 
-    Private Sub cmdSetRxAudLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetRxAudLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetRxAudLevel.Click
         Try
             HexIn = Hex(CInt(txtRxAudLevel.Text))
             If Hex2Dec(HexIn, False) > 65535 Then Exit Sub
@@ -296,7 +296,7 @@ Partial Public Class FormCDMA1X_FTM4
 
     End Sub
 
-    Private Sub cmdTxWBDOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTxWBDOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTxWBDOn.Click
         Try
 
             CommQC("FTM_SET_TX_WBD", AnsQC, "01", "", True)
@@ -317,7 +317,7 @@ Partial Public Class FormCDMA1X_FTM4
 
     End Sub
 
-    Private Sub cmdTxWBDOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTxWBDOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTxWBDOff.Click
         Try
 
             CommQC("FTM_SET_TX_WBD", AnsQC, "00", "", True)

@@ -8,7 +8,7 @@ Partial Public Class FormCDMA1X_FTM5 : Inherits System.Windows.Forms.Form
     ''' Sends FTM_ACQ_PILOT_FL with the band class, channel and ACQ mode taken from the form, then
     ''' colors the button from the reply.
     ''' </summary>
-    Private Sub cmdAcquirePilot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAcquirePilot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAcquirePilot.Click
         Dim bClassDataOnly, bClass, strChannel As String
         Try
             bClass = ""
@@ -95,7 +95,7 @@ Partial Public Class FormCDMA1X_FTM5 : Inherits System.Windows.Forms.Form
     ''' Sends FTM_ASGN_FFC with the radio config and the power control settings from the FFC boxes,
     ''' then colors the button from the reply.
     ''' </summary>
-    Private Sub cmdAssignFFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAssignFFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAssignFFC.Click
         Dim bRadioConfig, bWalsh, bQOfMaskId, bBypassLongCode, bFrameOffset, bSubChanGain, bFFPCEnable, bFpcMode As String
         Dim bInitSetPt, bTargetFer, bMinSetPt, bMaxSetPt As String
         Try
@@ -571,6 +571,192 @@ Partial Public Class FormCDMA1X_FTM5 : Inherits System.Windows.Forms.Form
 #End Region
 
 #End Region
+
+#End Region
+
+
+#Region "SER Logging"
+
+    Public Sub cmdEnableLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnableLogging.Click
+        Try
+            AnsGeneral = CommQCPtr.SetClearBufferState(False)
+            AnsGeneral = CommQCPtr.ClearGlobalTempBuffer
+
+            lblTotalFrames.Visible = True : txtTotalFrames.Visible = True
+            lblFRErrors.Visible = True : txtFRErrors.Visible = True
+            lblHRErrors.Visible = True : txtHRErrors.Visible = True
+            lblQRErrors.Visible = True : txtQRErrors.Visible = True
+            lblERErrors.Visible = True : txtERErrors.Visible = True
+            txtFRSER.Visible = True : txtHRSER.Visible = True : txtQRSER.Visible = True : txtERSER.Visible = True
+            txtFREnergy.Visible = True : txtHREnergy.Visible = True : txtQREnergy.Visible = True : txtEREnergy.Visible = True
+            lblSER.Visible = True : lblSERErrors.Visible = True : lblEnergy.Visible = True
+            lblRC.Visible = True : txtRC.Visible = True
+            lblErrorFrames.Visible = True : txtErrorFrames.Visible = True
+            lblFER.Visible = True : txtFER.Visible = True
+            lblDB.Visible = True : txtDB.Visible = True
+            chkShowRawData.Visible = True
+
+            cmdEnableLogging.BackColor = ButtonColorGreen
+            Timer1.Enabled = True
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Public Sub cmdDisableLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDisableLogging.Click
+        Try
+            Timer1.Enabled = False
+            AnsGeneral = CommQCPtr.SetClearBufferState(True)
+            cmdEnableLogging.BackColor = ButtonColorOrig
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        Try
+            AnsGeneral = CommQCPtr.ClearGlobalTempBuffer
+            HexOut = CommQCPtr.GetGlobalTempBuffer
+
+            If HexOut <> "" And chkShowRawData.Checked = True Then
+                If txtRawSERData.Text = "" Then
+                    txtRawSERData.AppendText(HexOut)
+                Else
+                    txtRawSERData.AppendText(vbCrLf & vbCrLf & HexOut)
+                End If
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub chkShowRawData_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShowRawData.CheckedChanged
+        Try
+            If (FormCDMA1X_FTM5Ptr Is Nothing) Then Exit Sub
+
+            lblSERRawData.Visible = chkShowRawData.Checked
+            txtRawSERData.Visible = chkShowRawData.Checked
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Radio Config Dedicated Control Channel"
+
+    Private Sub cmdAssignFDCC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAssignFDCC.Click
+        Dim bRadioConfig, bWalsh, bQOfMaskId, bBypassLongCode, bFrameOffset, bSubChanGain, bILPCEnable, bOLPCEnable As String
+        Dim bInitSetPt, bTargetFer, bMinSetPt, bMaxSetPt, bSOPri, bSOSec As String
+        Try
+            bRadioConfig = ""
+
+            cmdAssignFDCC.BackColor = ButtonColorOrig
+
+            If comboRadioCFGFDCC.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for Radio Config.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+
+            If comboRadioCFGFDCC.Text = "RC_3" Then
+                bRadioConfig = ByteSwap("00000003")
+            ElseIf comboRadioCFGFDCC.Text = "RC_4" Then
+                bRadioConfig = ByteSwap("00000004")
+            ElseIf comboRadioCFGFDCC.Text = "RC_5" Then
+                bRadioConfig = ByteSwap("00000005")
+            End If
+
+            bWalsh = Dec2Hex(Val(txtFDCCWalsh.Text), 1)
+            bQOfMaskId = Dec2Hex(Val(txtQofMaskIdFDCC.Text), 1)
+            bBypassLongCode = Dec2Hex(Val(txtBypassLcFDCC.Text), 1)
+            bFrameOffset = Dec2Hex(Val(txtFrameOffsetFDCC.Text), 1)
+            bSubChanGain = Dec2Hex(Val(txtSubChanGainFDCC.Text), 1)
+            bILPCEnable = Dec2Hex(Val(txtILPCEnable.Text), 1)
+            bOLPCEnable = Dec2Hex(Val(txtOLPCEnable.Text), 1)
+            bInitSetPt = Dec2Hex(Val(txtInitSetPtFDCC.Text), 1)
+            bTargetFer = Dec2Hex(Val(txtTargetFerFDCC.Text), 1)
+            bMinSetPt = Dec2Hex(Val(txtMinSetPtFDCC.Text), 1)
+            bMaxSetPt = Dec2Hex(Val(txtMaxSetPtFDCC.Text), 1)
+            bSOPri = ByteSwap(Dec2Hex(Val(txtSOPri.Text), 2))
+            bSOSec = ByteSwap(Dec2Hex(Val(txtSOSec.Text), 2))
+
+            HexIn = bRadioConfig & bWalsh & bQOfMaskId & bBypassLongCode & bFrameOffset & _
+                    bSubChanGain & bILPCEnable & bOLPCEnable & bInitSetPt & bTargetFer & _
+                    bMinSetPt & bMaxSetPt & bSOPri & bSOSec
+
+            CommQC("FTM_ASGN_FDCC", AnsQC, HexIn, HexOut, True)
+
+            If AnsQC = True Then
+                If FullSendData = FullReturnData Then
+                    cmdAssignFDCC.BackColor = ButtonColorGreen
+                Else
+                    If Mid$(HexOut, 13, 2) = "00" Then
+                        cmdAssignFDCC.BackColor = ButtonColorGreen
+                    Else
+                        cmdAssignFDCC.BackColor = ButtonColorRed
+                    End If
+                End If
+            Else
+                cmdAssignFDCC.BackColor = ButtonColorRed
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdAssignRDCC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAssignRDCC.Click
+        Dim bRadioConfig, bFrameOffset, bSchOn, bSchRc, bSchRate, bSchTurbo, bSchLtuSize, bNumPreamble, bTxPattern As String
+        Try
+            bRadioConfig = ""
+
+            cmdAssignRDCC.BackColor = ButtonColorOrig
+
+            If comboRadioCFGRDCC.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for Radio Config.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+
+            If comboRadioCFGRDCC.Text = "RC_3" Then
+                bRadioConfig = ByteSwap("00000003")
+            ElseIf comboRadioCFGRDCC.Text = "RC_4" Then
+                bRadioConfig = ByteSwap("00000004")
+            End If
+
+            bFrameOffset = Dec2Hex(Val(txtFrameOffsetRDCC.Text), 1)
+            bSchOn = Dec2Hex(Val(txtSchOn.Text), 1)
+            bSchRc = ByteSwap(Dec2Hex(Val(txtSchRc.Text), 4))
+            bSchRate = ByteSwap(Dec2Hex(Val(txtSchRateRDCC.Text), 4))
+            bSchTurbo = Dec2Hex(Val(txtSchTurbo.Text), 1)
+            bSchLtuSize = ByteSwap(Dec2Hex(Val(txtSchLtuSize.Text), 2))
+            bNumPreamble = ByteSwap(Dec2Hex(Val(txtNumPreamblesRDCC.Text), 2))
+            bTxPattern = ByteSwap(Dec2Hex(Val(txtTxPatternRDCC.Text), 4))
+
+            HexIn = bRadioConfig & bFrameOffset & bSchOn & bSchRc & bSchRate & bSchTurbo & _
+                    bSchLtuSize & bNumPreamble & bTxPattern
+
+            CommQC("FTM_ASGN_RDCC", AnsQC, HexIn, HexOut, True)
+
+            If AnsQC = True Then
+                If FullSendData = FullReturnData Then
+                    cmdAssignRDCC.BackColor = ButtonColorGreen
+                Else
+                    If Mid$(HexOut, 13, 2) = "00" Then
+                        cmdAssignRDCC.BackColor = ButtonColorGreen
+                    Else
+                        cmdAssignRDCC.BackColor = ButtonColorRed
+                    End If
+                End If
+            Else
+                cmdAssignRDCC.BackColor = ButtonColorRed
+            End If
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
 
 #End Region
 

@@ -86,4 +86,17 @@ Partial Class FormCDMA1X_FTM5
     Friend WithEvents TextBoxHandoff As System.Windows.Forms.TextBox
     Friend WithEvents ComboBoxHandoff As System.Windows.Forms.ComboBox
 #End Region 'Windows Form Designer generated code
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents grpAcquirePilot As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdAcquirePilot As System.Windows.Forms.Button
+    Friend WithEvents lblChannel As System.Windows.Forms.Label
+    Friend WithEvents groupASGNFFC As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdAssignFFC As System.Windows.Forms.Button
+
 End Class

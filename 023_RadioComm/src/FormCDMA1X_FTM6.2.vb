@@ -31,7 +31,7 @@ Partial Public Class FormCDMA1X_FTM6
 	''' Drains buffered diagnostic responses, decodes each complete packet into the grid and updates
 	''' the confidence label from the last one.
 	''' </summary>
-	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 		' Stops the timer so a slow parse can't overlap the next tick. It is re-enabled after the
 		' Try even when parsing fails.
 		Timer1.Enabled = False
@@ -454,7 +454,7 @@ SkipOverStuff:
     ''' Pauses the timer for the current mode while the reset command is sent, so a tick can't use
     ''' HexOut at the same time. An EVDOMode other than "O" or "A" pauses nothing.
     ''' </summary>
-    Private Sub cmdResetTCStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdResetTCStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetTCStats.Click
         Try
             If EVDOMode = "O" Then
                 Timer1.Enabled = False
@@ -484,4 +484,45 @@ SkipOverStuff:
         End Try
     End Sub
 	
+
+    ''' <summary>
+    ''' Starts collecting the phone's log data into the driver's buffer and shows the TC stats
+    ''' grid for the EVDO mode last set up (Rev A by Mod RTC Rev A, else Rev 0).
+    ''' </summary>
+    Public Sub cmdEnableLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnableLogging.Click
+        Try
+            AnsGeneral = CommQCPtr.SetClearBufferState(False)
+            AnsGeneral = CommQCPtr.ClearGlobalTempBuffer
+
+            If EVDOMode = "A" Then
+                DataGridTCStats.DataSource = CreateDataSourceTCStatsRevA()
+                Timer2.Enabled = True
+            Else
+                EVDOMode = "O"
+                DataGridTCStats.DataSource = CreateDataSourceTCStatsRevO()
+                Timer1.Enabled = True
+            End If
+
+            lblTCStats.Visible = True
+            DataGridTCStats.Visible = True
+            cmdResetTCStats.Visible = True
+            chkShowRawData.Visible = True
+            chkNotifyAtConfidence.Visible = True
+            cmdEnableLogging.BackColor = ButtonColorGreen
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Public Sub cmdDisableLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDisableLogging.Click
+        Try
+            Timer1.Enabled = False
+            Timer2.Enabled = False
+            AnsGeneral = CommQCPtr.SetClearBufferState(True)
+            cmdEnableLogging.BackColor = ButtonColorOrig
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

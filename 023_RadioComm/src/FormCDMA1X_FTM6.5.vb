@@ -58,7 +58,7 @@ Partial Public Class FormCDMA1X_FTM6
     Friend WithEvents ComboBoxModRTCRevAAckMode As System.Windows.Forms.ComboBox
     Friend WithEvents ButtonPollHDRSync As System.Windows.Forms.Button
 
-    Private Sub chkShowRawData_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkShowRawData_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShowRawData.CheckedChanged
         Try
             If (FormCDMA1X_FTM6Ptr Is Nothing) Then Exit Sub 'Avoid Windows Error when Form
 
@@ -75,7 +75,7 @@ Partial Public Class FormCDMA1X_FTM6
         End Try
     End Sub
 
-    Private Sub chkNotifyAtConfidence_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkNotifyAtConfidence_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNotifyAtConfidence.CheckedChanged
         Try
             If (FormCDMA1X_FTM6Ptr Is Nothing) Then Exit Sub 'Avoid Windows Error when Form
             If chkNotifyAtConfidence.Checked = True Then
@@ -96,7 +96,7 @@ Partial Public Class FormCDMA1X_FTM6
         End Try
     End Sub
 
-    Private Sub ButtonPollHDRSync_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonPollHDRSync_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPollHDRSync.Click
         Try
             ' DateAndTime.Timer returns seconds since midnight as a Single, and the loop measures
             ' elapsed time against this start value.
@@ -130,7 +130,7 @@ Partial Public Class FormCDMA1X_FTM6
     End Sub
 
 
-    Private Sub cmdSetIdleMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSetIdleMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetIdleMode.Click
         Try
             ' The idle-mode command carries no payload, so an empty string is passed as the input
             ' data.
@@ -159,7 +159,7 @@ Partial Public Class FormCDMA1X_FTM6
         End Try
     End Sub
 
-    Private Sub cmdModRACRevA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdModRACRevA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModRACRevA.Click
         Try
             Dim AcTxPatternByteSwappedHex As String
             Dim MaskIHiByteSwapped As String, MaskILoByteSwapped As String, MaskQHiByteSwapped As String, MaskQLoByteSwapped As String
@@ -262,7 +262,7 @@ Partial Public Class FormCDMA1X_FTM6
         End Try
     End Sub
 
-    Private Sub ButtonConfigRevAMAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonConfigRevAMAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonConfigRevAMAC.Click
         Try
             Dim FwdTrafUserPktEnableHex As String, FwdTrafShortPktEnableHex As String
 
@@ -304,7 +304,7 @@ Partial Public Class FormCDMA1X_FTM6
 
     End Sub
 
-    Private Sub cmdModRTCRevA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdModRTCRevA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModRTCRevA.Click
         Try
             Dim DRCValueHex As String, ACKGainHex As String, DRCCoverHex As String, DRCLengthHex As String
             Dim DRCGatingHex As String, DRCGainHex As String, DSCValueHex As String, DSCLengthHex As String
@@ -377,6 +377,7 @@ Partial Public Class FormCDMA1X_FTM6
 
             CommQC("FTM_MOD_RTC_REVA", AnsQC, HexIn, HexOut, True)
             If AnsQC Then
+                EVDOMode = "A"
                 If FullSendData = FullReturnData Then
                     cmdModRTCRevA.BackColor = ButtonColorGreen
                 Else

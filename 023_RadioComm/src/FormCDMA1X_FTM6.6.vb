@@ -17,7 +17,7 @@ Partial Public Class FormCDMA1X_FTM6
     ''' DataGridTCStats. Totals go to row 41 and the sequence number to row 42, and the confidence
     ''' label is updated when that option is checked.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
         ' The timer stays off until NoMoreData. Every exit path reaches NoMoreData and turns it
         ' back on, including the GoTo jumps out of the Try and the fall-through after the Catch.

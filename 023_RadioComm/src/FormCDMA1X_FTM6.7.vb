@@ -11,7 +11,7 @@ Partial Public Class FormCDMA1X_FTM6
     ''' block to a text file the user picks. Each key name must match the one read in
     ''' ButtonLoadConfig_Click exactly, or that value is never restored.
     ''' </summary>
-    Private Sub ButtonSaveConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSaveConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveConfig.Click
         Try
 
             Dim ResultsString As String
@@ -150,7 +150,7 @@ Partial Public Class FormCDMA1X_FTM6
     ''' Reads a file written by ButtonSaveConfig_Click and puts each tagged value back into its
     ''' control. A cancel, or a file that cannot be read, leaves every control unchanged.
     ''' </summary>
-    Private Sub ButtonLoadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonLoadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoadConfig.Click
         Try
 
             Dim Filename As String = ""

@@ -1980,4 +1980,129 @@ Partial Public Class FormCDMA1X_FTM6
 
 #End Region
 
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents frmModRac As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblPreambleLength As System.Windows.Forms.Label
+    Friend WithEvents lblPowerStep As System.Windows.Forms.Label
+    Friend WithEvents lblProbeNumStep As System.Windows.Forms.Label
+    Friend WithEvents lblProbeInitialAdjust As System.Windows.Forms.Label
+    Friend WithEvents lblOpenLoopAdjust As System.Windows.Forms.Label
+    Friend WithEvents lblAccessCycleDuration As System.Windows.Forms.Label
+    Friend WithEvents lblAcTxPattern As System.Windows.Forms.Label
+    Friend WithEvents lblAclcMaskQLo As System.Windows.Forms.Label
+    Friend WithEvents lblAclcMaskQHi As System.Windows.Forms.Label
+    Friend WithEvents lblAclcMaskILo As System.Windows.Forms.Label
+    Friend WithEvents cmdModRAC As System.Windows.Forms.Button
+    Friend WithEvents lblAclcMaskIHi As System.Windows.Forms.Label
+    Friend WithEvents frmDemodEVDO As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDRCLockLength As System.Windows.Forms.Label
+    Friend WithEvents lblDRCLockPeriod As System.Windows.Forms.Label
+    Friend WithEvents txtArqEnable As System.Windows.Forms.TextBox
+    Friend WithEvents lblARQEnable As System.Windows.Forms.Label
+    Friend WithEvents lblRABOffset As System.Windows.Forms.Label
+    Friend WithEvents txtRABOffset As System.Windows.Forms.TextBox
+    Friend WithEvents lblRABLength As System.Windows.Forms.Label
+    Friend WithEvents txtRABLength As System.Windows.Forms.TextBox
+    Friend WithEvents lblMacIndex As System.Windows.Forms.Label
+    Friend WithEvents txtMacIndex As System.Windows.Forms.TextBox
+    Friend WithEvents txtDRCLockLength As System.Windows.Forms.TextBox
+    Friend WithEvents txtDRCLockPeriod As System.Windows.Forms.TextBox
+    Friend WithEvents cmdDemodEVDO As System.Windows.Forms.Button
+    Friend WithEvents cmdDeassignAllEVDO As System.Windows.Forms.Button
+    Friend WithEvents cmdAcqEVDOSystemTime As System.Windows.Forms.Button
+    Friend WithEvents frmAcquirePilot As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxAcquirePilotDiversity As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdAcquirePilot As System.Windows.Forms.Button
+    Friend WithEvents lblChannel As System.Windows.Forms.Label
+    Friend WithEvents txtChannel As System.Windows.Forms.TextBox
+    Friend WithEvents comboBandClass As System.Windows.Forms.ComboBox
+    Friend WithEvents frmModRTC As System.Windows.Forms.GroupBox
+    Friend WithEvents lblRtcTxDutyCycle As System.Windows.Forms.Label
+    Friend WithEvents txtRtcTxDutyCycle As System.Windows.Forms.TextBox
+    Friend WithEvents lblRtcTxPattern As System.Windows.Forms.Label
+    Friend WithEvents txtRtcTxPattern As System.Windows.Forms.TextBox
+    Friend WithEvents lblRtclcMaskQLo As System.Windows.Forms.Label
+    Friend WithEvents txtRtclcMaskQLo As System.Windows.Forms.TextBox
+    Friend WithEvents lblRtclcMaskQHi As System.Windows.Forms.Label
+    Friend WithEvents txtRtclcMaskQHi As System.Windows.Forms.TextBox
+    Friend WithEvents lblRtclcMaskILo As System.Windows.Forms.Label
+    Friend WithEvents txtRtclcMaskILo As System.Windows.Forms.TextBox
+    Friend WithEvents lblRtclcMaskIHi As System.Windows.Forms.Label
+    Friend WithEvents txtRtclcMaskIHi As System.Windows.Forms.TextBox
+    Friend WithEvents lblRri As System.Windows.Forms.Label
+    Friend WithEvents txtRri As System.Windows.Forms.TextBox
+    Friend WithEvents lblRpcStep As System.Windows.Forms.Label
+    Friend WithEvents txtRpcStep As System.Windows.Forms.TextBox
+    Friend WithEvents lblRpcEnable As System.Windows.Forms.Label
+    Friend WithEvents txtRpcEnable As System.Windows.Forms.TextBox
+    Friend WithEvents lblFrameOffset As System.Windows.Forms.Label
+    Friend WithEvents txtFrameOffset As System.Windows.Forms.TextBox
+    Friend WithEvents lblDrcGating As System.Windows.Forms.Label
+    Friend WithEvents txtDrcGating As System.Windows.Forms.TextBox
+    Friend WithEvents lblDrcLength As System.Windows.Forms.Label
+    Friend WithEvents txtDrcLength As System.Windows.Forms.TextBox
+    Friend WithEvents lblDrcGain As System.Windows.Forms.Label
+    Friend WithEvents txtDrcGain As System.Windows.Forms.TextBox
+    Friend WithEvents lblDrcCover As System.Windows.Forms.Label
+    Friend WithEvents txtDrcCover As System.Windows.Forms.TextBox
+    Friend WithEvents lblDrcValue As System.Windows.Forms.Label
+    Friend WithEvents txtDrcValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffset153K6 As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffset153K6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffset76K8 As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffset76K8 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffset38K4 As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffset38K4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffset19K2 As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffset19K2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffset9K6 As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffset9K6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataOffsetNom As System.Windows.Forms.Label
+    Friend WithEvents txtDataOffsetNom As System.Windows.Forms.TextBox
+    Friend WithEvents cmdModRTC As System.Windows.Forms.Button
+    Friend WithEvents lblAckGain As System.Windows.Forms.Label
+    Friend WithEvents txtAckGain As System.Windows.Forms.TextBox
+    Friend WithEvents cmdDisableLogging As System.Windows.Forms.Button
+    Friend WithEvents cmdEnableLogging As System.Windows.Forms.Button
+    Friend WithEvents cmdResetTCStats As System.Windows.Forms.Button
+    Friend WithEvents lblTCStats As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxConfigRevAMac As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxModRTCRevA As System.Windows.Forms.GroupBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents ButtonSaveConfig As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadConfig As System.Windows.Forms.Button
+
 End Class

@@ -66,4 +66,102 @@ Partial Friend Class FormCDMA1X_LoadCAGC
 	Public WithEvents lblTxSlp12 As System.Windows.Forms.Label
 	Public WithEvents lblTxSlp11 As System.Windows.Forms.Label
 #End Region
+
+	''' <summary>
+	''' The slope and offset boxes by name: TxSlp0..35, TxOffset, RxSlp0..15, RxOffset.
+	''' </summary>
+	Private Function CAGCBoxes() As System.Windows.Forms.TextBox()
+		Dim Boxes(53) As System.Windows.Forms.TextBox
+		Dim i As Integer
+		For i = 0 To 35
+			Boxes(i) = Me.Controls.Find("txtTxSlp" & i, True)(0)
+		Next i
+		Boxes(36) = txtTxOffset
+		For i = 0 To 15
+			Boxes(37 + i) = Me.Controls.Find("txtRxSlp" & i, True)(0)
+		Next i
+		Boxes(53) = txtRxOffset
+		Return Boxes
+	End Function
+	
+	Private Sub FormCDMA1X_LoadCAGC_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Try
+			StraightLineValues = New String(53) {}
+			Dim i As Integer
+			For i = 0 To 53
+				StraightLineValues(i) = CAGCBoxes()(i).Text
+			Next i
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+	
+	Private StraightLineValues() As String
+	
+	Private Sub FormCDMA1X_LoadCAGC_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+		FormCDMA1X_LoadCAGCPtr = Nothing
+	End Sub
+	
+	''' <summary>
+	''' Straight line shows the fixed table the form opens with, locked; Custom unlocks the boxes
+	''' and fills them with the values last saved.
+	''' </summary>
+	Private Sub optLoadStraightLine_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optLoadStraightLine.CheckedChanged, optLoadCustom.CheckedChanged
+		Try
+			If Not eventSender.Checked Or StraightLineValues Is Nothing Then Exit Sub
+			Dim Boxes() As System.Windows.Forms.TextBox = CAGCBoxes()
+			Dim i As Integer
+			For i = 0 To 53
+				Boxes(i).Enabled = optLoadCustom.Checked
+				If optLoadStraightLine.Checked Then Boxes(i).Text = StraightLineValues(i)
+			Next i
+			If optLoadCustom.Checked Then cmdRestoreValues_Click(cmdRestoreValues, New System.EventArgs())
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+	
+	Private Sub cmdSaveValues_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaveValues.Click
+		Try
+			For Each Box As System.Windows.Forms.TextBox In CAGCBoxes()
+				SaveSetting("RadioComm", "LoadCAGC", Box.Name, Box.Text)
+			Next
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+	
+	Private Sub cmdRestoreValues_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRestoreValues.Click
+		Try
+			For Each Box As System.Windows.Forms.TextBox In CAGCBoxes()
+				Box.Text = GetSetting("RadioComm", "LoadCAGC", Box.Name, Box.Text)
+			Next
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+	
+	''' <summary>
+	''' Sends the Tx table (offset, two bytes low first, then the 36 slopes, a byte each) and the
+	''' Rx table (offset, then the 16 slopes).
+	''' </summary>
+	Private Sub cmdLoadCAGC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLoadCAGC.Click
+		Try
+			Dim Boxes() As System.Windows.Forms.TextBox = CAGCBoxes()
+			Dim i As Integer
+			HexIn = ByteSwap(Dec2Hex(Val(txtTxOffset.Text), 2))
+			For i = 0 To 35
+				HexIn = HexIn & Dec2Hex(Val(Boxes(i).Text), 1)
+			Next i
+			HexIn = HexIn & ByteSwap(Dec2Hex(Val(txtRxOffset.Text), 2))
+			For i = 37 To 52
+				HexIn = HexIn & Dec2Hex(Val(Boxes(i).Text), 1)
+			Next i
+			Call CommQC("PhoneT_LoadCAGC", AnsQC, HexIn, "", True)
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+	
+
 End Class

@@ -2182,7 +2182,7 @@ Partial Class FormCDMA1X_P2K1
         'ComboBoxLEDS
         '
         Me.ComboBoxLEDS.FormattingEnabled = True
-        Me.ComboBoxLEDS.Items.AddRange(New Object() {"00 - Keypad", "01 - Main Disp", "02 - CLI Disp", "03 - Red LED", "04 - Green LED", "00 - PM6x50 KYBD", "06 - PM6x50 LCD DRV", "07 - PM6x50 GP1 DRV", "08 - PM6x50 GP2 DRV", "09 - Sign of Life", "0A - Camera Flash", "0B - Touchpad BL", "0C - BT Indic."})
+        Me.ComboBoxLEDS.Items.AddRange(New Object() {"00 - Keypad", "01 - Main Disp", "02 - CLI Disp", "03 - Red LED", "04 - Green LED", "05 - PM6x50 KYBD", "06 - PM6x50 LCD DRV", "07 - PM6x50 GP1 DRV", "08 - PM6x50 GP2 DRV", "09 - Sign of Life", "0A - Camera Flash", "0B - Touchpad BL", "0C - BT Indic."})
         Me.ComboBoxLEDS.Location = New System.Drawing.Point(6, 14)
         Me.ComboBoxLEDS.Name = "ComboBoxLEDS"
         Me.ComboBoxLEDS.Size = New System.Drawing.Size(174, 21)

@@ -491,4 +491,237 @@ Partial Friend Class FormCDMA1X_P2K2
 		End Try
 	End Sub
 
+    Private Sub ComboSBSDY_LCK_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComboSBSDY_LCK.SelectedIndexChanged
+		Dim SBFeature As String
+		
+		' SelectedIndex is -1 when the selection is cleared, so the field states are left as they
+		' were.
+		If ComboSBSDY_LCK.SelectedIndex = -1 Then Exit Sub
+		' The first two characters of the item text give the lock type. Any code other than 00,
+		' 01, 02 or 04 leaves both controls unchanged.
+		SBFeature = Mid(ComboSBSDY_LCK.Text, 1, 2)
+		If SBFeature = "00" Then
+			lblSBSDY_LCK.Enabled = FALSE
+			txtSBSDYData.Enabled = FALSE
+		ElseIf SBFeature = "01" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		ElseIf SBFeature = "02" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		ElseIf SBFeature = "04" Then 
+			lblSBSDY_LCK.Enabled = TRUE
+			txtSBSDYData.Enabled = TRUE
+		End If
+	End Sub
+
+    Private Sub cmdBTExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBTExecute.Click
+		
+		Dim TCIin, DataIn As String
+		Dim InputParmByte As String
+		
+		Try
+			
+			InputParmByte = ""
+			DataIn = ""
+			TCIin = ""
+			
+			If ComboBTTCIParm.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for BT TCI Parameter", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			
+			' The first two characters of the combo entry are the TCI parameter byte; "99" means
+			' enter it by hand.
+			Select Case VB.Mid(ComboBTTCIParm.Text, 1, 2)
+				
+				Case "99"
+					
+GetAnotherBTParm: 
+					InputAnswer = InputBox("Enter BT TCI Parameter (1 Byte Hex)", "BT TCI Parameter Manual Entry")
+					' An empty answer, including Cancel, abandons the command.
+					If InputAnswer = "" Then Exit Sub
+					If Len(InputAnswer) <> 2 Then
+						IntResponse = MsgBox("Invalid BT TCI Parameter Value", MsgBoxStyle.Critical, "Error")
+						' The prompt repeats until exactly two characters are entered.
+						GoTo GetAnotherBTParm
+					End If
+					
+					InputParmByte = InputAnswer
+					TCIin = New String("0", 2 - Len(InputParmByte)) & InputParmByte
+					
+				Case Else
+					TCIin = VB.Mid(ComboBTTCIParm.Text, 1, 2)
+			End Select
+			
+			DataIn = txtBTDataToRadio.Text
+			HexIn = TCIin & DataIn
+			
+			' Polling is requested only when the checkbox is ticked, and it is reset after the
+			' reply in the same case.
+			If chkBlueTooth.CheckState = System.Windows.Forms.CheckState.Checked Then Poll_After_Command = True
+			
+            CommP2K("BT", AnsP2K, HexIn, HexOut, True)
+			
+			txtBTDataFromRadio.Text = HexOut
+			If chkBlueTooth.CheckState = System.Windows.Forms.CheckState.Checked Then
+				txtBTPollData.Text = PollingHexData
+				Poll_After_Command = False
+			End If
+		Catch excep As System.Exception
+			ErrorHandler(excep, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdAutocycle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAutocycle.Click
+		' Same message as Execute w/AWS, with the AMPS channel and power in the third band slot.
+		Try
+			DialogResult = MessageBox.Show("You have chosen to start AUTOCYCLE Mode.  The only way to exit AUTOCYCLE Mode is to Power Cylce the Radio.  Are you sure you want to start AUTOCYCLE Mode?", "AUTOCYCLE Mode", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+			If DialogResult = System.Windows.Forms.DialogResult.No Then
+				Exit Sub
+			End If
+			HexIn = "01000000" & "0000" & _
+			        "0000" & Dec2Hex(Val(txtCDMAChannel.Text), 2) & _
+			        "0000" & Dec2Hex(Val(txtPCSChannel.Text), 2) & _
+			        "0000" & Dec2Hex(Val(txtAMPSChannel.Text), 2) & _
+			        "0000" & "00" & Dec2Hex(Val(txtCDMAPWR.Text), 1) & Dec2Hex(Val(txtPCSPWR.Text), 1) & Dec2Hex(Val(txtAMPSPWR.Text), 1) & _
+			        "00" & Dec2Hex(Val(txtAudioGain.Text), 1) & _
+			        "000000" & Dec2Hex(Val(txtRingerGain.Text), 1) & _
+			        "0000000000"
+			Call CommP2K("AUTOCYCLE", AnsP2K, HexIn, "", True)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdLongStat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLongStat.Click
+		Try
+			Call CommP2K("LONG_STAT", AnsP2K, "", HexOut, True)
+			txtLongStatData.Text = HexOut
+			' Only a 9-byte reply is split into the hex box and the eight bit boxes.
+			If (Len(HexOut) / 2) = 9 Then
+				txtLongStatHex0.Text = Mid(HexOut, 1, 2)
+				Dim Boxes() As System.Windows.Forms.TextBox = {txtLongStatBin0, txtLongStatBin1, txtLongStatBin2, txtLongStatBin3, txtLongStatBin4, txtLongStatBin5, txtLongStatBin6, txtLongStatBin7}
+				For i As Integer = 0 To 7
+					Boxes(i).Text = Mid(Dec2Bin(CLng(Hex2Dec(Mid(HexOut, 3 + 2 * i, 2), False))), 9, 8)
+				Next
+			End If
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdClearLongStat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClearLongStat.Click
+		Try
+			For Each Box As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtLongStatData, txtLongStatHex0, txtLongStatBin0, txtLongStatBin1, txtLongStatBin2, txtLongStatBin3, txtLongStatBin4, txtLongStatBin5, txtLongStatBin6, txtLongStatBin7}
+				Box.Text = ""
+			Next
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdI2C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdI2C.Click
+		Try
+			' Read (00) or write (01), slave address, register, options, length, then the data
+			' on a write. A read shows the reply in the data box.
+			HexIn = IIf(optWrite.Checked, "01", "00") & txtSlaveAddress.Text & txtRegister.Text & txtOptions.Text & txtLength.Text
+			If optWrite.Checked Then HexIn &= txtI2CData.Text
+			Call CommP2K("I2C", AnsP2K, HexIn, HexOut, True)
+			If optRead.Checked Then txtI2CData.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdSBSDY_LCK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSBSDY_LCK.Click
+		Try
+			If ComboSBSDY_LCK.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for SBSDY_LCK", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			' The lock type, then (when the code box is enabled) the decimal code as ASCII.
+			HexIn = Mid(ComboSBSDY_LCK.Text, 1, 2)
+			If txtSBSDYData.Enabled Then HexIn &= Ascii2Hex(txtSBSDYData.Text)
+			Call CommP2K("SBSDY_LCK", AnsP2K, HexIn, HexOut, True)
+			txtSBSDYStatus.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdTST_MMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTST_MMC.Click
+		Try
+			If ComboTST_MMC.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for TST_MMC Parameter", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			HexIn = Mid(ComboTST_MMC.Text, 1, 4)
+			If HexIn = "9999" Then
+				InputAnswer = InputBox("Enter TST_MMC Parameter (2 Bytes Hex)", "TST_MMC Parameter Manual Entry", "")
+				If InputAnswer = "" Or Len(InputAnswer) > 4 Then Exit Sub
+				HexIn = New String("0", 4 - Len(InputAnswer)) & InputAnswer
+			End If
+			' Parameters from 0100 up write the data box; the others read into it.
+			If HexIn >= "0100" Then HexIn &= txtTST_MMCData.Text
+			Call CommP2K("TST_MMC", AnsP2K, HexIn, HexOut, True)
+			If Mid(HexIn, 1, 4) < "0100" Then txtTST_MMCData.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub comboCameraOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboCameraOptions.SelectedIndexChanged
+		' The viewfinder starts and stop need no supporting data.
+		txtData.Enabled = (comboCameraOptions.SelectedIndex > 8)
+		lblData.Enabled = txtData.Enabled
+	End Sub
+
+	''' <summary>
+	''' Viewfinder starts are 0001 then the size (00 VGA ... 07 2048x1536), stop is 0000, the
+	''' captures are 01 then the store (00 JPEG, 01 raw, 02 RAM) and the name as ASCII, user defined
+	''' sends the data as typed, and the later options send their index from 02 on with the data.
+	''' </summary>
+	Private Sub cmdTstCamera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTstCamera.Click
+		Try
+			Dim Index As Integer = comboCameraOptions.SelectedIndex
+			Select Case Index
+				Case -1
+					IntResponse = MsgBox("Not a Valid Selection for TST_CAMERA", MsgBoxStyle.Critical, "Error")
+					Exit Sub
+				Case 0 To 7
+					HexIn = "0001" & Dec2Hex(Index, 1)
+				Case 8
+					HexIn = "0000"
+				Case 9 To 11
+					HexIn = "01" & Dec2Hex(Index - 9, 1) & Ascii2Hex(txtData.Text)
+				Case 12
+					HexIn = txtData.Text
+				Case Else
+					HexIn = Dec2Hex(Index - 11, 1) & txtData.Text
+			End Select
+			Call CommP2K("TST_CAMERA", AnsP2K, HexIn, HexOut, True)
+			txtCamera.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdWR_PBK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWR_PBK.Click
+		Try
+			If ComboWR_PBK.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for Phonebook Type", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			' Location (2 bytes), type (list index), then the number and the name, each as a length
+			' byte and ASCII.
+			HexIn = Dec2Hex(Val(txtWR_PBKLocation.Text), 2) & Dec2Hex(ComboWR_PBK.SelectedIndex, 1) & _
+			        Dec2Hex(Len(txtWR_PBKNumber.Text), 1) & Ascii2Hex(txtWR_PBKNumber.Text) & _
+			        Dec2Hex(Len(txtWR_PBKName.Text), 1) & Ascii2Hex(txtWR_PBKName.Text)
+			Call CommP2K("WR_PBK", AnsP2K, HexIn, "", True)
+			cmdWR_PBK.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
 End Class

@@ -12,6 +12,9 @@ Partial Public Class FormCDMA1X_P2K5
         End If
         MyBase.Dispose(disposing)
     End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Public WithEvents frmEGPM As System.Windows.Forms.GroupBox
     Public WithEvents cmdEGPMDisable As System.Windows.Forms.Button
     Public WithEvents cmdEGPMEnable As System.Windows.Forms.Button

@@ -47,4 +47,39 @@ Partial Friend Class FormCDMA1X_PhoneT2
     Public WithEvents OptHandover As System.Windows.Forms.RadioButton
     Public WithEvents txtHandoverFilename As System.Windows.Forms.TextBox
     Public WithEvents frmWriteHandover As System.Windows.Forms.GroupBox
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Friend WithEvents frmRawData As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSendData As System.Windows.Forms.Button
+    Friend WithEvents lblFromRadio As System.Windows.Forms.Label
+    Friend WithEvents lblToRadio As System.Windows.Forms.Label
+    Friend WithEvents frmSBI As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSBIExecute As System.Windows.Forms.Button
+    Friend WithEvents lblSBIData As System.Windows.Forms.Label
+    Friend WithEvents lblSBIMask As System.Windows.Forms.Label
+    Friend WithEvents lblSBIRegister As System.Windows.Forms.Label
+    Friend WithEvents lblSBIDevice As System.Windows.Forms.Label
+    Friend WithEvents frmAutocycle As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdAutocycle As System.Windows.Forms.Button
+    Friend WithEvents lblAutocycle As System.Windows.Forms.Label
+    Friend WithEvents frmPeek As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdPoke As System.Windows.Forms.Button
+    Friend WithEvents cmdPeek As System.Windows.Forms.Button
+    Friend WithEvents lblPeekData As System.Windows.Forms.Label
+    Friend WithEvents lblPeekLen As System.Windows.Forms.Label
+    Friend WithEvents lblPeekAddress As System.Windows.Forms.Label
+    Friend WithEvents frmSetDTMF As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSetDTMF As System.Windows.Forms.Button
+    Friend WithEvents frmGPIOTristate As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSetGPIOLowTristate As System.Windows.Forms.Button
+    Friend WithEvents comboGPIOTristate As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdSetGPIOHighTristate As System.Windows.Forms.Button
+    Friend WithEvents lblSetGPIOTristate As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdWriteNVData As System.Windows.Forms.Button
+
 End Class

@@ -40,7 +40,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
         End Try
 	End Sub
 	
-	Private Sub cmdAutocycle_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdAutocycle_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAutocycle.Click
 		Try
 			IntResponse = MsgBox("You have chosen to start AUTOCYCLE Mode.  The only way to exit AUTOCYCLE Mode is to Power Cylce the Radio.  Are you sure you want to start AUTOCYCLE Mode?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "AUTOCYCLE Mode")
 			
@@ -153,7 +153,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		
 	End Sub
 	
-	Private Sub cmdPeek_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdPeek_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPeek.Click
 		
 		Dim strAddress, strLen As String
 		Dim I As Short
@@ -200,7 +200,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		
 	End Sub
 	
-	Private Sub cmdPoke_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdPoke_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPoke.Click
 		
 		Dim strAddress, strLen, strData, strHexIn As String
 		' Uses a local flag, so the shared AnsQC is left as the last command set it.
@@ -321,7 +321,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
         End Try
     End Sub
 	
-	Private Sub cmdSBIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdSBIExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSBIExecute.Click
 		
 		Dim strDevice As String
 		Dim strRegister As String
@@ -395,7 +395,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		
 	End Sub
 	
-    Private Sub cmdSendData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdSendData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSendData.Click
         Try
             ' The text is sent as typed, with no check or padding.
             HexIn = txtToRadio.Text
@@ -448,7 +448,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
 
     End Sub
 
-	Private Sub cmdSetDTMF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdSetDTMF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetDTMF.Click
 		
 		Try
 			
@@ -625,6 +625,64 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		End Try
 		
 		Exit Sub
+		
+	End Sub
+	
+
+	Private Sub cmdSetDVTOptionVibOn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetDVTOptionVibOn.Click
+		
+		Try
+			Call CommQC("PhoneT_SetDVTOption", AnsQC, "0600BCBC0333", "", True)
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+		
+	End Sub
+	
+	Private Sub comboDVTOption_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles comboDVTOption.SelectedIndexChanged
+		
+		Try
+			' "User Defined" takes the option number typed in; GPS Ant Switch is option 2300 (FC08), as its two buttons send.
+			txtDVTOption.Enabled = (comboDVTOption.SelectedIndex = 0)
+			If comboDVTOption.Text = "GPS Ant Switch" Then txtDVTOption.Text = "2300"
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+		
+	End Sub
+	
+	Private Sub cmdSetGPIOHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetGPIOHigh.Click, cmdSetGPIOLow.Click, cmdSetGPIOHighTristate.Click, cmdSetGPIOLowTristate.Click
+		
+		Dim strGPIO As String
+		Dim comboX As System.Windows.Forms.ComboBox
+		
+		Try
+			' The Tristate buttons set the GPIO's tristate from their own drop-down, the others its level.
+			If eventSender Is cmdSetGPIOHighTristate Or eventSender Is cmdSetGPIOLowTristate Then comboX = comboGPIOTristate Else comboX = comboGPIO
+			
+			If comboX.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for GPIO", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			
+			strGPIO = Mid(comboX.Text, 1, 2)
+			strGPIO = New String("0", 2 - Len(strGPIO)) & strGPIO
+			
+			If eventSender Is cmdSetGPIOHigh Or eventSender Is cmdSetGPIOHighTristate Then
+				HexIn = strGPIO & "0001"
+			Else
+				HexIn = strGPIO & "0000"
+			End If
+			
+			If comboX Is comboGPIOTristate Then
+				Call CommQC("PhoneT_SetGPIOTristate", AnsQC, HexIn, "", True)
+			Else
+				Call CommQC("PhoneT_SetGPIO", AnsQC, HexIn, "", True)
+			End If
+			
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
 		
 	End Sub
 	

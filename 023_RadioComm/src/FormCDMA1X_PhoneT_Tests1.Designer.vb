@@ -1047,4 +1047,73 @@ Partial Class FormCDMA1X_PhoneT_Tests1
 
     End Sub
 #End Region 
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Friend WithEvents frmRTCCheck As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRTCCheck As System.Windows.Forms.Button
+    Friend WithEvents txtRTCCheck As System.Windows.Forms.TextBox
+    Friend WithEvents frmAudioTests As System.Windows.Forms.GroupBox
+    Friend WithEvents UpDownTrackLoAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents UpDownRxAudLev As System.Windows.Forms.NumericUpDown
+    Friend WithEvents UpDownFSG As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frmGPSSINAD As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdGPSSINAD As System.Windows.Forms.Button
+    Friend WithEvents frmRxMute As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRxMute2 As System.Windows.Forms.Button
+    Friend WithEvents cmdRxMute1 As System.Windows.Forms.Button
+    Friend WithEvents frmRxDistortion As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRxDistortion As System.Windows.Forms.Button
+    Friend WithEvents frmRXResponse As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRxResponse As System.Windows.Forms.Button
+    Friend WithEvents frmRXHum As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRxHum As System.Windows.Forms.Button
+    Friend WithEvents frmSinad As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSinad As System.Windows.Forms.Button
+    Friend WithEvents frmTxMute As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTxMute2 As System.Windows.Forms.Button
+    Friend WithEvents cmdTxMute1 As System.Windows.Forms.Button
+    Friend WithEvents frmTxDistortion As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTxDistortion As System.Windows.Forms.Button
+    Friend WithEvents frmTxResponse As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTxResponse As System.Windows.Forms.Button
+    Friend WithEvents frmTxHum As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdTxHum As System.Windows.Forms.Button
+    Friend WithEvents frmRXAudio As System.Windows.Forms.GroupBox
+    Friend WithEvents UpDownRxAudioLev As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetupRXAudio As System.Windows.Forms.Button
+    Friend WithEvents LineRXAudio As System.Windows.Forms.Label
+    Friend WithEvents lblRxAudioLev As System.Windows.Forms.Label
+    Friend WithEvents frmSATDev As System.Windows.Forms.GroupBox
+    Friend WithEvents UpDownSATDevLev As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetupSATDev As System.Windows.Forms.Button
+    Friend WithEvents LineSATDev As System.Windows.Forms.Label
+    Friend WithEvents lblSATDevLev As System.Windows.Forms.Label
+    Friend WithEvents frmDTMFDev As System.Windows.Forms.GroupBox
+    Friend WithEvents UpDownDTMFDevLev As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetupDTMFDev As System.Windows.Forms.Button
+    Friend WithEvents LineDTMFDev As System.Windows.Forms.Label
+    Friend WithEvents lblDTMFDevLev As System.Windows.Forms.Label
+    Friend WithEvents frmSTDev As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSetupSTDev As System.Windows.Forms.Button
+    Friend WithEvents LineSTDev As System.Windows.Forms.Label
+    Friend WithEvents frmMicDev As System.Windows.Forms.GroupBox
+    Friend WithEvents UpDownMicDevAudLev As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdSetupMicDev As System.Windows.Forms.Button
+    Friend WithEvents LineMaxDev As System.Windows.Forms.Label
+    Friend WithEvents lblMaxDevAudLev As System.Windows.Forms.Label
+    Friend WithEvents txtPDM As System.Windows.Forms.TextBox
+    Friend WithEvents lblFSG As System.Windows.Forms.Label
+    Friend WithEvents lblAudioChannel As System.Windows.Forms.Label
+    Friend WithEvents lblTxFSG As System.Windows.Forms.Label
+    Friend WithEvents lblTxAudLev As System.Windows.Forms.Label
+    Friend WithEvents lblRxAudLev As System.Windows.Forms.Label
+    Friend WithEvents lblTxPDM As System.Windows.Forms.Label
+    Friend WithEvents Line2 As System.Windows.Forms.Label
+    Friend WithEvents lblPDM As System.Windows.Forms.Label
+    Friend WithEvents lblTrackLoAdj As System.Windows.Forms.Label
+
 End Class

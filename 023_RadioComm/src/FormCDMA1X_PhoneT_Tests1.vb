@@ -12,7 +12,7 @@ Partial Friend Class FormCDMA1X_PhoneT_Tests1
 	''' Sends the transmit test setup with the compander on. Each command after SetMode is sent only
 	''' while AnsQC is still True, so the first failure skips the rest.
 	''' </summary>
-	Private Sub cmdTxMute1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdTxMute1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxMute1.Click
 		
 		Dim bAudioLevel As String
 		Dim iChannel As Short
@@ -101,7 +101,7 @@ Partial Friend Class FormCDMA1X_PhoneT_Tests1
 	''' Sends only the transmit mute, whatever the state of AnsQC, and leaves the rest of the setup
 	''' in place.
 	''' </summary>
-	Private Sub cmdTxMute2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdTxMute2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxMute2.Click
 		
 		Try
 			
@@ -115,7 +115,7 @@ Partial Friend Class FormCDMA1X_PhoneT_Tests1
 	''' <summary>
 	''' Same sequence as cmdTxMute1_Click except the compander setting. Keep the two in step.
 	''' </summary>
-	Private Sub cmdTxResponse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cmdTxResponse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxResponse.Click
 		
 		Dim bAudioLevel As String
 		Dim iChannel As Short

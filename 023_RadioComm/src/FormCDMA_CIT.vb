@@ -116,4 +116,512 @@ Partial Friend Class FormCDMA_CIT
         cmdVibOn.BackColor = ButtonColorGreen
         cmdVibOff.BackColor = ButtonColorOrig
     End Sub
+
+    Private Sub cmdAlertDisable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAlertDisable.Click
+		
+		Try
+			
+			' Both alert payloads are 14 bytes, and disable sends all zeros. The colours change
+			' only if CommP2K returns without throwing, so a failed send leaves the last green
+			' button as it was.
+			Call CommP2K("AUD_TN_GEN", AnsP2K, "0000000000000000000000000000", "", True)
+			
+			cmdAlertEnable.BackColor = ButtonColorOrig
+			cmdAlertDisable.BackColor = ButtonColorGreen
+			
+		Catch ex As Exception 
+			
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+    Private Sub cmdAlertEnable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAlertEnable.Click
+		
+		Try
+			
+			Call CommP2K("AUD_TN_GEN", AnsP2K, "81005A837FFF0000000000000000", "", True)
+			
+			cmdAlertEnable.BackColor = ButtonColorGreen
+			cmdAlertDisable.BackColor = ButtonColorOrig
+			
+		Catch ex As Exception 
+			
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+    Private Sub cmdAutoCycleEnable_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAutoCycleEnable.Click
+		
+		Try
+			
+			' This sets the form's DialogResult property, not a local variable.
+			DialogResult = MessageBox.Show("You have chosen to start AUTOCYCLE Mode.  The only way to exit AUTOCYCLE Mode is to Power Cylce the Radio.  Are you sure you want to start AUTOCYCLE Mode?", "AUTOCYCLE Mode", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+			
+			' Only an explicit No stops here. Per the prompt, once "01" is sent the radio leaves
+			' this mode only by a power cycle.
+			If DialogResult = System.Windows.Forms.DialogResult.No Then Exit Sub
+			
+			' AnsP2K is not read after any CommP2K call in this file.
+			Call CommP2K("AUTOCYCLE", AnsP2K, "01", "", True)
+			
+		Catch ex As Exception 
+			
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+    Private Sub cmdDisableTone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDisableTone.Click
+		
+		Dim str As String
+		
+		Try
+			
+			' The limit is checked on the upper-cased text before conversion, and the same check
+			' guards enable.
+			If UCase(txtTone.Text) > "7FFF" Then
+				IntResponse = MsgBox("Max Val for Tone is 011F Hex", CInt(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical), "Error")
+				Exit Sub
+			End If
+			
+			' The tone number goes hex to decimal to binary text. The leading binary character is
+			' then overwritten with 0 and the rest is kept.
+			str = Dec2Bin(Hex2Dec(UCase(txtTone.Text), False))
+			str = "0" & Mid(str, 2)
+			' Dec2Hex is asked for 2, where the vocoder path uses 1.
+			HexIn = Dec2Hex(Bin2Dec(str), 2)
+			Call CommP2K("AUD_TN_LST", AnsP2K, HexIn, "", True)
+			
+			cmdEnableTone.BackColor = ButtonColorOrig
+			cmdDisableTone.BackColor = ButtonColorGreen
+			
+		Catch ex As Exception 
+			
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+    Private Sub cmdEnableTone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnableTone.Click
+		
+		Dim str As String
+		
+		Try
+			
+			If UCase(txtTone.Text) > "7FFF" Then
+				IntResponse = MsgBox("Max Val for Tone is 011F Hex", CInt(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical), "Error")
+				Exit Sub
+			End If
+			
+			str = Dec2Bin(Hex2Dec(UCase(txtTone.Text), False))
+			' Same conversion as disable, but the leading binary character is forced to 1.
+			str = "1" & Mid(str, 2)
+			' 65536 is 2^16, added to the binary value before it is formatted to hex.
+			HexIn = Dec2Hex(65536 + Bin2Dec(str), 2)
+			Call CommP2K("AUD_TN_LST", AnsP2K, HexIn, "", True)
+			
+			' The tone buttons show only the last command sent. They are not tied to the value in
+			' txtTone, so editing the box leaves the green marking unchanged.
+			cmdEnableTone.BackColor = ButtonColorGreen
+			cmdDisableTone.BackColor = ButtonColorOrig
+			
+		Catch ex As Exception 
+			
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+    Private Sub cmdGenerateTone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGenerateTone.Click
+        'This procedure accepts user input from the form and sends the appropriate message to
+        'the radio to generate a tone of one, two or three frequencies.
+        'All variables are required to generate the Update Value to configure the audio path
+        Dim Mod4 As String 'Mod4 selected
+        Dim Source As String
+        Dim UpdateValue As String 'command sent to phone
+        Dim Command As String 'Bin Representation of Mode and Source
+        Dim CommandDec As Short 'Dec representation of Mode and Source
+        'This is all of the data that will be sent in the Hex String along with the
+        'AUD_TN_GEN command and Command hex in the UpdateValue.
+        Dim Freq1 As String
+        Dim Freq2 As String
+        Dim Freq3 As String
+        Dim Level1 As String
+        Dim Level2 As String
+        Dim Level3 As String
+        'These are just temporary place holders for the purpose of making conversions.
+        Dim FirstFreqInt As Short
+        Dim SecondFreqInt As Short
+        Dim ThirdFreqInt As Short
+        Dim Freq1float As Single
+        Dim Freq1Hex As String
+        Dim Freq2float As Single
+        Dim Freq2Hex As String
+        Dim Freq3float As Single
+        Dim Freq3Hex As String
+        Try
+            'Initialize all of the variables
+            Mod4 = ""
+            Source = ""
+            Command = ""
+            UpdateValue = ""
+            Freq1 = ""
+            Level1 = ""
+            Freq2 = ""
+            Level2 = ""
+            Freq3 = ""
+            Level3 = ""
+            Freq1Hex = ""
+            Freq2Hex = ""
+            Freq3Hex = ""
+            'Create the Command String
+            'Mode
+            Mod4 = "1" 'Mod4 is the only option
+            'Source
+            If opt1Freq.Checked = True Then
+                Source = "0000001"
+                ' Command is the mode bit followed by seven source bits, so one tone gives
+                ' 10000001, which is 129 read as binary. Two and three tones give 130 and 131.
+                Command = Mod4 & Source
+                CommandDec = CShort(Bin2Dec(Command))
+                UpdateValue = Dec2Hex(CommandDec, 1)
+                'Freq
+                If Len(txtFirstFreq.Text) > 4 Or Len(txtFirstFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    ' Val reads leading digits, so text with no leading number becomes 0 rather
+                    ' than raising an error.
+                    FirstFreqInt = CShort(Val(txtFirstFreq.Text))
+                    ' The value sent is 32768 times the cosine of 6.283 × f / 8000, with 6.283
+                    ' close to 2π. For example, 1000 Hz gives about 23171 and 2000 Hz about 1.5.
+                    ' Dec2Hex turns it into the frequency word placed ahead of that tone's level.
+                    Freq1float = CSng(32768 * System.Math.Cos(6.283 * (FirstFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq1Hex = Dec2Hex(Freq1float, 2)
+                    Freq1 = Freq1Hex
+                End If
+                'Level
+                If Len(txtFirstLevel.Text) > 4 Or Len(txtFirstLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level1 = txtFirstLevel.Text
+                    ' The level text is not converted; it is sent as typed, left-padded with zeros
+                    ' to four characters, so "7F" becomes "007F". The length check above keeps the
+                    ' pad count from going negative.
+                    Level1 = New String("0", 4 - Len(Level1)) & Level1
+                End If
+                ' The second and third tone slots are zero so the message keeps the same layout
+                ' for every tone count.
+                Freq2 = "0000"
+                Level2 = "0000"
+                Freq3 = "0000"
+                Level3 = "0000"
+            End If
+            'Source
+            If opt2Freqs.Checked = True Then
+                Source = "0000010"
+                Command = Mod4 & Source
+                CommandDec = CShort(Bin2Dec(Command))
+                UpdateValue = Dec2Hex(CommandDec, 1)
+                'Freq1
+                If Len(txtFirstFreq.Text) > 4 Or Len(txtFirstFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq. 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    FirstFreqInt = CShort(Val(txtFirstFreq.Text))
+                    Freq1float = CSng(32768 * System.Math.Cos(6.283 * (FirstFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq1Hex = Dec2Hex(Freq1float, 2)
+                    Freq1 = Freq1Hex
+                End If
+                'Level1
+                If Len(txtFirstLevel.Text) > 4 Or Len(txtFirstLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level1 = txtFirstLevel.Text
+                    Level1 = New String("0", 4 - Len(Level1)) & Level1
+                End If
+                'Freq 2
+                If Len(txtSecondFreq.Text) > 4 Or Len(txtSecondFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq. 2", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    SecondFreqInt = CShort(Val(txtSecondFreq.Text))
+                    Freq2float = CSng(32768 * System.Math.Cos(6.283 * (SecondFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq2Hex = Dec2Hex(Freq2float, 2)
+                    Freq2 = Freq2Hex
+                End If
+                'Level2
+                If Len(txtSecondLevel.Text) > 4 Or Len(txtSecondLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 2", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level2 = txtSecondLevel.Text
+                    Level2 = New String("0", 4 - Len(Level2)) & Level2
+                End If
+                Freq3 = "0000"
+                Level3 = "0000"
+            End If
+            'Source
+            If opt3Freqs.Checked = True Then
+                Source = "0000011"
+                Command = Mod4 & Source
+                CommandDec = CShort(Bin2Dec(Command))
+                UpdateValue = Dec2Hex(CommandDec, 1)
+                'Freq1
+                If Len(txtFirstFreq.Text) > 4 Or Len(txtFirstFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq. 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    FirstFreqInt = CShort(Val(txtFirstFreq.Text))
+                    Freq1float = CSng(32768 * System.Math.Cos(6.283 * (FirstFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq1Hex = Dec2Hex(Freq1float, 2)
+                    Freq1 = Freq1Hex
+                End If
+                'Level1
+                If Len(txtFirstLevel.Text) > 4 Or Len(txtFirstLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 1", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level1 = txtFirstLevel.Text
+                    Level1 = New String("0", 4 - Len(Level1)) & Level1
+                End If
+                'Freq 2
+                If Len(txtSecondFreq.Text) > 4 Or Len(txtSecondFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq. 2", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    SecondFreqInt = CShort(Val(txtSecondFreq.Text))
+                    Freq2float = CSng(32768 * System.Math.Cos(6.283 * (SecondFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq2Hex = Dec2Hex(Freq2float, 2)
+                    Freq2 = Freq2Hex
+                End If
+                'Level2
+                If Len(txtSecondLevel.Text) > 4 Or Len(txtSecondLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 2", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level2 = txtSecondLevel.Text
+                    Level2 = New String("0", 4 - Len(Level2)) & Level2
+                End If
+                'Freq3
+                If Len(txtThirdFreq.Text) > 4 Or Len(txtThirdFreq.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Frequency for Freq. 3", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    ThirdFreqInt = CShort(Val(txtThirdFreq.Text))
+                    Freq3float = CSng(32768 * System.Math.Cos(6.283 * (ThirdFreqInt / 8000))) ' We need the cos of the frequency, multiply it by 32768, convert it to a two byte hex string, then &H it and it will work as two separate 16 bit levels to generate the tone
+                    Freq3Hex = Dec2Hex(Freq3float, 2)
+                    Freq3 = Freq3Hex
+                End If
+                'Level3
+                If Len(txtThirdLevel.Text) > 4 Or Len(txtThirdLevel.Text) < 1 Then
+                    intResponse = MsgBox("Not a valid Level for Freq. 3", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                Else
+                    Level3 = txtThirdLevel.Text
+                    Level3 = New String("0", 4 - Len(Level3)) & Level3
+                End If
+            End If
+            'Create the Hex String that will be sent to the phone.
+            HexIn = UpdateValue & "00" & Freq1 & Level1 & Freq2 & Level2 & Freq3 & Level3
+            Call CommP2K("AUD_TN_GEN", AnsP2K, HexIn, "", True)
+            ' These colours are reached only after CommP2K returns. If it raises an exception, the
+            ' handler runs and the buttons keep their old colours.
+            cmdGenerateTone.BackColor = ButtonColorGreen
+            cmdStopGeneratingTone.BackColor = ButtonColorOrig
+            cmdClear.BackColor = ButtonColorOrig
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGetDisplayConfig_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetDisplayConfig.Click
+        Try
+            Call CommP2K("TST_DISP", AnsP2K, "00", HexOut, True)
+            ' A 54-character reply is shown as three groups of 18. An 18-character reply is shown
+            ' whole. Any other length leaves the box unchanged.
+            If Len(HexOut) = 54 Then
+                txtGetDisplayConfig.Text = Mid(HexOut, 1, 18) & " " & Mid(HexOut, 19, 18) & " " & Mid(HexOut, 37, 18)
+            ElseIf Len(HexOut) = 18 Then
+                txtGetDisplayConfig.Text = HexOut
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdGetVersion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetVersion.Click
+        'This procedure sends the Version Parameter message to the radio and interprets the response as ASCII to display what the software version is.
+
+        Try
+            If ComboGetVersion.SelectedIndex = -1 Then 'Make sure something is selected
+                intResponse = MsgBox("Not a Valid Selection for VERSION Parameter", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            ' Items whose text starts with "9999" open manual entry. Any other item sends its
+            ' first four characters as the parameter.
+            Select Case Mid(ComboGetVersion.Text, 1, 4)
+                Case "9999"
+                    Do While True 'Manual Entry for Version Parameter
+                        InputAnswer = InputBox("Enter Version Parameter (2 Bytes Hex)", "Version Parameter Manual Entry", "")
+                        ' InputBox returns an empty string for both Cancel and an empty entry, so
+                        ' either one ends the procedure without sending.
+                        If InputAnswer = "" Then
+                            Exit Sub
+                        End If
+                        Select Case Len(InputAnswer)
+                            Case 0, 1, 2, 3, 4
+                                ' One to four characters are padded to four, so "1A" becomes
+                                ' "001A". Longer entries are refused and the box asks again. The
+                                ' characters are not checked to be hex digits.
+                                HexIn = New String("0", 4 - Len(InputAnswer)) & InputAnswer 'Make sure that the result is four hex characters
+                                Exit Do
+                            Case Else
+                                intResponse = MsgBox("Invalid Version Parameter Value", MsgBoxStyle.Critical, "Error")
+                        End Select
+                    Loop
+                Case Else
+                    HexIn = Mid(ComboGetVersion.Text, 1, 4) 'Preselected Version Parameter Value
+            End Select
+            ' The box is cleared before sending, so an empty reply leaves it blank instead of
+            ' showing the last version.
+            txtGetVersion.Text = ""
+            Call CommP2K("VERSION", AnsP2K, HexIn, HexOut, True)
+            If HexOut <> "" Then
+                txtGetVersion.Text = Hex2Ascii(HexOut, False)
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+	Private Sub cmdClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear.Click
+		txtFirstFreq.Text = ""
+		txtFirstLevel.Text = ""
+		txtSecondFreq.Text = ""
+		txtSecondLevel.Text = ""
+		txtThirdFreq.Text = ""
+		txtThirdLevel.Text = ""
+	End Sub
+
+	Private Sub cmdStopGeneratingTone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStopGeneratingTone.Click
+		Try
+			CommP2K("AUD_TN_GEN", AnsP2K, "0000", "", True)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdLongStat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLongStat.Click
+		Try
+			Call CommP2K("LONG_STAT", AnsP2K, "", HexOut, True)
+			txtLongStatData.Text = HexOut
+			' Only a 9-byte reply is split into the hex box and the eight bit boxes.
+			If (Len(HexOut) / 2) = 9 Then
+				txtLongStatHex0.Text = Mid(HexOut, 1, 2)
+				Dim Boxes() As System.Windows.Forms.TextBox = {txtLongStatBin0, txtLongStatBin1, txtLongStatBin2, txtLongStatBin3, txtLongStatBin4, txtLongStatBin5, txtLongStatBin6, txtLongStatBin7}
+				For i As Integer = 0 To 7
+					Boxes(i).Text = Mid(Dec2Bin(CLng(Hex2Dec(Mid(HexOut, 3 + 2 * i, 2), False))), 9, 8)
+				Next
+			End If
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdClearLongStat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearLongStat.Click
+		For Each Box As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtLongStatData, txtLongStatHex0, txtLongStatBin0, txtLongStatBin1, txtLongStatBin2, txtLongStatBin3, txtLongStatBin4, txtLongStatBin5, txtLongStatBin6, txtLongStatBin7}
+			Box.Text = ""
+		Next
+	End Sub
+
+	''' <summary>
+	''' FACTORY_BYTE: 80 reads the factory byte (01 in, 00 out), 01 sets it in, 00 sets it out; the
+	''' button of the state now set turns green.
+	''' </summary>
+	Private Sub FactoryByte_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFactoryByteGet.Click, cmdFactoryByteSetIn.Click, cmdFactoryByteSetOut.Click
+		Try
+			Dim Data As String = IIf(eventSender Is cmdFactoryByteGet, "80", IIf(eventSender Is cmdFactoryByteSetIn, "01", "00"))
+			CommP2K("FACTORY_BYTE", AnsP2K, Data, HexOut, True)
+			If Data = "80" Then Data = HexOut
+			cmdFactoryByteSetIn.BackColor = IIf(Data = "01", ButtonColorGreen, ButtonColorOrig)
+			cmdFactoryByteSetOut.BackColor = IIf(Data = "00", ButtonColorGreen, ButtonColorOrig)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdGetFlipState_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetFlipState.Click
+		Try
+			Call CommP2K("FLIP", AnsP2K, "80", HexOut, True)
+			Select Case HexOut
+				Case "00" : lblFlipState.Text = "Flip State: CLOSED"
+				Case "01" : lblFlipState.Text = "Flip State: OPEN"
+				Case Else : lblFlipState.Text = "Flip State: UNKNOWN"
+			End Select
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdSetFlipOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipOpen.Click
+		Try
+			Call CommP2K("FLIP", AnsP2K, "40", "", True)
+			cmdSetFlipOpen.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+			cmdSetFlipClosed.BackColor = ButtonColorOrig
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdSetFlipClosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipClosed.Click
+		Try
+			Call CommP2K("FLIP", AnsP2K, "00", "", True)
+			cmdSetFlipClosed.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+			cmdSetFlipOpen.BackColor = ButtonColorOrig
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdPWROFF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPWROFF.Click
+		Try
+			CommP2K("PWR_OFF", AnsP2K, "", "", True)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdSBSDY_LCK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSBSDY_LCK.Click
+		Try
+			If ComboSBSDY_LCK.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for SBSDY_LCK", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			' The lock type, then (when the code box is enabled) the decimal code as ASCII.
+			HexIn = Mid(ComboSBSDY_LCK.Text, 1, 2)
+			If txtSBSDYData.Enabled Then HexIn &= Ascii2Hex(txtSBSDYData.Text)
+			CommP2K("SBSDY_LCK", AnsP2K, HexIn, HexOut, True)
+			txtSBSDYStatus.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' TST_DISP: 01 chooses the display (00 main, 01 CLI, 02 external), 02 sends a pre defined
+	''' pattern (00 all pixels off, 01 on, 02 checkerboard A, 03 checkerboard B).
+	''' </summary>
+	Private Sub TstDisp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetTstDispMain.Click, cmdSetTstDispCLI.Click, cmdSetTstDispExternal.Click, cmdTstDispAllPixelsOff.Click, cmdTstDispAllPixelsOn.Click, cmdTstDispCheckerboardA.Click, cmdTstDispCheckerboardB.Click
+		Dim Buttons() As System.Windows.Forms.Button = {cmdSetTstDispMain, cmdSetTstDispCLI, cmdSetTstDispExternal, cmdTstDispAllPixelsOff, cmdTstDispAllPixelsOn, cmdTstDispCheckerboardA, cmdTstDispCheckerboardB}
+		Dim i As Integer = Array.IndexOf(Buttons, eventSender)
+		Try
+			If i < 3 Then
+				CommP2K("TST_DISP", AnsP2K, "010" & CStr(i), HexOut, True)
+			Else
+				CommP2K("TST_DISP", AnsP2K, "020" & CStr(i - 3), HexOut, True)
+			End If
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
 End Class

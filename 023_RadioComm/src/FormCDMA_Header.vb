@@ -117,6 +117,14 @@ Partial Friend Class FormCDMA_Header
         'put data in text box
         txtUpidData.Text = Trim(Mid(Data50, 3, 2) & Mid(Data59, 3, 2))
     End Sub
+    Private Sub cmdSetUpid_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim UpidData As String
+        'Write UPID Data to 0x5A (first byte) and 0x59 (second byte) data items
+        UpidData = Trim(txtUpidData.Text)
+        UpidData = New String("0"c, 4 - Len(UpidData)) & UpidData
+        CommP2K("PHASE", AnsP2K, "005A00" & Mid(UpidData, 1, 2), "", True)
+        CommP2K("PHASE", AnsP2K, "005900" & Mid(UpidData, 3, 2), "", True)
+    End Sub
     Private Sub cmdGetVersion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetVersion.Click
         txtVersion.Text = ""
         CommP2K("VERSION", AnsP2K, "FFFF", HexOut, True)

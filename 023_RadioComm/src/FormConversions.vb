@@ -37,7 +37,7 @@ Partial Friend Class FormConversions
     Public WithEvents txtDec11_4 As System.Windows.Forms.TextBox
     Public WithEvents txtResult11_4 As System.Windows.Forms.TextBox
 
-    Private Sub cmdChan2Freq_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdChan2Freq_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdChan2Freq.Click
 
         Dim tempString As String
         Dim Chan As Short
@@ -119,7 +119,7 @@ Partial Friend Class FormConversions
     ''' This clears only the channel and frequency boxes. The fixed-point, UARFCN and hex boxes each
     ''' have their own clear button.
     ''' </summary>
-    Private Sub cmdClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear.Click
         txtChan2FreqChan.Text = ""
         txtChan2FreqRx.Text = ""
         txtChan2FreqTx.Text = ""
@@ -128,32 +128,32 @@ Partial Friend Class FormConversions
         txtFreq2ChanResult.Text = ""
 
     End Sub
-    Private Sub cmdClear11_4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClear11_4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear11_4.Click
         txtDec11_4.Text = ""
         txtResult11_4.Text = ""
         txt11_4Dec.Text = ""
         txtResult11_4Dec.Text = ""
     End Sub
-    Private Sub cmdClear4_11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClear4_11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear4_11.Click
         txtDec4_11.Text = ""
         txtResult4_11.Text = ""
         txt4_11Dec.Text = ""
         txtResult4_11Dec.Text = ""
     End Sub
-    Private Sub cmdClear5_2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClear5_2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear5_2.Click
         txtDec5_2.Text = ""
         txtResult5_2.Text = ""
         txt5_2Dec.Text = ""
         txtResult5_2Dec.Text = ""
     End Sub
-    Private Sub cmdClear6_9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClear6_9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClear6_9.Click
         txtDec6_9.Text = ""
         txtResult6_9.Text = ""
         txt6_9Dec.Text = ""
         txtResult6_9Dec.Text = ""
     End Sub
 
-    Private Sub cmdClearUARFCN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClearUARFCN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearUARFCN.Click
 
         txtUARFCN2FreqChan.Text = ""
         txtUARFCN2Freq.Text = ""
@@ -166,7 +166,7 @@ Partial Friend Class FormConversions
     ''' This is the reverse of cmdChan2Freq_Click. The same band buttons pick the conversion, and
     ''' optRx or optTx picks which side of the pair the frequency is on.
     ''' </summary>
-    Private Sub cmdFreq2Chan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdFreq2Chan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFreq2Chan.Click
         Dim tempString As String
         Dim Chan As Short
         Dim Freq As Single
@@ -259,31 +259,31 @@ Partial Friend Class FormConversions
         ' Chan stays 0 when no band is checked, so the result box then shows " 0".
         txtFreq2ChanResult.Text = Str(Chan)
     End Sub
-    Private Sub cmdGo11_4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo11_4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo11_4.Click
         ' CInt(Val(...)) rounds the decimal input to a whole number before conversion, so a
         ' fraction typed here is lost. Values outside the Integer range throw OverflowException.
         txtResult11_4.Text = Conversions.ConvertTo11_4(CInt(Val(txtDec11_4.Text)))
     End Sub
-    Private Sub cmdGo11_4Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo11_4Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo11_4Dec.Click
         ' The fixed-point text goes to ConvertFrom11_4 as typed, with no parsing here.
         txtResult11_4Dec.Text = CStr(Conversions.ConvertFrom11_4((txt11_4Dec.Text)))
     End Sub
-    Private Sub cmdGo4_11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo4_11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo4_11.Click
         txtResult4_11.Text = Conversions.ConvertTo4_11(CInt(Val(txtDec4_11.Text)))
     End Sub
-    Private Sub cmdGo4_11Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo4_11Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo4_11Dec.Click
         txtResult4_11Dec.Text = CStr(Conversions.ConvertFrom4_11((txt4_11Dec.Text)))
     End Sub
-    Private Sub cmdGo5_2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo5_2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo5_2.Click
         txtResult5_2.Text = Conversions.ConvertTo5_2(CInt(Val(txtDec5_2.Text)))
     End Sub
-    Private Sub cmdGo5_2Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo5_2Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo5_2Dec.Click
         txtResult5_2Dec.Text = CStr(Conversions.ConvertFrom5_2((txt5_2Dec.Text)))
     End Sub
-    Private Sub cmdGo6_9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo6_9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo6_9.Click
         txtResult6_9.Text = Conversions.ConvertTo6_9(CInt(Val(txtDec6_9.Text)))
     End Sub
-    Private Sub cmdGo6_9Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdGo6_9Dec_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo6_9Dec.Click
         txtResult6_9Dec.Text = CStr(Conversions.ConvertFrom6_9((txt6_9Dec.Text)))
     End Sub
     Private Sub cmdUARFCN2Freq_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUARFCN2Freq.Click
@@ -310,7 +310,7 @@ Partial Friend Class FormConversions
         txtFreq2UARFCNResult.Text = Str(lFrequency * 5)
 
     End Sub
-    Private Sub formConversions_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub formConversions_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' The form copies its icon from the main MDI form, so both windows show the same icon.
         FormConversionsPtr.Icon = FormMDIMainPtr.Icon
     End Sub
@@ -325,7 +325,7 @@ Partial Friend Class FormConversions
         ' Pressing again converts that result a second time.
         txtHexToASCII.Text = Hex2Ascii(txtHexToASCII.Text)
     End Sub
-    Private Sub FormConversions_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormConversions_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Clearing the shared reference means it no longer points at this form once the form has
         ' closed.
         FormConversionsPtr = Nothing

@@ -44,7 +44,7 @@ Friend Class FormFlash
 			
 			lblStatus.Text = "Ready to flash phone..."
 			' Restores the neutral background after an earlier pass or fail color.
-			lblStatus.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+			lblStatus.BackColor = System.Drawing.SystemColors.Control 'OLE &H8000000F
 			
 		Catch ex As Exception
 			ErrorHandler(ex, "", Nothing, Nothing)

@@ -86,4 +86,25 @@ Friend Class FormFlex
         FormFlexPtr = Nothing
     End Sub
 
+    Private Sub cmdConverttcstohs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Writes the P2K lines ("P2K,Cmd,HexIn") of a test command script as a flex file beside it.
+        Dim Fields() As String
+        Dim OutLines As String = ""
+        Try
+            FormGeneralPtr.OpenFileDialog1.Filter = "Test Command Script Files (*.tcs)|*.tcs"
+            FormGeneralPtr.OpenFileDialog1.FileName = ""
+            FormGeneralPtr.OpenFileDialog1.ShowDialog()
+            If FormGeneralPtr.OpenFileDialog1.FileName = "" Then Exit Sub
+            For Each Line As String In IO.File.ReadAllLines(FormGeneralPtr.OpenFileDialog1.FileName)
+                Fields = Split(Line & ",,", ",")
+                If UCase(Trim(Fields(0))) = "P2K" Then OutLines = OutLines & Trim(Fields(1)) & Trim(Fields(2)) & vbCrLf
+            Next
+            FlexName = IO.Path.ChangeExtension(FormGeneralPtr.OpenFileDialog1.FileName, ".hs")
+            IO.File.WriteAllText(FlexName, OutLines)
+            txtFlex.Text = FlexName
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

@@ -68,4 +68,40 @@ Partial Class FormGSM_3
     Public WithEvents ComboBoxPRG_OTPFieldParameter As System.Windows.Forms.ComboBox
     Public WithEvents TextBoxPRG_OTPKeyContents As System.Windows.Forms.TextBox
 #End Region
+
+    Friend WithEvents frmTST_MMC As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTST_MMCData As System.Windows.Forms.TextBox
+    Friend WithEvents cmdTST_MMC As System.Windows.Forms.Button
+    Friend WithEvents ComboTST_MMC As System.Windows.Forms.ComboBox
+    Friend WithEvents lblTST_MMCData As System.Windows.Forms.Label
+    Friend WithEvents frmBT As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBTTCIParm As System.Windows.Forms.ComboBox
+    Friend WithEvents txtBTDataToRadio As System.Windows.Forms.TextBox
+    Friend WithEvents txtBTDataFromRadio As System.Windows.Forms.TextBox
+    Friend WithEvents cmdBTExecute As System.Windows.Forms.Button
+    Friend WithEvents chkBlueTooth As System.Windows.Forms.CheckBox
+    Friend WithEvents lblBTDataFromRadio As System.Windows.Forms.Label
+    Friend WithEvents lblBTParam As System.Windows.Forms.Label
+    Friend WithEvents lblBTDataToRadio As System.Windows.Forms.Label
+    Friend WithEvents frmRD_IC As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdRD_IC As System.Windows.Forms.Button
+    Friend WithEvents frmCALL As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdCALLEnd As System.Windows.Forms.Button
+    Friend WithEvents cmdCALLPlace As System.Windows.Forms.Button
+    Friend WithEvents frmKJAVA As System.Windows.Forms.GroupBox
+    Friend WithEvents txtKJAVAData As System.Windows.Forms.TextBox
+    Friend WithEvents txtKJAVAStatus As System.Windows.Forms.TextBox
+    Friend WithEvents comboKJAVA As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdKJAVA As System.Windows.Forms.Button
+    Friend WithEvents lblKJAVAResultStatus As System.Windows.Forms.Label
+    Friend WithEvents lblKJAVA As System.Windows.Forms.Label
+    Friend WithEvents frmHibernate As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdHibernate As System.Windows.Forms.Button
+    Friend WithEvents txtSBSDYData As System.Windows.Forms.TextBox
+    Friend WithEvents txtSBSDYStatus As System.Windows.Forms.TextBox
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
 End Class

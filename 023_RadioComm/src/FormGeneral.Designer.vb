@@ -19,6 +19,7 @@ Partial Class FormGeneral
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ScenarioRunningTimer As System.Windows.Forms.Timer
+    Friend WithEvents FlashTimer As System.Windows.Forms.Timer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -27,11 +28,16 @@ Partial Class FormGeneral
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.ScenarioRunningTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.FlashTimer = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'ScenarioRunningTimer
         '
         Me.ScenarioRunningTimer.Interval = 2000
+        '
+        'FlashTimer
+        '
+        Me.FlashTimer.Interval = 1000
         '
         'FormGeneral
         '

@@ -24,4 +24,13 @@ Friend Class FormGeneral
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
+
+    Private Sub FlashTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlashTimer.Tick
+        'flashing progress: a dot a second on the Flash window's status
+        Try
+            FormFlashPtr.lblStatus.Text = FormFlashPtr.lblStatus.Text & "."
+        Catch ex As System.Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
 End Class

@@ -59,9 +59,9 @@ Partial Friend Class FormMDIMain
 
             ' ODM builds open the ODM manual, and all other builds open the standard one.
             If Compile = CompileType.GSMODM Or Compile = CompileType.GSMODMBasic Or Compile = CompileType.i3GODM Or Compile = CompileType.CDMAODM Or Compile = CompileType.CommonODMMotOnly Then
-                strAcrobat = RCAppPath & "\RadioComm_ODM_UserManual.pdf"
+                strAcrobat = IO.Path.Combine(RCAppPath, "RadioComm_ODM_UserManual.pdf")
             Else
-                strAcrobat = RCAppPath & "\RadioComm_UserManual.pdf"
+                strAcrobat = IO.Path.Combine(RCAppPath, "RadioComm_UserManual.pdf")
             End If
 
 			Try
@@ -267,7 +267,7 @@ Partial Friend Class FormMDIMain
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
 	End Sub
-	Public Sub MenuToggleOnOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Public Sub MenuToggleOnOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MenuToggleOnOff.Click
 		Try
 			' Outside RS232 mode the port is opened from the saved settings only for this toggle
 			' and closed again afterward.
@@ -293,7 +293,7 @@ Partial Friend Class FormMDIMain
 	Public Sub MenuReleaseNotes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MenuReleaseNotes.Click
 		Try
 			Dim strNotesFullPath As String 
-			strNotesFullPath = RCAppPath & "\releasenotes.rtf"
+			strNotesFullPath = IO.Path.Combine(RCAppPath, "releasenotes.rtf")
 
 			Try
 				' A missing file or an unregistered viewer ends here with a message instead of

@@ -22,7 +22,7 @@ Partial Module General
     ''' With it True, lines are appended to the header box and never cleared, so the caller clears
     ''' the box first if it wants only this header.
     ''' </summary>
-    Function ParseTestCommandheader(ByVal CommandType As String, ByVal Inputstring As String, ByVal DisplayResult As Boolean) As String
+    Function ParseTestCommandheader(ByVal CommandType As String, ByVal Inputstring As String, Optional ByVal DisplayResult As Boolean = False) As String
         Dim strTemp As String
 
         ' The default result. Only the response codes 80, 83, 84, 85, 87, 8A, 8C and 91 replace it

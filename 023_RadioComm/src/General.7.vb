@@ -110,7 +110,7 @@ Partial Friend Module General
     End Function
 
     ''Used to parse errors and optionally send them via email
-    Function ErrorHandler(ByVal ex As Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
+    Function ErrorHandler(ByVal ex As Exception, Optional ByVal DataIn As Object = "", Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
         Dim VersionDetails As String
         Dim Ans As Integer
 

@@ -325,6 +325,7 @@ Module ModuleGlobalVariables
                                                                                        SetLastError:=True)> Public Function GetDeviceCaps(ByVal hDC As Integer, ByVal nIndex As Integer) As Integer
     End Function
 
+    Public Const LOGPIXELSX As Integer = 88
     Public hDC As Integer
     Public SystemFontDPI As Integer
     Public ScaleFactor As Double
@@ -437,6 +438,23 @@ Module ModuleGlobalVariables
     Public FormCommon_ETS_1Ptr As FormCommon_ETS_1
     Public FormRCUpdatesPtr As New FormRCUpdates
     Public FormKeysteon_1PTR As FormCommon_NAM_1
+    Public FormCDMA1X_6550_TabPtr As FormCDMA1X_6550_Tab
+    Public FormConversionsPtr As FormConversions
+    'from GlobalVars.vb (older copy of this module)
+    Public GSM_Cpmode As Short
+    Public CDMA_Cpmode As Short
+    Public TDMA_Cpmode As Short
+    Public CDMA1XP2K_Cpmode As Short
+    Public CDMA1X_Cpmode As Short
+    Public FlexName As String
+    Public FormCameraPtr As FormCamera
+    Public FormFactoryInfoPtr As FormFactoryInfo
+    Public FormFlashPtr As FormFlash
+    Public FormFlexPtr As FormFlex
+    Public FormGPSPtr As FormGPS
+    Public FormCDMA_CITPtr As FormCDMA_CIT
+    Public FormCDMA_HeaderPtr As FormCDMA_Header
+    Public FormTDMA_HeaderPtr As FormTDMA_Header
 
     ''' <summary>
     ''' Failures are negative, 0 means no error, and success starts at 1, so the sign alone
@@ -518,12 +536,12 @@ Module ModuleGlobalVariables
     ''' the whole module, not just this image. Image.FromFile also keeps each file locked until the
     ''' image is disposed.
     ''' </summary>
-    Public ImageRed As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\Red.gif")
-    Public ImageBlue As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\Blue.gif")
-    Public ImageGreen As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\Green.gif")
-    Public ImagePink As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\Pink.gif")
-    Public ImageYellow As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\Yellow.gif")
-    Public ImageDarkGreen As System.Drawing.Image = System.Drawing.Image.FromFile(RCAppPath & "\DarkGreen.gif")
+    Public ImageRed As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "Red.gif"))
+    Public ImageBlue As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "Blue.gif"))
+    Public ImageGreen As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "Green.gif"))
+    Public ImagePink As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "Pink.gif"))
+    Public ImageYellow As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "Yellow.gif"))
+    Public ImageDarkGreen As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(RCAppPath, "DarkGreen.gif"))
 
     Public dummyCallBack As System.Drawing.Image.GetThumbnailImageAbort
 

@@ -98,7 +98,7 @@ Module Start
             ' standard output contains TRUE in any case. A missing or failing helper lands in the
             ' Catch and disables USB. ReadToEnd blocks until the helper closes its output.
             ' Redirecting output requires UseShellExecute = False.
-            ProcStart.StartInfo.FileName = RCAppPath & "\OS_Driver_Checker.exe"
+            ProcStart.StartInfo.FileName = IO.Path.Combine(RCAppPath, "OS_Driver_Checker.exe")
             ProcStart.StartInfo.Arguments = ""
             ProcStart.StartInfo.UseShellExecute = False
             ProcStart.StartInfo.CreateNoWindow = True
@@ -591,7 +591,7 @@ Module Start
         Show_Splash()
 
         'Finally re-assign the Main Dialog box color from background to face
-        FormMDIMainPtr.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        FormMDIMainPtr.BackColor = System.Drawing.SystemColors.Control 'OLE &H8000000F (button face), which Mono's FromOle does not map
 
 
         ' If the program is not being run from PTE .net then show the main form, else

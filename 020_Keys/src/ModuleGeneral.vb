@@ -1,0 +1,403 @@
+''' <summary>
+''' Keys helpers (written for this applet from 016_CameraTester's module and 011's CommQC, with
+''' only the routines this applet uses). Shared helpers for sending radio commands, showing status, reporting errors and converting hex.
+''' They work through module-level globals such as CommP2KPtr, RunAs and ERR_HANDLER.
+''' </summary>
+Module ModuleGeneral
+    ''''''''''''''''''''''''''''''''''''''''''''''''''''''
+    ' Function: Error Handler ( System.Exception, string, optional string, optional string ) - Integer
+    '
+    ' Inputs:   System.Exception - exception object
+    '           
+    ' Outputs:  0  - unable to create ERRORHANDLER object
+    '
+    ' Calls:    None
+    '
+    ' Purpose:  Implement error handling for the Keys 
+    '           application (we use the ERRORHANDLER object)
+    ''''''''''''''''''''''''''''''''''''''''''''''''''''''
+    Public Function ErrorHandler(ByVal ex As System.Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
+        Dim DiagAns As New DialogResult
+        Dim AppVersion As String
+        Dim Ans As Integer
+        Try
+            'Do we have application scope pointers to requisite objects?
+            If (ERR_HANDLER Is Nothing) Then
+                'No, so get scope pointers.
+                InitializeObjects()
+
+                If (ERR_HANDLER Is Nothing) Then
+                    'Set return value to an error number (positive values allowed).
+                    'You can set it to be "-1" if you want to leave the error handler
+                    'code inline.
+                    Dim ErrMessage As String = ex.Message
+                    If ex.InnerException IsNot Nothing Then ErrMessage = ex.InnerException.Message
+                    DiagAns = MsgBox("Missing pointer to ERRORHANDLER object" & vbNewLine & " in " & _
+                    "ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & _
+                        ErrMessage, MsgBoxStyle.Critical, _
+                        "ClassUtilities.ErrorHandler Function Error")
+                    ' Both failure paths return 0, because the Catch below has no Return and an
+                    ' Integer function then yields 0.
+                    Return (0)
+                End If
+            End If
+
+            AppVersion = StripVersion()
+
+            ' App details and e-mail state are set again on every call, so the report always
+            ' carries the current RunAs prefix.
+            Ans = ERR_HANDLER.SetAppDetails("AppName=" & RunAs & ":Keys" & _
+                "|AppVersion=" & AppVersion, "")
+            Ans = ERR_HANDLER.SetEmailNotificationState(EMAILNOTIFIER, "EmailState=ON", "")
+            Ans = ERR_HANDLER.ErrorHandler(ex, DataIn, DataIn_2, Datain_3)
+            Return Ans
+        Catch ex2 As Exception
+            Dim ErrMessage2 As String = ex2.Message
+            If ex2.InnerException IsNot Nothing Then ErrMessage2 = ex2.InnerException.Message
+            DiagAns = MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & _
+                ErrMessage2, MsgBoxStyle.Critical, _
+                        "ClassUtilities.ErrorHandler Function Error")
+        End Try
+    End Function
+    Public Sub InitializeObjects()
+        Try
+            ERR_HANDLER = Engine.GetObjectReference("ERRORHANDLER")
+            EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+        End Try
+    End Sub
+
+    Function StripVersion() As String
+        Try
+            Dim FileVers As FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(ModuleGlobalVariables.KSAppPath + "\Applications\Keys.dll")
+            Const DOT As String = "."
+            Dim StrVersion As String = FileVers.FileVersion
+            Dim Dot1 As Integer = InStr(1, StrVersion, DOT)
+            Dim Dot2 As Integer = InStr(Dot1 + 1, StrVersion, DOT)
+            Dim Dot3 As Integer = InStr(Dot2 + 1, StrVersion, DOT)
+            StripVersion = Mid(StrVersion, 1, Len(StrVersion) - Len(Mid(StrVersion, Dot3)))
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+            StripVersion = ""
+        End Try
+    End Function
+
+    Sub CommP2K(ByRef Cmd As String, ByRef Cans As Integer, ByRef HexIn As String, ByRef HexOut As String, Optional ByRef WritePort As Boolean = True)
+        Dim CmdStatus As ModuleGlobalVariables.TCStatusP2K
+        Dim DataPolled As String = ""
+        Dim Ans As Short
+        Try
+
+            HexOut = ""
+
+            FullSendData = ""
+            FullReturnData = ""
+
+            If WritePort = True Then
+
+                PrintStatus("NEW")
+
+            End If
+
+            Cursor.Current = Cursors.WaitCursor
+
+            Ans = 0
+
+            ' HexIn is passed ByRef, so the caller's string is upper-cased too. This must run
+            ' before the FSAC comparisons below, so lower-case data still matches the zero-test
+            ' string.
+            HexIn = UCase(HexIn)
+
+            If RunAs = "RADIOCOMM" Then
+                If WritePort = True Then
+                    PrintStatus("Sending '" & Cmd & "' command with data '" & HexIn & "' to the radio...")
+                End If
+            Else
+                If WritePort = True Then
+                    PrintStatus("Sending '" & Cmd & "' command to the radio...")
+                End If
+            End If
+
+            Try
+
+
+                CmdStatus = CommP2KPtr.TESTCMD(Cmd, HexIn, HexOut, FullSendData, FullReturnData, True)
+
+            Catch
+
+                If RunAs = "RADIOCOMM" Then
+                    PrintStatus("Error occured while sending '" & Cmd & "' with data '" & HexIn & "'.", 2)
+                Else
+                    PrintStatus("Error occured while sending '" & Cmd & "'.", 2)
+                End If
+                PrintStatus("Error number is: " & Err.Number, 2)
+                PrintStatus("Error description is: " & Err.Description, 2)
+                PrintStatus("LINEFEED", 2)
+
+                ' TESTCMD threw, so CmdStatus still holds the enum's default (zero) value. GoTo 10
+                ' skips result reporting but still runs the timeout restore and the polling check.
+                Cans = CmdStatus
+                GoTo 10
+
+            End Try
+
+            If WritePort = True Then
+
+                If RunAs = "RADIOCOMM" Then
+                    PrintStatus("Sent to radio: " & FullSendData, 0)
+
+                    PrintStatus("Returned from radio: " & FullReturnData, 0)
+                End If
+                ' Four statuses count as success. The two flag-bit cases are reported with colour
+                ' code 3, which PrintStatusLocal ignores, so the local status window keeps its
+                ' previous colour.
+                If CmdStatus <> TCStatusP2K.TCSuccess_DataP2K And CmdStatus <> TCStatusP2K.TCSuccess_NoDataP2K And CmdStatus <> TCStatusP2K.TCSuccess_DataPresentBitNotSet And CmdStatus <> TCStatusP2K.TCSuccess_FailBitSet Then
+
+                    PrintStatus(Cmd & " ==>FAILED", 2)
+
+                    PrintStatus("LINEFEED", 2)
+
+                    Cans = CmdStatus
+
+
+
+                ElseIf CmdStatus = TCStatusP2K.TCSuccess_DataPresentBitNotSet Then
+
+                    PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
+
+                    PrintStatus("DataPresentBit not Set", 3)
+
+                    PrintStatus("LINEFEED", 3)
+
+                    Cans = 6
+                ElseIf CmdStatus = TCStatusP2K.TCSuccess_FailBitSet Then
+
+                    PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
+
+                    PrintStatus("FailBit is Set", 3)
+
+                    PrintStatus("LINEFEED", 3)
+
+                    Cans = 6
+                Else
+
+                    PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
+
+                    PrintStatus("LINEFEED", 1)
+
+                    Cans = CmdStatus
+
+                End If
+
+            Else
+                ' With WritePort False, HexOut is overwritten with the full frame sent rather than
+                ' the reply. Cans is not set on this path, so it keeps whatever the caller passed
+                ' in.
+                HexOut = FullSendData
+            End If
+10:
+            Cursor.Current = Cursors.Default
+
+
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+        End Try
+
+    End Sub
+    Sub CommQC(ByRef Cmd As String, ByRef Pass As Boolean, ByRef HexIn As String, _
+    ByRef HexOut As String, Optional ByRef WritePort As Boolean = True)
+        Try
+            Dim temp As String = ""
+            Pass = False
+            HexOut = ""
+            FullSendData = ""
+            FullReturnData = ""
+            If WritePort Then PrintStatus("NEW")
+            Cursor.Current = Cursors.WaitCursor
+            Dim TestReturn As Short = 0
+            Dim CmdStatus As TCStatusQC
+            Dim SendFailed As Boolean = False
+
+            'Print the sending and recieving command to the screen
+            If WritePort Then PrintStatus("Sending '" & Cmd & "' command with data '" & HexIn & "' to the radio...")
+
+            ' This runs after the status line is printed, so the screen shows the caller's casing
+            ' while the caller's ByRef variable ends up uppercase.
+            HexIn = UCase(HexIn)
+
+            'Send the command to the phone
+            Try
+                CmdStatus = CommQCPtr.TESTCMD(Cmd, HexIn, HexOut, FullSendData, FullReturnData, True)
+            Catch ex As Exception
+                If RunAs = "RADIOCOMM" Then
+                    PrintStatus("Error occured while sending opcode '" & Cmd & "' with data '" & HexIn & "'.", 2)
+                Else
+                    PrintStatus("Error occured while sending opcode '" & Cmd & "'.", 2)
+                End If
+                PrintStatus("Error number is: " & Err.Number, 2)
+                PrintStatus("Error description is: " & Err.Description, 2)
+                PrintStatus("LINEFEED", 2)
+                Pass = False
+                SendFailed = True
+            End Try
+
+            If Not SendFailed Then
+                If WritePort Then
+                    If RunAs = "RADIOCOMM" Then
+                        PrintStatus("Sent to radio: " & FullSendData)
+                        PrintStatus("Returned from radio: " & FullReturnData)
+                    End If
+                    'Print to the screen as to if the command passed or failed'
+                    'If we get a command failure, return to conduct a phone dump to find out what happened.
+                    If CmdStatus <> TCStatusQC.TCSuccess_DataQC Then
+                        PrintStatus(Cmd & " ==>FAILED", 2)
+                        PrintStatus("LINEFEED", 2)
+                        Pass = False
+                    Else
+                        PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
+                        PrintStatus("LINEFEED", 1)
+                        Pass = True
+                    End If
+                Else
+                    ' With WritePort False, Pass stays False even when the command succeeds, and
+                    ' HexOut receives the frame that was sent rather than the reply.
+                    HexOut = FullSendData
+                End If
+            End If
+            Cursor.Current = Cursors.Default
+        Catch ex As Exception
+            ErrorHandler(ex, "")
+        End Try
+    End Sub
+    Sub PrintStatus(ByVal DatatoSend As String, Optional ByVal PassFail As Integer = 0)
+        Try
+
+            ' Output follows RunAs: RADIOCOMM goes to Engine, anything else to the local status
+            ' box.
+            If RunAs <> "RADIOCOMM" Then
+                PrintStatusLocal(DatatoSend, PassFail)
+            Else
+                Engine.DisplayData(DatatoSend, PassFail)
+            End If
+
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+        End Try
+    End Sub
+    Sub PrintStatusLocal(ByRef InputString As String, Optional ByRef Success As Short = 0)
+        Dim Line As String
+
+        Try
+
+            ' "CLEAR" and "NEW" wipe the window, and "LINEFEED" only adds a newline, so a message
+            ' exactly equal to one of these words is never shown as text.
+            Select Case InputString
+
+                Case "CLEAR" 'Clears Status Window and erases everything
+                    FormMainPtr.txtStatus.Text = ""
+
+                Case "COLOR"
+
+                Case "NEW"
+                    FormMainPtr.txtStatus.Text = ""
+
+                Case "LINEFEED"
+                    FormMainPtr.txtStatus.Text = FormMainPtr.txtStatus.Text & vbNewLine
+
+                Case Else
+                    Line = FormMainPtr.txtStatus.Text
+
+                    Select Case Line
+
+                        Case Is = ""
+
+                            FormMainPtr.txtStatus.Text = InputString
+
+                        Case Else
+
+                            FormMainPtr.txtStatus.Text = FormMainPtr.txtStatus.Text & vbNewLine & InputString
+
+                    End Select
+
+            End Select
+
+            ' Only 0, 1 and 2 change the colour. Any other value leaves the back colour unchanged.
+            Select Case Success
+
+                Case 0
+
+                    FormMainPtr.txtStatus.BackColor = Color.White
+
+                Case 1 'Green
+
+                    FormMainPtr.txtStatus.BackColor = Color.LawnGreen
+
+                Case 2  'Red
+
+                    FormMainPtr.txtStatus.BackColor = Color.Red
+
+            End Select
+
+            ' Repaints the window so messages appear while a long command blocks the UI thread.
+            System.Windows.Forms.Application.DoEvents()
+
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+        End Try
+    End Sub
+    Sub SetupUSBMode(ByVal Mode As String)
+        Try
+
+            ' The current link is always shut down first. "SHUTDOWN" stops there, before
+            ' SetCommMode.
+            AnsGeneral = CommP2KPtr.USB_Shutdown()
+
+            Select Case Mode
+
+                Case "SHUTDOWN"
+                    Exit Sub
+
+                Case "TCPIPUSB"
+
+                    AnsGeneral = CommP2KPtr.SetSocketsInfo("169.1.2.2", 11000)
+                    CommMode = CommModeType.TCPIPUSB
+
+                Case "PSTTCPIPUSB"
+
+                    CommMode = CommModeType.PSTTCPIPUSB
+
+
+                Case "MLINKTCPIPUSB"
+
+                    CommMode = CommModeType.MLINKTCPIPUSB
+
+                Case "PSTUSB", "PSTUSBMODEM"
+
+                    CommMode = CommModeType.PSTUSB
+
+                Case "USB", "USBMODEM"
+
+                    CommMode = CommModeType.GNPOUSB
+
+                Case "MLINKUSB", "MLINKUSBMODEM"
+
+                    CommMode = CommModeType.MLINKUSB
+
+
+            End Select
+
+            ' An unlisted mode leaves CommMode unchanged but is still passed to SetCommMode.
+            AnsGeneral = CommP2KPtr.SetCommMode(Mode)
+
+        Catch ex As Exception
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
+        End Try
+    End Sub
+End Module

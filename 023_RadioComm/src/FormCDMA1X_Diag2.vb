@@ -1,0 +1,23 @@
+' Written for RadioComm: the "Diag GSM" page, which the first commit names (its tabs hide and show it)
+' but does not hold; a plain page with its caption.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Friend Class FormCDMA1X_Diag2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblCaption As System.Windows.Forms.Label
+
+    Private Sub InitializeComponent()
+        Me.lblCaption = New System.Windows.Forms.Label
+        Me.lblCaption.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.lblCaption.Location = New System.Drawing.Point(8, 8)
+        Me.lblCaption.Size = New System.Drawing.Size(300, 20)
+        Me.lblCaption.Text = "Diag GSM"
+        Me.ClientSize = New System.Drawing.Size(912, 536)
+        Me.Controls.Add(Me.lblCaption)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "FormCDMA1X_Diag2"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "Diag GSM"
+    End Sub
+End Class
