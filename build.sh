@@ -3,9 +3,9 @@
 set -e
 cd "$(dirname "$0")"
 mkdir -p out/Applications
-bash stubs/WinApi/build.sh out out/Applications
+bash stubs/WinApi/build.sh "$PWD/out" "$PWD/out/Applications"
 for script in stubs/*/build.sh; do
-  [ "$script" = stubs/WinApi/build.sh ] || bash "$script" out
+  [ "$script" = stubs/WinApi/build.sh ] || bash "$script" "$PWD/out"
 done
 dotnet build RadioComm.slnx -nologo -v:q -m:1 2>&1 | grep -E " error |rror\(s\)|arning\(s\)" | sort -u
 [ "${PIPESTATUS[0]}" -eq 0 ]
