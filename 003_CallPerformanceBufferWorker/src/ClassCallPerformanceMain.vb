@@ -260,7 +260,8 @@ ExitWithError:
             'get primary operating parameters
             BatchConvert = UCase(GetTokenValue(CtrlStringIn, "BATCH_CONVERSION", "|", "", "="))
             Operation = UCase(GetTokenValue(CtrlStringIn, "OPERATION", "|", "", "="))
-            SourceDevice = GetTokenValue(CtrlStringIn, "SOURCE", "|", "", "=")  'file or folder path
+            ' A path with "/" (as dialogs give it under Mono) is split at "\" below like any other.
+            SourceDevice = Replace(GetTokenValue(CtrlStringIn, "SOURCE", "|", "", "="), "/", "\")  'file or folder path
             Method = UCase(GetTokenValue(CtrlStringIn, "METHOD", "|", "", "="))  'P2K, LJ, AND
 
             'do the magic based on single or batch conversion

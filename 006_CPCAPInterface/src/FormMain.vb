@@ -37,8 +37,6 @@ Public Class FormMain
                 Next
             End If
 
-            ' MainSocket writes the status box from the socket thread.
-            CheckForIllegalCrossThreadCalls = False
             SocketThreadClassPointer = New ClassTorlalioInterface
             SocketThread = New Thread(AddressOf SocketLoop)
             SocketThread.IsBackground = True

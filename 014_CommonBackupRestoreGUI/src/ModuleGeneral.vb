@@ -33,7 +33,7 @@ Module ModuleGeneral
 
             tmp = StripVersion()
             ' App details and e-mail state are sent again on every call, not once at load.
-            Rtn = ERR_HANDLER.SetAppDetails("AppName=" + RunAs + ":PanicReaderParser|AppVersion=" + tmp, "")
+            Rtn = ERR_HANDLER.SetAppDetails("AppName=" + RunAs + ":CommonBackupRestoreGUI|AppVersion=" + tmp, "")
             Rtn = ERR_HANDLER.SetEmailNotificationState(EMAILNOTIFIER, "EmailState=ON", "")
 
             '

@@ -54,11 +54,11 @@ Partial Public Class FormMain
 
             ' A missing image file throws here. ErrorHandler then runs and the rest of Load,
             ' including the driver setup, is skipped.
-            ImageRed = Image.FromFile(PBAppPath + "\" + "Red.gif")
-            ImageBlue = Image.FromFile(PBAppPath + "\" + "Blue.gif")
-            ImageGreen = Image.FromFile(PBAppPath + "\" + "Green.gif")
-            ImagePink = Image.FromFile(PBAppPath + "\" + "Pink.gif")
-            ImageYellow = Image.FromFile(PBAppPath + "\" + "Yellow.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(PBAppPath, "Red.gif"))
+            ImageBlue = Image.FromFile(IO.Path.Combine(PBAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(PBAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(PBAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(PBAppPath, "Yellow.gif"))
             'Convert it to a thumbnail.
             ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
             ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
@@ -128,7 +128,7 @@ Partial Public Class FormMain
             TextBoxModel.Text = ""
             TextBoxEnhancedPhonebook.Text = ""
             ' The grid is reset to an empty table before the read starts.
-            DataGridPhoneBook.DataSource = CType(CreateDataSource(0), DataTable)
+            DataGridPhoneBook.DataSource = CreateDataSource(0)
             DebugIndex = 1
             'Not in the middle of streaming from phone
             Call PrintStatus("CLEAR", 0, True)
@@ -161,7 +161,7 @@ Partial Public Class FormMain
                     If chkDisableResults.Checked Then DisableResultsDisplay = False
                     Call PrintStatus("Reading 'Standard PhoneBook', Please Stand-By.", 3, True)
                     If chkDisableResults.Checked Then DisableResultsDisplay = True
-                    DataGridPhoneBook.DataSource = CType(CreateDataSource(0), DataTable)
+                    DataGridPhoneBook.DataSource = CreateDataSource(0)
                     DebugIndex = 3
                     Call ReadPhoneBook(Success)
                     If chkDisableResults.Checked Then DisableResultsDisplay = False
@@ -172,7 +172,7 @@ Partial Public Class FormMain
                     If chkDisableResults.Checked Then DisableResultsDisplay = False
                     Call PrintStatus("Reading 'Enhanced PhoneBook', Please Stand-By.", 3, True)
                     If chkDisableResults.Checked Then DisableResultsDisplay = True
-                    DataGridPhoneBook.DataSource = CType(CreateDataSource(0), DataTable)
+                    DataGridPhoneBook.DataSource = CreateDataSource(0)
                     DebugIndex = 4
                     Call ReadEnhancedPhoneBook(Success)
                     If chkDisableResults.Checked Then DisableResultsDisplay = False
@@ -363,7 +363,7 @@ Partial Public Class FormMain
 
             ' The grid is emptied before the dialog opens, so cancelling still leaves an empty
             ' grid.
-            DataGridPhoneBook.DataSource = CType(CreateDataSource(0), DataTable)
+            DataGridPhoneBook.DataSource = CreateDataSource(0)
             OpenFileDialog1.Filter = "All Files (*.*)|*.*|RPB Files (*.RPB)|*.RPB"
             OpenFileDialog1.FilterIndex = 2
             OpenFileDialog1.FileName = ""
@@ -518,7 +518,7 @@ Partial Public Class FormMain
             Dim TempStr As String = "This will ERASE the entire phonebook for the selected location (Phone or SIM) depending on the GUI selection.  Are you sure you want to do this?"
             If MsgBox(TempStr, vbYesNo, "Erase Phonebook?") = MsgBoxResult.Yes Then
                 ' The grid is cleared only after the erase is confirmed.
-                DataGridPhoneBook.DataSource = CType(CreateDataSource(0), DataTable)
+                DataGridPhoneBook.DataSource = CreateDataSource(0)
 
                 TimeOutTemp = CmdTimeout
                 CmdTimeout = 30

@@ -2305,7 +2305,8 @@ NextEntry:
             'Add the individual column to the table
             ts.GridColumnStyles.Add(cs)
 
-            ' Add the table style to the datagrid
+            ' Add the table style to the datagrid, in place of the one an earlier call added
+            FormMainPtr.DataGridPhoneBook.TableStyles.Clear()
             FormMainPtr.DataGridPhoneBook.TableStyles.Add(ts)
 
             FormMainPtr.DataGridPhoneBook.CaptionVisible = False
@@ -2414,7 +2415,8 @@ NextEntry:
             'Add the individual column to the table
             ts.GridColumnStyles.Add(cs2)
 
-            ' Add the table style to the datagrid
+            ' Add the table style to the datagrid, in place of the one an earlier call added
+            FormMainPtr.DataGridPhoneBook.TableStyles.Clear()
             FormMainPtr.DataGridPhoneBook.TableStyles.Add(ts)
 
             FormMainPtr.DataGridPhoneBook.CaptionVisible = False

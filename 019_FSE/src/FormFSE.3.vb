@@ -25,11 +25,11 @@ Partial Public Class FormFSE
 
             ''THUMBIMAGE LOAD
             ''HERE WE CREATE THE IMAGE TO BE PUT IN APPIMAGE
-            ImageRed = Image.FromFile(FSEAppPath & "\" & "Red.gif")
-            ImageBlue = Image.FromFile(FSEAppPath & "\" & "Blue.gif")
-            ImageGreen = Image.FromFile(FSEAppPath & "\" & "Green.gif")
-            ImagePink = Image.FromFile(FSEAppPath & "\" & "Pink.gif")
-            ImageYellow = Image.FromFile(FSEAppPath & "\" & "Yellow.gif")
+            ImageRed = Image.FromFile(IO.Path.Combine(FSEAppPath, "Red.gif"))
+            ImageBlue = Image.FromFile(IO.Path.Combine(FSEAppPath, "Blue.gif"))
+            ImageGreen = Image.FromFile(IO.Path.Combine(FSEAppPath, "Green.gif"))
+            ImagePink = Image.FromFile(IO.Path.Combine(FSEAppPath, "Pink.gif"))
+            ImageYellow = Image.FromFile(IO.Path.Combine(FSEAppPath, "Yellow.gif"))
 
             ' This replaces each loaded image with a 20 by 20 pixel thumbnail, so later users of
             ' these variables only ever see the small version.

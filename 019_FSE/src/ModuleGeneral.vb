@@ -911,10 +911,10 @@ EndPrintLine:
                             'Make the nodes easy to view.
                             .ImageIndex = 0
                             .SelectedImageIndex = 0
-                            ' "C:\" gives "C:" for both text and tag. The tree joins node texts
-                            ' with "\", so child paths come out as "C:\...".
-                            .Text = Split(D, "\")(0)
-                            .Tag = Split(D, "\")(0)
+                            ' "C:\" gives "C:" for both text and tag (the root "/" gives ""). The
+                            ' tree joins node texts with "\", so child paths come out as "C:\...".
+                            .Text = Split(D.TrimEnd("/"c), "\")(0)
+                            .Tag = Split(D.TrimEnd("/"c), "\")(0)
                         End With
                         'Add the node to the TreeView.
                         FormFSEPtr.TreeViewPC.Nodes.Add(LVNode)
@@ -1041,7 +1041,7 @@ EndPrintLine:
 
         Try
 
-            PCFilesArray.Add(Temp.FullName)
+            PCFilesArray.Add(Replace(Temp.FullName, "/", "\")) ' the list splits paths on "\"
             PCFilesAttributes.Add(Temp.Attributes.ToString)
 
             If System.Text.RegularExpressions.Regex.Match(Temp.Attributes.ToString, "(Directory)").Success Then
@@ -1085,8 +1085,8 @@ EndPrintLine:
             FormFSEPtr.ListViewPC.Clear()
             ListViewPCHeader()
             GetLogicalDrives()
-            ' Selects the second drive node, so at least two drives must be listed.
-            FormFSEPtr.TreeViewPC.SelectedNode = FormFSEPtr.TreeViewPC.Nodes.Item(1)
+            ' Selects the second drive node (the first hard disk on Windows), or the only one.
+            FormFSEPtr.TreeViewPC.SelectedNode = FormFSEPtr.TreeViewPC.Nodes.Item(Math.Min(1, FormFSEPtr.TreeViewPC.Nodes.Count - 1))
             FormFSEPtr.LabelSystemFolders.Text = "System Directories"
 
 

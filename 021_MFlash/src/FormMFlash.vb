@@ -88,6 +88,8 @@ Partial Public Class FormMFlash
 
             ' Stops at the first uninstall entry whose DisplayName matches exactly. Entries
             ' without a DisplayName give Nothing and do not match.
+            ' No uninstall key (as on a machine without the package list) leaves the default False.
+            If regKey IsNot Nothing Then
             For Each skModuleName In regKey.GetSubKeyNames()
                 newKey = regKey.OpenSubKey(skModuleName)
                 OpVersion = newKey.GetValue("DisplayName")
@@ -96,6 +98,7 @@ Partial Public Class FormMFlash
                     Exit For
                 End If
             Next
+            End If
 
             'Evaluate the Command Line options that have been used to open the application
             CommandArgs = Environment.GetCommandLineArgs()
@@ -224,7 +227,9 @@ Partial Public Class FormMFlash
                 ' helper return at once while AppRunning is False, and StatusFlag 2 makes the
                 ' first poll check the connection.
                 DeviceInfoThread = New Thread(DeviceInfoThreadStart)
-                DeviceInfoThread.Start()
+                ' Started once Load has returned: until then (under Mono) the form does not yet
+                ' report calls from other threads as needing Invoke.
+                Me.BeginInvoke(New MethodInvoker(AddressOf DeviceInfoThread.Start))
 
                 'Initialize the MFlash Object
                 'Kill the logging abilities now
@@ -393,7 +398,7 @@ Partial Public Class FormMFlash
                 ' File details are gathered on a separate thread; it re-enables Start Flash
                 ' when done.
                 FileProcThread = New Thread(FileProcThreadStart)
-                FileProcThread.Start()
+                Me.BeginInvoke(New MethodInvoker(AddressOf FileProcThread.Start)) ' after Load, as above
             End If
 
         Catch ex As Exception

@@ -10,6 +10,7 @@ Module ModuleGlobalVariables
     Public Const RecipientList As String = "user01,user02"
 
     ' Global form pointers (i.e. FormMFlashPtr)
+    Public MFlashAPIVersion As String = New String(" "c, 64) ' buffer the API writes its version into; set before the form below is made
     Public FormMFlashPtr As New FormMFlash
     Public FormImageSelectPtr As New FormImageSelect
 
@@ -204,7 +205,6 @@ Module ModuleGlobalVariables
     Public VBNetDll As Boolean
     Public NewInstance As Boolean
     Public MFlashVersion As String
-    Public MFlashAPIVersion As String
     Public MFlashFormValid As Boolean = False
 
     Public MSJSharpRedistFound As Boolean = False

@@ -69,7 +69,7 @@ Public Class ClassEngine
 		DllClassName = ""
 		
 		Name = Split(DllName, ".")
-		DllPath = PathName & "\" & DllName
+		DllPath = IO.Path.Combine(PathName, DllName)
 		DllClassName = Name(0) & "." & DllClass
 		ObjectPoint = Nothing
 		

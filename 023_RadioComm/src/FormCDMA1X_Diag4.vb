@@ -374,7 +374,6 @@ Partial Public Class FormCDMA1X_Diag4
         Me.ButtonSetChannel.Size = New System.Drawing.Size(100, 23)
         Me.ButtonSetChannel.TabIndex = 35
         Me.ButtonSetChannel.Text = "Set Chan"
-        Me.NumericUpDownChannel.Value = Hex2Dec(HexOut, False)
         Me.NumericUpDownChannel.Location = New System.Drawing.Point(8, 18)
         Me.NumericUpDownChannel.Name = "NumericUpDownChannel"
         Me.NumericUpDownChannel.Size = New System.Drawing.Size(80, 20)

@@ -172,4 +172,19 @@ Public Class FormCDMA1X_FTM13
         End Try
     End Sub
 
+
+    Private Sub ButtonStartWCDMAIdleMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStartWCDMAIdleMode.Click
+        Try
+            ButtonStartWCDMAIdleMode.BackColor = ButtonColorOrig
+            Call CommQC("FTM_WCDMA_BER_START_WCDMA_IDLE_MODE", AnsQC, "00000000", HexOut, True)
+            If Mid(HexOut, 9, 4) = "0000" Then
+                ButtonStartWCDMAIdleMode.BackColor = ButtonColorGreen
+            Else
+                ButtonStartWCDMAIdleMode.BackColor = ButtonColorRed
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

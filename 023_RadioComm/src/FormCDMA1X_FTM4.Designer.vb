@@ -242,7 +242,6 @@ Partial Class FormCDMA1X_FTM4
         Me.ButtonGainBlockRead.TabIndex = 16
         Me.ButtonGainBlockRead.Text = "Read"
         Me.UpDownAudLvl.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
-        Me.UpDownAudLvl.Value = CDec(Hex2Dec(HexOut, False))
         Me.UpDownAudLvl.Location = New System.Drawing.Point(8, 18)
         Me.UpDownAudLvl.Name = "UpDownAudLvl"
         Me.UpDownAudLvl.Size = New System.Drawing.Size(80, 20)

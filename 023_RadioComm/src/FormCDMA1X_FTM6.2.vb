@@ -494,6 +494,8 @@ SkipOverStuff:
             AnsGeneral = CommQCPtr.SetClearBufferState(False)
             AnsGeneral = CommQCPtr.ClearGlobalTempBuffer
 
+            ' Each table builder adds its own grid style; a second style for the same table is refused.
+            DataGridTCStats.TableStyles.Clear()
             If EVDOMode = "A" Then
                 DataGridTCStats.DataSource = CreateDataSourceTCStatsRevA()
                 Timer2.Enabled = True

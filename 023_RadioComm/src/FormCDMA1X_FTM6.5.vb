@@ -396,4 +396,106 @@ Partial Public Class FormCDMA1X_FTM6
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' Marks a button green when the phone accepted its command, red otherwise, as the Rev A
+    ''' buttons do.
+    ''' </summary>
+    Private Sub ShowResult(ByVal Button As System.Windows.Forms.Button)
+        If AnsQC And (FullSendData = FullReturnData Or Mid(HexOut, 13, 2) = "00") Then
+            Button.BackColor = ButtonColorGreen
+        Else
+            Button.BackColor = ButtonColorRed
+        End If
+    End Sub
+
+    Private Function Hex32(ByVal Text As String) As String
+        Return ByteSwap(New String("0"c, 8 - Len(Text)) & Text)
+    End Function
+
+    Private Sub cmdAcquirePilot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAcquirePilot.Click
+        Dim bClass As String = ""
+        Try
+            cmdAcquirePilot.BackColor = ButtonColorOrig
+            If comboBandClass.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for Band Class.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            Select Case comboBandClass.Text
+                Case "CDMA" : bClass = "00"
+                Case "PCS" : bClass = "01"
+                Case "AWS" : bClass = "0F"
+                Case "BC10" : bClass = "0A"
+                Case "BC14" : bClass = "0E"
+            End Select
+            HexIn = bClass & ByteSwap(Dec2Hex(Val(txtChannel.Text), 2))
+            If CheckBoxAcquirePilotDiversity.Checked Then HexIn = HexIn & "01" Else HexIn = HexIn & "00"
+            CommQC("FTM_HDR_ACQ_PILOT", AnsQC, HexIn, HexOut, True)
+            ShowResult(cmdAcquirePilot)
+        Catch tException As System.Exception
+            ErrorHandler(tException, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdAcqEVDOSystemTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAcqEVDOSystemTime.Click, cmdDeassignAllEVDO.Click
+        Try
+            sender.BackColor = ButtonColorOrig
+            If sender Is cmdAcqEVDOSystemTime Then
+                CommQC("FTM_HDR_ACQ_SYS_TIME", AnsQC, "", HexOut, True)
+            Else
+                CommQC("FTM_HDR_DEASSIGN_ALL", AnsQC, "", HexOut, True)
+            End If
+            ShowResult(sender)
+        Catch tException As System.Exception
+            ErrorHandler(tException, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdDemodEVDO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDemodEVDO.Click
+        Try
+            cmdDemodEVDO.BackColor = ButtonColorOrig
+            HexIn = Dec2Hex(Val(txtMacIndex.Text), 1) & Dec2Hex(Val(txtRABLength.Text), 1) & Dec2Hex(Val(txtRABOffset.Text), 1) & _
+                    Dec2Hex(Val(txtArqEnable.Text), 1) & Dec2Hex(Val(txtDRCLockPeriod.Text), 1) & Dec2Hex(Val(txtDRCLockLength.Text), 1)
+            CommQC("FTM_HDR_DEMOD_FTC", AnsQC, HexIn, HexOut, True)
+            ShowResult(cmdDemodEVDO)
+        Catch tException As System.Exception
+            ErrorHandler(tException, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdModRAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModRAC.Click
+        Try
+            cmdModRAC.BackColor = ButtonColorOrig
+            HexIn = Hex32(txtAclcMaskIHi.Text) & Hex32(txtAclcMaskILo.Text) & Hex32(txtAclcMaskQHi.Text) & Hex32(txtAclcMaskQLo.Text) & _
+                    Hex32(txtAcTxPattern.Text) & Dec2Hex(Val(txtAccessCycleDuration.Text), 1) & Dec2Hex(Val(txtOpenLoopAdjust.Text), 1) & _
+                    Dec2Hex(Val(txtProbeInitialAdjust.Text), 1) & Dec2Hex(Val(txtProbeNumStep.Text), 1) & Dec2Hex(Val(txtPowerStep.Text), 1) & _
+                    Dec2Hex(Val(txtPreambleLength.Text), 1)
+            CommQC("FTM_MOD_RAC", AnsQC, HexIn, HexOut, True)
+            ShowResult(cmdModRAC)
+        Catch tException As System.Exception
+            ErrorHandler(tException, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets up the Rev 0 reverse traffic channel; logging then gathers Rev 0 stats.
+    ''' </summary>
+    Private Sub cmdModRTC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModRTC.Click
+        Try
+            cmdModRTC.BackColor = ButtonColorOrig
+            HexIn = Dec2Hex(Val(txtDrcValue.Text), 1) & Dec2Hex(Val(txtDrcCover.Text), 1) & Dec2Hex(Val(txtDrcLength.Text), 1) & _
+                    Dec2Hex(Val(txtDrcGating.Text), 1) & Dec2Hex(Val(txtDrcGain.Text), 1) & Dec2Hex(Val(txtAckGain.Text), 1) & _
+                    Dec2Hex(Val(txtDataOffsetNom.Text), 1) & Dec2Hex(Val(txtDataOffset9K6.Text), 1) & Dec2Hex(Val(txtDataOffset19K2.Text), 1) & _
+                    Dec2Hex(Val(txtDataOffset38K4.Text), 1) & Dec2Hex(Val(txtDataOffset76K8.Text), 1) & Dec2Hex(Val(txtDataOffset153K6.Text), 1) & _
+                    Dec2Hex(Val(txtRpcStep.Text), 1) & Dec2Hex(Val(txtFrameOffset.Text), 1) & Dec2Hex(Val(txtRpcEnable.Text), 1) & Dec2Hex(Val(txtRri.Text), 1) & _
+                    Hex32(txtRtcTxPattern.Text) & Dec2Hex(Hex2Dec(txtRtcTxDutyCycle.Text, False), 1) & _
+                    Hex32(txtRtclcMaskIHi.Text) & Hex32(txtRtclcMaskILo.Text) & Hex32(txtRtclcMaskQHi.Text) & Hex32(txtRtclcMaskQLo.Text)
+            CommQC("FTM_MOD_RTC", AnsQC, HexIn, HexOut, True)
+            If AnsQC Then EVDOMode = "O"
+            ShowResult(cmdModRTC)
+        Catch tException As System.Exception
+            ErrorHandler(tException, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

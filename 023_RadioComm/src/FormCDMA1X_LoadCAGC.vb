@@ -103,19 +103,22 @@ Partial Friend Class FormCDMA1X_LoadCAGC
 	End Sub
 	
 	''' <summary>
-	''' Straight line shows the fixed table the form opens with, locked; Custom unlocks the boxes
-	''' and fills them with the values last saved.
+	''' Straight line shows the fixed table the form opens with, locked; Custom unlocks the boxes,
+	''' fills them with the values last saved and shows Save/Restore.
 	''' </summary>
 	Private Sub optLoadStraightLine_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optLoadStraightLine.CheckedChanged, optLoadCustom.CheckedChanged
 		Try
 			If Not eventSender.Checked Or StraightLineValues Is Nothing Then Exit Sub
+			Dim Custom As Boolean = eventSender Is optLoadCustom
 			Dim Boxes() As System.Windows.Forms.TextBox = CAGCBoxes()
 			Dim i As Integer
 			For i = 0 To 53
-				Boxes(i).Enabled = optLoadCustom.Checked
-				If optLoadStraightLine.Checked Then Boxes(i).Text = StraightLineValues(i)
+				Boxes(i).Enabled = Custom
+				If Not Custom Then Boxes(i).Text = StraightLineValues(i)
 			Next i
-			If optLoadCustom.Checked Then cmdRestoreValues_Click(cmdRestoreValues, New System.EventArgs())
+			cmdSaveValues.Visible = Custom
+			cmdRestoreValues.Visible = Custom
+			If Custom Then cmdRestoreValues_Click(cmdRestoreValues, New System.EventArgs())
 		Catch ex As Exception
 			Call ErrorHandler(ex, "", Nothing, Nothing)
 		End Try

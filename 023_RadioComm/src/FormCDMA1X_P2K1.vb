@@ -295,11 +295,10 @@ CheckADCChannel:    InputAnswer = InputBox("Enter the ADC Channel (In Hex, Ex: 0
                 Else
                     HexIn = Mid(comboGetADCVal.Text, 1, 2)
                 End If
-                ' The channel byte is padded with three zero bytes to make the request parameter.
-                CommQC("FTM_GET_ADC_VAL", AnsQC, (HexIn + "000000"), HexOut, True)
-                ' The reply bytes at characters 5-6 and 7-8 are swapped before conversion, so a
-                ' reply ending in 3412 reads as 1234 hex, which is 4660.
-                If AnsQC Then txtADC.Text = (Hex2Dec(Mid(HexOut, 7, 2) + Mid(HexOut, 5, 2), False))
+                ' This page's READ_ADC test command takes the channel byte; the reading is shown
+                ' in decimal.
+                CommP2K("READ_ADC", AnsP2K, HexIn, HexOut, True)
+                If HexOut <> "" Then txtADC.Text = Hex2Dec(HexOut, False)
             Catch ex As Exception
                 ErrorHandler(ex, "", Nothing, Nothing)
             End Try
@@ -617,7 +616,8 @@ GpioEntryPort:
             ' This sends one byte, zero-padded to two digits. A value above 255 makes the padding
             ' count negative and throws, so the up-down range must stay within 0 to 255.
             HexIn = New String("0", 2 - Len(HexIn)) & HexIn
-            CommQC("FTM_SET_AUDIO_LEVEL", AnsQC, HexIn, "", True)
+            ' The same AUD_LVL test command that Get reads with 80.
+            CommP2K("AUD_LVL", AnsP2K, HexIn, "", True)
 
         Catch er As Exception
             ErrorHandler(er, "", Nothing, Nothing)

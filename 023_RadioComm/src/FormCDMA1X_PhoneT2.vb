@@ -686,4 +686,52 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		
 	End Sub
 	
+	''' <summary>
+	''' Writes each NV section of the cal file chosen with Browse straight to NV, as FTM Common 1's
+	''' Write does: the number in a section's "NV" lead line is the item, the lines after it its data
+	''' in hex ("#" or "'" lines are comments). The handover block has no command here.
+	''' </summary>
+	Private Sub cmdWriteHandoverFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWriteHandoverFile.Click
+		
+		Dim Items As New List(Of String)
+		Dim Line, strNVNum As String
+		
+		Try
+			cmdWriteHandoverFile.BackColor = ButtonColorOrig
+			If OptHandover.Checked Then
+				PrintStatus("Write to Handover Block is not available; choose Write Direct to NV.", 2)
+				Exit Sub
+			End If
+			
+			For Each Line In IO.File.ReadAllLines(HandoverFilePath)
+				Line = Trim(Line)
+				If Line = "" Or Line.Contains("#") Or Line.Contains("'") Then Continue For
+				If Mid(Line, 1, 2) = "NV" Or Mid(Line, 1, 2) = "MO" Then
+					Items.Add(Line & "|")
+				ElseIf Items.Count > 0 Then
+					Items(Items.Count - 1) = Items(Items.Count - 1) & Replace(Replace(Line, " ", ""), ",", "")
+				End If
+			Next
+			
+			AnsQC = True
+			For Each Line In Items
+				strNVNum = System.Text.RegularExpressions.Regex.Match(Line, "\d+").Value
+				If Mid(Line, 1, 2) <> "NV" Or strNVNum = "" Then Continue For
+				strNVNum = Hex(strNVNum)
+				strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+				Line = Mid(Line, InStr(Line, "|") + 1)
+				If Len(Line) > 256 Then Line = Mid(Line, 1, 256)
+				HexIn = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2) & Line & New String("0", 256 - Len(Line)) & "0000"
+				Call CommQC("NVWrite", AnsQC, HexIn, HexOut, True)
+				If Not AnsQC Then Exit For
+			Next
+			
+			If AnsQC Then cmdWriteHandoverFile.BackColor = ButtonColorGreen Else cmdWriteHandoverFile.BackColor = ButtonColorRed
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+		
+	End Sub
+	
+
 End Class

@@ -98,7 +98,6 @@ Partial Class FormTDMA_Tests
         HexIn = HexIn & "00"
 
         Call Comm_P2K.CommP2K("SUSPEND", AnsP2K, "00", "", True)
-        Call CDMA_CPModeAMPS()
         Call Comm_P2K.CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
         Call Comm_P2K.CommP2K("AUD_PATH", AnsP2K, "1401", "", True)
         Call Comm_P2K.CommP2K("AUD_LVL", AnsP2K, "03", "", True)
@@ -121,7 +120,6 @@ Partial Class FormTDMA_Tests
         HexIn = HexIn & "00"
 
         Call Comm_P2K.CommP2K("SUSPEND", AnsP2K, "00", "", True)
-        Call CDMA_CPModeAMPS()
         Call Comm_P2K.CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
 
         Call Comm_P2K.CommP2K("AUD_PATH", AnsP2K, "3400", "", True)
@@ -141,7 +139,6 @@ Partial Class FormTDMA_Tests
         HexIn = HexIn & "00"
 
         Call Comm_P2K.CommP2K("SUSPEND", AnsP2K, "00", "", True)
-        Call CDMA_CPModeAMPS()
         Call Comm_P2K.CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
         Call Comm_P2K.CommP2K("AUD_PATH", AnsP2K, "1401", "", True)
         Call Comm_P2K.CommP2K("AUD_LVL", AnsP2K, "03", "", True)
@@ -160,7 +157,6 @@ Partial Class FormTDMA_Tests
         HexIn = HexIn & "00"
 
         Call Comm_P2K.CommP2K("SUSPEND", AnsP2K, "00", "", True)
-        Call CDMA_CPModeAMPS()
         Call Comm_P2K.CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
         Call Comm_P2K.CommP2K("AUD_PATH", AnsP2K, "3102", "", True)
         Call Comm_P2K.CommP2K("AUD_LVL", AnsP2K, "03", "", True)
@@ -180,7 +176,6 @@ Partial Class FormTDMA_Tests
         HexIn = HexIn & "00"
 
         Call Comm_P2K.CommP2K("SUSPEND", AnsP2K, "00", "", True)
-        Call CDMA_CPModeAMPS()
         Call Comm_P2K.CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
         Call Comm_P2K.CommP2K("AUD_PATH", AnsP2K, "3102", "", True)
         Call Comm_P2K.CommP2K("AUD_LVL", AnsP2K, "03", "", True)
@@ -210,7 +205,6 @@ Partial Class FormTDMA_Tests
         ' power and carrier.
         CommP2K("SUSPEND", AnsP2K, "00", "", True)
 
-        CDMA_CPModeAMPS()
 
         CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
 
@@ -234,7 +228,6 @@ Partial Class FormTDMA_Tests
 
         CommP2K("SUSPEND", AnsP2K, "00", "", True)
 
-        CDMA_CPModeAMPS()
 
         CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
 
@@ -258,7 +251,6 @@ Partial Class FormTDMA_Tests
 
         CommP2K("SUSPEND", AnsP2K, "00", "", True)
 
-        CDMA_CPModeAMPS()
 
         CommP2K("LOAD_SYN", AnsP2K, HexIn, "", True)
 

@@ -60,7 +60,7 @@ Partial Friend Module General
                 AppPathName = RCAppPath & "\Applications\" & strFilename
 
                 intItem = intItem + 1
-                ApplicationThreadDllPointer(intItem) = EnginePtr.LoadDll(RCAppPath & "\Applications", strFilename, "ClassStartUp")
+                ApplicationThreadDllPointer(intItem) = EnginePtr.LoadDll(IO.Path.Combine(RCAppPath, "Applications"), strFilename, "ClassStartUp")
 
                 If Not ApplicationThreadDllPointer(intItem) Is Nothing Then
                     Try

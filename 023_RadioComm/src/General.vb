@@ -211,7 +211,7 @@ Partial Module General
     End Sub
 
     Public Sub SetupUSBMode(ByVal Mode As String)
-        'Purpose:   set the driver to the USB / USB LAN mode, or shut the USB link down
+        'Purpose:   set the driver to a USB, USB LAN or TCPIP mode, or shut the USB link down
         Try
             AnsGeneral = CommP2KPtr.USB_Shutdown
             Select Case Mode
@@ -229,6 +229,10 @@ Partial Module General
                     CommMode = CommModeType.PSTTCPIPUSB
                 Case "MLINKTCPIPUSB"
                     CommMode = CommModeType.MLINKTCPIPUSB
+                Case "TCPIP"
+                    CommMode = CommModeType.TCPIP
+                Case "MLINKTCPIP"
+                    CommMode = CommModeType.MLINKTCPIP
             End Select
             'USB LAN links use RadioComm's IP and port (11008 for QC, 11000 for P2K)
             If InStr(Mode, "TCPIP") > 0 Then AnsGeneral = CommP2KPtr.SetSocketsInfo(NetworkSocketsIP, NetworkSocketsPort)
@@ -593,7 +597,8 @@ Partial Module General
                 ScriptFailCount += 1
                 If ScriptStoponFail Then StopScript = True
             End If
-            If LogFile <> "" Then IO.File.AppendAllText(LogFile, IIf(Pass, "PASS, ", "FAIL, ") & Lines(i) & IIf(ScriptLogFileType = "COMPLETE", ", " & HexOut, "") & vbCrLf)
+            'BASIC logs the failures only, COMPLETE every line with its result
+            If LogFile <> "" And (ScriptLogFileType = "COMPLETE" Or Not Pass) Then IO.File.AppendAllText(LogFile, IIf(Pass, "PASS, ", "FAIL, ") & Lines(i) & ", " & HexOut & vbCrLf)
             If TimeDelay > 0 Then Wait_Monitor(TimeDelay)
         Next i
     End Sub

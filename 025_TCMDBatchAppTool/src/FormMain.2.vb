@@ -148,17 +148,17 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub ComboBoxTCIList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxTCIList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTCIList.SelectedIndexChanged
         LoadTCMDCommands(FormMainPtr.ComboBoxTCIList.Text)
     End Sub
 
-    Private Sub ComboBoxTCMDCommand_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxTCMDCommand_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTCMDCommand.SelectedIndexChanged
         ' The opcode list is kept index-aligned with the command list, so the same index selects
         ' the matching opcode.
         FormMainPtr.ComboBoxTCMDOpcode.SelectedIndex = FormMainPtr.ComboBoxTCMDCommand.SelectedIndex
     End Sub
 
-    Private Sub ButtonOpenBatchFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonOpenBatchFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpenBatchFile.Click
 
         Try
             Dim FileName As String = ""

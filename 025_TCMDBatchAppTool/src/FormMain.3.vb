@@ -42,7 +42,7 @@ Partial Public Class FormMain
     End Sub
 
     'Add a row to the DataGrid
-    Private Sub ToolStripMenuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuAdd.Click
 
         Try
             ' The first cell gets the row count taken before the add, so with 3 rows the new row
@@ -62,7 +62,7 @@ Partial Public Class FormMain
     End Sub
 
     'If refresh PC button is clicked
-    Private Sub ButtonRefreshPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRefreshPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRefreshPC.Click
 
         Dim PCFileDirectory As String
 

@@ -362,7 +362,7 @@ Partial Public Class FormMain
     ''' Copies the chosen buffer option's text into the buffer field. A missing selection gives an
     ''' empty string through CStr.
     ''' </summary>
-    Private Sub ComboBoxBufferOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxBufferOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxBufferOptions.SelectedIndexChanged
         FormMainPtr.TextBoxBufferASCII.Text = CStr(FormMainPtr.ComboBoxBufferOptions.SelectedItem)
     End Sub
 

@@ -242,12 +242,12 @@ Module ModuleConversions
     Public Sub Wait_Monitor(ByRef Seconds As Double)
         Try
             Dim u As Double
-            u = Timer
+            u = DateAndTime.Timer
             Do
                 ' DoEvents keeps the window handling messages during the wait, so other event
                 ' handlers can run before this returns.
                 System.Windows.Forms.Application.DoEvents()
-            Loop While Timer - u < Seconds
+            Loop While DateAndTime.Timer - u < Seconds
         Catch ex As Exception
             Dim identifier As String = ""
             ErrorHandler(ex, identifier)

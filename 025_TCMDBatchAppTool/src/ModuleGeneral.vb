@@ -88,7 +88,7 @@ Friend Module ModuleGeneral
         RunAs = "Anthem"
 
         'Get the applications run path.
-        TCMD_Batch_Application_ToolAppPath = Application.StartupPath
+        TCMD_Batch_Application_ToolAppPath = Replace(Application.StartupPath, "/", "\") ' "\"-separated, as the paths below are split
 
         'Load the phone communication DLL
         CommP2KPtr = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\phonecomm", "PhoneComm.dll", "CommP2K")
@@ -1041,7 +1041,7 @@ CommandComplete:
                 ' position counts as True.
                 If InStr(filename, ".tci") Then
                     'Strip out any file path
-                    temp_array = Strings.Split(filename, "\")
+                    temp_array = Strings.Split(IO.Path.GetFileName(filename), "\")
                     filename = temp_array(temp_array.GetUpperBound(0))
 
                     ReDim Preserve tci_array(tci_indx)

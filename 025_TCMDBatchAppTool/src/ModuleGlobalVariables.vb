@@ -17,6 +17,31 @@ Module ModuleGlobalVariables
 
 #Region "ENUMERATIONS"
     ' ****************************************************************** '
+    ''' <summary>
+    ''' Status colours of PrintStatusLocal: None white, Single green, Failed red, Warning yellow.
+    ''' </summary>
+    Public Enum Success
+        None = 0
+        [Single] = 1
+        Failed = 2
+        Warning = 3
+    End Enum
+
+    ''' <summary>Columns of the file contents grid.</summary>
+    Public Enum MainFileFields
+        LineNumber = 0
+        ControlBlockLength = 1
+        ControlBlockAction = 2
+        ControlBlockData = 3
+    End Enum
+
+    ''' <summary>Columns of the conversion contents grid.</summary>
+    Public Enum ConversionContentsFields
+        LineNumber = 0
+        Action = 1
+        Description = 2
+    End Enum
+
     Public Enum IMAGEPTR
         ''' <summary>
         ''' Members take the values 0 to 9 in declaration order, so inserting or reordering one

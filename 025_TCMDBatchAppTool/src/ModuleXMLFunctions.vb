@@ -114,7 +114,7 @@ Module ModuleXMLFunctions
             End Try
 
 
-            Dim writer As New StringWriter()
+            Dim writer As New StringWriter() With {.NewLine = vbCrLf} ' read back split on CRLF
 
             With writer
                 '  Get a collection of XmlNode objects and print 
@@ -171,7 +171,7 @@ Module ModuleXMLFunctions
                 Return ""
             End Try
 
-            Dim writer As New StringWriter()
+            Dim writer As New StringWriter() With {.NewLine = vbCrLf} ' read back split on CRLF
 
             ReDim sAllLines(-1)
             sLine = ""

@@ -52,7 +52,8 @@ Public Class CommP2K
         ElseIf CommMode = "RS232" And Not PortOpen Then
             Status = -1
         End If
-        If Status = 6 And HexOut <> "" Then Status = 8
+        ' A P2K phone answers 8 when it sends data; a P2K05 phone answers 6 either way.
+        If Status = 6 And HexOut <> "" And CmdFormat <> "P2K05" Then Status = 8
         If Data.StartsWith("4154") Then
             FullReturnData = HexOut
         ElseIf CmdFormat = "P2K05" Then
