@@ -11,6 +11,11 @@ RUNNER="$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)"
 if [ ! -f "$OUT/RadioComm.exe" ] && [ -z "$RC_EXE" ] && [ -f /work/scratch/RadioComm.exe ]; then
   export RC_EXE=/work/scratch/RadioComm.exe
 fi
+# A stray out/tests/Tests.dll would be taken for every part's own under MONO_IOMAP=all.
+rm -f "$OUT/tests/Tests.dll"
+# Settings (the registry) and file-dialog memory start empty in a home of the tests' own.
+export HOME="$OUT/tests/home"
+rm -rf "$HOME"; mkdir -p "$HOME"
 PASSED=0; FAILED=0
 for PART in $PARTS; do
   echo "== $PART"
@@ -19,7 +24,12 @@ for PART in $PARTS; do
   dotnet build Tests.vbproj -nologo -v:q -p:OnlyPart="$PART" 2>&1 | grep -E " error " | sort -u
   [ -d "$RUNNER" ] && cp -u "$RUNNER"/* "$OUT/"
   if [ -f "$DIR/Tests.dll" ]; then
-    MONO_IOMAP=all timeout 300 xvfb-run -a mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none -noshadow -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
+    # Tests run in an AppDomain of their own; where Mono fails while unloading it (forms left to
+    # the finalizer), the part runs again in the runner's own domain.
+    for DOMAIN in -noshadow -noappdomain; do
+      MONO_IOMAP=all timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none $DOMAIN -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
+      [ -f "$DIR/results.xml" ] && break
+    done
     grep -E "\[FAIL\]" -A6 "$DIR/run.txt" | head -60
   fi
   COUNTS=$(python3 - "$DIR/results.xml" <<'PY'

@@ -386,7 +386,7 @@ Partial Friend Class FormSeem
 
     ''' <summary>
     ''' Returns a DataView over a new table with NumberofRows blank string rows in six columns. With
-    ''' 0 rows only the columns exist. Each call also adds another table style to DataGridSEEM.
+    ''' 0 rows only the columns exist. Each call also replaces the table style of DataGridSEEM.
     ''' </summary>
     Private Function CreateDataSource(ByVal NumberofRows As Integer) As System.Collections.ICollection
         Dim MyDataTable As DataTable = New DataTable()
@@ -477,6 +477,8 @@ Partial Friend Class FormSeem
             Col6Style.Width = 333
             ts.GridColumnStyles.Add(Col6Style)
 
+            'the style of the grid's earlier table has the same (empty) mapping name
+            DataGridSEEM.TableStyles.Clear()
             DataGridSEEM.TableStyles.Add(ts)
             DataGridSEEM.CaptionVisible = False
 

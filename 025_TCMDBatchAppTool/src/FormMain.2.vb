@@ -84,11 +84,11 @@ Partial Public Class FormMain
 
                 ' Everything from the last backslash of the app path on is dropped and "\dll" is
                 ' added, so "C:\Tools\bin" gives "C:\Tools\dll".
-                ClassStartUpPtr = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\dll", _
+                ClassStartUpPtr = LoadDll(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\dll", _
                                         "FileSystem.dll", "ClassStartUp")
 
                 Call ClassStartUpPtr.Initialize(Engine)
-                FSACPtr = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\dll", _
+                FSACPtr = LoadDll(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\dll", _
                                         "FileSystem.dll", "FSAC")
             End If
 

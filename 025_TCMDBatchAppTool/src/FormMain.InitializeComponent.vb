@@ -684,6 +684,7 @@ Partial Class FormMain
         Me.ComboBoxDataType.Items.AddRange(New Object() {"Pipe Delimited", "XML"})
         Me.ComboBoxMacroPlayLogging.Items.AddRange(New Object() {"No Logging", "Log Successful Responses", "Log Error Responses", "Log All Responses"})
         Me.ComboBoxBufferOptions.Items.AddRange(New Object() {"buf"})
+        Me.ComboBoxMacroFileName.Items.Add("")
         Me.ComboBoxAction.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxDataType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxMacroPlayLogging.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

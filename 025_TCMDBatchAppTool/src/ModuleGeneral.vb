@@ -88,10 +88,10 @@ Friend Module ModuleGeneral
         RunAs = "Anthem"
 
         'Get the applications run path.
-        TCMD_Batch_Application_ToolAppPath = Replace(Application.StartupPath, "/", "\") ' "\"-separated, as the paths below are split
+        TCMD_Batch_Application_ToolAppPath = Application.StartupPath
 
         'Load the phone communication DLL
-        CommP2KPtr = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\phonecomm", "PhoneComm.dll", "CommP2K")
+        CommP2KPtr = LoadDll(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\phonecomm", "PhoneComm.dll", "CommP2K")
 
         'Set the default communication mode
         CommP2KPtr.SetCommMode("PSTUSB")
@@ -116,8 +116,8 @@ Friend Module ModuleGeneral
                 EMAILNOTIFIER = LoadDll(TCMD_Batch_Application_ToolAppPath, "EmailNotifier.dll", "ClassSendEmail")
                 ERR_HANDLER = LoadDll(TCMD_Batch_Application_ToolAppPath, "ErrorHandler.dll", "ClassErrorHandler")
             Else
-                EMAILNOTIFIER = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\dll", "EmailNotifier.dll", "ClassSendEmail")
-                ERR_HANDLER = LoadDll(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\dll", "ErrorHandler.dll", "ClassErrorHandler")
+                EMAILNOTIFIER = LoadDll(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\dll", "EmailNotifier.dll", "ClassSendEmail")
+                ERR_HANDLER = LoadDll(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\dll", "ErrorHandler.dll", "ClassErrorHandler")
             End If
 
 
@@ -1032,7 +1032,7 @@ CommandComplete:
                 file_array = Directory.GetFiles(TCMD_Batch_Application_ToolAppPath & "\")
             Else
                 'Second passing does not like these paths, so they are hard coded here for now.
-                file_array = Directory.GetFiles(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\phonecomm")
+                file_array = Directory.GetFiles(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\phonecomm")
             End If
 
             'find all tci files and add them to the combobox selection list.
@@ -1100,7 +1100,7 @@ CommandComplete:
 
                 Else
                     'Second passing does not like these paths, so they are hard coded here for now.
-                    R = New StreamReader(TCMD_Batch_Application_ToolAppPath.Remove(TCMD_Batch_Application_ToolAppPath.LastIndexOf("\")) & "\phonecomm\" & TCI_Filename & ".tci")
+                    R = New StreamReader(IO.Path.GetDirectoryName(TCMD_Batch_Application_ToolAppPath) & "\phonecomm\" & TCI_Filename & ".tci")
                 End If
 
             Catch

@@ -214,7 +214,6 @@ static void post_status(const char *text, int dev)
     xFlush = dlsym(x, "XFlush"); xFree = dlsym(x, "XFree"); xCloseDisplay = dlsym(x, "XCloseDisplay");
     if ((d = xOpenDisplay(NULL)) == NULL) return;
     form = find_form(d, xDefaultRootWindow(d), &client);
-    if (getenv("MFLASH_DEBUG")) fprintf(stderr, "post %s form=%lx client=%lx msg=%x\n", text, form, client, status_message());
     if (form && status_message()) {
         memset(&ev, 0, sizeof ev);
         ev.client.type = 33; /* ClientMessage */

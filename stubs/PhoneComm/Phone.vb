@@ -22,7 +22,7 @@ Friend Module Phone
 
     Friend ReadOnly Property Folder() As String
         Get
-            Return IO.Path.GetDirectoryName(GetType(Phone).Assembly.Location)
+            Return IO.Path.GetDirectoryName(GetType(Phone).Assembly.Location.Replace("\"c, "/"c))
         End Get
     End Property
 

@@ -114,7 +114,7 @@ Public Class CameraTesterTests
 
     <Fact>
     Public Sub SaveToFileWritesThePictureShown()
-        SaveAs = IO.Path.Combine(IO.Path.GetTempPath(), "ct" & Guid.NewGuid.ToString("N") & ".jpg")
+        SaveAs = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "ct" & Guid.NewGuid.ToString("N"))).FullName, "picture.jpg")
         WhileShown(
             Sub(F)
                 Prepare(F)

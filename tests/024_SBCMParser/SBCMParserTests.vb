@@ -41,6 +41,12 @@ Public Class SBCMParserTests
         T.Dispose()
     End Sub
 
+    ' A file in a folder of its own: the file dialog opens where the last answer was, and Mono's
+    ' dialog fails on a folder as full as the temp folder.
+    Private Function NewLogFile() As String
+        Return IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "sbcm" & Guid.NewGuid.ToString("N"))).FullName, "log.SBM")
+    End Function
+
     Private Function FSAC(ByVal HexIn As String) As String
         Return "P2K|FSAC|" & HexIn
     End Function
@@ -100,7 +106,7 @@ Public Class SBCMParserTests
 
     <Fact>
     Public Sub DownloadAndParseLog()
-        Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "sbcm" & Guid.NewGuid.ToString("N") & ".SBM")
+        Dim File As String = NewLogFile()
         Dim Read As String = "0000000100000FA0"
         Run(Sub(F)
                 Reply("FSAC", Read, 8, Chunk)
@@ -127,7 +133,7 @@ Public Class SBCMParserTests
 
     <Fact>
     Public Sub ParseLogFromComputer()
-        Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "sbcm" & Guid.NewGuid.ToString("N") & ".SBM")
+        Dim File As String = NewLogFile()
         IO.File.WriteAllLines(File, {Header, Records})
         Run(Sub(F)
                 ClickWithFile(F, "cmdParsefromComputer", "OpenFileDialog1", File)
@@ -143,7 +149,7 @@ Public Class SBCMParserTests
 
     <Fact>
     Public Sub DownloadStoppedByUser()
-        Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "sbcm" & Guid.NewGuid.ToString("N") & ".SBM")
+        Dim File As String = NewLogFile()
         Run(Sub(F)
                 SetMember(ModuleType(F.GetType().Assembly, "ModuleGlobalVariables"), "StopDownloading", True)
                 ClickWithFile(F, "cmdDownloadandParse", "SaveFileDialog1", File)

@@ -55,6 +55,7 @@ Public Module BatchUi
                                End Sub
         Dim Go As New Timer With {.Interval = 200}
         AddHandler Go.Tick, Sub()
+                                If Application.OpenForms.Count <> 1 OrElse Not Application.OpenForms(0).Visible Then Return ' not yet up, or a box open
                                 Go.Stop()
                                 Try
                                     Steps()

@@ -1,0 +1,88 @@
+Imports System.Windows.Forms
+
+' RadioComm as its users start it: Start.Main runs once on its own STA thread into the program's
+' message loop; tests act on the real windows through OnUi. Message boxes are closed and kept.
+Public Module RadioCommApp
+
+    Public ReadOnly Messages As New List(Of String)
+    Public AtStart As String ' status bar, saved keys and menu checks right after the start
+    Private UiThread As Threading.Thread, Failure As Exception, Ready As New Threading.ManualResetEvent(False)
+
+    Public ReadOnly Property G As Type
+        Get
+            If UiThread Is Nothing Then Dim Started As Form = Main
+            Return Engine.GetType().Assembly.GetType("RadioComm.ModuleGlobalVariables")
+        End Get
+    End Property
+
+    Private Sub RunProgram()
+        Try
+            Dim Boxes As New Timer With {.Interval = 100}
+            AddHandler Boxes.Tick, Sub()
+                                       For Each F As Form In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType().Name.Contains("MessageBox")).ToList()
+                                           Messages.Add(CStr(GetMember(F, "msgbox_text")))
+                                           F.Close()
+                                       Next
+                                   End Sub
+            Boxes.Start()
+            ' the globals module (and its forms) starts on this thread, not beside it on the test's
+            Dim RC As Reflection.Assembly = Engine.GetType().Assembly
+            Ready.Set()
+            RC.GetType("RadioComm.Start").GetMethod("Main").Invoke(Nothing, Nothing)
+        Catch ex As Exception
+            Failure = ex
+            Ready.Set()
+        End Try
+    End Sub
+
+    ' The main window, once Start.Main has shown it (a first run: no saved settings).
+    Public ReadOnly Property Main As Form
+        Get
+            If UiThread Is Nothing Then
+                Try
+                    DeleteSetting("RadioComm")
+                Catch
+                End Try
+                UiThread = New Threading.Thread(AddressOf RunProgram) With {.IsBackground = True}
+                UiThread.SetApartmentState(Threading.ApartmentState.STA)
+                UiThread.Start()
+                Ready.WaitOne()
+                Threading.SpinWait.SpinUntil(Function() Failure IsNot Nothing OrElse GetMember(G, "ThirdPartyAppDetails") IsNot Nothing, 180000)
+                If Failure IsNot Nothing Then Throw New Exception("Start.Main failed", Failure)
+                Dim W As Form = GetMember(G, "FormMDIMainPtr")
+                AtStart = CStr(W.Invoke(Function() String.Join("|", {"StatusBarCM", "StatusBarCT", "StatusBarCR", "StatusBarCF"}.Select(Function(N) Ctl(W, N).Text)) & "|" & Ctl(W, "MenuPSTUSB").Checked & Ctl(W, "MenuCmdTimeout15").Checked)) & "|" & Setting("CommMode") & "|" & Setting("CommandTimeout")
+            End If
+            Return CType(GetMember(G, "FormMDIMainPtr"), Form)
+        End Get
+    End Property
+
+    ' Runs Work on the program's UI thread; its exception comes back here.
+    Public Sub OnUi(ByVal Work As Action)
+        Dim Err As Exception = Nothing
+        Main.Invoke(Sub()
+                        Try
+                            Work()
+                        Catch ex As Exception
+                            Err = ex
+                        End Try
+                    End Sub)
+        If Err IsNot Nothing Then Throw New Exception(Err.Message, Err)
+    End Sub
+
+    Public Sub Menu(ByVal Name As String)
+        OnUi(Sub() Ctl(Main, Name).PerformClick())
+    End Sub
+
+    Public Function Panel(ByVal Name As String) As String
+        Return CStr(Ctl(Main, Name).Text)
+    End Function
+
+    Public Function Setting(ByVal Key As String) As String
+        Return GetSetting("RadioComm", "Settings", Key, "")
+    End Function
+
+    Public Function Log() As String
+        Return String.Join(vbLf, Sent())
+    End Function
+
+End Module
