@@ -117,13 +117,27 @@ Partial Friend Class FormMDIMain
 			Header.Show()
 			Tab = FamilyForm(Parts(1))
 			Tab.Location = New System.Drawing.Point(0, 145)
+			'the tab form takes the focus back after each click: its page stays in front of it
+			Dim TabMain As System.Windows.Forms.Control = Tab.Controls("TabMain")
+			RemoveHandler TabMain.GotFocus, AddressOf TabFocused
+			RemoveHandler TabMain.Click, AddressOf TabFocused
+			AddHandler TabMain.GotFocus, AddressOf TabFocused
+			AddHandler TabMain.Click, AddressOf TabFocused
 			Tab.Show()
 			OldMasterMode = ""
 			'the first tab's page
 			CallByName(Tab, "TabMain_Click", CallType.Method, Tab.Controls("TabMain"), New System.EventArgs())
+			TabFocused(TabMain, New System.EventArgs())
 		Catch ex As System.Exception
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
+	End Sub
+
+	''' <summary>The tab strip's form lies under its pages: when it takes the focus, the pages shown come back in front.</summary>
+	Private Sub TabFocused(ByVal sender As Object, ByVal e As System.EventArgs)
+		For Each Page As System.Windows.Forms.Form In FamilyForms
+			If Page IsNot CType(sender, System.Windows.Forms.Control).FindForm() AndAlso Not Page.IsDisposed AndAlso Page.Visible Then Page.BringToFront()
+		Next
 	End Sub
 
 	''' <summary>The form a global pointer (e.g. "FormCDMA1X_FTM1Ptr") names, created as a child of this window when missing.</summary>

@@ -56,11 +56,14 @@ Public Module RadioCommApp
         End Get
     End Property
 
-    ' Runs Work on the program's UI thread; its exception comes back here.
+    ' Runs Work on the program's UI thread; its exception comes back here. Finalizers are run first:
+    ' libgdiplus is not safe against them freeing fonts while a form is being built.
     Public Sub OnUi(ByVal Work As Action)
         Dim Err As Exception = Nothing
         Main.Invoke(Sub()
                         Try
+                            GC.Collect()
+                            GC.WaitForPendingFinalizers()
                             Work()
                         Catch ex As Exception
                             Err = ex
@@ -68,6 +71,13 @@ Public Module RadioCommApp
                     End Sub)
         If Err IsNot Nothing Then Throw New Exception(Err.Message, Err)
     End Sub
+
+    ' Reads a control's value on the UI thread (text boxes and grids lay out text when read).
+    Public Function UiText(ByVal Read As Func(Of Object)) As String
+        Dim Value As String = Nothing
+        OnUi(Sub() Value = CStr(Read()))
+        Return Value
+    End Function
 
     Public Sub Menu(ByVal Name As String)
         OnUi(Sub() Ctl(Main, Name).PerformClick())

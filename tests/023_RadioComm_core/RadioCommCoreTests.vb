@@ -28,7 +28,7 @@ Public Class RadioCommCoreTests
             ' the first tab's page shows under the tab, and the status window is this header's
             Assert.True(Main.MdiChildren.Any(Function(C) C.Visible AndAlso C.Top = Tab.Top + 28 AndAlso C IsNot Tab), Fam.Item1)
             OnUi(Sub() Invoke(G.Assembly.GetType("RadioComm.General"), "PrintStatus", "family " & Fam.Item1, CShort(0)))
-            Assert.Contains("family " & Fam.Item1, Ctl(Header, "txtStatus").Text)
+            Assert.Contains("family " & Fam.Item1, UiText(Function() Ctl(Header, "txtStatus").Text))
         Next
         Assert.Equal("", String.Join(vbLf, Messages))
     End Sub
@@ -98,7 +98,7 @@ Public Class RadioCommCoreTests
         Assert.Contains("P2K|USB_GetInterfaceHandle|False", Log())
         Assert.Equal(" USB: PhoneComm stand-in device 1 ", Panel("StatusBarUSB"))
         Menu("MenuItemDriverDetails")
-        Assert.Contains("Command Format: P2K", Ctl(GetMember(G, "FormCDMA1X_HeaderPtr"), "txtStatus").Text)
+        Assert.Contains("Command Format: P2K", UiText(Function() Ctl(GetMember(G, "FormCDMA1X_HeaderPtr"), "txtStatus").Text))
         Menu("MenuAbout")
         Dim About As Form = GetMember(G, "FormAboutPtr")
         Assert.True(About.Visible)

@@ -19,15 +19,14 @@ Public Class RadioCommToolTests
         Menu("MenuGNPOUSB")
         Dim F As Form = Tool("MenuBackupRestore", "FormSeemPtr")
         Dim Grid As Object = Ctl(F, "DataGridSEEM")
-        Assert.Equal("NV_ESN_I", CStr(Grid(0, 0)))
+        Assert.Equal("NV_ESN_I", UiText(Function() Grid(0, 0)))
         PhoneQC.AddReply("NVRead", "0000", 8, "260000" & "12345678" & New String("0"c, 248) & "0000")
         PhoneQC.AddReply("NVRead", "5500", 8, "265500" & New String("0"c, 256) & "0500")
         PhoneQC.AddReply("RawData", "41", 8, "4101")
         PhoneQC.AddReply("NVWrite", "", 8, "270000" & New String("0"c, 256) & "0000")
         ClearLog()
         OnUi(Sub() Click(F, "cmdSEEMRead"))
-        Assert.Equal("12345678", CStr(Grid(0, 4)))
-        Assert.Equal("Not Programmed", CStr(Grid(1, 4)))
+        Assert.Equal("12345678|Not Programmed", UiText(Function() Grid(0, 4) & "|" & Grid(1, 4)))
         Assert.Contains("QC|NVRead|C501", Log())
         ClearLog()
         OnUi(Sub() Click(F, "cmdSEEMWrite"))
@@ -124,7 +123,7 @@ Public Class RadioCommToolTests
                  Ctl(F, "TextBoxTestCommandHeaderInput").Text = "8001000000000004"
                  Click(F, "ButtonDecodeTestCommandHeader")
              End Sub)
-        Assert.Contains("Cmd / Rsp: 1 (Response)", Ctl(F, "RichTextBoxHeaderParsing").Text)
+        Assert.Contains("Cmd / Rsp: 1 (Response)", UiText(Function() Ctl(F, "RichTextBoxHeaderParsing").Text))
         OnUi(Sub() F.Close())
     End Sub
 
