@@ -39,33 +39,6 @@ Public Class CallPerformanceBufferTests
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
-    ' Answers the next file dialog as a user would: the name it offered is kept in Offered,
-    ' FileName is typed in its place and the dialog's Save/Open button pressed.
-    Private Shared Offered As String
-    Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-    Private Shared Sub AnswerFileDialog(ByVal FileName As String)
-        Dim Watcher As New Timer With {.Interval = 10}
-        ' The dialog opens in the folder it used last: the answer's own here, which holds no
-        ' pictures for it to be making thumbnails of while it closes.
-        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.GetDirectoryName(FileName)})
-        AddHandler Watcher.Tick, Sub()
-                                     Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.GetType.FullName.StartsWith("System.Windows.Forms.CommonDialog"))
-                                     If Dialog Is Nothing Then Exit Sub
-                                     Watcher.Stop()
-                                     Try
-                                         Dim Owner As Object = Dialog.GetType.GetField("owner", Hidden).GetValue(Dialog)
-                                         Dim NameBox As Control = GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Owner)
-                                         Offered = NameBox.Text
-                                         NameBox.Text = FileName
-                                         DirectCast(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(Owner), Button).PerformClick()
-                                     Finally
-                                         ' A dialog that did not take the name is cancelled, so nothing hangs.
-                                         If Dialog.Visible Then Dialog.Close()
-                                     End Try
-                                 End Sub
-        Watcher.Start()
-    End Sub
-
     <Fact>
     Public Sub ConvertsAP2KFileOnDiskToItsReport()
         Dim Folder As String = NewFolder()
@@ -163,7 +136,7 @@ Public Class CallPerformanceBufferTests
                      Assert.Equal("ANSWER=PASS", Ctl(Main, "TextBoxStatusDC").Text)
                  End Sub)
         Phone.SetCommandFormat("P2K")
-        Assert.Equal("stat", Offered)
+        Assert.Equal("stat", OfferedFileName)
         ' While it works, the worker's command log shows in the phone section's status box.
         Assert.StartsWith("Sending 'OPCODE=004A' command with data '0001000100000400'", Shown)
         Dim Log() As String = Sent().Where(Function(L) L.Contains("|OPCODE=")).ToArray()

@@ -35,30 +35,6 @@ Public Class CommonBackupRestoreTests
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
-    ' Answers the next file dialog as a user would: FileName typed in, Save/Open pressed.
-    Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-    Private Shared Sub AnswerFileDialog(ByVal FileName As String)
-        Dim Watcher As New Timer With {.Interval = 10}
-        ' The dialog opens in the folder it used last: the answer's own here, which holds no
-        ' pictures for it to be making thumbnails of while it closes.
-        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.GetDirectoryName(FileName)})
-        AddHandler Watcher.Tick, Sub()
-                                     Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.GetType.FullName.StartsWith("System.Windows.Forms.CommonDialog"))
-                                     If Dialog Is Nothing Then Exit Sub
-                                     Watcher.Stop()
-                                     Try
-                                         Dim Owner As Object = Dialog.GetType.GetField("owner", Hidden).GetValue(Dialog)
-                                         Dim NameBox As Control = GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Owner)
-                                         NameBox.Text = FileName
-                                         DirectCast(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(Owner), Button).PerformClick()
-                                     Finally
-                                         ' A dialog that did not take the name is cancelled, so nothing hangs.
-                                         If Dialog.Visible Then Dialog.Close()
-                                     End Try
-                                 End Sub
-        Watcher.Start()
-    End Sub
-
     Private Shared Function Commands() As String()
         Return Sent().Where(Function(L) L.StartsWith("P2K|UDD_BACKUP|") Or L.StartsWith("P2K|OPCODE=")).ToArray()
     End Function

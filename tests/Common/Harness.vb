@@ -116,6 +116,35 @@ Public Module Harness
         Ctl(Form, Name).PerformClick()
     End Sub
 
+    ' The name the last file dialog answered by AnswerFileDialog had offered.
+    Public OfferedFileName As String
+
+    ' Answers the next file dialog as a user would: the name it offers is kept in OfferedFileName,
+    ' FileName is typed in its place and the dialog's Save/Open button pressed.
+    Public Sub AnswerFileDialog(ByVal FileName As String)
+        Dim Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim Watcher As New Windows.Forms.Timer With {.Interval = 10}
+        ' The dialog opens in the folder it used last: the answer's own here, which holds no
+        ' pictures for it to be making thumbnails of while it closes.
+        GetType(Windows.Forms.Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.GetDirectoryName(FileName)})
+        AddHandler Watcher.Tick, Sub()
+                                     Dim Dialog As Windows.Forms.Form = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).FirstOrDefault(Function(F) F.GetType.FullName.StartsWith("System.Windows.Forms.CommonDialog"))
+                                     If Dialog Is Nothing Then Exit Sub
+                                     Watcher.Stop()
+                                     Try
+                                         Dim Owner As Object = Dialog.GetType.GetField("owner", Hidden).GetValue(Dialog)
+                                         Dim NameBox As Windows.Forms.Control = GetType(Windows.Forms.FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Owner)
+                                         OfferedFileName = NameBox.Text
+                                         NameBox.Text = FileName
+                                         DirectCast(GetType(Windows.Forms.FileDialog).GetField("openSaveButton", Hidden).GetValue(Owner), Windows.Forms.Button).PerformClick()
+                                     Finally
+                                         ' A dialog that did not take the name is cancelled, so nothing hangs.
+                                         If Dialog.Visible Then Dialog.Close()
+                                     End Try
+                                 End Sub
+        Watcher.Start()
+    End Sub
+
     Public Function Invoke(ByVal Target As Object, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
         Dim T As Type = If(TypeOf Target Is Type, DirectCast(Target, Type), Target.GetType())
         Dim Instance As Object = If(TypeOf Target Is Type, Nothing, Target)
