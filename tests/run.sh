@@ -25,10 +25,10 @@ for PART in $PARTS; do
   [ -d "$RUNNER" ] && cp -u "$RUNNER"/* "$OUT/"
   if [ -f "$DIR/Tests.dll" ]; then
     # Tests run in an AppDomain of their own; where Mono fails while unloading it (forms left to
-    # the finalizer), the part runs again in the runner's own domain, and once more where Mono's
+    # the finalizer), the part runs again in the runner's own domain, and again (up to four times) where Mono's
     # native graphics library crashes the run (it does now and then while forms are built).
-    for DOMAIN in -noshadow -noappdomain -noappdomain; do
-      MONO_IOMAP=all timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none $DOMAIN -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
+    for DOMAIN in -noshadow -noappdomain -noappdomain -noappdomain -noappdomain; do
+      MONO_IOMAP=all timeout 180 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none $DOMAIN -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
       [ -f "$DIR/results.xml" ] && break
     done
     grep -E "\[FAIL\]" -A6 "$DIR/run.txt" | head -60
