@@ -164,6 +164,12 @@ Public Class RegisterDisplay
             .Size = Size
             .Text = "Clear"
         End With
+        'Mono draws a button's caption only where its text area is a line high: the 20 px buttons get the room of their padding
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ReadButton.Padding = New Padding(0, -2, 0, -2)
+            WriteButton.Padding = ReadButton.Padding
+            ClearButton.Padding = ReadButton.Padding
+        End If
         'GroupBox
 
         With GroupBox

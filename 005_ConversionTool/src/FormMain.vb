@@ -126,6 +126,8 @@ Partial Public Class FormMain
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        'Mono draws a button's caption only where its text area is a line high: the 21 px button gets the room of its padding
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then cmdExecute.Padding = New Padding(0, -2, 0, -2)
     End Sub
 
 End Class

@@ -22,6 +22,8 @@ Partial Public Class FormFSE
             ' This reads the saved state before anything else, so an empty value on first run or
             ' an unknown value falls to the Case Else below.
             Dim FormState As String = GetSetting("FSE", "WindowState", "State", "")
+            'Mono draws a button's caption only where its text area is a line high: the 20 px button gets the room of its padding
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then ButtonReadFiles.Padding = New Padding(0, -2, 0, -2)
 
             ''THUMBIMAGE LOAD
             ''HERE WE CREATE THE IMAGE TO BE PUT IN APPIMAGE

@@ -450,6 +450,11 @@ Partial Module General
             RunApplicationThreadClassPointer = New ClassLaunchApplication
             RunApplicationThreadClassPointer.EnginePointer = EnginePtr
             RunApplicationThreadClassPointer.DllPointer = ApplicationThreadDllPointer(Index)
+            'under Mono a window on a second UI thread hangs when it scrolls (X11 ScrollWindow), so there it runs on this one
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                RunApplicationThreadClassPointer.LaunchApplication()
+                Exit Sub
+            End If
             ApplicationThread(Index) = New System.Threading.Thread(AddressOf RunApplicationThreadClassPointer.LaunchApplication)
             ApplicationThread(Index).SetApartmentState(System.Threading.ApartmentState.STA)
             ApplicationThread(Index).Start()

@@ -14,6 +14,7 @@ Partial Public Class FormMain
 
             'Change the start location of the form
             FormMainPtr.StartPosition = FormStartPosition.CenterScreen
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then FitButtonCaptions(FormMainPtr)
 
             'Get the pointer to the CommP2K objects
             CommP2KPtr = _

@@ -468,4 +468,13 @@ Twodigits:
         Dec2Hex = temp_holder0
 
     End Function
+
+    'Mono draws a button's caption only where its text area is a line high, which the 19 px buttons
+    'lack; a padding of -2 above and below gives them that room
+    Public Sub FitButtonCaptions(ByVal Parent As Control)
+        For Each Child As Control In Parent.Controls
+            If TypeOf Child Is Button AndAlso Child.Height < 22 Then Child.Padding = New Padding(0, -2, 0, -2)
+            FitButtonCaptions(Child)
+        Next
+    End Sub
 End Module

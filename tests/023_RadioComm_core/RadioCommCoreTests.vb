@@ -120,13 +120,13 @@ Public Class RadioCommCoreTests
         Assert.Contains(Titles(0) & " - ", CStr(GetMember(G, "ThirdPartyAppDetails")))
         ' the applets ask the engine for RadioComm's utilities
         Assert.Equal("ClassUtilities", Engine.GetObjectReference("Utilities").GetType().Name)
-        ' clicking an item starts that applet on its own thread with RadioComm's engine
-        Dim Pointers As Object() = CType(GetMember(G, "ApplicationThreadDllPointer"), Object())
-        Dim Applet As New FakeApplet
-        Pointers(1) = Applet
-        OnUi(Sub() Apps.MenuItems(1).PerformClick())
-        Assert.True(CType(GetMember(G, "ApplicationThread"), Threading.Thread())(1).Join(20000))
-        Assert.Same(GetMember(G, "EnginePtr"), Applet.EnginePointer)
+        ' clicking an item starts that applet with RadioComm's engine; ATLAS Reader's window scrolls while it is shown
+        Dim Shown As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(X) X.Visible AndAlso X.Text.StartsWith("ATLAS Reader"))
+        F.BeginInvoke(New MethodInvoker(Sub() Apps.MenuItems(Array.IndexOf(Titles, "ATLAS Reader")).PerformClick()))
+        Assert.True(Threading.SpinWait.SpinUntil(Function() UiText(Function() Shown() IsNot Nothing) = "True", 60000))
+        ' under Mono on the program's UI thread: X11 hangs a second UI thread when its window scrolls
+        Assert.Equal("False", UiText(Function() Shown().InvokeRequired))
+        OnUi(Sub() Shown().Close())
     End Sub
 
     <Fact>
@@ -144,13 +144,4 @@ Public Class RadioCommCoreTests
         Assert.Equal(Mails + 1, IO.Directory.GetFiles(Outbox).Length)
     End Sub
 
-End Class
-
-' Stands for an applet's ClassStartUp: keeps the engine Initialize is given.
-Public Class FakeApplet
-    Public EnginePointer As Object
-    Public Function Initialize(ByVal Engine As Object) As Double
-        EnginePointer = Engine
-        Return 1
-    End Function
 End Class
