@@ -16,6 +16,25 @@ rm -f "$OUT/tests/Tests.dll"
 # Settings (the registry) and file-dialog memory start empty in a home of the tests' own.
 export HOME="$OUT/tests/home"
 rm -rf "$HOME"; mkdir -p "$HOME"
+# "passed failed" of the part's last run: from results.xml, or, where Mono crashed while the
+# runner wrote it, from the summary the runner printed before; nothing where neither is there.
+counts() {
+  python3 - "$DIR/results.xml" "$DIR/run.txt" <<'PY'
+import re, sys, xml.etree.ElementTree as ET
+try:
+    p = f = 0
+    for a in ET.parse(sys.argv[1]).getroot().iter('assembly'):
+        p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0))
+    print(p, f)
+except Exception:
+    try:
+        m = re.search(r"Total: (\d+), Errors: (\d+), Failed: (\d+), Skipped: (\d+)", open(sys.argv[2]).read())
+        t, e, f, s = map(int, m.groups())
+        print(t - f - s, f + e)
+    except Exception:
+        pass
+PY
+}
 PASSED=0; FAILED=0
 for PART in $PARTS; do
   echo "== $PART"
@@ -29,22 +48,13 @@ for PART in $PARTS; do
     # native graphics library crashes the run (it does now and then while forms are built).
     for DOMAIN in -noshadow -noappdomain -noappdomain -noappdomain -noappdomain; do
       MONO_IOMAP=all timeout 180 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none $DOMAIN -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
-      [ -f "$DIR/results.xml" ] && break
+      [ -n "$(counts)" ] && break
     done
     grep -E "\[FAIL\]" -A6 "$DIR/run.txt" | head -60
   fi
-  COUNTS=$(python3 - "$DIR/results.xml" <<'PY'
-import sys, xml.etree.ElementTree as ET
-try:
-    r = ET.parse(sys.argv[1]).getroot()
-except Exception:
-    print(0, 1); sys.exit()
-p = f = 0
-for a in r.iter('assembly'):
-    p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0))
-print(p, f)
-PY
-)
+  COUNTS=$(counts)
+  # A part that gave no counts shows how its last run ended.
+  [ -n "$COUNTS" ] || { grep -v "^  at " "$DIR/run.txt" 2>/dev/null | tail -15; COUNTS="0 1"; }
   set -- $COUNTS
   echo "$PART: $1 passed, $2 failed"
   PASSED=$((PASSED + $1)); FAILED=$((FAILED + $2))
