@@ -39,7 +39,9 @@ PASSED=0; FAILED=0
 for PART in $PARTS; do
   echo "== $PART"
   DIR="$OUT/tests/$PART"
-  rm -f "$DIR/results.xml"
+  # A stale run.txt would give a part that no longer builds the counts of its last run.
+  rm -f "$DIR/results.xml" "$DIR/run.txt"
+  COUNTS=
   dotnet build Tests.vbproj -nologo -v:q -p:OnlyPart="$PART" 2>&1 | grep -E " error " | sort -u
   [ -d "$RUNNER" ] && cp -u "$RUNNER"/* "$OUT/"
   if [ -f "$DIR/Tests.dll" ]; then
@@ -48,11 +50,11 @@ for PART in $PARTS; do
     # native graphics library crashes the run (it does now and then while forms are built).
     for DOMAIN in -noshadow -noappdomain -noappdomain -noappdomain -noappdomain; do
       MONO_IOMAP=all timeout 180 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$OUT/xunit.console.exe" "$DIR/Tests.dll" -parallel none $DOMAIN -xml "$DIR/results.xml" > "$DIR/run.txt" 2>&1
-      [ -n "$(counts)" ] && break
+      COUNTS=$(counts)
+      [ -n "$COUNTS" ] && break
     done
     grep -E "\[FAIL\]" -A6 "$DIR/run.txt" | head -60
   fi
-  COUNTS=$(counts)
   # A part that gave no counts shows how its last run ended.
   [ -n "$COUNTS" ] || { grep -v "^  at " "$DIR/run.txt" 2>/dev/null | tail -15; COUNTS="0 1"; }
   set -- $COUNTS
