@@ -47,9 +47,11 @@ Public Module RadioCommApp
                 UiThread.SetApartmentState(Threading.ApartmentState.STA)
                 UiThread.Start()
                 Ready.WaitOne()
-                Threading.SpinWait.SpinUntil(Function() Failure IsNot Nothing OrElse GetMember(G, "ThirdPartyAppDetails") IsNot Nothing, 180000)
-                If Failure IsNot Nothing Then Throw New Exception("Start.Main failed", Failure)
+                ' Mono shows the window and runs its Load inside the handle's creation, and only then ties the
+                ' handle to the thread: until that, Invoke would run the test's work on the test's own thread
                 Dim W As Form = GetMember(G, "FormMDIMainPtr")
+                Threading.SpinWait.SpinUntil(Function() Failure IsNot Nothing OrElse W.InvokeRequired, 180000)
+                If Failure IsNot Nothing Then Throw New Exception("Start.Main failed", Failure)
                 AtStart = CStr(W.Invoke(Function() String.Join("|", {"StatusBarCM", "StatusBarCT", "StatusBarCR", "StatusBarCF"}.Select(Function(N) Ctl(W, N).Text)) & "|" & Ctl(W, "MenuPSTUSB").Checked & Ctl(W, "MenuCmdTimeout15").Checked)) & "|" & Setting("CommMode") & "|" & Setting("CommandTimeout")
             End If
             Return CType(GetMember(G, "FormMDIMainPtr"), Form)
