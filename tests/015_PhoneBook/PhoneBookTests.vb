@@ -17,11 +17,11 @@ Public Class PhoneBookTests
 
     ' Starts the applet and runs Steps on its open form; the dialog is closed afterwards.
     Private Shared Sub WithApplet(ByVal Steps As Action(Of Form))
-        PhoneBookUi.Run(Sub()
-                            Dim StartUp As Object = Engine.LoadDll(AppsDir, "PhoneBook.dll", "ClassStartUp")
-                            Asm = StartUp.GetType().Assembly
-                            PhoneBookUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormMainPtr")))
-                        End Sub)
+        ModalUi.Run(Sub()
+                        Dim StartUp As Object = Engine.LoadDll(AppsDir, "PhoneBook.dll", "ClassStartUp")
+                        Asm = StartUp.GetType().Assembly
+                        ModalUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormMainPtr")))
+                    End Sub)
     End Sub
 
     Private Shared Sub PhoneAnswersReads()
@@ -53,7 +53,7 @@ Public Class PhoneBookTests
         Assert.Contains("P2K|USB_SetupModem", Log)
         Assert.Contains("P2K|RAW_DATA|" & At("AT+MPBR=1,2"), Log)
         Assert.Contains("P2K|RAW_DATA|" & Hx("AT+MPBW=2,""777"""), Log)
-        Assert.Empty(PhoneBookUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>
@@ -65,22 +65,8 @@ Public Class PhoneBookTests
                        Click(F, "cmdPhoneBookRead")
                        Assert.Equal(0, Ctl(F, "DataGridPhoneBook").DataSource.Table.Rows.Count)
                    End Sub)
-        Assert.Equal({"AT+MPBR=? failed."}, PhoneBookUi.Messages)
+        Assert.Equal({"AT+MPBR=? failed."}, ModalUi.Messages)
         Assert.DoesNotContain(Sent(), Function(L) L.Contains(At("AT+MPBR=1,2")))
-    End Sub
-
-    ' The file dialog that Click opens is answered with File (as a user typing its name).
-    Private Shared Sub ClickWithFile(ByVal F As Form, ByVal Button As String, ByVal Dialog As String, ByVal File As String)
-        Dim T As New Timer With {.Interval = 300}
-        AddHandler T.Tick, Sub()
-                               Dim Box As Form = Application.OpenForms.Cast(Of Form).LastOrDefault()
-                               If Box Is F Then Return
-                               T.Stop()
-                               Ctl(F, Dialog).FileName = File
-                               Box.Close()
-                           End Sub
-        T.Start()
-        Click(F, Button)
     End Sub
 
     <Fact>
@@ -89,14 +75,16 @@ Public Class PhoneBookTests
         PhoneAnswersReads()
         WithApplet(Sub(F)
                        Click(F, "cmdPhoneBookRead")
-                       ClickWithFile(F, "cmdPhoneBookSave", "SaveFileDialog1", File)
+                       AnswerFileDialog(File)
+                       Click(F, "cmdPhoneBookSave")
                        Ctl(F, "DataGridPhoneBook")(0, 1) = "changed"
-                       ClickWithFile(F, "cmdPhoneBookOpen", "OpenFileDialog1", File)
+                       AnswerFileDialog(File)
+                       Click(F, "cmdPhoneBookOpen")
                        Assert.Equal("AL", CStr(Ctl(F, "DataGridPhoneBook")(0, 1)))
                        Assert.Equal("777", CStr(Ctl(F, "DataGridPhoneBook")(1, 2)))
                    End Sub)
         Assert.Equal("1,""AL"",5551234,Home", IO.File.ReadAllLines(File)(0))
-        Assert.Empty(PhoneBookUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
 End Class

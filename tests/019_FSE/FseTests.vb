@@ -8,35 +8,17 @@ Public Class FseTests
         Return String.Concat(Text.Select(Function(C) Asc(C).ToString("X2")))
     End Function
 
-    ' Library module globals (FileSystem.dll as FSE loaded it).
-    Private Shared Function Lib018() As Type
-        Return ModuleType(AppDomain.CurrentDomain.GetAssemblies().Last(Function(A) A.GetName().Name = "FileSystem"), "ModuleGlobalVars")
-    End Function
-
     ' Starts FSE and runs Steps on its open form; the user picks model 3G when asked.
     Private Shared Sub WithFse(ByVal Steps As Action(Of Form))
-        FseUi.Answers("FormProductSelection") = Sub(P)
-                                                    Ctl(P, "ComboBoxProductSelection").SelectedIndex = 3
-                                                    Click(P, "ButtonOk")
-                                                End Sub
-        FseUi.Run(Sub()
-                      Dim StartUp As Object = Engine.LoadDll(AppsDir, "FSE.dll", "ClassStartUp")
-                      Dim Asm As Reflection.Assembly = StartUp.GetType().Assembly
-                      FseUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormFSEPtr")))
-                  End Sub)
-    End Sub
-
-    ' The phone answers a paged FSAC command (Sub = its subcommand hex) with Pages, one per request,
-    ' then with Last: each answer is set as soon as the library reports sending its request.
-    Private Shared Sub Paged(ByVal Sub_ As String, ByVal Last As String, ByVal ParamArray Pages() As String)
-        Dim Sends As Integer = 0
-        Dim Status As RichTextBox = GetMember(GetMember(Lib018, "FormMainPtr"), "txtStatus")
-        AddHandler Status.TextChanged, Sub()
-                                           If Status.Text.EndsWith("with data '" & Sub_ & "' to the radio...") Then
-                                               Sends += 1
-                                               Reply("OPCODE=004A", Sub_, 8, If(Sends <= Pages.Length, Pages(Sends - 1), Last))
-                                           End If
-                                       End Sub
+        ModalUi.Answers("FormProductSelection") = Sub(P)
+                                                      Ctl(P, "ComboBoxProductSelection").SelectedIndex = 3
+                                                      Click(P, "ButtonOk")
+                                                  End Sub
+        ModalUi.Run(Sub()
+                        Dim StartUp As Object = Engine.LoadDll(AppsDir, "FSE.dll", "ClassStartUp")
+                        Dim Asm As Reflection.Assembly = StartUp.GetType().Assembly
+                        ModalUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormFSEPtr")))
+                    End Sub)
     End Sub
 
     ' A listing page: 4-byte header, then per file its name (zero-padded to one width), 8 zero
@@ -76,7 +58,7 @@ Public Class FseTests
                     Assert.Equal("b", Tree.Nodes(0).Nodes(0).Text)
                 End Sub)
         Assert.Contains("P2K|OPCODE=004A|0008", Sent())
-        Assert.Empty(FseUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>
@@ -96,7 +78,7 @@ Public Class FseTests
                     Assert.Equal("d", CType(Ctl(F, "TreeViewPhone"), TreeView).Nodes(0).Nodes(0).Text)
                 End Sub)
         Assert.Contains("QC|RawData|4B130C000200000001000000", Sent())
-        Assert.Empty(FseUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>
@@ -108,9 +90,9 @@ Public Class FseTests
                     Reply("OPCODE=004A", "0005", 8, "00")
                     ClearLog()
                     Paged("0008", "00", Listing("/a/", "/a/b/d.txt"))
-                    FseUi.Confirm = True
+                    ModalUi.Confirm = True
                     Ctl(F, "MenuItemLV_Delete").PerformClick()
-                    Assert.Equal("Are you sure you want to delete the file " & vbCrLf & vbCrLf & "a/b/c.txt.", FseUi.Messages.Single())
+                    Assert.Equal("Are you sure you want to delete the file " & vbCrLf & vbCrLf & "a/b/c.txt.", ModalUi.Messages.Single())
                 End Sub)
         Assert.Contains("P2K|OPCODE=004A|0005" & Hx("/a/b/c.txt"), Sent())
     End Sub
@@ -133,7 +115,7 @@ Public Class FseTests
                 End Sub)
         Assert.Contains("P2K|OPCODE=004A|0000FFFFFFFF" & Hx("/a/b/c.txt"), Sent())
         Assert.Equal("Hi", IO.File.ReadAllText(IO.Path.Combine(Folder, "c.txt")))
-        Assert.Empty(FseUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>

@@ -1,10 +1,10 @@
 Imports System.Windows.Forms
 
 ' RadioComm as its users start it: Start.Main runs once on its own STA thread into the program's
-' message loop; tests act on the real windows through OnUi. Message boxes are closed and kept.
+' message loop; tests act on the real windows through OnUi. Message boxes are closed and kept
+' (ModalUi.AnswerBoxes).
 Public Module RadioCommApp
 
-    Public ReadOnly Messages As New List(Of String)
     Public AtStart As String ' status bar, saved keys and menu checks right after the start
     Private UiThread As Threading.Thread, Failure As Exception, Ready As New Threading.ManualResetEvent(False)
 
@@ -18,12 +18,7 @@ Public Module RadioCommApp
     Private Sub RunProgram()
         Try
             Dim Boxes As New Timer With {.Interval = 100}
-            AddHandler Boxes.Tick, Sub()
-                                       For Each F As Form In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType().Name.Contains("MessageBox")).ToList()
-                                           Messages.Add(CStr(GetMember(F, "msgbox_text")))
-                                           F.Close()
-                                       Next
-                                   End Sub
+            AddHandler Boxes.Tick, Sub() AnswerBoxes()
             Boxes.Start()
             ' the globals module (and its forms) starts on this thread, not beside it on the test's
             Dim RC As Reflection.Assembly = Engine.GetType().Assembly

@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ' 024_SBCMParser as RadioComm starts it (ClassEngine.LoadDll + ClassStartUp.Initialize, modal main
 ' window); each check presses the window's buttons and reads what the PhoneComm stand-in got.
@@ -24,21 +23,6 @@ Public Class SBCMParserTests
         StartApplet("SBCMParser.dll")
         T.Dispose()
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
-    End Sub
-
-    ' Presses Button; the file dialog it opens is answered with FileName as a user would type it.
-    Private Sub ClickWithFile(ByVal F As Object, ByVal Button As String, ByVal Dialog As String, ByVal FileName As String)
-        Dim D As Object = Ctl(F, Dialog)
-        Dim T As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler T.Tick, Sub()
-                               T.Stop()
-                               Dim Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-                               GetType(Windows.Forms.FileDialog).GetField("fileNameComboBox", Flags).GetValue(D).Text = FileName
-                               GetType(Windows.Forms.FileDialog).GetField("openSaveButton", Flags).GetValue(D).PerformClick()
-                           End Sub
-        T.Start()
-        Click(F, Button)
-        T.Dispose()
     End Sub
 
     ' A file in a folder of its own: the file dialog opens where the last answer was, and Mono's
@@ -119,7 +103,8 @@ Public Class SBCMParserTests
                                                       Reply("FSAC", Read, 8, "08")
                                                   End Sub)
                 Watch.Start()
-                ClickWithFile(F, "cmdDownloadandParse", "SaveFileDialog1", File)
+                AnswerFileDialog(File)
+                Click(F, "cmdDownloadandParse")
                 Watch.Join()
                 Assert.Equal(FSAC("00000004"), Sent().Last(Function(L) L.StartsWith("P2K|FSAC")))
                 Assert.StartsWith("Downloaded and parse successfull", Ctl(F, "lblStatus").Text)
@@ -136,7 +121,8 @@ Public Class SBCMParserTests
         Dim File As String = NewLogFile()
         IO.File.WriteAllLines(File, {Header, Records})
         Run(Sub(F)
-                ClickWithFile(F, "cmdParsefromComputer", "OpenFileDialog1", File)
+                AnswerFileDialog(File)
+                Click(F, "cmdParsefromComputer")
                 Assert.StartsWith("Open and parse successfull", Ctl(F, "lblStatus").Text)
                 Dim Report As String = IO.File.ReadAllText(IO.Path.ChangeExtension(File, ".txt"))
                 For Each Line As String In {"AB", "Logger Version:" & vbTab & "1.2", "Phone MA:" & vbTab & "GSM", "Phone Flex:" & vbTab & "F1", "Phone Chipset:" & vbTab & "Neptune LT", "Phone Power IC:" & vbTab & "PCAP",
@@ -152,7 +138,8 @@ Public Class SBCMParserTests
         Dim File As String = NewLogFile()
         Run(Sub(F)
                 SetMember(ModuleType(F.GetType().Assembly, "ModuleGlobalVariables"), "StopDownloading", True)
-                ClickWithFile(F, "cmdDownloadandParse", "SaveFileDialog1", File)
+                AnswerFileDialog(File)
+                Click(F, "cmdDownloadandParse")
                 Assert.Equal({"P2K|SUSPEND|00", FSAC("0000000000000000" & Hex("/a/mobile/SBCM_logfile.bin")), FSAC("00000004")}, Sent().Where(Function(L) L.StartsWith("P2K|FSAC") Or L.StartsWith("P2K|SUSPEND")).ToArray())
                 Assert.Equal("Downloading aborted by user.", Ctl(F, "lblStatus").Text)
                 Assert.True(IO.File.Exists(File))

@@ -9,25 +9,11 @@ Public Class BatchToolTests
     End Function
 
     Private Shared Sub WithTool(ByVal Steps As Action(Of Form))
-        BatchUi.Run(Sub()
+        ModalUi.Run(Sub()
                         Dim StartUp As Object = Engine.LoadDll(AppsDir, "TCMD_Batch_App_Tool.dll", "ClassStartUp")
                         Dim Asm As Reflection.Assembly = StartUp.GetType().Assembly
-                        BatchUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormMainPtr")))
+                        ModalUi.WhileModal(Sub() StartUp.Initialize(Engine), Sub() Steps(GetMember(ModuleType(Asm, "ModuleGlobalVariables"), "FormMainPtr")))
                     End Sub)
-    End Sub
-
-    ' The file dialog that Click opens is answered with File (as a user typing its name).
-    Private Shared Sub ClickWithFile(ByVal F As Form, ByVal Button As String, ByVal Dialog As String, ByVal File As String)
-        Dim T As New Timer With {.Interval = 300}
-        AddHandler T.Tick, Sub()
-                               Dim Box As Form = Application.OpenForms.Cast(Of Form).LastOrDefault()
-                               If Box Is F Then Return
-                               T.Stop()
-                               GetMember(ModuleType(F.GetType().Assembly, "ModuleGlobalVariables"), Dialog).FileName = File
-                               Box.Close()
-                           End Sub
-        T.Start()
-        Click(F, Button)
     End Sub
 
     Private Shared Function GridRows(ByVal F As Form) As String()
@@ -36,43 +22,31 @@ Public Class BatchToolTests
 
     <Fact>
     Public Sub EditedLinesAreSavedAndLoadBack()
-        Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "bt" & Guid.NewGuid.ToString("N") & ".bat")
+        Dim File As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "bt" & Guid.NewGuid.ToString("N"))).FullName, "batch.bat")
         WithTool(Sub(F)
                      Ctl(F, "ComboBoxAction").Text = "Add Comment"
                      Ctl(F, "TextBoxCommentString").Text = "Hi"
                      Click(F, "ButtonAcceptChanges")
                      Assert.Equal({"0004|1100|4869"}, GridRows(F))
-                     ClickWithFile(F, "ButtonSave", "SaveFileDialogPtr", File)
+                     AnswerFileDialog(File)
+                     Click(F, "ButtonSave")
                      Click(F, "ButtonNewBatchFile")
                      Assert.Empty(GridRows(F))
-                     ClickWithFile(F, "ButtonOpenBatchFile", "OpenFileDialogPtr", File)
+                     AnswerFileDialog(File)
+                     Click(F, "ButtonOpenBatchFile")
                      Assert.Equal({"0004|1100|4869"}, GridRows(F))
                  End Sub)
-        Assert.Empty(BatchUi.Messages)
-    End Sub
-
-    ' The phone answers a paged FSAC command with Pages, one per request, then with Last: each answer
-    ' is set when FileSystem.dll reports sending its request.
-    Private Shared Sub Paged(ByVal Sub_ As String, ByVal Last As String, ByVal ParamArray Pages() As String)
-        Dim Sends As Integer = 0
-        Dim Lib018 As Type = ModuleType(AppDomain.CurrentDomain.GetAssemblies().Last(Function(A) A.GetName().Name = "FileSystem"), "ModuleGlobalVars")
-        Dim Status As RichTextBox = GetMember(GetMember(Lib018, "FormMainPtr"), "txtStatus")
-        AddHandler Status.TextChanged, Sub()
-                                           If Status.Text.EndsWith("with data '" & Sub_ & "' to the radio...") Then
-                                               Sends += 1
-                                               Reply("OPCODE=004A", Sub_, 8, If(Sends <= Pages.Length, Pages(Sends - 1), Last))
-                                           End If
-                                       End Sub
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>
     Public Sub RefreshPhoneListsThePhoneFilesOfTheChosenFolder()
         Phone.SetCommMode("PSTUSB")
-        BatchUi.Answers("FormProductSelection") = Sub(P)
+        ModalUi.Answers("FormProductSelection") = Sub(P)
                                                       Ctl(P, "ComboBoxProductSelection").SelectedIndex = 3
                                                       Click(P, "ButtonOk")
                                                   End Sub
-        BatchUi.Answers("FormPhoneTree") = Sub(P)
+        ModalUi.Answers("FormPhoneTree") = Sub(P)
                                                Dim Tree As TreeView = Ctl(P, "TreeViewPhone")
                                                Tree.SelectedNode = Tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(N) N.Text = "b")
                                                Click(P, "ButtonOK")
@@ -87,7 +61,7 @@ Public Class BatchToolTests
                      Assert.Equal("a/b", Ctl(F, "TextBoxPhoneDirectory").Text)
                      Assert.Equal({"c.bat", "d.txt"}, CType(Ctl(F, "ListViewPhoneFileList"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
                  End Sub)
-        Assert.Empty(BatchUi.Messages)
+        Assert.Empty(ModalUi.Messages)
     End Sub
 
     <Fact>
