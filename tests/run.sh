@@ -6,8 +6,10 @@ cd "$(dirname "$0")"
 OUT="$(cd .. && pwd)/out"
 PARTS="$1"
 [ -n "$PARTS" ] || PARTS=$(ls -d */ | tr -d / | grep -v '^Common$')
-# The runner sits in out/ so that the program's start-up folder is RadioComm's own.
-RUNNER="$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)"
+# The runner sits in out/ so that the program's start-up folder is RadioComm's own; it comes from
+# the user's NuGet folder, where the first build of the tests restores it.
+NUGET_HOME=~
+RUNNER="$NUGET_HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48"
 if [ ! -f "$OUT/RadioComm.exe" ] && [ -z "$RC_EXE" ] && [ -f /work/scratch/RadioComm.exe ]; then
   export RC_EXE=/work/scratch/RadioComm.exe
 fi
@@ -42,7 +44,7 @@ for PART in $PARTS; do
   # A stale run.txt would give a part that no longer builds the counts of its last run.
   rm -f "$DIR/results.xml" "$DIR/run.txt"
   COUNTS=
-  dotnet build Tests.vbproj -nologo -v:q -p:OnlyPart="$PART" 2>&1 | grep -E " error " | sort -u
+  HOME="$NUGET_HOME" dotnet build Tests.vbproj -nologo -v:q -p:OnlyPart="$PART" 2>&1 | grep -E " error " | sort -u
   [ -d "$RUNNER" ] && cp -u "$RUNNER"/* "$OUT/"
   if [ -f "$DIR/Tests.dll" ]; then
     # Tests run in an AppDomain of their own; where Mono fails while unloading it (forms left to
