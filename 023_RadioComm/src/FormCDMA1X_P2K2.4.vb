@@ -724,4 +724,299 @@ GetAnotherBTParm:
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
 	End Sub
+
+	Private Sub cmdPrefModeCDMA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrefModeCDMA.Click
+
+		Try
+			cmdPrefModeCDMA.BackColor = ButtonColorOrig
+			cmdPrefModeGSM.BackColor = ButtonColorOrig
+			cmdPrefModeGLOBAL.BackColor = ButtonColorOrig
+			' "0002" selects CDMA, matching the "02" the read handler looks for.
+			Call CommP2K("MASWITCH", AnsP2K, "0002", "", True)
+			If AnsP2K = 6 Then
+				cmdPrefModeCDMA.BackColor = ButtonColorGreen
+			End If
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdHOBState_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHOBState.Click
+		Try
+			txtHOBState.Text = ""
+			' The state reply is shown as it comes back, with no pass or fail colour.
+			Call CommP2K("HOB", AnsP2K, "03", HexOut, True)
+			txtHOBState.Text = HexOut
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' HOB 00 saves the RF calibration to the HOB and 01 restores it from there; each passes only on a
+	''' reply of exactly eight zeros. The reply is shown in the button's result box either way.
+	''' </summary>
+	Private Sub cmdSaveRFToHOB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveRFToHOB.Click
+		Try
+			txtSaveRFToHOBResults.Text = ""
+			cmdSaveRFToHOB.BackColor = ButtonColorOrig
+			Call CommP2K("HOB", AnsP2K, "00", HexOut, True)
+			txtSaveRFToHOBResults.Text = HexOut
+			cmdSaveRFToHOB.BackColor = IIf(HexOut = "00000000", ButtonColorGreen, ButtonColorRed)
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdRestoreRFFromHOB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRestoreRFFromHOB.Click
+		Try
+			txtSaveHOBToRFResults.Text = ""
+			cmdRestoreRFFromHOB.BackColor = ButtonColorOrig
+			Call CommP2K("HOB", AnsP2K, "01", HexOut, True)
+			txtSaveHOBToRFResults.Text = HexOut
+			cmdRestoreRFFromHOB.BackColor = IIf(HexOut = "00000000", ButtonColorGreen, ButtonColorRed)
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdValidateBarker_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdValidateBarker.Click
+		Try
+			txtValidateBarker.Text = ""
+			cmdValidateBarker.BackColor = ButtonColorOrig
+			Call CommP2K("HOB", AnsP2K, "02", HexOut, True)
+			txtValidateBarker.Text = HexOut
+			' This check passes on four zeros, not eight.
+			cmdValidateBarker.BackColor = IIf(HexOut = "0000", ButtonColorGreen, ButtonColorRed)
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdFSACExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFSACExecute.Click
+		Try
+			' Cleared before the command so an earlier result is not left showing if this one
+			' fails.
+			txtFSACOut.Text = "" ' Clear out field before excuting a command.
+			
+			
+			If ComboFSAC.SelectedIndex = - 1 Then
+				IntResponse = MsgBox("Not a Valid Selection for FSAC Command", MsgBoxStyle.Critical+MsgBoxStyle.OKOnly, "Error")
+				Exit Sub
+			Else
+				' Case numbers follow the ComboFSAC item order; reordering the list changes which
+				' command is sent.
+				Select Case ComboFSAC.SelectedIndex
+					
+					Case 0 ' FSACOpenFile
+						' The prompt only informs and does not exit, so the command is still sent
+						' with whatever text is present.
+						If txtFSACIn.Text = "" Then
+							IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						End If
+						
+						If CheckBoxFSACUNICODE.Checked = False Then
+							' Eight bytes come before the name: a 4-byte command 0 and a 4-byte
+							' flag word. Open sends no flag; each create case sets one bit (01,
+							' 02, 04 up to 40).
+							HexIn = "0000000000000000" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000000" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+						
+					Case 1 'FSACCreateFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000001" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000001" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+						
+						
+					Case 2 'FSACCreateReadOnlyFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000002" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000002" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+						
+						
+					Case 3 'FSACCreateHiddenPhoneFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000004" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000004" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+					Case 4 'FSACCreateSystemFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000008" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000008" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+					Case 5 'FSACCreateUTF8File
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000010" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000010" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+					Case 6 'FSACCreateSecurePhoneFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000020" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000020" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+					Case 7 'FSACCreateUnencryptedFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x00 = File Already Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "0000000000000040" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "0000000000000040" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+						
+					Case 8 'FSACReadFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter number of Bytes to Read in Dat TO Radio section. (4 Bytes in Hex) The maximum amount of information that can be read from an open file in one call to READ is 1024 bytes. Subsequent READ calls will return the next 1024 bytes until the file is read out completely. This command will return a EOF error when all of the information has been read out of a file. Response data: 0x01 = File Not Open, 0x08 = EOF error.", MsgBoxStyle.OKOnly, "Enter Number of Bytes to Read")
+						' From here on the first four bytes are the command number and the rest is
+						' the typed hex, passed as entered.
+						HexIn = "00000001" & txtFSACIn.Text
+					Case 9 'FSACWriteFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter Number of Bytes to Write and Data in Data TO Radio section. Bytes 1-4 = Number of Bytes to write. Bytes 5+ = data to be written. The maximum amount of information that can be written to the phone in one call to Write is 1024 bytes. The first write to a newly open file will truncate it to zero length and overwrite it. Subsequent WRITE calls will append the new information to the end of the file. If a SEEK is preformed before the first write to an open file,the file will not be truncated to zero length but instead be overwritten at the current file position. Response Data: 0x01 = File not open.", MsgBoxStyle.OKOnly, "Enter Number of Bytes to Write and Data")
+						HexIn = "00000002" & txtFSACIn.Text
+					Case 10 'FSACSeekFile
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter Request Data and Size in Dat TO Radio Section. 5 Bytes total. Bytes 1-4 = Offset to move by. Byte 5 = Initial location of pointer in the file. Must be one of the following: 0x00 - Absolute offset position from the beginning of the file., 0x01 - Offset is added to the current position of the file., 0x02 - Offset is subtracted from the end position of file.", MsgBoxStyle.OKOnly, "Enter Request Data and Size")
+						HexIn = "00000003" & txtFSACIn.Text
+					Case 11 'FSACSyncFile
+						HexIn = "00000004"
+					Case 12 'FSACDeleteFile
+						' Confirmation comes before the name check, so answering No sends nothing.
+						DialogResult = System.Windows.Forms.MessageBox.Show("You have chosen to delete a file.  Are you sure you want to delete the chosen file?", "FSAC Delete File", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+						If DialogResult = Windows.Forms.DialogResult.No Then Exit Sub
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter File Name in Data TO Radio section. Only One File is allowed to be open at any one time. Response 0x01 = File Not Open", MsgBoxStyle.OKOnly, "Enter File Name")
+						If CheckBoxFSACUNICODE.Checked = False Then
+							HexIn = "00000005" & Ascii2Hex(txtFSACIn.Text)
+						Else
+							HexIn = "00000005" & Ascii2UnicodeHex(txtFSACIn.Text)
+						End If
+					Case 13 'FSACClearAllFiles
+						DialogResult = System.Windows.Forms.MessageBox.Show("You have chosen to clear all files.  Are you sure you want to clear all files?", "FSAC Delete File", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+						If DialogResult = Windows.Forms.DialogResult.No Then Exit Sub
+						' Command 6 takes one selector byte: 00 all, 01 read-only, 02 hidden, 04
+						' preload/system.
+						HexIn = "0000000600"
+					Case 14 'FSACClearPhoneReadOnlyFiles
+						DialogResult = System.Windows.Forms.MessageBox.Show("You have chosen to clear all read only files.  Are you sure you want to clear all read only files?", "FSAC Delete File", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+						If DialogResult = Windows.Forms.DialogResult.No Then Exit Sub
+						HexIn = "0000000601"
+					Case 15 'FSACClearPhoneHiddenFiles
+						DialogResult = System.Windows.Forms.MessageBox.Show("You have chosen to clear all hidden files.  Are you sure you want to clear all hidden files?", "FSAC Delete File", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+						If DialogResult = Windows.Forms.DialogResult.No Then Exit Sub
+						HexIn = "0000000602"
+					Case 16 'FSACClearPhonePreloadAndSystemFiles
+						DialogResult = System.Windows.Forms.MessageBox.Show("You have chosen to clear all preload/system files.  Are you sure you want to clear all preload/system files?", "FSAC Delete File", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+						If DialogResult = Windows.Forms.DialogResult.No Then Exit Sub
+						HexIn = "0000000604"
+						
+					Case 17 'FSACGetFileAttributes
+						HexIn = "00000007" & txtFSACIn.Text
+					Case 18 'FSACSetFileAttributes
+						HexIn = "00000008" & txtFSACIn.Text
+					Case 19 'FSACGetNumberOfFiles
+						HexIn = "00000009"
+					Case 20 'FSACGetVolumeList
+						HexIn = "0000000A"
+					Case 21 'FSACGetPhoneVolumeInfo
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter Request Data and Size in Data TO Radio section. 2-513 Bytes. Bytes 1-2 = Owner ID, Bytes 3-513 = Volume Name. Owner ID is defined as one of the DL_FS_OWNER_T types. Volume Name should be one of the UNICODE volumes returned in the (Get File Volumes) test command. It will be formatted as a UNICODE string and is terminated with a UNICODE NULL (0x00 0x00). Only one volume name is allowed to be passed in one call. Response Data and Size: 4 Bytes - Free space in a phone volume.", MsgBoxStyle.OKOnly, "Enter Request Data and Size")
+						HexIn = "0000000B" & txtFSACIn.Text
+					Case 22 'FSACSetFileDateTime
+						If txtFSACIn.Text = "" Then IntResponse = MsgBox("Enter Request Data in Data TO Radio section. 511 Bytes maximum.", MsgBoxStyle.OKOnly, "Enter Request Data")
+						' This is always UTF-16 whatever the checkbox says, ended by a two-byte
+						' null (0000).
+						HexIn = "00000011" & Ascii2UnicodeHex(txtFSACIn.Text) & "0000"
+				End Select
+				
+				' Cleared first so a call that returns nothing shows an empty result, not the
+				' previous one.
+				HexOut = "" ' If nothing happens during call, clears out out
+				CommP2K("FSAC", AnsP2K, HexIn, HexOut, True)
+				txtFSACOut.Text = HexOut
+			End If
+			
+		Catch excep As System.Exception
+			ErrorHandler(excep, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdSmartExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSmartExecute.Click
+		Try
+			' Read (00) or write (01), then ID, file, record number, offset and length as typed, and
+			' the data on a write. A read shows the reply in the data box.
+			CommP2K("SMARTCARD", AnsP2K, IIf(optSmartRead.Checked, "00", "01") & txtSmartID.Text & txtSmartFile.Text & txtSmartRecNum.Text & txtSmartRecOffset.Text & txtSmartLength.Text & IIf(optSmartWrite.Checked, txtSmartData.Text, ""), HexOut, True)
+			If optSmartRead.Checked Then txtSmartData.Text = HexOut
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' FACTORY_BYTE 00 reads the byte (01 In, 00 Out, shown green on its button); 01 followed by the
+	''' value sets it.
+	''' </summary>
+	Private Sub cmdFactoryByteGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFactoryByteGet.Click
+		Try
+			CommP2K("FACTORY_BYTE", AnsP2K, "00", HexOut, True)
+			cmdFactoryByteSetIn.BackColor = IIf(HexOut = "01", ButtonColorGreen, ButtonColorOrig)
+			cmdFactoryByteSetOut.BackColor = IIf(HexOut = "00", ButtonColorGreen, ButtonColorOrig)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdFactoryByteSetIn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFactoryByteSetIn.Click
+		Try
+			CommP2K("FACTORY_BYTE", AnsP2K, "0101", HexOut, True)
+			cmdFactoryByteSetIn.BackColor = ButtonColorGreen
+			cmdFactoryByteSetOut.BackColor = ButtonColorOrig
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdFactoryByteSetOut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFactoryByteSetOut.Click
+		Try
+			CommP2K("FACTORY_BYTE", AnsP2K, "0100", HexOut, True)
+			cmdFactoryByteSetIn.BackColor = ButtonColorOrig
+			cmdFactoryByteSetOut.BackColor = ButtonColorGreen
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' No page has Flex Switch's handlers, so the command is the group's caption, and its buttons are
+	''' sent as Factory Byte's are: 00 reads the flex in use (01 Factory, 00 Customer, shown green on
+	''' its button), 01 followed by one of them switches to it. The group has no input of its own.
+	''' </summary>
+	Private Sub cmdFlexSwitchGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFlexSwitchGet.Click
+		Try
+			CommP2K("FLEX_SWITCH", AnsP2K, "00", HexOut, True)
+			cmdFlexSwitchFactory.BackColor = IIf(HexOut = "01", ButtonColorGreen, ButtonColorOrig)
+			cmdFlexSwitchCustomer.BackColor = IIf(HexOut = "00", ButtonColorGreen, ButtonColorOrig)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
+
+	Private Sub cmdFlexSwitchFactory_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFlexSwitchFactory.Click, cmdFlexSwitchCustomer.Click
+		Try
+			CommP2K("FLEX_SWITCH", AnsP2K, IIf(eventSender Is cmdFlexSwitchFactory, "0101", "0100"), HexOut, True)
+			cmdFlexSwitchFactory.BackColor = IIf(eventSender Is cmdFlexSwitchFactory, ButtonColorGreen, ButtonColorOrig)
+			cmdFlexSwitchCustomer.BackColor = IIf(eventSender Is cmdFlexSwitchCustomer, ButtonColorGreen, ButtonColorOrig)
+		Catch ex As Exception
+			ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+	End Sub
 End Class

@@ -337,6 +337,7 @@ Partial Module General
         Try
             CommP2K("CP_MODE", AnsP2K, "0" & Mode, "", True)
             CDMA_Cpmode = Mode
+            If FormCDMA_HeaderPtr Is Nothing Then Exit Sub ' the CDMA1X pages have no such header
             FormCDMA_HeaderPtr.cmdCpmodeAmps.BackColor = IIf(Mode = 0, ButtonColorGreen, ButtonColorOrig)
             FormCDMA_HeaderPtr.cmdCpmodeCDMA800.BackColor = IIf(Mode = 1, ButtonColorGreen, ButtonColorOrig)
             FormCDMA_HeaderPtr.cmdCpmodeCDMA1900.BackColor = IIf(Mode = 2, ButtonColorGreen, ButtonColorOrig)
