@@ -181,6 +181,13 @@ Sub PrintStatus(ByVal DatatoSend As String, Optional ByVal PassFail As Integer =
 
     Try
 
+        ' The socket thread answers requests through here; the status boxes are edited on the UI
+        ' thread only, in the order sent, without holding up the answer to the client.
+        If FormMainPtr.InvokeRequired Then
+            FormMainPtr.BeginInvoke(New MethodInvoker(Sub() PrintStatus(DatatoSend, PassFail, Alwaysshow)))
+            Return
+        End If
+
         If RunAs <> "RADIOCOMM" Then
             PrintStatusLocal(DatatoSend, PassFail)
         Else

@@ -252,7 +252,8 @@ int M_FlashStartFlash(int dev)
 {
     pthread_t t;
     if (device() == NULL || file_size < 0) {
-        post_status("MFLASH_ERROR=No device or no flash file|", dev);
+        /* M-Flash reads the reason up to the "|" before the next field */
+        post_status("MFLASH_ERROR=No device or no flash file|MFLASH_PROG=0", dev);
         post_status("MFLASH_STATUS=Flash complete|MFLASH_PROG=0", dev);
         return 1;
     }
