@@ -435,4 +435,36 @@ GetManualParameterInput: 'I shudda used a while loop
         End Try
     End Sub
 
+    Private Sub ButtonRDWR_STATIC_RAM_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonRDWR_STATIC_RAM.Click
+        Try
+            CommP2K("RDWR_STATIC_RAM", AnsP2K, IIf(RadioButtonRDWR_STATIC_RAMRead.Checked, "00", "01") & Mid(ComboBoxRDWR_STATIC_RAM.Text, 1, 2) & IIf(RadioButtonRDWR_STATIC_RAMWrite.Checked, TextBoxRDWR_STATIC_RAMData.Text, ""), HexOut, True)
+            If RadioButtonRDWR_STATIC_RAMRead.Checked Then TextBoxRDWR_STATIC_RAMData.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' No page gives GPIO_MUX_CTRL's layout (README, Notes): the group's caption is the command and
+    ''' its inputs the data: processor, port, pin, the action (00 read, 01 write, 02 configure),
+    ''' then the data to write, or the pin direction (00 input, 01 output) and the IOMUX register,
+    ''' input and output configuration.
+    ''' </summary>
+    Private Sub ButtonGPIO_MUX_CTRL_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonGPIO_MUX_CTRL.Click
+        Try
+            HexIn = Mid(ComboBoxGPIO_MUX_CTRLProcessor.Text, 1, 2) & Mid(ComboBoxGPIO_MUX_CTRLGPIOPort.Text, 1, 2) & TextBoxGPIO_MUX_CTRLGPIOPinNumber.Text
+            If RadioButtonGPIO_MUX_CTRLWrite.Checked Then
+                HexIn = HexIn & "01" & TextBoxGPIO_MUX_CTRLGPIOData.Text
+            ElseIf RadioButtonGPIO_MUX_CTRLConfigure.Checked Then
+                HexIn = HexIn & "02" & IIf(RadioButtonGPIO_MUX_CTRLPinDirectionOutput.Checked, "01", "00") & TextBoxGPIO_MUX_CTRLIOMUXRegister.Text & TextBoxGPIO_MUX_CTRLIOMUXInputCfg.Text & TextBoxGPIO_MUX_CTRLIOMUXOutputCfg.Text
+            Else
+                HexIn = HexIn & "00"
+            End If
+            CommP2K("GPIO_MUX_CTRL", AnsP2K, HexIn, HexOut, True)
+            TextBoxLabelGPIO_MUX_CTRLResponseData.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

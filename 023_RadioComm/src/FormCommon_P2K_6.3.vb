@@ -342,8 +342,8 @@ GetManualParameterInput: 'I shudda used a while loop
 
             Select Case ComboBoxTST_CAMERA.SelectedIndex
                 ' Cases go by list position, not item text. Inserting or reordering camera items
-                ' shifts every index here and in ButtonTST_CAMERA_Click and the index 25 check
-                ' after the send.
+                ' shifts every index here, in TST_CAMERAHexIn (which Form3GSM_GSM_3 also uses) and
+                ' in the index 25 check after the send.
                 Case 7, 8, 9, 10, 11, 13, 14, 16, 22, 24, 25, 27, 28, 32, 33, 34, 35, 36, 37 'None or Hex
                     LabelTST_CAMERASupportingData.Enabled = False
                     LabelTST_CAMERASupportingData.Text = "Supporting Data (Hex):"
@@ -363,6 +363,116 @@ GetManualParameterInput: 'I shudda used a while loop
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sets HexIn to the TST_CAMERA data of the item at Index of this page's list (Form3GSM_GSM_3,
+    ''' whose shorter list holds the same items, sends its own through it too).
+    ''' </summary>
+    Friend Shared Sub TST_CAMERAHexIn(ByVal Index As Integer, ByVal TextBoxTST_CAMERASupportingData As System.Windows.Forms.TextBox)
+        ' Each index maps to a fixed command prefix. For the Hex cases the supporting data is
+        ' appended as typed, with no check of length or digits.
+        Select Case Index
+
+            Case 0
+                ' ASCII cases send the text converted to hex, followed by a 00 byte after the
+                ' text.
+                HexIn = "0100" & Ascii2Hex(TextBoxTST_CAMERASupportingData.Text) & "00"
+            Case 1
+                HexIn = "0104" & Ascii2Hex(TextBoxTST_CAMERASupportingData.Text) & "00"
+            Case 2
+                HexIn = "06" & TextBoxTST_CAMERASupportingData.Text
+            Case 3
+                HexIn = "080000" & TextBoxTST_CAMERASupportingData.Text
+            Case 4
+                HexIn = "080001" & TextBoxTST_CAMERASupportingData.Text
+            Case 5
+                HexIn = "080008" & TextBoxTST_CAMERASupportingData.Text
+            Case 6
+                HexIn = "08000A" & TextBoxTST_CAMERASupportingData.Text
+            Case 7
+                HexIn = "0801"
+            Case 8 'Get Status
+                HexIn = "0A01"
+            Case 9 'Smooth Zoom Stop
+                HexIn = "0A0000"
+            Case 10
+                ' "0A00010000" followed by 16 hex digits, so this sends 8 bytes of 00. Case 11
+                ' sends the same layout with 8 bytes of FF.
+                HexIn = "0A000100000000000000000000"
+            Case 11
+                HexIn = "0A00010000FFFFFFFFFFFFFFFF"
+            Case 12
+                HexIn = "0A00010000" & TextBoxTST_CAMERASupportingData.Text
+            Case 13
+                HexIn = "0A000200000000000000000000"
+            Case 14
+                HexIn = "0A00020000FFFFFFFFFFFFFFFF"
+            Case 15
+                HexIn = "0A00020000" & TextBoxTST_CAMERASupportingData.Text
+            Case 16 'Get Status
+                HexIn = "0B01"
+            Case 17
+                HexIn = "0B0000" & TextBoxTST_CAMERASupportingData.Text
+            Case 18
+                HexIn = "0B0001" & TextBoxTST_CAMERASupportingData.Text
+            Case 19
+                HexIn = "0B0002" & TextBoxTST_CAMERASupportingData.Text
+            Case 20 'White Balance Lock
+                HexIn = "0C"
+            Case 21 'Get Status
+                HexIn = "0D01"
+            Case 22 'Lamp Off
+                HexIn = "0D00"
+            Case 23
+                HexIn = "31" & TextBoxTST_CAMERASupportingData.Text
+            Case 24 'Get status
+                HexIn = "32" & TextBoxTST_CAMERASupportingData.Text
+            Case 25
+                HexIn = "33"
+            Case 26
+                HexIn = "36" & TextBoxTST_CAMERASupportingData.Text
+            Case 27
+                HexIn = "5000"
+            Case 28
+                HexIn = "5001"
+            Case 29
+                HexIn = "51" & TextBoxTST_CAMERASupportingData.Text
+            Case 30 'Get status
+                HexIn = "52"
+            Case 31 'Get Profile
+                HexIn = "53"
+            Case 32
+                HexIn = "60" & TextBoxTST_CAMERASupportingData.Text
+            Case 33
+                HexIn = "6100" & TextBoxTST_CAMERASupportingData.Text
+            Case 34
+                HexIn = "6101" & TextBoxTST_CAMERASupportingData.Text
+            Case 35
+                HexIn = "610200" & TextBoxTST_CAMERASupportingData.Text
+            Case 36
+                HexIn = "61030000"
+            Case 37
+                HexIn = "61030100"
+            Case 38
+                HexIn = "61040000"
+            Case 39
+                HexIn = "61050000"
+            Case 40
+                HexIn = "61050100"
+            Case 41
+                HexIn = "63"
+            Case 42
+                HexIn = "6400"
+            Case 43
+                HexIn = "6401"
+            Case 44 'NOTE:  This subcommand tends to reboot the radio.  It then comes back up on the second camera.
+                HexIn = "6500"
+            Case 45
+                ' Index 45 sends the supporting data as the whole command body, with no
+                ' prefix.
+                HexIn = TextBoxTST_CAMERASupportingData.Text
+        End Select
+    End Sub
+
     Private Sub ButtonTST_CAMERA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTST_CAMERA.Click
         Try
             If (ComboBoxTST_CAMERA.SelectedIndex = -1) Then
@@ -370,109 +480,7 @@ GetManualParameterInput: 'I shudda used a while loop
                 Exit Sub
             End If
 
-            ' Each index maps to a fixed command prefix. For the Hex cases the supporting data is
-            ' appended as typed, with no check of length or digits.
-            Select Case ComboBoxTST_CAMERA.SelectedIndex
-
-                Case 0
-                    ' ASCII cases send the text converted to hex, followed by a 00 byte after the
-                    ' text.
-                    HexIn = "0100" & Ascii2Hex(TextBoxTST_CAMERASupportingData.Text) & "00"
-                Case 1
-                    HexIn = "0104" & Ascii2Hex(TextBoxTST_CAMERASupportingData.Text) & "00"
-                Case 2
-                    HexIn = "06" & TextBoxTST_CAMERASupportingData.Text
-                Case 3
-                    HexIn = "080000" & TextBoxTST_CAMERASupportingData.Text
-                Case 4
-                    HexIn = "080001" & TextBoxTST_CAMERASupportingData.Text
-                Case 5
-                    HexIn = "080008" & TextBoxTST_CAMERASupportingData.Text
-                Case 6
-                    HexIn = "08000A" & TextBoxTST_CAMERASupportingData.Text
-                Case 7
-                    HexIn = "0801"
-                Case 8 'Get Status
-                    HexIn = "0A01"
-                Case 9 'Smooth Zoom Stop
-                    HexIn = "0A0000"
-                Case 10
-                    ' "0A00010000" followed by 16 hex digits, so this sends 8 bytes of 00. Case 11
-                    ' sends the same layout with 8 bytes of FF.
-                    HexIn = "0A000100000000000000000000"
-                Case 11
-                    HexIn = "0A00010000FFFFFFFFFFFFFFFF"
-                Case 12
-                    HexIn = "0A00010000" & TextBoxTST_CAMERASupportingData.Text
-                Case 13
-                    HexIn = "0A000200000000000000000000"
-                Case 14
-                    HexIn = "0A00020000FFFFFFFFFFFFFFFF"
-                Case 15
-                    HexIn = "0A00020000" & TextBoxTST_CAMERASupportingData.Text
-                Case 16 'Get Status
-                    HexIn = "0B01"
-                Case 17
-                    HexIn = "0B0000" & TextBoxTST_CAMERASupportingData.Text
-                Case 18
-                    HexIn = "0B0001" & TextBoxTST_CAMERASupportingData.Text
-                Case 19
-                    HexIn = "0B0002" & TextBoxTST_CAMERASupportingData.Text
-                Case 20 'White Balance Lock
-                    HexIn = "0C"
-                Case 21 'Get Status
-                    HexIn = "0D01"
-                Case 22 'Lamp Off
-                    HexIn = "0D00"
-                Case 23
-                    HexIn = "31" & TextBoxTST_CAMERASupportingData.Text
-                Case 24 'Get status
-                    HexIn = "32" & TextBoxTST_CAMERASupportingData.Text
-                Case 25
-                    HexIn = "33"
-                Case 26
-                    HexIn = "36" & TextBoxTST_CAMERASupportingData.Text
-                Case 27
-                    HexIn = "5000"
-                Case 28
-                    HexIn = "5001"
-                Case 29
-                    HexIn = "51" & TextBoxTST_CAMERASupportingData.Text
-                Case 30 'Get status
-                    HexIn = "52"
-                Case 31 'Get Profile
-                    HexIn = "53"
-                Case 32
-                    HexIn = "60" & TextBoxTST_CAMERASupportingData.Text
-                Case 33
-                    HexIn = "6100" & TextBoxTST_CAMERASupportingData.Text
-                Case 34
-                    HexIn = "6101" & TextBoxTST_CAMERASupportingData.Text
-                Case 35
-                    HexIn = "610200" & TextBoxTST_CAMERASupportingData.Text
-                Case 36
-                    HexIn = "61030000"
-                Case 37
-                    HexIn = "61030100"
-                Case 38
-                    HexIn = "61040000"
-                Case 39
-                    HexIn = "61050000"
-                Case 40
-                    HexIn = "61050100"
-                Case 41
-                    HexIn = "63"
-                Case 42
-                    HexIn = "6400"
-                Case 43
-                    HexIn = "6401"
-                Case 44 'NOTE:  This subcommand tends to reboot the radio.  It then comes back up on the second camera.
-                    HexIn = "6500"
-                Case 45
-                    ' Index 45 sends the supporting data as the whole command body, with no
-                    ' prefix.
-                    HexIn = TextBoxTST_CAMERASupportingData.Text
-            End Select
+            TST_CAMERAHexIn(ComboBoxTST_CAMERA.SelectedIndex, TextBoxTST_CAMERASupportingData)
 
             Call CommP2K("TST_CAMERA", AnsP2K, HexIn, HexOut, True)
             ' Only index 25 (subcommand "33") has its reply decoded to ASCII. Every other reply is
