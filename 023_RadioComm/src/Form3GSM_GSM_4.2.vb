@@ -114,9 +114,9 @@ Partial Public Class Form3GSM_GSM_4
 			FormGeneralPtr.SaveFileDialog1.ShowDialog()
 			OutputFileName = FormGeneralPtr.SaveFileDialog1.FileName
 			
-			' Exits on an empty name or on a name with no backslash, before any file is opened or
+			' Exits on an empty name or on a name with no folder separator, before any file is opened or
 			' command sent.
-			If OutputFileName = "" Or InStr(1, OutputFileName, "\") = 0 Then
+			If OutputFileName = "" Or InStr(1, OutputFileName, IO.Path.DirectorySeparatorChar) = 0 Then
 				Exit Sub
 			End If
 			

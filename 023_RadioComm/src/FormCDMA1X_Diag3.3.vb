@@ -205,8 +205,8 @@ Partial Public Class FormCDMA1X_Diag3
 			ModuleGlobalVariables.FormGeneralPtr.SaveFileDialog1.OverwritePrompt = True
 			ModuleGlobalVariables.FormGeneralPtr.SaveFileDialog1.ShowDialog()
 			FileName = ModuleGlobalVariables.FormGeneralPtr.SaveFileDialog1.FileName
-			' Rejects a name with no backslash, so only a full path is accepted.
-			If FileName = "" Or InStr(1, FileName, "\") = 0 Then
+			' Rejects a name with no folder separator, so only a full path is accepted.
+			If FileName = "" Or InStr(1, FileName, IO.Path.DirectorySeparatorChar) = 0 Then
 				Exit Sub
 			End If
 			

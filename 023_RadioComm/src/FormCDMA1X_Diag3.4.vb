@@ -380,9 +380,9 @@ Partial Public Class FormCDMA1X_Diag3
         ' Read outside the Try so a failure while setting up or showing the dialog still returns a
         ' value. That value is empty once the reset above has run and no file was picked.
         TmpString = ModuleGlobalVariables.FormGeneralPtr.SaveFileDialog1.FileName
-        ' InStr is 1-based and returns 0 when "\" is absent, so only names with a folder part are
+        ' InStr is 1-based and returns 0 when the folder separator is absent, so only names with a folder part are
         ' kept. For example, "C:\Logs\poll.txt" is returned and "poll.txt" becomes "".
-        If TmpString = "" Or InStr(1, TmpString, "\") = 0 Then TmpString = ""
+        If TmpString = "" Or InStr(1, TmpString, IO.Path.DirectorySeparatorChar) = 0 Then TmpString = ""
         Return TmpString
     End Function
 End Class

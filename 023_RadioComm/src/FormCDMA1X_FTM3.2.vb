@@ -25,7 +25,7 @@ Partial Friend Class FormCDMA1X_FTM3
             Do
                 SlashPos = TempPos
                 FirstPos = FirstPos + 1
-                TempPos = InStr(FirstPos, FilePath, "\")
+                TempPos = InStr(FirstPos, FilePath, IO.Path.DirectorySeparatorChar)
             Loop While TempPos <> 0
             If SlashPos <> 0 Then
                 Path = Mid(FilePath, SlashPos + 1, Len(FilePath) - SlashPos)

@@ -97,7 +97,7 @@ Partial Friend Class FormCDMA1X_PhoneT2
             Do 
                 B = A
                 intStart = intStart + 1
-                A = InStr(intStart, HandoverFilePath, "\")
+                A = InStr(intStart, HandoverFilePath, IO.Path.DirectorySeparatorChar)
             Loop Until A = 0
             If B <> 0 Then
                 sPath = Mid(HandoverFilePath, B + 1, Len(HandoverFilePath) - B)

@@ -280,7 +280,7 @@ Partial Friend Class FormGSM_4
             FName = FormGeneralPtr.SaveFileDialog1.FileName
 
             ' Check that a file was selected
-            If FName = "" Or InStr(1, FName, "\") = 0 Then
+            If FName = "" Or InStr(1, FName, IO.Path.DirectorySeparatorChar) = 0 Then
                 Exit Sub
             End If
 

@@ -388,6 +388,10 @@ Partial Friend Class FormMDIMain
 			mnuSetVirtualPort.Enabled = False
 			CommP2KPtr.Virtual_Port = "0"
 			CommQCPtr.Virtual_Port = "0"
+			VirtualPortQC = 0
+			VirtualPortP2K = 0
+			SaveSetting("RadioComm", "Settings", "VirtualPortQC", "0")
+			SaveSetting("RadioComm", "Settings", "VirtualPortP2K", "0")
 		Catch ex As System.Exception
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try

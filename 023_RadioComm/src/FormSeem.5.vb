@@ -71,10 +71,10 @@ Partial Friend Class FormSeem
 					'the reply's first byte is its status
 					If ReadOK Then DataGridSEEM.Item(I, 4) = Mid(HexOut, 3)
 				Else
-					'item low byte first, 128 data bytes, status; the reply echoes the opcode and item
+					'item low byte first, 128 data bytes, status; the reply echoes the item
 					CommQC("NVRead", AnsQC, Mid(SEEMFull, 3, 2) & Mid(SEEMFull, 1, 2) & New String("0"c, 256) & "0000", HexOut, True)
 					ReadOK = AnsQC
-					If ReadOK Then DataGridSEEM.Item(I, 4) = IIf(HexOut.EndsWith("0000"), Mid(HexOut, 7, SEEMDataStoredSize * 2), "Not Programmed")
+					If ReadOK Then DataGridSEEM.Item(I, 4) = IIf(HexOut.EndsWith("0000"), Mid(HexOut, 5, SEEMDataStoredSize * 2), "Not Programmed")
 				End If
 
 				If ReadOK Then

@@ -108,8 +108,8 @@ Partial Friend Class FormSeem
             strSaveFileName = FormGeneralPtr.SaveFileDialog1.FileName
 
             ' InStr returns a position and False converts to 0, so this exits when the dialog was
-            ' cancelled or when the name holds no backslash.
-            If strSaveFileName = "" Or InStr(1, strSaveFileName, "\") = False Then Exit Sub
+            ' cancelled or when the name holds no folder separator.
+            If strSaveFileName = "" Or InStr(1, strSaveFileName, IO.Path.DirectorySeparatorChar) = False Then Exit Sub
 
             StopRowColChecking = True
 

@@ -43,7 +43,7 @@ Partial Friend Class FormSeem
 
 
 			If Style = "FromFile" Then
-				PathArray = Split(FileName, "\")
+				PathArray = Split(FileName, IO.Path.DirectorySeparatorChar)
 
 				If PathArray(UBound(PathArray)) = "Complete_QC_NV_Backup.RBU" Then
 
@@ -507,7 +507,7 @@ Partial Friend Class FormSeem
             OutFile = FormGeneralPtr.SaveFileDialog1.FileName
             ' The file name is set empty before the dialog, so a cancelled dialog leaves it empty
             ' and nothing is written.
-            If (OutFile = "") Or InStr(1, OutFile, "\") = 0 Then
+            If (OutFile = "") Or InStr(1, OutFile, IO.Path.DirectorySeparatorChar) = 0 Then
                 Exit Sub
             End If
             Try

@@ -37,7 +37,7 @@ Friend Class FormTestCommandScript
             Do
                 IPos = NextPos
                 I += 1
-                NextPos = InStr(I, ScriptPath, "\")
+                NextPos = InStr(I, ScriptPath, IO.Path.DirectorySeparatorChar)
             Loop Until NextPos = 0
 		    
 		    ' Under Option Strict Off any nonzero IPos counts as True.

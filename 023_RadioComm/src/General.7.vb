@@ -339,7 +339,7 @@ EnterSPC:
                 Dim fos As java.io.FileOutputStream
 
                 Dim Outputfolder As String
-                Outputfolder = Mid$(Filename, 1, Filename.LastIndexOf("\") + 1)
+                Outputfolder = Mid$(Filename, 1, Filename.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
                 Dim BaseFolder As String = Path.GetFullPath(If(Outputfolder = "", ".", Outputfolder))
                 If Not BaseFolder.EndsWith(Path.DirectorySeparatorChar.ToString()) Then

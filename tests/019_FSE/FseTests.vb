@@ -9,7 +9,7 @@ Public Class FseTests
     End Function
 
     ' Starts FSE and runs Steps on its open form; the user picks model 3G when asked.
-    Private Shared Sub WithFse(ByVal Steps As Action(Of Form))
+    Friend Shared Sub WithFse(ByVal Steps As Action(Of Form))
         ModalUi.Answers("FormProductSelection") = Sub(P)
                                                       Ctl(P, "ComboBoxProductSelection").SelectedIndex = 3
                                                       Click(P, "ButtonOk")
