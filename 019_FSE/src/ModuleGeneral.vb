@@ -579,6 +579,7 @@ Module ModuleGeneral
 
         Try
 
+            Path = Replace(Path, "/", "\") ' the PC file list holds its paths with "\"
             SplitPath = Split(Path, "\")
             MaxArray = SplitPath.GetUpperBound(0)
             ViewFilesModifyDate = New CollectionInt16
@@ -1005,7 +1006,7 @@ EndPrintLine:
                         'Display the child directory name in the tree.
                         LVNode.Text = oChildDir.Name
                         'Store the full directory path in the tag.
-                        LVNode.Tag = oChildDir.FullName
+                        LVNode.Tag = Replace(oChildDir.FullName, "/", "\") ' as the PC file list holds it
                         'Make the nodes easy to view.
                         LVNode.ImageIndex = 0
                         LVNode.SelectedImageIndex = 0

@@ -7,6 +7,7 @@ Public Class CommP2K
     Private PortNumber As Integer = 1
     Private BaudRate As Integer = 115200
     Private PortOpen As Boolean
+    Private ModeBeforePort As String = "RS232"
     Private DTRLine As Boolean = True
     Private SocketsIP As String = ""
     Private SocketsPort As String = ""
@@ -103,6 +104,9 @@ Public Class CommP2K
         PortNumber = Port
         BaudRate = Baud
         PortOpen = True
+        ' The link goes over the COM port while it is open; closing it gives the link back to the
+        ' mode the driver was set to before (Toggle On/Off Line opens it only for the toggle).
+        If CommMode <> "RS232" Then ModeBeforePort = CommMode
         CommMode = "RS232"
         Phone.Log("P2K|SetupComPort|" & Port & "|" & Baud)
         Return 1
@@ -110,6 +114,7 @@ Public Class CommP2K
 
     Public Function CloseComPort() As Integer
         PortOpen = False
+        CommMode = ModeBeforePort
         Phone.Log("P2K|CloseComPort|")
         Return 1
     End Function

@@ -3,6 +3,12 @@ Imports System.Windows.Forms
 ' 019_FSE as RadioComm starts it (ClassEngine.LoadDll + ClassStartUp.Initialize(Engine)); all phone
 ' file access goes through 018's FileSystem.dll, which FSE loads from RadioComm's folder.
 Public Class FseTests
+    Implements IDisposable
+
+    ' The reply file a test wrote goes with it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ReplyFile()
+    End Sub
 
     Private Shared Function Hx(ByVal Text As String) As String
         Return String.Concat(Text.Select(Function(C) Asc(C).ToString("X2")))
@@ -28,13 +34,12 @@ Public Class FseTests
         Return "00000002" & String.Concat(Files.Select(Function(F, I) Hx(F).PadRight(Width, "0"c) & New String("0"c, 16) & "0001" & "0002" & (I + 12).ToString("X8")))
     End Function
 
-    ' Mode P2K, Read Files: the phone lists its folder /a/ (first, as a volume lists itself), /a/b/c.txt and /a/b/d.txt.
-    Private Shared Sub ReadPhone(ByVal F As Form)
+    ' Mode P2K, Read Files: the reply file has the phone list its folder /a/ (first, as a volume
+    ' lists itself), /a/b/c.txt and /a/b/d.txt, a page and the end reply "00"; More follows.
+    Private Shared Sub ReadPhone(ByVal F As Form, ByVal ParamArray More() As String)
         Phone.SetCommMode("PSTUSB")
         Click(F, "RadioButtonP2k")
-        Reply("OPCODE=004A", "000A", 8, "")
-        Reply("OPCODE=004A", "0007", 8, "0002")
-        Paged("0008", "00", Listing("/a/", "/a/b/c.txt", "/a/b/d.txt"))
+        ReplyFile({"OPCODE=004A|000A|8|", "OPCODE=004A|0007|8|0002", "OPCODE=004A|0008|8|" & Listing("/a/", "/a/b/c.txt", "/a/b/d.txt"), "OPCODE=004A|0008|8|00"}.Concat(More).ToArray())
         Click(F, "ButtonReadFiles")
     End Sub
 
@@ -84,12 +89,12 @@ Public Class FseTests
     <Fact>
     Public Sub DeleteRemovesThePhoneFileAfterConfirmation()
         WithFse(Sub(F)
-                    ReadPhone(F)
+                    ' after the delete the phone lists its files again
+                    ReadPhone(F, "OPCODE=004A|0008|8|" & Listing("/a/", "/a/b/d.txt"), "OPCODE=004A|0008|8|00")
                     PickPhoneFile(F, 0)
                     Assert.Equal("c.txt d.txt", String.Join(" ", CType(Ctl(F, "ListViewPhone"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text)))
                     Reply("OPCODE=004A", "0005", 8, "00")
                     ClearLog()
-                    Paged("0008", "00", Listing("/a/", "/a/b/d.txt"))
                     ModalUi.Confirm = True
                     Ctl(F, "MenuItemLV_Delete").PerformClick()
                     Assert.Equal("Are you sure you want to delete the file " & vbCrLf & vbCrLf & "a/b/c.txt.", ModalUi.Messages.Single())
@@ -101,7 +106,8 @@ Public Class FseTests
     Public Sub DraggingAPhoneFileToAPcFolderCopiesIt()
         Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "fse" & Guid.NewGuid.ToString("N"))).FullName
         WithFse(Sub(F)
-                    ReadPhone(F)
+                    ' the phone's file c.txt reads "Hi" in one page, then the end reply "08"
+                    ReadPhone(F, "OPCODE=004A|000100000400|8|4869", "OPCODE=004A|000100000400|8|08")
                     Dim PC As TreeView = Ctl(F, "TreeViewPC")
                     For Each Part As String In Folder.Trim("/"c).Split("/"c)
                         PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
@@ -110,7 +116,6 @@ Public Class FseTests
                     Reply("OPCODE=004A", "0000FFFFFFFF", 8, "00")
                     Reply("OPCODE=004A", "0004", 8, "00")
                     ClearLog()
-                    Paged("000100000400", "08", "4869")
                     Invoke(F, "ListViewPC_MouseUp", Ctl(F, "ListViewPC"), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                 End Sub)
         Assert.Contains("P2K|OPCODE=004A|0000FFFFFFFF" & Hx("/a/b/c.txt"), Sent())

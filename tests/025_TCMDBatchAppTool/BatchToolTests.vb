@@ -3,6 +3,12 @@ Imports System.Windows.Forms
 ' 025_TCMDBatchAppTool as RadioComm's applet: ClassEngine.LoadDll + ClassStartUp.Initialize(Engine)
 ' (Applications/TCMD_Batch_App_Tool.dll), phone access through 018's FileSystem.dll.
 Public Class BatchToolTests
+    Implements IDisposable
+
+    ' The reply file a test wrote goes with it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ReplyFile()
+    End Sub
 
     Private Shared Function Hx(ByVal Text As String) As String
         Return String.Concat(Text.Select(Function(C) Asc(C).ToString("X2")))
@@ -53,10 +59,8 @@ Public Class BatchToolTests
                                            End Sub
         WithTool(Sub(F)
                      Ctl(F, "TabControlMain").SelectedIndex = 3
-                     Reply("OPCODE=004A", "000A", 8, "")
-                     Reply("OPCODE=004A", "0007", 8, "0002")
                      Dim Item As Func(Of String, String) = Function(N) Hx(N).PadRight(20, "0"c) & New String("0"c, 16) & "00010002" & "00000800"
-                     Paged("0008", "00", "00000002" & Item("/a/") & Item("/a/b/c.bat") & Item("/a/b/d.txt"))
+                     ReplyFile("OPCODE=004A|000A|8|", "OPCODE=004A|0007|8|0002", "OPCODE=004A|0008|8|00000002" & Item("/a/") & Item("/a/b/c.bat") & Item("/a/b/d.txt"), "OPCODE=004A|0008|8|00")
                      Click(F, "ButtonRefreshPhone")
                      Assert.Equal("a/b", Ctl(F, "TextBoxPhoneDirectory").Text)
                      Assert.Equal({"c.bat", "d.txt"}, CType(Ctl(F, "ListViewPhoneFileList"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text))

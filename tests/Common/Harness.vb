@@ -68,6 +68,13 @@ Public Module Harness
         Phone.AddReply(Cmd, HexInPrefix, Status, HexOut)
     End Sub
 
+    ' The simulated phone's reply file (out/PhoneCommReplies.txt) as a user writes it, one reply a
+    ' line "Cmd|HexInPrefix|Status|HexOut"; with no lines the file is removed.
+    Public Sub ReplyFile(ByVal ParamArray Lines() As String)
+        Dim FileName As String = IO.Path.Combine(OutDir, "PhoneCommReplies.txt")
+        If Lines.Length = 0 Then IO.File.Delete(FileName) Else IO.File.WriteAllLines(FileName, Lines)
+    End Sub
+
     Private ReadOnly Property LogFile() As String
         Get
             Return IO.Path.Combine(OutDir, "PhoneComm.log")
