@@ -16,10 +16,11 @@ Partial Class Form3G_4
     Private Sub cmdSetAudLvl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetAudLvl.Click
         Try
             HexIn = Hex(UpDownAudLvl.Value)
-            ' This sends one byte, zero-padded to two digits. A value above 255 makes the padding
-            ' count negative and throws, so the up-down range must stay within 0 to 255.
+            ' AUD_LVL takes the level as one byte (the Get sends 80), zero-padded to two digits. A
+            ' value above 255 makes the padding count negative and throws, so the up-down range must
+            ' stay within 0 to 255.
             HexIn = New String("0", 2 - Len(HexIn)) & HexIn
-            CommQC("FTM_SET_AUDIO_LEVEL", AnsQC, HexIn, "", True)
+            CommP2K("AUD_LVL", AnsP2K, HexIn, HexOut, True)
 
         Catch er As Exception
             ErrorHandler(er, "", Nothing, Nothing)

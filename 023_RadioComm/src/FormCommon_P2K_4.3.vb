@@ -257,4 +257,123 @@ Partial Class FormCommon_P2K_4
         End Try
     End Sub
 
+    Private Sub ButtonSBSDY_LCK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSBSDY_LCK.Click
+        Try
+            If ComboBoxSBSDY_LCK.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for SBSDY_LCK", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            ' The lock type, then the decimal code as ASCII.
+            CommP2K("SBSDY_LCK", AnsP2K, Mid(ComboBoxSBSDY_LCK.Text, 1, 2) & Ascii2Hex(TextBoxSBSDY_LCKCode.Text), HexOut, True)
+            TextBoxSBSDY_LCKStatus.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonSMARTCARD_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSMARTCARD.Click
+        Try
+            CommP2K("SMARTCARD", AnsP2K, Mid(ComboBoxSMARTCARD.Text, 1, 2) & TextBoxSMARTCARDReaderID.Text & TextBoxSMARTCARDFile.Text & TextBoxSMARTCARDRecordNumber.Text & TextBoxSMARTCARDRecordOffset.Text & TextBoxSMARTCARDLength.Text & TextBoxSMARTCARDData.Text, HexOut, True)
+            TextBoxSMARTCARDData.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonSTACK_DEBUG_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSTACK_DEBUG.Click
+        Try
+            CommP2K("STACK_DEBUG", AnsP2K, TextBoxSTACK_DEBUGInput.Text, HexOut, True)
+            TextBoxSTACK_DEBUGOutput.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonSWT_RFOn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSWT_RFOn.Click
+        Try
+            Call CommP2K("SWT_RF", AnsP2K, "01", "", True)
+            ButtonSWT_RFOn.BackColor = ButtonColorGreen
+            ButtonSWT_RFOff.BackColor = ButtonColorOrig
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonSWT_RFOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSWT_RFOff.Click
+        Try
+            Call CommP2K("SWT_RF", AnsP2K, "00", "", True)
+            ButtonSWT_RFOff.BackColor = ButtonColorGreen
+            ButtonSWT_RFOn.BackColor = ButtonColorOrig
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonVERSION_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVERSION.Click
+        Try
+            If ComboBoxVERSION.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for VERSION Parameter", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+
+            If Mid(ComboBoxVERSION.Text, 1, 4) = "9999" Then        'Manual Entry
+TryAgain:
+                InputAnswer = InputBox("Enter Version Parameter (2 Bytes Hex)", "Version Parameter Manual Entry", "", -1, -1)
+                If InputAnswer = "" Then Exit Sub
+                If Len(InputAnswer) <> 4 Then
+                    IntResponse = MsgBox("Invalid Version Parameter Value", MsgBoxStyle.Critical, "Error")
+                    GoTo TryAgain
+                End If
+                HexIn = InputAnswer
+            Else
+                HexIn = Mid(ComboBoxVERSION.Text, 1, 4)
+            End If
+
+            TextBoxVERSION.Text = ""        'Clean out text window
+
+            Call CommP2K("VERSION", AnsP2K, HexIn, HexOut, True)
+
+            If AnsP2K = 6 Or AnsP2K = 8 Then       'ACK, with data or without
+                Select Case Mid(ComboBoxVERSION.Text, 1, 4)
+                    Case "0001"
+                        TextBoxVERSION.Text = Mid(HexOut, 3)
+                    Case "0003", "0007", "0008", "0009", "FFFF"
+                        TextBoxVERSION.Text = Hex2Ascii(Mid(HexOut, 3), False)
+                    Case "110F"
+                        TextBoxVERSION.Text = Hex2Ascii(HexOut, False)
+                    Case Else
+                        TextBoxVERSION.Text = HexOut
+                End Select
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonVibratorOff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonVibratorOff.Click
+        Try
+            CommP2K("VIBRATOR", AnsP2K, "00", HexOut, True)
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonVibratorPrimaryFull_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonVibratorPrimaryFull.Click
+        Try
+            CommP2K("VIBRATOR", AnsP2K, "64", HexOut, True)
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonVibratorSecFull_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonVibratorSecFull.Click
+        Try
+            ' No page gives the second vibrator's layout (README, Notes): its number (01) goes
+            ' before the full level, as LEDS puts the LED before its state.
+            CommP2K("VIBRATOR", AnsP2K, "0164", HexOut, True)
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

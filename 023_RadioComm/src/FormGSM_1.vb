@@ -88,10 +88,10 @@ Partial Friend Class FormGSM_1
     Friend WithEvents lblWriteDAData As System.Windows.Forms.Label
     Friend WithEvents frmWriteDA As System.Windows.Forms.GroupBox
     Friend WithEvents txtRecordNumber As System.Windows.Forms.TextBox
-    Friend WithEvents comboPhase As System.Windows.Forms.ComboBox
+    Public WithEvents comboPhase As System.Windows.Forms.ComboBox
     Friend WithEvents cmdPhaseExecute As System.Windows.Forms.Button
-    Friend WithEvents optPhaseGet As System.Windows.Forms.RadioButton
-    Friend WithEvents optPhaseSet As System.Windows.Forms.RadioButton
+    Public WithEvents optPhaseGet As System.Windows.Forms.RadioButton
+    Public WithEvents optPhaseSet As System.Windows.Forms.RadioButton
     Friend WithEvents cmdClearPhaseData As System.Windows.Forms.Button
     Friend WithEvents lblRecordNumber As System.Windows.Forms.Label
     Friend WithEvents lblPhaseParameter As System.Windows.Forms.Label
@@ -132,7 +132,7 @@ Partial Friend Class FormGSM_1
     Friend WithEvents UpDownDPDelay4 As System.Windows.Forms.NumericUpDown
     Friend WithEvents UpDownDPDelay5 As System.Windows.Forms.NumericUpDown
     Friend WithEvents chkLCA As System.Windows.Forms.CheckBox
-    Friend WithEvents chkPhaseFormatting As System.Windows.Forms.CheckBox
+    Public WithEvents chkPhaseFormatting As System.Windows.Forms.CheckBox
     Friend WithEvents Line4 As System.Windows.Forms.Label
     Friend WithEvents CheckBoxCARRIER_SYN_ATTN As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxCARRIERDynamicPower As System.Windows.Forms.CheckBox

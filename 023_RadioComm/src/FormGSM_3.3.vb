@@ -565,4 +565,149 @@ Partial Class FormGSM_3
         End Try
     End Sub
 
+    Private Sub cmdBTExecute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBTExecute.Click
+        Dim TCIin As String
+        Try
+            If ComboBTTCIParm.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for BT TCI Parameter", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            ' The first two characters of the combo entry are the TCI parameter byte; "99" means
+            ' enter it by hand.
+            If Mid(ComboBTTCIParm.Text, 1, 2) = "99" Then
+GetAnotherBTParm:
+                InputAnswer = InputBox("Enter BT TCI Parameter (1 Byte Hex)", "BT TCI Parameter Manual Entry")
+                If InputAnswer = "" Then Exit Sub
+                If Len(InputAnswer) <> 2 Then
+                    IntResponse = MsgBox("Invalid BT TCI Parameter Value", MsgBoxStyle.Critical, "Error")
+                    GoTo GetAnotherBTParm
+                End If
+                TCIin = InputAnswer
+            Else
+                TCIin = Mid(ComboBTTCIParm.Text, 1, 2)
+            End If
+            HexIn = TCIin & txtBTDataToRadio.Text
+
+            If chkBlueTooth.CheckState = System.Windows.Forms.CheckState.Checked Then Poll_After_Command = True
+
+            CommP2K("BT", AnsP2K, HexIn, HexOut, True)
+
+            txtBTDataFromRadio.Text = HexOut
+            If chkBlueTooth.CheckState = System.Windows.Forms.CheckState.Checked Then
+                txtBTPollData.Text = PollingHexData
+                Poll_After_Command = False
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdCALLPlace_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCALLPlace.Click
+        Try
+            cmdCALLPlace.BackColor = ButtonColorOrig
+            CommP2K("CALL", AnsP2K, "00", HexOut, True)
+            If HexOut = "00" Then
+                cmdCALLPlace.BackColor = ButtonColorGreen
+            Else
+                cmdCALLPlace.BackColor = ButtonColorRed
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdCALLEnd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCALLEnd.Click
+        Try
+            cmdCALLEnd.BackColor = ButtonColorOrig
+            CommP2K("CALL", AnsP2K, "03", HexOut, True)
+            If HexOut = "00" Then
+                cmdCALLEnd.BackColor = ButtonColorGreen
+            Else
+                cmdCALLEnd.BackColor = ButtonColorRed
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdHibernate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHibernate.Click
+        Try
+            ' No page gives a HIBERNATE handler (README, Notes): the group's caption is the command
+            ' and, with no inputs in the group, it goes with no data.
+            CommP2K("HIBERNATE", AnsP2K, "", HexOut, True)
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdKJAVA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdKJAVA.Click
+        Try
+            If comboKJAVA.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for KJAVA Parameter", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            txtKJAVAStatus.Text = ""
+            txtKJAVAData.Text = ""
+            ' The reply is the result status byte, then the versions as ASCII (as Form3G_6 reads
+            ' KJAVA 00).
+            CommP2K("KJAVA", AnsP2K, Mid(comboKJAVA.Text, 1, 2), HexOut, True)
+            txtKJAVAStatus.Text = Mid(HexOut, 1, 2)
+            txtKJAVAData.Text = Hex2Ascii(Mid(HexOut, 3), False)
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdRD_IC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRD_IC.Click
+        Dim Filename As String
+        Try
+            ' The group's caption names the command; sent with a single 00 byte as RD_ID is on
+            ' Form3G_5, and the reply saved to a text file.
+            CommP2K("RD_ID_GSM", AnsP2K, "00", HexOut, True)
+            If Len(HexOut) > 0 Then
+                FormGeneralPtr.SaveFileDialog1.Filter = "Text Files (*.txt)|*.txt"
+                FormGeneralPtr.SaveFileDialog1.FilterIndex = 1
+                FormGeneralPtr.SaveFileDialog1.DefaultExt = ".txt"
+                FormGeneralPtr.SaveFileDialog1.FileName = ""
+                FormGeneralPtr.SaveFileDialog1.Title = "Save to File"
+                FormGeneralPtr.SaveFileDialog1.OverwritePrompt = True
+                FormGeneralPtr.SaveFileDialog1.ShowDialog()
+                Filename = FormGeneralPtr.SaveFileDialog1.FileName
+                If Filename = "" Then Exit Sub
+                Try
+                    FileOpen(1, Filename, OpenMode.Output)
+                Catch
+                    IntResponse = MsgBox("Error while attempting to open output file.", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                End Try
+                PrintLine(1, "Full Response from test command:  0x" & HexOut)
+                PrintLine(1, "0x" & Mid(HexOut, 1, 2) & " 0x" & Mid(HexOut, 3, 2) & " 0x" & Mid(HexOut, 5, 2) & " 0x" & Mid(HexOut, 7, 2) & " 0x" & Mid(HexOut, 9, 2) & " 0x" & Mid(HexOut, 11, 2) & " 0x" & Mid(HexOut, 13, 2) & " 0x" & Mid(HexOut, 15, 2) & " 0x" & Mid(HexOut, 17, 2) & " 0x" & Mid(HexOut, 19, 2) & " 0x" & Mid(HexOut, 21, 2) & " 0x" & Mid(HexOut, 23, 2) & " 0x" & Mid(HexOut, 25, 2) & " 0x" & Mid(HexOut, 27, 2) & " 0x" & Mid(HexOut, 29, 2) & " 0x" & Mid(HexOut, 31, 2))
+                FileClose(1)
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub cmdTST_MMC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTST_MMC.Click
+        Try
+            If ComboTST_MMC.SelectedIndex = -1 Then
+                IntResponse = MsgBox("Not a Valid Selection for TST_MMC Parameter", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+            HexIn = Mid(ComboTST_MMC.Text, 1, 4)
+            If HexIn = "9999" Then
+                InputAnswer = InputBox("Enter TST_MMC Parameter (2 Bytes Hex)", "TST_MMC Parameter Manual Entry", "")
+                If InputAnswer = "" Or Len(InputAnswer) > 4 Then Exit Sub
+                HexIn = New String("0", 4 - Len(InputAnswer)) & InputAnswer
+            End If
+            ' Parameters from 0100 up write the data box; the others read into it.
+            If HexIn >= "0100" Then HexIn &= txtTST_MMCData.Text
+            Call CommP2K("TST_MMC", AnsP2K, HexIn, HexOut, True)
+            If Mid(HexIn, 1, 4) < "0100" Then txtTST_MMCData.Text = HexOut
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
 End Class

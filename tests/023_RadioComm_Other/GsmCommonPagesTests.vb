@@ -1,0 +1,50 @@
+Imports System.Windows.Forms
+
+' The GSM and Common pages' buttons that had no handler, PHASE on GSM 1 and Set Aud Lvl, built and
+' pressed as in RadioCommOtherTests (whose page helpers these share).
+Partial Public Class RadioCommOtherTests
+
+    <Fact>
+    Public Sub CommonPage4UnlocksWithTheTypedCode()
+        Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_4")
+        Ctl(P, "ComboBoxSBSDY_LCK").SelectedIndex = 1
+        Ctl(P, "TextBoxSBSDY_LCKCode").Text = "1234"
+        Reply("SBSDY_LCK", "01", 8, "00")
+        Click(P, "ButtonSBSDY_LCK")
+        Assert.Equal({"P2K|SBSDY_LCK|0131323334"}, Cmds("SBSDY_LCK"))
+        Assert.Equal("00", Ctl(P, "TextBoxSBSDY_LCKStatus").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GSMPage3SendsBlueToothDataAndShowsTheReply()
+        Dim P As Form = Page(2, "FormGSM_Header", "FormGSM_3")
+        Ctl(P, "ComboBTTCIParm").SelectedIndex = 1
+        Ctl(P, "txtBTDataToRadio").Text = "0C03"
+        Reply("BT", "01", 8, "0E04")
+        Click(P, "cmdBTExecute")
+        Assert.Equal({"P2K|BT|010C03"}, Cmds("BT"))
+        Assert.Equal("0E04", Ctl(P, "txtBTDataFromRadio").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GSMPage1GetsThePhaseParameter()
+        Dim P As Form = Page(2, "FormGSM_Header", "FormGSM_1")
+        Ctl(P, "comboPhase").SelectedIndex = 1
+        Ctl(P, "optPhaseGet").Checked = True
+        Reply("PHASE", "005B40", 8, "0011223344")
+        Click(P, "cmdPhaseExecute")
+        Assert.Equal({"P2K|PHASE|005B40"}, Cmds("PHASE"))
+        Assert.StartsWith("1122  3344", Ctl(P, "txtPhaseData").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ThreeGPage4SetsTheAudioLevelOverP2K()
+        Dim P As Form = Page(5, "Form3G_Header", "Form3G_4")
+        Ctl(P, "UpDownAudLvl").Value = 7
+        Click(P, "cmdSetAudLvl")
+        Assert.Equal({"P2K|AUD_LVL|07"}, Cmds("AUD_LVL"))
+        Assert.Empty(Sent().Where(Function(L) L.StartsWith("QC|")))
+        Assert.Contains("AUD_LVL", Status())
+    End Sub
+
+End Class
