@@ -92,6 +92,15 @@ Public Class RadioCommOtherTests
     End Sub
 
     <Fact>
+    Public Sub CommonPage4ReadsBatteryData()
+        Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_4")
+        Reply("BATT", "00", 8, "0123")
+        Click(P, "ButtonBATTReadData")
+        Assert.Equal({"P2K|BATT|00"}, Cmds("BATT"))
+        Assert.Equal("0123", Ctl(P, "TextBoxBATTOutput").Text)
+    End Sub
+
+    <Fact>
     Public Sub CommonPage6SetsTheDmbFrequency()
         Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_6")
         Ctl(P, "TextBoxDMBFrequency").Text = "1000"
@@ -128,6 +137,15 @@ Public Class RadioCommOtherTests
         Assert.Equal({"P2K|RDWR_I2C|0001A00002BEEF", "P2K|RDWR_I2C|0000A000020002"}, Cmds("RDWR_I2C"))
         Assert.Equal("1234", Ctl(P, "TextBoxRDWR_I2CData").Text)
         Assert.False(Ctl(P, "TextBoxRDWR_I2CData").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub GSMPage3AsksTheHardDiskForItsStatus()
+        Dim P As Form = Page(2, "FormGSM_Header", "FormGSM_3")
+        Reply("TST_HDD", "03", 8, "0F")
+        Click(P, "ButtonTST_HDDGetFSStatus")
+        Assert.Equal({"P2K|TST_HDD|03"}, Cmds("TST_HDD"))
+        Assert.Equal("0F", Ctl(P, "TextBoxTST_HDDResults").Text)
     End Sub
 
     <Fact>
