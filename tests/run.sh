@@ -10,9 +10,6 @@ PARTS="$1"
 # the user's NuGet folder, where the first build of the tests restores it.
 NUGET_HOME=~
 RUNNER="$NUGET_HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48"
-if [ ! -f "$OUT/RadioComm.exe" ] && [ -z "$RC_EXE" ] && [ -f /work/scratch/RadioComm.exe ]; then
-  export RC_EXE=/work/scratch/RadioComm.exe
-fi
 # A stray out/tests/Tests.dll would be taken for every part's own under MONO_IOMAP=all.
 rm -f "$OUT/tests/Tests.dll"
 # Settings (the registry) and file-dialog memory start empty in a home of the tests' own.

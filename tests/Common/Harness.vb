@@ -30,9 +30,7 @@ Public Module Harness
     Public ReadOnly Property Engine() As Object
         Get
             If EngineObject Is Nothing Then
-                Dim Exe As String = Environment.GetEnvironmentVariable("RC_EXE")
-                If String.IsNullOrEmpty(Exe) Then Exe = IO.Path.Combine(OutDir, "RadioComm.exe")
-                Dim RC As Assembly = Assembly.LoadFrom(Exe)
+                Dim RC As Assembly = Assembly.LoadFrom(IO.Path.Combine(OutDir, "RadioComm.exe"))
                 Dim Globals As Type = RC.GetType("RadioComm.ModuleGlobalVariables")
                 SetMember(Globals, "RCAppPath", OutDir)
                 EngineObject = Activator.CreateInstance(RC.GetType("RadioComm.ClassEngine"))
