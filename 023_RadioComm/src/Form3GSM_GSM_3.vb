@@ -205,6 +205,37 @@ Partial Class Form3GSM_GSM_3
         End Try
     End Sub
 
+    Private Stop_RQBER_Polling As Boolean
+
+    Private Sub ButtonRQBERPollOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRQBERPollOn.Click
+        Try
+            ButtonRQBERPollOn.BackColor = ButtonColorGreen
+            ButtonRQBERPollOff.BackColor = ButtonColorOrig
+
+            Stop_RQBER_Polling = False
+
+            ' The loop runs on the UI thread; DoEvents lets the Stop Poll click run and set the flag.
+            Do Until Stop_RQBER_Polling = True
+                Call ButtonRQBER_Click(Form3GSM_GSM_3Ptr, New System.EventArgs())
+                System.Windows.Forms.Application.DoEvents()
+                Wait_Monitor(1)
+            Loop
+
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub ButtonRQBERPollOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRQBERPollOff.Click
+        Try
+            Stop_RQBER_Polling = True
+            ButtonRQBERPollOn.BackColor = ButtonColorOrig
+            ButtonRQBERPollOff.BackColor = ButtonColorGreen
+        Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
     Private Sub ButtonRQBER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRQBER.Click
         Try
             Call CommP2K("RQBER", AnsP2K, "", HexOut, True)

@@ -87,7 +87,7 @@ Partial Friend Class FormGSM_1
     Friend WithEvents comboWriteDA As System.Windows.Forms.ComboBox
     Friend WithEvents lblWriteDAData As System.Windows.Forms.Label
     Friend WithEvents frmWriteDA As System.Windows.Forms.GroupBox
-    Friend WithEvents txtRecordNumber As System.Windows.Forms.TextBox
+    Public WithEvents txtRecordNumber As System.Windows.Forms.TextBox
     Public WithEvents comboPhase As System.Windows.Forms.ComboBox
     Friend WithEvents cmdPhaseExecute As System.Windows.Forms.Button
     Public WithEvents optPhaseGet As System.Windows.Forms.RadioButton

@@ -347,8 +347,10 @@ Partial Module General
     End Sub
 
     Public Sub PHASE_Command(ByVal FormPtr As Object)
-        'PHASE Get/Set of the parameter picked in FormPtr.comboPhase ("5B - ...", record 0), data in txtPhaseData
+        'PHASE Get/Set of the parameter picked in FormPtr.comboPhase ("5B - ...") and record FormPtr.txtRecordNumber, data in txtPhaseData
         Dim PHASEData As String
+        Dim RecordNumber As Integer
+        Dim RecordBits As String
         Dim TextBoxData As String
         Dim Row As Integer
         Dim j As Integer
@@ -363,12 +365,16 @@ Partial Module General
             Else
                 PHASEData = "00" & Mid(FormPtr.comboPhase.Text, 1, 2)
             End If
+            ' The record byte (as on Form3GSM_GSM_1): the action bits (Set 00, Get 01), three bits of
+            ' the record number, then 000 for records up to 7 or 100 above; record 3 Get is 58.
+            RecordNumber = CInt(Val(FormPtr.txtRecordNumber.Text))
+            RecordBits = Mid(Dec2Bin(RecordNumber), 14, 3) & IIf(RecordNumber <= 7, "000", "100")
             If FormPtr.optPhaseSet.Checked Then
                 TextBoxData = FormPtr.txtPhaseData.Text
                 If FormPtr.chkPhaseFormatting.Checked = False Then TextBoxData = Replace(Replace(Replace(TextBoxData, " ", ""), vbCr, ""), vbLf, "")
-                CommP2K("PHASE", AnsP2K, PHASEData & "00" & TextBoxData, "", True)
+                CommP2K("PHASE", AnsP2K, PHASEData & Dec2Hex(Bin2Dec("00" & RecordBits), 1) & TextBoxData, "", True)
             ElseIf FormPtr.optPhaseGet.Checked Then
-                CommP2K("PHASE", AnsP2K, PHASEData & "40", HexOut, True)
+                CommP2K("PHASE", AnsP2K, PHASEData & Dec2Hex(Bin2Dec("01" & RecordBits), 1), HexOut, True)
                 If HexOut <> "" Then
                     HexOut = Mid(HexOut, 3)
                     FormPtr.txtPhaseData.Text = ""

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
-' The GSM and Common pages' buttons that had no handler, PHASE on GSM 1 and Set Aud Lvl, built and
-' pressed as in RadioCommOtherTests (whose page helpers these share).
+' The GSM and Common pages' buttons that had no handler, PHASE on GSM 1 and 3G 1 and Set Aud Lvl,
+' built and pressed as in RadioCommOtherTests (whose page helpers these share).
 Partial Public Class RadioCommOtherTests
 
     <Fact>
@@ -35,6 +35,23 @@ Partial Public Class RadioCommOtherTests
         Click(P, "cmdPhaseExecute")
         Assert.Equal({"P2K|PHASE|005B40"}, Cmds("PHASE"))
         Assert.StartsWith("1122  3344", Ctl(P, "txtPhaseData").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GSM1And3G1PhaseSendsTheRecordNumber()
+        For Each Names As String() In {New String() {"2", "FormGSM_Header", "FormGSM_1"}, New String() {"5", "Form3G_Header", "Form3G_1"}}
+            Dim P As Form = Page(CInt(Names(0)), Names(1), Names(2))
+            Ctl(P, "comboPhase").SelectedIndex = 1
+            Ctl(P, "txtPhaseData").Text = "AB"
+            For Each Record As String In {"3", "9"}
+                Ctl(P, "txtRecordNumber").Text = Record
+                Ctl(P, "optPhaseGet").Checked = True
+                Click(P, "cmdPhaseExecute")
+                Ctl(P, "optPhaseSet").Checked = True
+                Click(P, "cmdPhaseExecute")
+            Next
+            Assert.Equal({"P2K|PHASE|005B58", "P2K|PHASE|005B18AB", "P2K|PHASE|005B4C", "P2K|PHASE|005B0CAB"}, Cmds("PHASE"))
+        Next
     End Sub
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
-' The 3GSM "GSM 2" and "GSM 3" pages' groups that had no handler (the page helpers are
-' RadioCommOtherTests').
+' The 3GSM "GSM 2" and "GSM 3" pages' groups that had no handler, and GSM 3's RQBER poll (the
+' page helpers are RadioCommOtherTests').
 Partial Public Class RadioCommOtherTests
 
     <Fact>
@@ -29,6 +29,30 @@ Partial Public Class RadioCommOtherTests
         Click(P, "ButtonGPIO_MUX_CTRL")
         Assert.Equal({"P2K|GPIO_MUX_CTRL|0102050101"}, Cmds("GPIO_MUX_CTRL"))
         Assert.Equal("AA", Ctl(P, "TextBoxLabelGPIO_MUX_CTRLResponseData").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GSM3PollsRQBERUntilStopPoll()
+        Dim P As Form = Page(6, "Form3GSM_Header", "Form3GSM_GSM_3")
+        ReplyFile("RQBER||8|0000000A0000000100000002", "RQBER||8|000003E800000005000000F4")
+        Dim OnWhilePolling As Object = Nothing
+        Dim Stopper As New Timer With {.Interval = 50}
+        AddHandler Stopper.Tick, Sub()
+                                     If Cmds("RQBER").Length < 2 Then Exit Sub
+                                     Stopper.Stop()
+                                     OnWhilePolling = Ctl(P, "ButtonRQBERPollOn").BackColor
+                                     Click(P, "ButtonRQBERPollOff")
+                                 End Sub
+        Stopper.Start()
+        Click(P, "ButtonRQBERPollOn")
+        ReplyFile()
+        Assert.InRange(Cmds("RQBER").Length, 2, 3)
+        Assert.All(Cmds("RQBER"), Sub(L) Assert.Equal("P2K|RQBER|", L))
+        Assert.Equal("1000", Ctl(P, "TextBoxRQBERFramesCollected").Text)
+        Assert.Equal("0.1", Ctl(P, "TextBoxRQBERBitsInErrorPercent").Text)
+        Assert.Equal(Drawing.Color.LawnGreen, OnWhilePolling)
+        Assert.Equal(Drawing.Color.LawnGreen, Ctl(P, "ButtonRQBERPollOff").BackColor)
+        Assert.Equal(Drawing.SystemColors.Control, Ctl(P, "ButtonRQBERPollOn").BackColor)
     End Sub
 
 End Class
