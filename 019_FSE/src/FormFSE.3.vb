@@ -388,6 +388,10 @@ Partial Public Class FormFSE
 
         Try
 
+            ' Under Mono the context menu comes before MouseUp, so the target is taken here from
+            ' the control the menu was opened on, as MouseUp takes it (on a tree, only at a node).
+            Dim MenuSource As Control = CType(sender, MenuItem).GetContextMenu().SourceControl
+            If TypeOf MenuSource Is ListView Or TVMouseSelection IsNot Nothing Then GetTargetInfo(MenuSource)
             CopyPasteDelete()
 
         Catch ex As Exception

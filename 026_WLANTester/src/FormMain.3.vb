@@ -533,7 +533,7 @@ Partial Public Class FormMain
 
             'check last submenu
             'If the sub menu is WLAN
-            If GetSetting("RadioComm", "Settings", "LastSubMA") = 17 Then
+            If Val(GetSetting("RadioComm", "Settings", "LastSubMA")) = 17 Then
 
                 'change the request accordingly
                 CommP2K("WLAN", AnsP2K, "00010000", HexOut, True)

@@ -18,7 +18,7 @@ Partial Public Class FormMain
 
             ' When LastSubMA is 17 the result is read from the reply byte in HexOut instead of by
             ' polling, and CmdTimeout keeps its current value.
-            If GetSetting("RadioComm", "Settings", "LastSubMA", "") = 17 Then
+            If Val(GetSetting("RadioComm", "Settings", "LastSubMA", "")) = 17 Then
                 ' Normal download is opcode 00010001 with no payload.
                 CommP2K("WLAN", AnsP2K, "00010001", HexOut, True)
                 ' An answer of 6 from CommP2K is the only one treated as a delivered command; any
@@ -104,7 +104,7 @@ Partial Public Class FormMain
             ButtonFWDLTestFile.BackColor = ButtonColorOrig
             ButtonFWDLNormalFile.BackColor = ButtonColorOrig
 
-            If GetSetting("RadioComm", "Settings", "LastSubMA", "") = 17 Then
+            If Val(GetSetting("RadioComm", "Settings", "LastSubMA", "")) = 17 Then
                 ' Test-file download is opcode 00010002 followed by the filename as ASCII hex, two
                 ' hex digits per character. The text box is not checked, so an empty name sends
                 ' the bare opcode.
@@ -181,7 +181,7 @@ Partial Public Class FormMain
             ButtonFWDLTestFile.BackColor = ButtonColorOrig
             ButtonFWDLNormalFile.BackColor = ButtonColorOrig
 
-            If GetSetting("RadioComm", "Settings", "LastSubMA", "") = 17 Then
+            If Val(GetSetting("RadioComm", "Settings", "LastSubMA", "")) = 17 Then
                 ' Normal-file download is opcode 00010003 plus the filename in ASCII hex; the
                 ' polling, timeout and colour rules match the other two download handlers.
                 CommP2K("WLAN", AnsP2K, "00010003" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)

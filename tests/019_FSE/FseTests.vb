@@ -123,6 +123,30 @@ Public Class FseTests
         Assert.Empty(ModalUi.Messages)
     End Sub
 
+    ' Copy from the phone file's menu, then Paste from the menu of a right-click on blank PC list
+    ' space: under Mono the menu comes before MouseUp, so Paste finds its target itself.
+    <Fact>
+    Public Sub PastingAPhoneFileFromThePcListMenuCopiesIt()
+        Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "fse" & Guid.NewGuid.ToString("N"))).FullName
+        WithFse(Sub(F)
+                    ReadPhone(F, "OPCODE=004A|000100000400|8|4869", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|0000FFFFFFFF|8|00", "OPCODE=004A|0004|8|00")
+                    Dim PC As TreeView = Ctl(F, "TreeViewPC")
+                    For Each Part As String In Folder.Trim("/"c).Split("/"c)
+                        Invoke(F, "TreeViewPC_Click", PC, EventArgs.Empty)
+                        PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
+                    Next
+                    PickPhoneFile(F, 0)
+                    Click(F, "MenuItemLV_Copy")
+                    Dim List As ListView = Ctl(F, "ListViewPC")
+                    Invoke(F, "ListViewPC_MouseDown", List, New MouseEventArgs(MouseButtons.Right, 1, 1, List.Height - 2, 0))
+                    ' the control the right-click opened the menu on, as Mono's ContextMenu.Show keeps it
+                    SetMember(List.ContextMenu, "src_control", List)
+                    Click(F, "MenuItemLVPaste")
+                End Sub)
+        Assert.Equal("Hi", IO.File.ReadAllText(IO.Path.Combine(Folder, "c.txt")))
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
     <Fact>
     Public Sub CommandTimeoutMenuSetsTheDriverAndIsKept()
         ClearLog()

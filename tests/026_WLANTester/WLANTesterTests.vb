@@ -76,6 +76,23 @@ Public Class WLANTesterTests
         End Try
     End Sub
 
+    ' A fresh home, no family picked in RadioComm yet: a download goes out as for a family other
+    ' than WLAN, with no error box.
+    <Fact>
+    Public Sub FirmwareDownloadBeforeAFamilyIsPicked()
+        If GetSetting("RadioComm", "Settings", "LastSubMA", "?") <> "?" Then DeleteSetting("RadioComm", "Settings", "LastSubMA")
+        ModalUi.Messages.Clear()
+        Run(Sub(F)
+                Dim Boxes As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler Boxes.Tick, Sub() ModalUi.AnswerBoxes()
+                Boxes.Start()
+                SetText(F, "TextBoxFWDLFilename", "fw.bin")
+                Assert.Equal(Color.LawnGreen, Press(F, "ButtonFWDLTestFile", "00010002" & Hex("fw.bin"), "", 6))
+                Boxes.Dispose()
+            End Sub)
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
     <Fact>
     Public Sub MacAddress()
         Run(Sub(F)
