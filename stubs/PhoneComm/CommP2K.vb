@@ -1,4 +1,6 @@
-' Stand-in for PhoneComm.CommP2K, the P2K side of the phone driver (see Phone.vb).
+' Stand-in for PhoneComm.CommP2K, the P2K side of the phone driver (see Phone.vb). Over RS232
+' its frames follow RadioComm's own setting SPPTState, read for each command: "TRUE" (Include, as a
+' first start sets it) wraps them in SPPT frames, anything else sends header and data bare.
 Public Class CommP2K
 
     Private CmdTimeout As Double = 5
@@ -42,6 +44,8 @@ Public Class CommP2K
             FullReturnData = ""
             Return 6
         End If
+        Dim Sppt As Boolean = CommMode = "RS232" AndAlso GetSetting("RadioComm", "Settings", "SPPTState", "TRUE") = "TRUE"
+        If Sppt And FullSendData <> Data Then FullSendData = SpptFrame(FullSendData) ' not RAW_DATA or AT
         Phone.Log("P2K|" & Cmd & "|" & Data)
         Phone.Record("P2K", Cmd, Data)
         Dim Answer As Phone.Reply = Phone.FindReply(Cmd, Data)
@@ -57,13 +61,33 @@ Public Class CommP2K
         If Status = 6 And HexOut <> "" And CmdFormat <> "P2K05" Then Status = 8
         If Data.StartsWith("4154") Then
             FullReturnData = HexOut
-        ElseIf CmdFormat = "P2K05" Then
-            FullReturnData = "000000000000" & "8" & Mid(Tag, 2) & Opcode & "00000000" & Phone.LengthHex(HexOut, 8) & HexOut
         Else
-            FullReturnData = "000000000000" & "8" & Mid(Tag, 2) & Opcode & "0000" & Phone.LengthHex(HexOut, 4) & HexOut
+            If CmdFormat = "P2K05" Then
+                FullReturnData = "8" & Mid(Tag, 2) & Opcode & "00000000" & Phone.LengthHex(HexOut, 8) & HexOut
+            Else
+                FullReturnData = "8" & Mid(Tag, 2) & Opcode & "0000" & Phone.LengthHex(HexOut, 4) & HexOut
+            End If
+            ' Over RS232 the reply comes bare, or in SPPT after the phone's acknowledgement (an
+            ' empty SPPT frame); other links put 12 characters of their own in front.
+            If Sppt Then
+                FullReturnData = SpptFrame("") & SpptFrame(FullReturnData)
+            ElseIf CommMode <> "RS232" Then
+                FullReturnData = "000000000000" & FullReturnData
+            End If
         End If
         ExecutionTime = (Now - Started).TotalSeconds
         Return Status
+    End Function
+
+    ' An SPPT frame as RadioComm's command calculator builds one for RS232: sync AAB0, 3000, the
+    ' body's length in bytes, the body, then the sum of the bytes after the sync (last 4 digits).
+    Private Function SpptFrame(ByVal Body As String) As String
+        Dim Frame As String = "3000" & Phone.LengthHex(Body, 4) & Body
+        Dim Sum As Integer = 0
+        For i As Integer = 1 To Len(Frame) Step 2
+            Sum += CInt(Val("&H" & Mid(Frame, i, 2)))
+        Next
+        Return "AAB0" & Frame & Hex(Sum And &HFFFF).PadLeft(4, "0"c)
     End Function
 
     Public Function SetCmdTimeout(ByVal Seconds As Double) As Integer
