@@ -43,6 +43,8 @@ Friend Class FormCDMA1X_510x_Tab
                 Case "PhoneT 2"
                     Page = FormCDMA1X_PhoneT2Ptr
                     MasterMode = "QC"
+                    'this page's NV list is filled when first shown (NV_Selections_Loaded may be set by another family before it was made)
+                    If FormCDMA1X_PhoneT2Ptr.comboNVAccess.Items.Count = 0 Then LoadNVDropDowns()
                 Case "Tests (PhoneT)"
                     Page = FormCDMA1X_PhoneT_Tests1Ptr
                     MasterMode = "QC"

@@ -40,6 +40,8 @@ Friend Class FormCDMA1X_6050_Tab
                 Case "FTM CDMA"
                     Page = FormCDMA1X_FTM1_6050Ptr
                     MasterMode = "QC"
+                    'this page's NV list is filled when first shown (NV_Selections_Loaded may be set by another family before it was made)
+                    If FormCDMA1X_FTM1_6050Ptr.comboNVAccess.Items.Count = 0 Then LoadNVDropDowns()
                 Case "FTM Common 1"
                     Page = FormCDMA1X_FTM2Ptr
                     MasterMode = "QC"

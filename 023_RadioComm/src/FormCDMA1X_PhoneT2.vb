@@ -733,5 +733,58 @@ Partial Friend Class FormCDMA1X_PhoneT2
 		
 	End Sub
 	
+	''' <summary>
+	''' Writes txtNVData (hex) to the NV item chosen, padded to the 128 data bytes NVWrite carries,
+	''' as FTM Common 1's Write does; with the restart box (which only an NV write offers) the phone
+	''' is restarted (mode 0200) after a write that went through.
+	''' </summary>
+	Private Sub cmdWriteNVData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWriteNVData.Click
+		
+		Dim I As Integer
+		Dim strNVNum, strData As String
+		
+		Try
+			cmdWriteNVData.BackColor = ButtonColorOrig
+			
+			If comboNVAccess.SelectedIndex = -1 Then
+				IntResponse = MsgBox("Not a Valid Selection for the NV item you wish to work with.", MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			
+			strData = Trim(txtNVData.Text)
+			I = InStr(1, comboNVAccess.Text, ",")
+			
+			If Mid(comboNVAccess.Text, 1, I - 1) = "FFFF" Then
+				InputAnswer = InputBox("Enter Decimal value of NV location desired to Write.", "NV Write Location Manual Entry")
+				If InputAnswer = "" Then Exit Sub
+				strNVNum = Hex(InputAnswer)
+				InputAnswer = InputBox("Enter the number of bytes for this location. (128 bytes Max)", "NV Write Number of Bytes Manual Entry")
+				If InputAnswer = "" Then Exit Sub
+				If Len(strData) / 2 <> Val(InputAnswer) Then
+					IntResponse = MsgBox("Incorrect amount of data entered to perform the desired command.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
+					Exit Sub
+				End If
+			Else
+				strNVNum = Hex(Mid(comboNVAccess.Text, 1, I - 1))
+			End If
+			
+			If Len(strData) > 256 Or Len(strData) Mod 2 <> 0 Then
+				IntResponse = MsgBox("Incorrect amount of data entered to perform the desired command.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
+				Exit Sub
+			End If
+			
+			strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
+			HexIn = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2) & strData & New String("0", 256 - Len(strData)) & "0000"
+			
+			Call CommQC("NVWrite", AnsQC, HexIn, HexOut, True)
+			If AnsQC And chkNVWriteRestart.Checked Then Call CommQC("ChangeMode", AnsQC, "0200", "", True)
+			
+			If AnsQC Then cmdWriteNVData.BackColor = ButtonColorGreen Else cmdWriteNVData.BackColor = ButtonColorRed
+		Catch ex As Exception
+			Call ErrorHandler(ex, "", Nothing, Nothing)
+		End Try
+		
+	End Sub
+	
 
 End Class

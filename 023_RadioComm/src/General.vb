@@ -253,7 +253,7 @@ Partial Module General
                 If UBound(Fields) >= 1 AndAlso Not Items.Contains(Trim(Fields(1)) & ", " & Trim(Fields(0))) Then Items.Add(Trim(Fields(1)) & ", " & Trim(Fields(0)))
             Next
             Items.Add("FFFF, Manual Entry")
-            For Each Combo As ComboBox In New ComboBox() {FormCDMA1X_FTM2Ptr.comboNVAccess, If(FormCDMA1X_PhoneT2Ptr Is Nothing, Nothing, FormCDMA1X_PhoneT2Ptr.comboNVAccess)}
+            For Each Combo As ComboBox In New ComboBox() {FormCDMA1X_FTM2Ptr.comboNVAccess, If(FormCDMA1X_PhoneT2Ptr Is Nothing, Nothing, FormCDMA1X_PhoneT2Ptr.comboNVAccess), If(FormCDMA1X_FTM1_6050Ptr Is Nothing, Nothing, FormCDMA1X_FTM1_6050Ptr.comboNVAccess)}
                 If Combo IsNot Nothing Then
                     Combo.Items.Clear()
                     Combo.Items.AddRange(Items.ToArray())
