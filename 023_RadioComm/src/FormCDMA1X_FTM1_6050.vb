@@ -183,10 +183,9 @@ Partial Friend Class FormCDMA1X_FTM1_6050
     End Sub
 
     Private Sub cmdTestGetDVGAOffset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTestGetDVGAOffset.Click
-        Dim IN1 As Integer
         Try
             ' This page has no RF level box: the converted level goes as 0.
-            HexIn = ByteSwap(Dec2Hex(IN1, 2))
+            HexIn = "0000"
             Call CommQC("FTM_GET_DVGA_OFFSET" & DiversityString, AnsQC, HexIn, HexOut, True)
             If AnsQC = True Then
                 txtTestGetDVGAOffset.Text = Hex2Dec(ByteSwap(HexOut), False)
@@ -225,12 +224,10 @@ Partial Friend Class FormCDMA1X_FTM1_6050
     End Sub
 
     Private Sub cmdTestGetLNAOffset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTestGetLNAOffset.Click
-        Dim IN1 As Double
         Try
             ' The index, then the converted RF level (0: this page has no RF level box), two bytes
             ' each, low byte first.
-            HexIn = ByteSwap(Dec2Hex(CInt(txtTestGetLNAOffsetIndex.Text), 2))
-            HexIn = HexIn & ByteSwap(Dec2Hex(IN1, 2))
+            HexIn = ByteSwap(Dec2Hex(CInt(txtTestGetLNAOffsetIndex.Text), 2)) & "0000"
             Call CommQC("FTM_GET_LNA_OFFSET" & DiversityString, AnsQC, HexIn, HexOut, True)
             If AnsQC = True Then
                 txtTestGetLNAOffsetValue.Text = Hex2Dec(Mid(HexOut, 7, 2) & Mid(HexOut, 5, 2), False)
