@@ -414,7 +414,9 @@ Partial Public Class FormFSE
         Dim A As System.Exception, CustomErrorMessage As String
         Try
             ' If (1) source is ListView and the Folder and (2) containes a copied child then allow PASTE
+            FormFSEPtr.MenuItemTV_Paste.Enabled = Status
             FormFSEPtr.MenuItemTV_Paste.Visible = Status
+            FormFSEPtr.MenuItemLV_Paste.Enabled = Status
             FormFSEPtr.MenuItemLV_Paste.Visible = Status
             FormFSEPtr.MenuItemLVPaste.Enabled = Status
             FormFSEPtr.MenuItemLVPaste.Visible = Status

@@ -268,6 +268,51 @@ Partial Friend Class FormCDMA1X_FTM1_6050
         End Try
     End Sub
 
+    ' True only while a Scroll handler copies the bar's position, so scrolling sends nothing.
+    Public TrackBarChange As Boolean
+
+    Private Sub UpDownSetTxAGC_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpDownSetTxAGC.ValueChanged
+        Try
+            If FormCDMA1X_FTM1_6050Ptr Is Nothing Then Exit Sub
+            If TrackBarChange = False Then
+                cmdSetTxAGC_Click(cmdSetTxAGC, New System.EventArgs())
+            End If
+        Catch ex As Exception
+            Call ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub UpDownSetTRKLo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpDownSetTRKLo.ValueChanged
+        Try
+            If FormCDMA1X_FTM1_6050Ptr Is Nothing Then Exit Sub
+            If TrackBarChange = False Then
+                cmdSetTRKLo_Click(cmdSetTRKLo, New System.EventArgs())
+            End If
+        Catch ex As Exception
+            Call ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub TrackBarTxAGC_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarTxAGC.Scroll
+        Try
+            TrackBarChange = True
+            UpDownSetTxAGC.Value = TrackBarTxAGC.Value
+            TrackBarChange = False
+        Catch ex As Exception
+            Call ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
+    Private Sub TrackBarTRKLo_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarTRKLo.Scroll
+        Try
+            TrackBarChange = True
+            UpDownSetTRKLo.Value = TrackBarTRKLo.Value
+            TrackBarChange = False
+        Catch ex As Exception
+            Call ErrorHandler(ex, "", Nothing, Nothing)
+        End Try
+    End Sub
+
     Private Sub cmdSetLNARange_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetLNARange.Click
         Try
             If comboLNARange.SelectedIndex = -1 Then

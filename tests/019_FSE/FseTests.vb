@@ -147,6 +147,34 @@ Public Class FseTests
         Assert.Empty(ModalUi.Messages)
     End Sub
 
+    ' A paste uses up the Copy; a new Copy offers a PC folder item's Paste again.
+    <Fact>
+    Public Sub AFolderItemPastesAgainAfterANewCopy()
+        Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "fse" & Guid.NewGuid.ToString("N"), "x")).Parent.FullName
+        WithFse(Sub(F)
+                    ' after the paste the phone lists its files again
+                    ReadPhone(F, "OPCODE=004A|0008|8|" & Listing("/a/", "/a/b/c.txt", "/a/b/d.txt"), "OPCODE=004A|0008|8|00", "OPCODE=004A|000100000400|8|4869", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|000100000400|8|596F", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|0000FFFFFFFF|8|00", "OPCODE=004A|0004|8|00")
+                    Dim PC As TreeView = Ctl(F, "TreeViewPC")
+                    Dim List As ListView = Ctl(F, "ListViewPC")
+                    For Each File As Integer In {0, 1}
+                        ' a paste shows the PC drives again
+                        For Each Part As String In Folder.Trim("/"c).Split("/"c)
+                            Invoke(F, "TreeViewPC_Click", PC, EventArgs.Empty)
+                            PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
+                        Next
+                        PickPhoneFile(F, File)
+                        Click(F, "MenuItemLV_Copy")
+                        Dim At As Drawing.Rectangle = List.Items(0).Bounds
+                        Invoke(F, "ListViewPC_MouseDown", List, New MouseEventArgs(MouseButtons.Right, 1, At.X + 2, At.Y + 2, 0))
+                        SetMember(List.ContextMenu, "src_control", List)
+                        Assert.True(Ctl(F, "MenuItemLV_Paste").Enabled)
+                        Click(F, "MenuItemLV_Paste")
+                    Next
+                End Sub)
+        Assert.Equal("Yo", IO.File.ReadAllText(IO.Path.Combine(Folder, "x", "d.txt")))
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
     <Fact>
     Public Sub CommandTimeoutMenuSetsTheDriverAndIsKept()
         ClearLog()

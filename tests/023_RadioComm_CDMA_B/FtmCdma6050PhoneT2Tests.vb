@@ -54,6 +54,18 @@ Public Class FtmCdma6050PhoneT2Tests
         Assert.Contains("Returned from radio: 000034127E", CStr(Ctl(Header, "txtStatus").Text))
     End Sub
 
+    ' A typed Tx AGC or TRK Lo value is sent at once; moving a bar sets its box and sends nothing.
+    <Fact>
+    Public Sub FtmCdmaSendsATypedPdmValueAndABarSetsItsBox()
+        Dim P As Form = Family("FTM1_6050")
+        CType(Ctl(P, "UpDownSetTxAGC"), NumericUpDown).Value = 300
+        Ctl(P, "TrackBarTRKLo").Value = 100
+        Invoke(P, "TrackBarTRKLo_Scroll", Ctl(P, "TrackBarTRKLo"), EventArgs.Empty)
+        Assert.Equal(100D, CType(Ctl(P, "UpDownSetTRKLo"), NumericUpDown).Value)
+        CType(Ctl(P, "UpDownSetTRKLo"), NumericUpDown).Value = 101
+        Assert.Equal({"QC|FTM_SET_PDM|02002C01", "QC|FTM_SET_PDM|04006500"}, Cmds())
+    End Sub
+
     <Fact>
     Public Sub PhoneT2WritesTheTypedBytesToTheNVItemPickedAndRestarts()
         Dim T As Form = Family("FTM1 PhoneT1 PhoneT2 PhoneT_Tests1 510x_Tab")
