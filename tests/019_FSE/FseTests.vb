@@ -52,6 +52,15 @@ Public Class FseTests
         Invoke(F, "ListViewPhone_MouseDown", List, New MouseEventArgs(MouseButtons.Left, 1, At.X + 2, At.Y + 2, 0))
     End Sub
 
+    ' The PC tree opened down to Folder, one click and choice a level, as a user does.
+    Private Shared Sub OpenPcFolder(ByVal F As Form, ByVal Folder As String)
+        Dim PC As TreeView = Ctl(F, "TreeViewPC")
+        For Each Part As String In Folder.Trim("/"c).Split("/"c)
+            Invoke(F, "TreeViewPC_Click", PC, EventArgs.Empty)
+            PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
+        Next
+    End Sub
+
     <Fact>
     Public Sub ReadFilesListsThePhoneFoldersAndFiles()
         ClearLog()
@@ -130,11 +139,7 @@ Public Class FseTests
         Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "fse" & Guid.NewGuid.ToString("N"))).FullName
         WithFse(Sub(F)
                     ReadPhone(F, "OPCODE=004A|000100000400|8|4869", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|0000FFFFFFFF|8|00", "OPCODE=004A|0004|8|00")
-                    Dim PC As TreeView = Ctl(F, "TreeViewPC")
-                    For Each Part As String In Folder.Trim("/"c).Split("/"c)
-                        Invoke(F, "TreeViewPC_Click", PC, EventArgs.Empty)
-                        PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
-                    Next
+                    OpenPcFolder(F, Folder)
                     PickPhoneFile(F, 0)
                     Click(F, "MenuItemLV_Copy")
                     Dim List As ListView = Ctl(F, "ListViewPC")
@@ -154,14 +159,10 @@ Public Class FseTests
         WithFse(Sub(F)
                     ' after the paste the phone lists its files again
                     ReadPhone(F, "OPCODE=004A|0008|8|" & Listing("/a/", "/a/b/c.txt", "/a/b/d.txt"), "OPCODE=004A|0008|8|00", "OPCODE=004A|000100000400|8|4869", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|000100000400|8|596F", "OPCODE=004A|000100000400|8|08", "OPCODE=004A|0000FFFFFFFF|8|00", "OPCODE=004A|0004|8|00")
-                    Dim PC As TreeView = Ctl(F, "TreeViewPC")
                     Dim List As ListView = Ctl(F, "ListViewPC")
                     For Each File As Integer In {0, 1}
                         ' a paste shows the PC drives again
-                        For Each Part As String In Folder.Trim("/"c).Split("/"c)
-                            Invoke(F, "TreeViewPC_Click", PC, EventArgs.Empty)
-                            PC.SelectedNode = PC.SelectedNode.Nodes.Cast(Of TreeNode).Single(Function(N) N.Text = Part)
-                        Next
+                        OpenPcFolder(F, Folder)
                         PickPhoneFile(F, File)
                         Click(F, "MenuItemLV_Copy")
                         Dim At As Drawing.Rectangle = List.Items(0).Bounds
