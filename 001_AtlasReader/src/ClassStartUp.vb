@@ -40,7 +40,7 @@ Public Class ClassStartUp
         ' Zero means the engine returned no COMMP2K reference, so no form is shown.
         If CommP2KPointer = 0 Then
             MsgBox("Could not find COMMP2K pointer.  Check settings and retry.  Cannot continue.", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Error")
-            MainFormPtr.Close()
+            If Not MainFormPtr Is Nothing Then MainFormPtr.Close()
         Else
             RunAs = UCase(Engine.RunningAs())
             Version = StripVersion()
