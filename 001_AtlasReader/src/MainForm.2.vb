@@ -47,11 +47,11 @@ Friend Class MainForm
         ImageYellow = Image.FromFile(IO.Path.Combine(AppPath, "Yellow.gif"))
         ' Shrinking to 20x20 matches the size of PictureBoxRadioConnection, so the icons fit
         ' without scaling.
-        ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-        ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-        ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-        ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-        ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        ImageBlue = ShrinkImage(ImageBlue)
+        ImageRed = ShrinkImage(ImageRed)
+        ImageGreen = ShrinkImage(ImageGreen)
+        ImagePink = ShrinkImage(ImagePink)
+        ImageYellow = ShrinkImage(ImageYellow)
 
         ' Under RADIOCOMM the status indicator is hidden and the phone counts as connected from
         ' the start. No USB or network link is set up here.
@@ -84,6 +84,14 @@ Friend Class MainForm
         End If
 
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
     Private Sub FormMain_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If Profile._ATLAS Then
