@@ -395,19 +395,23 @@ Friend Class ElementDisplay
         ' Any character that matches none of Hexa(0..length, 1) is removed. Assigning Text inside
         ' this handler raises TextChanged again, so the handler runs once more on the shortened
         ' text.
+        Dim Filtered As String = ""
         For i = 0 To ElementValue.TextLength - 1
             For j = 0 To length
-                If (ElementValue.Text.Chars(i - diff) = Hexa(j, 1)) Then
+                If (ElementValue.Text.Chars(i) = Hexa(j, 1)) Then
                     IsNum = True
                 End If
             Next j
 
-            If (Not IsNum) Then
-                ElementValue.Text = ElementValue.Text.Remove(i, 1)
-                diff = diff + 1
+            If (IsNum) Then
+                Filtered = Filtered & ElementValue.Text.Chars(i)
             End If
             IsNum = False
         Next
+
+        If (Filtered <> ElementValue.Text) Then
+            ElementValue.Text = Filtered
+        End If
 
         If (ElementValue.Text <> "") Then
             If (_Chipset.GetElementNumberInBits(_ElementName)) Then
