@@ -94,11 +94,11 @@ Module ModuleGeneral
 
     'Function to convert a hexadecimal string to binary string
     Function HexToBin(ByVal HexValue As String) As String
-        Dim intNum As Integer
+        Dim intNum As UInteger
         Dim strBinNum As String
         Dim i As Integer
 
-        intNum = HexToInt(HexValue)
+        intNum = CUInt(HexToInt(HexValue) And &HFFFFFFFFL)
         strBinNum = ""
 
         'Convert decimal to binary
