@@ -117,6 +117,9 @@ Friend Class Register
                 ElseIf Profile._PCAP2 Then
                     ' PCAP2 answers drop three leading characters instead of four.
                     _ValueInPhone = HexOut.Remove(0, 3)
+                Else
+                    ReadReg = CShort(-1)
+                    Exit Function
                 End If
                 _Value = _ValueInPhone
                 ReadReg = CShort(0)
