@@ -512,6 +512,7 @@ Partial Public Class FormMain
 			CommP2K("FSAC", AnsP2K, HexIn, HexOut, True)
 			If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
 				' File closed
+				FileOpenFlag = False
 			Else
 				' Close file failed
 				ErrorMessage = "FSAC command to Close File failed."
