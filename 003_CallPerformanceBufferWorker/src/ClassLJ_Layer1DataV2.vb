@@ -339,7 +339,7 @@ Public Class ClassLJ_Layer1DataV2
                 Case 17
                     retVal = "N302 counter, T302 timer: Cell Update failed after maximum retries for any other reason causing an established call to drop."
                 Case 11
-                    retVal = "RLC Unrecoverable Error occurred followed by T314 or T315 expiry during call setup."
+                    retVal = "Radio Link Failure occurred followed by T314 or T315 expiry causing an established call to drop."
                 Case 12
                     retVal = "RLC Unrecoverable Error occurred followed by T314 or T315 expiry during call setup."
                 Case 13
@@ -419,21 +419,21 @@ Public Class ClassLJ_Layer1DataV2
 			Dim retVal As String
 
 			retVal = ""
-            If code & &H0 Then
+            If code And &H1 Then
                 retVal = "wired headset"
-            ElseIf code & &H2 Then
+            ElseIf code And &H2 Then
                 retVal = "bluetooth headset"
-            ElseIf code & &H4 Then
+            ElseIf code And &H4 Then
                 retVal = "RS232 cable"
-            ElseIf code & &H8 Then
+            ElseIf code And &H8 Then
                 retVal = "USB cable"
-            ElseIf code & &HA Then
+            ElseIf code And &H10 Then
                 retVal = "charger"
-            ElseIf code & 20 Then
+            ElseIf code And &H20 Then
                 retVal = "flip open"
-            ElseIf code & 40 Then
+            ElseIf code And &H40 Then
                 retVal = "spare"
-            ElseIf code & 80 Then
+            ElseIf code And &H80 Then
                 retVal = "spare"
             End If
 
