@@ -241,7 +241,7 @@ Public Class ClassLJ_MMinsDataV1
                 Case "FF"
                     Return "DL_CC_GSM_SM_NULL_STATE = 255"
                 Case Else
-                    Return "UNKNOWN: HEX " & code
+                    Return "UNKNOWN: HEX " & temp
             End Select
         Catch ex As Exception
             Dim strMethodName As String = ""
