@@ -143,8 +143,8 @@ Public Class ClassLayer1DataV1
     End Function
 
     ''' <summary>
-    ''' Maps a channel mode code from 0 to 13 to its name. The code is taken as a position in
-    ''' the list, one step per case.
+    ''' Maps a channel mode code to its name, matched on the protocol value (the eTdChannelMode
+    ''' values of the later versions, 0 to 133).
     ''' </summary>
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Dim message As String = ""
@@ -156,42 +156,42 @@ Public Class ClassLayer1DataV1
                 Case 1
                     message = "TD_SPEECH_FULL_RATE"
                     Exit Select
-                Case 2
-                    ' For codes 2 to 8 the returned text has a "= n" suffix after the name. A
+                Case 3
+                    ' For codes 3 to 128 the returned text has a "= n" suffix after the name. A
                     ' caller comparing against a bare name must allow for it.
                     message = "TD_DATA_9600 = 3"
                     Exit Select
-                Case 3
+                Case 11
                     message = "TD_DATA_4800_FULL_RATE = 11"
                     Exit Select
-                Case 4
+                Case 15
                     message = "TD_DATA_14400 = 15"
                     Exit Select
-                Case 5
+                Case 19
                     message = "TD_DATA_2400_FULL_RATE = 19"
                     Exit Select
-                Case 6
+                Case 33
                     message = "TD_SPEECH_FULL_RATE_2 = 33"
                     Exit Select
-                Case 7
+                Case 65
                     message = "TD_SPEECH_FULL_RATE_3 = 65"
                     Exit Select
-                Case 8
+                Case 128
                     message = "TD_SPEECH_HALF_RATE = 128"
                     Exit Select
-                Case 9
+                Case 129
                     message = "TD_SPEECH_HALF_RATE_2"
                     Exit Select
-                Case &HA
+                Case 130
                     message = "TD_SPEECH_HALF_RATE_3"
                     Exit Select
-                Case &HB
+                Case 131
                     message = "TD_DATA_4800_HALF_RATE"
                     Exit Select
-                Case &HC
+                Case 132
                     message = "TD_DATA_2400_HALF_RATE"
                     Exit Select
-                Case &HD
+                Case 133
                     message = "TD_SIGNALLING_ONLY_HALF_RATE"
                     Exit Select
                 Case Else
