@@ -24,9 +24,8 @@ Public Class ClassLayer1DataV2
     ''' </summary>
     Public TdL1DataDedicatedState As eTdL1DataDedicatedState
     ''' <summary>
-    ''' Stored values are eTdChannelMode numbers (0, 1, 3, 11 ... 133), but TdChannelModeCode
-    ''' matches positions 0 to 13. Only 0 and 1 give the same name both ways: the enum value 3
-    ''' is TD_DATA_9600, while code 3 returns "TD_DATA_4800_FULL_RATE = 11".
+    ''' Stored values are eTdChannelMode numbers (0, 1, 3, 11 ... 133), and TdChannelModeCode
+    ''' matches those same values, so CShort(TdChannelMode) decodes to the matching mode.
     ''' </summary>
     Public TdChannelMode As eTdChannelMode
     Public CellId As String
@@ -154,7 +153,7 @@ Public Class ClassLayer1DataV2
     End Function
 
     ''' <summary>
-    ''' Matches codes 0 to 13 as list positions, not as the eTdChannelMode values below.
+    ''' Matches codes as the eTdChannelMode values below.
     ''' </summary>
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Dim message As String = ""
@@ -166,42 +165,42 @@ Public Class ClassLayer1DataV2
                 Case 1
                     message = "TD_SPEECH_FULL_RATE"
                     Exit Select
-                Case 2
-                    ' Codes 2 to 8 return text with a "= n" suffix, so the result is not
+                Case 3
+                    ' Codes 3 to 128 return text with a "= n" suffix, so the result is not
                     ' always a bare enum name.
                     message = "TD_DATA_9600 = 3"
                     Exit Select
-                Case 3
+                Case &HB
                     message = "TD_DATA_4800_FULL_RATE = 11"
                     Exit Select
-                Case 4
+                Case &HF
                     message = "TD_DATA_14400 = 15"
                     Exit Select
-                Case 5
+                Case &H13
                     message = "TD_DATA_2400_FULL_RATE = 19"
                     Exit Select
-                Case 6
+                Case &H21
                     message = "TD_SPEECH_FULL_RATE_2 = 33"
                     Exit Select
-                Case 7
+                Case &H41
                     message = "TD_SPEECH_FULL_RATE_3 = 65"
                     Exit Select
-                Case 8
+                Case &H80
                     message = "TD_SPEECH_HALF_RATE = 128"
                     Exit Select
-                Case 9
+                Case &H81
                     message = "TD_SPEECH_HALF_RATE_2"
                     Exit Select
-                Case &HA
+                Case &H82
                     message = "TD_SPEECH_HALF_RATE_3"
                     Exit Select
-                Case &HB
+                Case &H83
                     message = "TD_DATA_4800_HALF_RATE"
                     Exit Select
-                Case &HC
+                Case &H84
                     message = "TD_DATA_2400_HALF_RATE"
                     Exit Select
-                Case &HD
+                Case &H85
                     message = "TD_SIGNALLING_ONLY_HALF_RATE"
                     Exit Select
                 Case Else
