@@ -24,8 +24,8 @@ Public Class ClassLayer1DataV3
     ''' </summary>
     Public TdL1DataDedicatedState As eTdL1DataDedicatedState
     ''' <summary>
-    ''' Holds eTdChannelMode numbers up to 133, while TdChannelModeCode takes positions 0 to 13.
-    ''' For example, TD_SPEECH_HALF_RATE is stored as 128, and passing 128 returns "UNKNOWN".
+    ''' Holds eTdChannelMode numbers up to 133, and TdChannelModeCode takes the same numbers.
+    ''' For example, TD_SPEECH_HALF_RATE is stored as 128, and passing 128 returns its name.
     ''' </summary>
     Public TdChannelMode As eTdChannelMode
     Public CellId As String
@@ -153,8 +153,7 @@ Public Class ClassLayer1DataV3
     End Function
 
     ''' <summary>
-    ''' Matches codes 0 to 13 by position in the list, not by the eTdChannelMode values declared
-    ''' below.
+    ''' Matches codes by the eTdChannelMode values declared below.
     ''' </summary>
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Dim message As String = ""
@@ -166,42 +165,42 @@ Public Class ClassLayer1DataV3
                 Case 1
                     message = "TD_SPEECH_FULL_RATE"
                     Exit Select
-                Case 2
-                    ' From code 2 through 8 the text has a "= n" suffix after the name, so a
+                Case 3
+                    ' From code 3 through 128 the text has a "= n" suffix after the name, so a
                     ' caller matching names exactly must strip or allow for it.
                     message = "TD_DATA_9600 = 3"
                     Exit Select
-                Case 3
+                Case 11
                     message = "TD_DATA_4800_FULL_RATE = 11"
                     Exit Select
-                Case 4
+                Case 15
                     message = "TD_DATA_14400 = 15"
                     Exit Select
-                Case 5
+                Case 19
                     message = "TD_DATA_2400_FULL_RATE = 19"
                     Exit Select
-                Case 6
+                Case 33
                     message = "TD_SPEECH_FULL_RATE_2 = 33"
                     Exit Select
-                Case 7
+                Case 65
                     message = "TD_SPEECH_FULL_RATE_3 = 65"
                     Exit Select
-                Case 8
+                Case 128
                     message = "TD_SPEECH_HALF_RATE = 128"
                     Exit Select
-                Case 9
+                Case 129
                     message = "TD_SPEECH_HALF_RATE_2"
                     Exit Select
-                Case &HA
+                Case 130
                     message = "TD_SPEECH_HALF_RATE_3"
                     Exit Select
-                Case &HB
+                Case 131
                     message = "TD_DATA_4800_HALF_RATE"
                     Exit Select
-                Case &HC
+                Case 132
                     message = "TD_DATA_2400_HALF_RATE"
                     Exit Select
-                Case &HD
+                Case 133
                     message = "TD_SIGNALLING_ONLY_HALF_RATE"
                     Exit Select
                 Case Else
