@@ -212,7 +212,7 @@ Public Class ClassMMinsDataV3
                     Return "DL_CC_GSM_SM_STATE_MT_CALL_CONTROL_BY_SIM"
                 Case eDlCcGsmSmState.DL_CC_GSM_SM_STATE_RESOURCE_PENDING
                     Return "DL_CC_GSM_SM_STATE_RESOURCE_PENDING"
-                Case 24
+                Case eDlCcGsmSmState.DL_CC_GSM_SM_NULL_STATE
                     Return "DL_CC_GSM_SM_NULL_STATE = 255"
                 Case Else
                     Return "UNKNOWN"
