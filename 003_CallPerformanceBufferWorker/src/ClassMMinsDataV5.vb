@@ -227,7 +227,7 @@ Public Class ClassMMinsDataV5
                     DlCcGsmSmStateCode = "DL_CC_GSM_SM_STATE_MT_CALL_CONTROL_BY_SIM"
                 Case 23
                     DlCcGsmSmStateCode = "DL_CC_GSM_SM_STATE_RESOURCE_PENDING"
-                Case 24
+                Case 255
                     DlCcGsmSmStateCode = "DL_CC_GSM_SM_NULL_STATE = 255"
                 Case Else
                     DlCcGsmSmStateCode = "UNKNOWN: HEX " + Dec2Hex(code, 1)
