@@ -128,45 +128,44 @@ Public Class ClassLayer1DataV4
         End Try
     End Function
     ''' <summary>
-    ''' Returns the channel mode name for codes 0 to 13. Other codes, including negatives, return
+    ''' Returns the channel mode name for the eTdChannelMode values. Other codes, including negatives, return
     ''' the UNKNOWN text.
     ''' </summary>
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Try
-            ' Codes are matched by position in the list, 0 to 13, not by the numeric values of
-            ' eTdChannelMode. A raw 3 returns the TD_DATA_4800_FULL_RATE text, while the enum
-            ' gives that name the value 11, and a raw 128 falls to Case Else.
+            ' Codes are matched against the numeric values of eTdChannelMode, so a raw 11
+            ' returns the TD_DATA_4800_FULL_RATE text and a raw 128 the TD_SPEECH_HALF_RATE text.
             Select Case code
-                Case 0
+                Case eTdChannelMode.TD_SIGNALLING_ONLY
                     TdChannelModeCode = "TD_SIGNALLING_ONLY"
-                Case 1
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE"
-                Case 2
-                    ' Cases 2 to 8 return the name followed by its eTdChannelMode value, so 2
-                    ' gives "TD_DATA_9600 = 3". These strings differ in form from those of cases
-                    ' 0, 1 and 9 to 13.
+                Case eTdChannelMode.TD_DATA_9600
+                    ' The cases from TD_DATA_9600 to TD_SPEECH_HALF_RATE return the name followed
+                    ' by its eTdChannelMode value, so 3 gives "TD_DATA_9600 = 3". These strings
+                    ' differ in form from those of the other cases.
                     TdChannelModeCode = "TD_DATA_9600 = 3"
-                Case 3
+                Case eTdChannelMode.TD_DATA_4800_FULL_RATE
                     TdChannelModeCode = "TD_DATA_4800_FULL_RATE = 11"
-                Case 4
+                Case eTdChannelMode.TD_DATA_14400
                     TdChannelModeCode = "TD_DATA_14400 = 15"
-                Case 5
+                Case eTdChannelMode.TD_DATA_2400_FULL_RATE
                     TdChannelModeCode = "TD_DATA_2400_FULL_RATE = 19"
-                Case 6
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE_2
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE_2 = 33"
-                Case 7
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE_3
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE_3 = 65"
-                Case 8
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE = 128"
-                Case 9
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE_2
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE_2"
-                Case 10
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE_3
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE_3"
-                Case 11
+                Case eTdChannelMode.TD_DATA_4800_HALF_RATE
                     TdChannelModeCode = "TD_DATA_4800_HALF_RATE"
-                Case 12
+                Case eTdChannelMode.TD_DATA_2400_HALF_RATE
                     TdChannelModeCode = "TD_DATA_2400_HALF_RATE"
-                Case 13
+                Case eTdChannelMode.TD_SIGNALLING_ONLY_HALF_RATE
                     TdChannelModeCode = "TD_SIGNALLING_ONLY_HALF_RATE"
                 Case Else
                     TdChannelModeCode = "UNKNOWN: HEX " & Dec2Hex(code, 1)
@@ -327,7 +326,7 @@ Public Class ClassLayer1DataV4
     End Enum
     ''' <summary>
     ''' The values are not contiguous: full-rate modes run from 0 to 65 and half-rate modes from 128
-    ''' to 133. TdChannelModeCode does not read these values, so changing them does not change its
+    ''' to 133. TdChannelModeCode matches codes against these values, so changing them changes its
     ''' output.
     ''' </summary>
     Public Enum eTdChannelMode
@@ -463,36 +462,36 @@ Public Class ClassLayer1DataV5
     End Function
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Try
-            ' As in ClassLayer1DataV4, codes are matched by position 0 to 13, not by the
-            ' eTdChannelMode values, so a raw 128 returns the UNKNOWN text.
+            ' As in ClassLayer1DataV4, codes are matched against the eTdChannelMode values,
+            ' so a raw 128 returns the TD_SPEECH_HALF_RATE text.
             Select Case code
-                Case 0
+                Case eTdChannelMode.TD_SIGNALLING_ONLY
                     TdChannelModeCode = "TD_SIGNALLING_ONLY"
-                Case 1
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE"
-                Case 2
+                Case eTdChannelMode.TD_DATA_9600
                     TdChannelModeCode = "TD_DATA_9600 = 3"
-                Case 3
+                Case eTdChannelMode.TD_DATA_4800_FULL_RATE
                     TdChannelModeCode = "TD_DATA_4800_FULL_RATE = 11"
-                Case 4
+                Case eTdChannelMode.TD_DATA_14400
                     TdChannelModeCode = "TD_DATA_14400 = 15"
-                Case 5
+                Case eTdChannelMode.TD_DATA_2400_FULL_RATE
                     TdChannelModeCode = "TD_DATA_2400_FULL_RATE = 19"
-                Case 6
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE_2
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE_2 = 33"
-                Case 7
+                Case eTdChannelMode.TD_SPEECH_FULL_RATE_3
                     TdChannelModeCode = "TD_SPEECH_FULL_RATE_3 = 65"
-                Case 8
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE = 128"
-                Case 9
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE_2
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE_2"
-                Case 10
+                Case eTdChannelMode.TD_SPEECH_HALF_RATE_3
                     TdChannelModeCode = "TD_SPEECH_HALF_RATE_3"
-                Case 11
+                Case eTdChannelMode.TD_DATA_4800_HALF_RATE
                     TdChannelModeCode = "TD_DATA_4800_HALF_RATE"
-                Case 12
+                Case eTdChannelMode.TD_DATA_2400_HALF_RATE
                     TdChannelModeCode = "TD_DATA_2400_HALF_RATE"
-                Case 13
+                Case eTdChannelMode.TD_SIGNALLING_ONLY_HALF_RATE
                     TdChannelModeCode = "TD_SIGNALLING_ONLY_HALF_RATE"
                 Case Else
                     TdChannelModeCode = "UNKNOWN: HEX " & Dec2Hex(code, 1)
@@ -649,7 +648,7 @@ Public Class ClassLayer1DataV5
         IMPLEMENT_MULTIFRAME
     End Enum
     ''' <summary>
-    ''' Values are not contiguous and are not used by TdChannelModeCode.
+    ''' Values are not contiguous and are the codes matched by TdChannelModeCode.
     ''' </summary>
     Public Enum eTdChannelMode
         TD_SIGNALLING_ONLY = 0
