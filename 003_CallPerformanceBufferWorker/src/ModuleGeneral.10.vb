@@ -66,9 +66,9 @@ Partial Module ModuleGeneral
                 End Select
             Else
 
-                ' Four bits from ByteNum are turned back into hex and compared as text with the
+                ' Eight bits from ByteNum are turned back into hex and compared as text with the
                 ' codes below.
-                temp = Mid(BinData1, ByteNum, 4)
+                temp = Mid(BinData1, ByteNum, 8)
                 tStrOutput = Dec2Hex(Bin2Dec(temp), 1)
                 ' Only 80, 83, 84, 85, 87, 8A, 8C and 91 mark the reply as ASCII. The other listed
                 ' codes match but leave the result empty.
