@@ -109,6 +109,7 @@ Partial Module ModuleGeneral
             theFileData = CPBData
         Catch ex As Exception
             Dim ErrMsg As String = ""
+            Throw
         End Try
     End Sub
 
@@ -211,6 +212,7 @@ Partial Module ModuleGeneral
             Next
         Catch ex As Exception
             Dim ErrMsg As String = String.Format("X= {1}{0}", ChrW(219), i)
+            Throw
         End Try
     End Sub
 End Module
