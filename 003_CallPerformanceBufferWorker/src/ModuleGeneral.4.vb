@@ -103,7 +103,7 @@ Partial Module ModuleGeneral
                 ' Example: SizeEachRecord 64 skips 5 bytes.
                 If (CPBData.Header.SizeEachRecord > 59) Then
                     TempData = extractData(FileData, CPBData.Header.SizeEachRecord - 59, "HEX", "NO")
-                Else
+                ElseIf (CPBData.Header.SizeEachRecord < 59) Then
                     TempData = extractData(FileData, 4, "HEX", "NO")
                 End If
 
