@@ -128,14 +128,14 @@ Partial Module ModuleGeneral
                     EventSecondsString = extractData(FileData, 4, "HEX")
                     byteSwapped = extractData(FileData, 4, "HEX")
                     ' Seconds and milliseconds since 1/1/1970. For example, 10 s and 250 ms
-                    ' give 10250 ms, shown as "January 1, 1970 12:00:10.250" (hh is a 12-hour
+                    ' give 10250 ms, shown as "January 1, 1970 00:00:10.250" (HH is a 24-hour
                     ' clock).
                     EventTimespan = TimeSpan.FromMilliseconds((Hex2Dec(EventSecondsString) * 1000) + (Hex2Dec(byteSwapped)))
                     cdEvent.DlSeconds = String.Format("{0}x(Byte Swapped): {1} Seconds", EventSecondsString, Hex2Dec(EventSecondsString))
 
                     cdEvent.DlMilliseconds = String.Format("{0}x(Byte Swapped): {1} Milliseconds", byteSwapped, Hex2Dec(byteSwapped))
 
-                    cdEvent.DlTimeStamp = String.Format("{0:MMMM d, yyyy hh:mm:ss.fff}", StartDate.Add(EventTimespan))
+                    cdEvent.DlTimeStamp = String.Format("{0:MMMM d, yyyy HH:mm:ss.fff}", StartDate.Add(EventTimespan))
                 End If
 
                 byteSwapped = extractData(FileData, 2, "INTEGER", "NO")
