@@ -196,9 +196,10 @@ Partial Module ModuleGeneral
             End If
 
         Catch ex As Exception
-            ' The exception is not rethrown. A partial report stays on disk, and the viewer is not
-            ' opened.
+            ' The exception is rethrown with the paths attached. A partial report stays on disk, and
+            ' the viewer is not opened.
             Dim msg = String.Format("PathFile= {1}{0}tf= {2}{0}tempFile= {3}", ChrW(219), PathFile, tf, tempFile)
+            Throw New Exception(msg, ex)
         Finally
             ' Closing in Finally releases file number 1 after a failure, so the next report can
             ' open that number again.
