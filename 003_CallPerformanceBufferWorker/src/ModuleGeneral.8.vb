@@ -133,10 +133,10 @@ Partial Module ModuleGeneral
                         ' ranges do not overlap, so the branch order does not change the result.
                         Channel = Query.L1ChannelNumber
 
-                        ' Channel 50 is printed unchanged as EGSM.
+                        ' Channel 50 maps to EGSM ARFCN 0.
                         If Channel = 50 Then
 
-                            Channel = Query.L1ChannelNumber
+                            Channel = Query.L1ChannelNumber - 50
                             PrintLine(1, "           Layer 1 channel: " & Query.L1ChannelNumber & " (ARFCN = " & Channel & " EGSM)")
 
 
@@ -462,6 +462,7 @@ Partial Module ModuleGeneral
 
         Catch ex As Exception
             Dim msg As String = String.Format("PathFile= {1}{0}tf= {2}{0}tempFile= {3}", "Û"c, PathFile, tf, FileName)
+            Throw New ApplicationException(msg, ex)
 
         Finally
             ' Runs on both paths, so file number 1 is released even when writing stops partway
