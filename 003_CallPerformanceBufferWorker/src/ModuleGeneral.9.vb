@@ -75,14 +75,14 @@ Partial Module ModuleGeneral
 					Integer_Value = Convert.ToInt32(Hex2Dec(sTemp))
 					' Loops counts hex characters, so 16 ^ Loops is the field's range. For one
 					' byte, "FE" is 254 and gives 254 - 256 + 1 = -1.
-					If Integer_Value > 127 Then
+					If Integer_Value > (16 ^ Loops) / 2 - 1 Then
 						Hex_String = CStr(Integer_Value - (16 ^ Loops) + 1)
 					Else
 						Hex_String = CStr(Integer_Value)
 					End If
 				Case "2s COMPLEMENT"
 					Integer_Value = Convert.ToInt32(Hex2Dec(sTemp))
-					If Integer_Value > 127 Then
+					If Integer_Value > (16 ^ Loops) / 2 - 1 Then
 						' For one byte, "FF" is 255 and gives 255 - 256 = -1.
 						Hex_String = CStr(Integer_Value - (16 ^ Loops))
 					Else
@@ -334,6 +334,10 @@ CommandDone:
 
         Catch ex As Exception
             Dim exdata As String = ""
+            Comm_Port_In_Use = False
+            Cursor.Current = System.Windows.Forms.Cursors.Default
+            PrintStatus("Error occured while handling '" & Cmd & "': " & ex.Message, 2)
+            PrintStatus("LINEFEED", 2)
         End Try
 
     End Sub
