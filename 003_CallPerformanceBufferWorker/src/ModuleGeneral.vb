@@ -4,7 +4,7 @@ Module ModuleGeneral
     Private Sub ReadFileInfo(ByVal thePath As String, ByVal theFile As String, ByRef fileData As String, ByRef shouldReturn As Boolean)
         shouldReturn = False
         ' Only the text after the first dot is compared, so "a.bin.txt" is treated as binary.
-        If Split(theFile, ".")(1).ToUpper() = "BIN" Then
+        If UBound(Split(theFile, ".")) > 0 AndAlso Split(theFile, ".")(1).ToUpper() = "BIN" Then
             Dim fileStream As New System.IO.FileStream(thePath & "\" & theFile, IO.FileMode.Open)
             Dim reader As New System.IO.BinaryReader(fileStream)
             Dim byteValue As Byte
