@@ -295,13 +295,16 @@ GetOut:
                 CmdTimeout = OldTimeout
             End If
 
-            ' An exception before this point is swallowed by the outer Catch and leaves
-            ' Comm_Port_In_Use and the wait cursor as they were.
+            ' An exception before this point is caught by the outer Catch, which also clears
+            ' Comm_Port_In_Use and the wait cursor.
             Comm_Port_In_Use = False
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
             sError = ""
+            Cans = StatusP2K
+            Comm_Port_In_Use = False
+            Cursor.Current = Cursors.Default
         End Try
 
     End Sub
@@ -328,8 +331,7 @@ GetOut:
 
             If AnsP2K <> 6 Then
                 StrError = "FSAC Open File command failed."
-                ' Failure exits skip the close command, so the file on the handset gets no close
-                ' request.
+                ' The open failed, so there is no file on the handset to close.
                 GoTo CleanOut
             End If
 
@@ -340,6 +342,7 @@ GetOut:
 
                 If AnsP2K <> 6 Then
                     StrError = "FSAC read command failed."
+                    CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
                     GoTo CleanOut
                 End If
 
@@ -349,6 +352,7 @@ GetOut:
                     Exit While
                 ElseIf HexOut = "" Then
                     StrError = "FSAC read command is no longer returning data and is also not sending the EOF notice."
+                    CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
                     GoTo CleanOut
                 Else
                     Cursor.Current = Cursors.WaitCursor
@@ -381,6 +385,7 @@ CleanOut:
     ''' its size to Int32.
     ''' </summary>
     Public Function UploadFileToRadio(ByVal PathFileinAscii As String, ByVal LocalFilePath As String) As String
+        Dim RemoteFileOpen As Boolean = False
         Try
             Dim TestPoint As String
             TestPoint = ""
@@ -404,10 +409,11 @@ CleanOut:
                 StrError = "FSAC Open File command failed."
                 GoTo CleanOut
             End If
+            RemoteFileOpen = True
 
             '2 - Encode the file
             'Open file
-            FStream = New System.IO.FileStream(LocalFilePath, System.IO.FileMode.Open)
+            FStream = New System.IO.FileStream(LocalFilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
             FBinaryReader = New System.IO.BinaryReader(FStream)
             FFileSize = FStream.Length
             uploadDataByte = FBinaryReader.ReadBytes(CInt(FFileSize))
@@ -431,6 +437,7 @@ CleanOut:
                 CommP2K("OPCODE=004A", AnsP2K, TestPoint, HexOut)
                 If AnsP2K <> 6 Then
                     StrError = "FSAC Write File command failed."
+                    CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
                     GoTo CleanOut
                 End If
             Next
@@ -448,6 +455,9 @@ CleanOut:
             UploadFileToRadio = StrError
         Catch ex As Exception
             UploadFileToRadio = ex.Message
+            If RemoteFileOpen Then
+                CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
+            End If
 
         End Try
 
@@ -627,8 +637,8 @@ CleanOut:
             Else
                 Dim DecHex2 As String
                 Dim RAerror As String
-                RAerror = Mid(StrBinData, intBit, 4)
-                ' Takes the top four bits of the second word as the error code.
+                RAerror = Mid(StrBinData, intBit, 8)
+                ' Takes the top eight bits of the second word as the error code.
                 DecHex2 = Dec2Hex(Bin2Dec(RAerror), 1)
 
                 Select Case DecHex2
@@ -947,6 +957,10 @@ ApplyColor:
                 Catch err As System.Net.Sockets.SocketException
                     PrintStatus(err.Message)
                 End Try
+                If ReadBytes = 0 Then
+                    Client.Close()
+                    Exit Sub
+                End If
                 ReadData.CopyTo(RxData, ReadBytesTotal)
                 RxHeader -= ReadBytes
                 ReadBytesTotal += ReadBytes
