@@ -54,7 +54,7 @@ Module ModuleGeneral
             ERR_HANDLER = ENGINE.GetObjectReference("ERRORHANDLER")
             EMAILNOTIFIER = ENGINE.GetObjectReference("EMAILNOTIFIER")
         Catch ex As Exception
-            ErrorHandler(ex, "")
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, "")
         End Try
 
     End Sub
@@ -71,7 +71,7 @@ Module ModuleGeneral
             StripVersion = Mid(strTempVersion, 1, Len(strTempVersion) - Len(Mid(strTempVersion, intPosition3)))
 
         Catch ex As Exception
-            ErrorHandler(ex, "")
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
         End Try
 
@@ -1262,6 +1262,7 @@ Module ModuleGeneral
                 Next j
 
                 TempLine = Mid(TempLine, j + 1)
+                If Words = "" Then GoTo Exit_Search
 
                 'Look for a match in col 1 of "Words Found" array to the word in "Words"
                 For j = 1 To 5000
@@ -1641,8 +1642,8 @@ Exit_Search:
                     End Select
 
                 Case "GSM 1800"
-                    If TxRx = "RX" Then FreqOffset = 1805
-                    If TxRx = "TX" Then FreqOffset = 1710
+                    If TxRx = "RX" Then FreqOffset = 1805.2
+                    If TxRx = "TX" Then FreqOffset = 1710.2
                     Channel = ((Freq - FreqOffset) / 0.2) + 512
                     Select Case Channel
                         Case 512 To 885
