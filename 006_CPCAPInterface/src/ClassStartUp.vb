@@ -26,8 +26,8 @@ Public Class ClassStartUp
 
 
     ''' <summary>
-    ''' No Return is reached, so the engine gets the Double default 0, even after an error has been
-    ''' handled.
+    ''' Returns the Double default 0 on success, or 2 after an error has been handled so that the
+    ''' engine calls the aborted exit.
     ''' </summary>
     Function Initialize(ByVal EnginePointer) As Double
         'Required function - Called after application verification and before execution
@@ -59,6 +59,7 @@ Public Class ClassStartUp
             'Error handling - extend ErrorHandler as necessary
             ErrorHandler(ex, "", Nothing, Nothing)
             'end - leave this command in this location 
+            Return 2
         End Try
     End Function
 
