@@ -4,12 +4,19 @@ Option Explicit On
 Imports System.Net.Sockets
 
 Module ModuleGeneral
+' Per thread: the socket thread's reports are not dropped while the form thread reports.
+<ThreadStatic> Private InErrorHandler As Boolean
 ''' <summary>
 ''' Reports an exception through the shared error reporter and returns its answer. The result is 0
 ''' when no reporter can be found or when reporting itself throws.
 ''' </summary>
 Function ErrorHandler(ByVal ex As Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
 
+    ' A call made while a report is already in progress returns 0.
+    If InErrorHandler Then
+        Return 0
+    End If
+    InErrorHandler = True
     Try
 
         Dim Ans As Integer
@@ -36,6 +43,8 @@ Function ErrorHandler(ByVal ex As Exception, ByVal DataIn As Object, Optional By
     Catch ErrEx As Exception
         MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine _
                & If(ErrEx.InnerException IsNot Nothing, ErrEx.InnerException.Message, ErrEx.Message), MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
+    Finally
+        InErrorHandler = False
     End Try
 
 End Function
@@ -157,6 +166,7 @@ Sub CommP2K(ByRef Cmd As String _
             End If
         Else
             HexOut = FullSendData
+            Cans = Ans
         End If
 
 ResetTimeout:
