@@ -62,9 +62,9 @@ Public Class ClassErrorHandler
 
         Dim Results As String
         Dim IoFile As System.IO.StreamWriter = Nothing
-        ' This becomes False only when writing the log fails. It decides whether the user is told
+        ' This becomes True only once the log has been written. It decides whether the user is told
         ' to forward the file.
-        Dim TargetFileExisted As Boolean = True
+        Dim TargetFileExisted As Boolean = False
         Dim TargetFileName As String
         Try
             '===============================================================================
@@ -155,7 +155,15 @@ Public Class ClassErrorHandler
                     IoFile.WriteLine(TAB & TargetFile(i) & CRLF)
                 Next i
                 IoFile.Close()
+                TargetFileExisted = True
             Catch tempError As Exception
+                If IoFile IsNot Nothing Then
+                    Try
+                        IoFile.Close()
+                    Catch
+                    End Try
+                    IoFile = Nothing
+                End If
                 Dim MessageText, MessageTitle As String
                 MessageText = "Error while creating file for error logging.  Error: " & Err.Description
                 MessageTitle = "Error!"
