@@ -32,11 +32,11 @@ Public Class FormMain
 			ImageYellow = Image.FromFile(PRPAppPath & "\Yellow.gif")
 
 			' The picture box is 20x20, so each status image is scaled to fit it.
-			ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-			ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-			ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-			ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-			ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+			ImageBlue = ScaleStatusImage(ImageBlue)
+			ImageRed = ScaleStatusImage(ImageRed)
+			ImageGreen = ScaleStatusImage(ImageGreen)
+			ImagePink = ScaleStatusImage(ImagePink)
+			ImageYellow = ScaleStatusImage(ImageYellow)
 
 
 			PictureBoxRadioConnection.Image = ImageRed
@@ -120,6 +120,13 @@ Public Class FormMain
 			ErrorHandler(ex, md, Nothing, Nothing)
 		End Try
 	End Sub
+	Private Function ScaleStatusImage(ByVal Original As Image) As Image
+		Try
+			Return Original.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+		Finally
+			Original.Dispose()
+		End Try
+	End Function
 	Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
 		Try
 			' Icon colours: red means removed, blue means modem arrival, pink or yellow show the
@@ -420,6 +427,20 @@ Public Class FormMain
 			restcnt = SizeVal Mod interval
 		End If
 
+		Dim LastOffset As Long
+		LastOffset = Offset + ((iterations - 1) * interval)
+		If restcnt > 0 Then LastOffset = Offset + (iterations * interval)
+
+		If LastOffset > 65535 And chk65kFormat.Checked = True Then
+			IntResponse = MsgBox("The Offset of the last read (Offset plus Size) must be less than 65536", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Error")
+			Exit Sub
+		End If
+
+		If LastOffset > 4294967295 And chk42TFormat.Checked = True Then
+			IntResponse = MsgBox("The Offset of the last read (Offset plus Size) must be less than 4294967295", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Error")
+			Exit Sub
+		End If
+
 
 		For i = 0 To iterations - 1
 			full = Offset + (i * interval)
@@ -614,7 +635,7 @@ Public Class FormMain
 				End If
 
 				'get the extra data of the panic
-				FullPanic = Mid(PanicDataDigits, 25, CInt((blockstart - 12) * 2))
+				FullPanic = Mid(PanicDataDigits, 25, CInt(Math.Max(blockstart - 12, 0) * 2))
 
 				'display the message here
 				txtScreen.Text = txtScreen.Text & vbCrLf & "Length:  0x" & PanicLength & vbCrLf & "Panic Code:  0x" & PanicCodeStr & vbCrLf & "Time Stamp:  0x" & TimeStampStr & vbCrLf & "Version:  0x" & VersionStr & vbCrLf & "Extra Data (If Applicable):  " & FullPanic & vbCrLf
