@@ -343,6 +343,7 @@ Public Class FormMain
 
             cmdConvert.Enabled = False
             cmdConvertLJ.Enabled = False
+            cmdConvertAND.Enabled = False
 
             ' response message
             TextBoxStatusDC.Text = ConvertResponse
