@@ -53,11 +53,22 @@ Partial Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Yellow.gif"))
             ' The .gif files are scaled to 20x20 so they fit the connection status box, whatever
             ' their size on disk.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            Dim ImageDisk As Image
+            ImageDisk = ImageBlue
+            ImageBlue = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            ImageDisk.Dispose()
+            ImageDisk = ImageRed
+            ImageRed = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            ImageDisk.Dispose()
+            ImageDisk = ImageGreen
+            ImageGreen = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            ImageDisk.Dispose()
+            ImageDisk = ImagePink
+            ImagePink = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            ImageDisk.Dispose()
+            ImageDisk = ImageYellow
+            ImageYellow = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            ImageDisk.Dispose()
 
 
             ' Red means no radio, until WndProc receives an arrival or connect message.
