@@ -17,15 +17,15 @@ Partial Public Class FormMain
         cmdGPSLoggingModeSEEM.BackColor = ButtonColorOrig
         cmdGPSLoggingModeMMC.BackColor = ButtonColorOrig
 
-        ' CDbl throws on non-numeric text, so a blank box raises an error here. Each range check
+        ' A blank or non-numeric rate is rejected before CDbl converts it. Each range check
         ' returns before the frame is built, so nothing is sent on bad input.
-        If (CDbl(txtGPSLoggingModeUpdateRate.Text) < 0 Or CDbl(txtGPSLoggingModeUpdateRate.Text) > 30) Then
+        If (Not IsNumeric(txtGPSLoggingModeUpdateRate.Text) OrElse (CDbl(txtGPSLoggingModeUpdateRate.Text) < 0 Or CDbl(txtGPSLoggingModeUpdateRate.Text) > 30)) Then
             IntResponse = MsgBox("Incorrect Update Rate.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
         Dim StrUR As String
         StrUR = ModuleGeneral.Dec2Hex(Val(txtGPSLoggingModeUpdateRate.Text), 1)
-        If (CDbl(txtGPSLoggingModeNumberUpdates.Text) < 1 Or CDbl(txtGPSLoggingModeNumberUpdates.Text) > 600) Then
+        If (Not IsNumeric(txtGPSLoggingModeNumberUpdates.Text) OrElse (CDbl(txtGPSLoggingModeNumberUpdates.Text) < 1 Or CDbl(txtGPSLoggingModeNumberUpdates.Text) > 600)) Then
             IntResponse = MsgBox("Incorrect Number of Updates", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -60,7 +60,7 @@ Partial Public Class FormMain
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
 
-        If (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127) Then
+        If (Not IsNumeric(txtGPSGeolocationAccuracy.Text) OrElse (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127)) Then
             IntResponse = MsgBox("Incorrect Accuracy.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -77,7 +77,7 @@ Partial Public Class FormMain
             StrAccuracy = ModuleGeneral.Dec2Hex((IntAccuracy), 1)
         End If
         ' One byte holds up to 255, and zero is rejected.
-        If (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255) Then
+        If (Not IsNumeric(txtGPSGeolocationResponseTime.Text) OrElse (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255)) Then
             IntResponse = MsgBox("Incorrect Response Time", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Else
@@ -138,7 +138,7 @@ Partial Public Class FormMain
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
 
-        If (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127) Then
+        If (Not IsNumeric(txtGPSGeolocationAccuracy.Text) OrElse (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127)) Then
             IntResponse = MsgBox("Incorrect Accuracy.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -149,7 +149,7 @@ Partial Public Class FormMain
             IntAccuracy = Log(Val(txtGPSGeolocationAccuracy.Text) / 10 + 1) / Log(1.1)
             StrAccuracy = ModuleGeneral.Dec2Hex((IntAccuracy), 1)
         End If
-        If (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255) Then
+        If (Not IsNumeric(txtGPSGeolocationResponseTime.Text) OrElse (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255)) Then
             IntResponse = MsgBox("Incorrect Response Time", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Else
@@ -206,7 +206,7 @@ Partial Public Class FormMain
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
 
-        If (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127) Then
+        If (Not IsNumeric(txtGPSGeolocationAccuracy.Text) OrElse (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127)) Then
             IntResponse = MsgBox("Incorrect Accuracy.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -217,7 +217,7 @@ Partial Public Class FormMain
             IntAccuracy = Log(Val(txtGPSGeolocationAccuracy.Text) / 10 + 1) / Log(1.1)
             StrAccuracy = ModuleGeneral.Dec2Hex((IntAccuracy), 1)
         End If
-        If (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255) Then
+        If (Not IsNumeric(txtGPSGeolocationResponseTime.Text) OrElse (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255)) Then
             IntResponse = MsgBox("Incorrect Response Time", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Else
@@ -270,7 +270,7 @@ Partial Public Class FormMain
         Dim IntAccuracy As Integer
         Dim StrRespTime As String = ""
 
-        If (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127) Then
+        If (Not IsNumeric(txtGPSGeolocationAccuracy.Text) OrElse (CDbl(txtGPSGeolocationAccuracy.Text) < 0 Or CDbl(txtGPSGeolocationAccuracy.Text) > 127)) Then
             IntResponse = MsgBox("Incorrect Accuracy.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -281,7 +281,7 @@ Partial Public Class FormMain
             IntAccuracy = Log(Val(txtGPSGeolocationAccuracy.Text) / 10 + 1) / Log(1.1)
             StrAccuracy = ModuleGeneral.Dec2Hex((IntAccuracy), 1)
         End If
-        If (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255) Then
+        If (Not IsNumeric(txtGPSGeolocationResponseTime.Text) OrElse (CDbl(txtGPSGeolocationResponseTime.Text) < 1 Or CDbl(txtGPSGeolocationResponseTime.Text) > 255)) Then
             IntResponse = MsgBox("Incorrect Response Time", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Else
@@ -333,7 +333,7 @@ Partial Public Class FormMain
     Private Sub cmdGPSCNOTrackingNormal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGPSCNOTrackingNormal.Click
         Dim StrFreq As String
 
-        If (CDbl(txtGPSCNOTrackingFrequency.Text) < 1 Or CDbl(txtGPSCNOTrackingFrequency.Text) > 30) Then
+        If (Not IsNumeric(txtGPSCNOTrackingFrequency.Text) OrElse (CDbl(txtGPSCNOTrackingFrequency.Text) < 1 Or CDbl(txtGPSCNOTrackingFrequency.Text) > 30)) Then
             IntResponse = MsgBox("Incorrect Frequency.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Else
