@@ -8,14 +8,14 @@ Partial Public Class FormMain
         Dim Frequency As String
         Dim Satellite As String
 
-        If CDbl(txtGPSCNOTrackingFrequency.Text) < 1 Or CDbl(txtGPSCNOTrackingFrequency.Text) > 30 Then ' Invalid value
+        If Not IsNumeric(txtGPSCNOTrackingFrequency.Text) OrElse (CDbl(txtGPSCNOTrackingFrequency.Text) < 1 Or CDbl(txtGPSCNOTrackingFrequency.Text) > 30) Then ' Invalid value
             intResponse = MsgBox("Incorrect Frequency.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
             Exit Sub
         Else
             Frequency = Dec2Hex(Val(txtGPSCNOTrackingFrequency.Text), 1) ' Convert Frequency to Hex
         End If
 
-        If CDbl(txtGPSCNOTrackingSatellite.Text) < 1 Or CDbl(txtGPSCNOTrackingSatellite.Text) > 32 Then ' Invalid value
+        If Not IsNumeric(txtGPSCNOTrackingSatellite.Text) OrElse (CDbl(txtGPSCNOTrackingSatellite.Text) < 1 Or CDbl(txtGPSCNOTrackingSatellite.Text) > 32) Then ' Invalid value
             intResponse = MsgBox("Incorrect Satellite", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
             Exit Sub
         Else
@@ -107,7 +107,7 @@ Partial Public Class FormMain
 
 		cmdGAMStartGEolocation.BackColor = ButtonColorOrig
 
-		If CDbl(txtGAMStartGeolocationHorAcc.Text) < 0 Or CDbl(txtGAMStartGeolocationHorAcc.Text) > 127 Then ' Invalid value
+		If Not IsNumeric(txtGAMStartGeolocationHorAcc.Text) OrElse (CDbl(txtGAMStartGeolocationHorAcc.Text) < 0 Or CDbl(txtGAMStartGeolocationHorAcc.Text) > 127) Then ' Invalid value
 			intResponse = MsgBox("Incorrect Horizontal Accuracy.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
 			Exit Sub
 		Else
@@ -121,7 +121,7 @@ Partial Public Class FormMain
 			Interval = ""
 			ChangeThreshold = ""
 
-			If CDbl(txtReportingInterval.Text) < 1 Then
+			If Not IsNumeric(txtReportingInterval.Text) OrElse CDbl(txtReportingInterval.Text) < 1 Then
 				intResponse = MsgBox("Incorrect Reporting Interval.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
 				Exit Sub
 			Else
@@ -371,7 +371,7 @@ Partial Public Class FormMain
 			Do
 				InputAnswer = InputBox("Enter Component", "Component Manual Entry")
 				If InputAnswer = "" Then Exit Sub
-				If Not (CDbl(InputAnswer) < 0 Or CDbl(InputAnswer) > 255) Then Exit Do
+				If IsNumeric(InputAnswer) AndAlso Not (CDbl(InputAnswer) < 0 Or CDbl(InputAnswer) > 255) Then Exit Do
 				intResponse = MsgBox("Invalid Component Value", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
 			Loop
 			' Option Strict Off lets the string convert straight into a Short.
