@@ -34,6 +34,7 @@ Partial Class FormMain
     Public WithEvents txtStatus As System.Windows.Forms.RichTextBox
     Friend WithEvents optFromUserDefFile As System.Windows.Forms.RadioButton
     Friend WithEvents optFromPhoneDefFile As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelDefFile As System.Windows.Forms.Panel
     Friend WithEvents lblCDMA1XDefaultFileInfo As System.Windows.Forms.Label
     Friend WithEvents txtDefFileData As System.Windows.Forms.TextBox
     Public WithEvents txtDefFileInfo As System.Windows.Forms.TextBox
@@ -104,6 +105,7 @@ Partial Class FormMain
         Me.txtStatus = New System.Windows.Forms.RichTextBox
         Me.optFromUserDefFile = New System.Windows.Forms.RadioButton
         Me.optFromPhoneDefFile = New System.Windows.Forms.RadioButton
+        Me.PanelDefFile = New System.Windows.Forms.Panel
         Me.lblCDMA1XDefaultFileInfo = New System.Windows.Forms.Label
         Me.txtDefFileData = New System.Windows.Forms.TextBox
         Me.txtDefFileInfo = New System.Windows.Forms.TextBox
@@ -300,9 +302,18 @@ Partial Class FormMain
         Me.txtStatus.TabIndex = 61
         Me.txtStatus.Text = ""
         '
+        'PanelDefFile
+        '
+        Me.PanelDefFile.Controls.Add(Me.optFromUserDefFile)
+        Me.PanelDefFile.Controls.Add(Me.optFromPhoneDefFile)
+        Me.PanelDefFile.Location = New System.Drawing.Point(416, 32)
+        Me.PanelDefFile.Name = "PanelDefFile"
+        Me.PanelDefFile.Size = New System.Drawing.Size(288, 16)
+        Me.PanelDefFile.TabIndex = 138
+        '
         'optFromUserDefFile
         '
-        Me.optFromUserDefFile.Location = New System.Drawing.Point(536, 32)
+        Me.optFromUserDefFile.Location = New System.Drawing.Point(120, 0)
         Me.optFromUserDefFile.Name = "optFromUserDefFile"
         Me.optFromUserDefFile.Size = New System.Drawing.Size(168, 16)
         Me.optFromUserDefFile.TabIndex = 139
@@ -311,7 +322,7 @@ Partial Class FormMain
         'optFromPhoneDefFile
         '
         Me.optFromPhoneDefFile.Checked = True
-        Me.optFromPhoneDefFile.Location = New System.Drawing.Point(416, 32)
+        Me.optFromPhoneDefFile.Location = New System.Drawing.Point(0, 0)
         Me.optFromPhoneDefFile.Name = "optFromPhoneDefFile"
         Me.optFromPhoneDefFile.Size = New System.Drawing.Size(112, 16)
         Me.optFromPhoneDefFile.TabIndex = 138
@@ -482,8 +493,7 @@ Partial Class FormMain
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(736, 541)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.optFromUserDefFile)
-        Me.Controls.Add(Me.optFromPhoneDefFile)
+        Me.Controls.Add(Me.PanelDefFile)
         Me.Controls.Add(Me.lblCDMA1XDefaultFileInfo)
         Me.Controls.Add(Me.txtDefFileData)
         Me.Controls.Add(Me.txtDefFileInfo)
