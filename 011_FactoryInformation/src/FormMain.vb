@@ -66,13 +66,23 @@ Public Class FormMain
 
             'set height and width of the above images.
             'do this because the default size of the images is too large.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            Using imgFull As Image = ImageBlue
+                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
             ' 20 x 20 matches the size of PictureBoxRadioConnection, so each icon fills the box
             ' exactly.
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            Using imgFull As Image = ImageRed
+                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageGreen
+                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImagePink
+                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageYellow
+                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
 
             ' Red means no handset. It changes only when WndProc receives one of the device
             ' messages.
