@@ -51,13 +51,13 @@ Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(TSSAppPath, "Yellow.gif"))
 
             ' Resize the images
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            ImageBlue = ResizeImage(ImageBlue)
             ' The originals are replaced by 20x20 copies, whatever their shape. The callback is
             ' only there because the signature needs it.
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            ImageRed = ResizeImage(ImageRed)
+            ImageGreen = ResizeImage(ImageGreen)
+            ImagePink = ResizeImage(ImagePink)
+            ImageYellow = ResizeImage(ImageYellow)
 
             If RunAs = "RADIOCOMM" Then
                 ' Do nothing
@@ -67,6 +67,12 @@ Public Class FormMain
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
+
+    Private Function ResizeImage(ByVal Source As Image) As Image
+        Dim Resized As Image = Source.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Source.Dispose()
+        Return Resized
+    End Function
 
     ''' <summary>
     ''' The X and Y values are pixels from the panel's top-left corner, not from the form or the
