@@ -4,12 +4,16 @@
 ''' </summary>
 Module ModuleGeneral
 
+    Private ErrorHandlerActive As Boolean
+
     ''' <summary>
-    ''' Returns the plugin's result, or 0 when no handler could be loaded or this function itself
-    ''' fails.
+    ''' Returns the plugin's result, or 0 when no handler could be loaded, this function itself
+    ''' fails, or it is called again while already running.
     ''' </summary>
     Public Function ErrorHandler(ByVal ex As Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
         Dim tmpAnswer As DialogResult
+        If ErrorHandlerActive Then Return (0)
+        ErrorHandlerActive = True
         Try
             ' -- Begin Edit Here --
 
@@ -45,6 +49,8 @@ Module ModuleGeneral
             ' -- End Edit Here --
         Catch errEx As Exception
             tmpAnswer = MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & If(errEx.InnerException IsNot Nothing, errEx.InnerException.Message, errEx.Message), MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
+        Finally
+            ErrorHandlerActive = False
         End Try
     End Function
 
@@ -198,7 +204,7 @@ Module ModuleGeneral
                     ' later parts are joined back with "=".
                     For j = 1 To UBound(aString1)
                         If j = 1 Then
-                            TokenValue &= Trim(aString1(j))
+                            TokenValue = Trim(aString1(j))
                         Else
                             TokenValue &= "=" & Trim(aString1(j))
                         End If
@@ -278,8 +284,11 @@ Module ModuleGeneral
                         ' File number 1 is fixed, so no other code may hold it open while this
                         ' runs; PrintLine writes the text without formatting.
                         FileOpen(1, FileName, OpenMode.Output)
-                        PrintLine(1, HeaderForm.Text)
-                        FileClose(1)
+                        Try
+                            PrintLine(1, HeaderForm.Text)
+                        Finally
+                            FileClose(1)
+                        End Try
                     Else
                         HeaderForm.SaveFile(FileName)
                     End If
@@ -294,8 +303,11 @@ Module ModuleGeneral
                 Try 'don't display your errors, handle them with grace
                     If InStr(1, UCase(FileName), ".TXT") > 0 Or FilterIndex = 2 Then 'is text
                         FileOpen(1, FileName, OpenMode.Output)
-                        PrintLine(1, HeaderForm.Text)
-                        FileClose(1)
+                        Try
+                            PrintLine(1, HeaderForm.Text)
+                        Finally
+                            FileClose(1)
+                        End Try
                     Else
                         HeaderForm.SaveFile(FileName)
                     End If
@@ -334,7 +346,7 @@ Module ModuleGeneral
                 ' re-entered.
                 System.Windows.Forms.Application.DoEvents()
 
-            Loop While DateAndTime.Timer - TimeEnd < Seconds
+            Loop While (DateAndTime.Timer - TimeEnd + 86400) Mod 86400 < Seconds
 
         Catch ex As Exception
 
