@@ -60,11 +60,21 @@ Partial Public Class FormMain
             ImagePink = Image.FromFile(IO.Path.Combine(PBAppPath, "Pink.gif"))
             ImageYellow = Image.FromFile(IO.Path.Combine(PBAppPath, "Yellow.gif"))
             'Convert it to a thumbnail.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            Using imgFull As Image = ImageBlue
+                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageRed
+                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageGreen
+                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImagePink
+                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageYellow
+                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
 
             'Reestablish pointer incase reset loses it
             If RunAs = "RADIOCOMM" Then
@@ -116,13 +126,14 @@ Partial Public Class FormMain
         ' DebugIndex records the last stage reached. The Catch block reports it to ErrorHandler.
         Dim DebugIndex As Short = 0
         Dim Success As Integer = 0
+        Dim TimeOutTemp As Single = CmdTimeout
         Try
             StopRowColChecking = True   'Don't check for Col/Row lost focus when in this subroutine
             InProcess = True
             StopPressed = False
             ' The timeout is raised to 30 for the whole read and put back from TimeOutTemp at the
             ' end. The CmdTimeout variable and the driver setting have to be restored together.
-            Dim TimeOutTemp As Single = CmdTimeout
+            TimeOutTemp = CmdTimeout
             CmdTimeout = 30
             AnsGeneral = CType(CommP2KPtr.SetCmdTimeout(CmdTimeout), Short)
             TextBoxModel.Text = ""
@@ -201,6 +212,13 @@ Partial Public Class FormMain
             InProcess = False
         Catch ex As Exception
             InProcess = False
+            CmdTimeout = TimeOutTemp
+            StopRowColChecking = False
+            Try
+                AnsGeneral = CType(CommP2KPtr.SetCmdTimeout(CmdTimeout), Short)
+            Catch ex2 As Exception
+                Call ErrorHandler(ex2)
+            End Try
             ' The diagnostic fields are separated by ChrW(219).
             Dim TempStr As String = "" : TempStr = String.Format("DebugIndex = {1}{0}Success= {2}", ChrW(219), DebugIndex, Success)
             Call ErrorHandler(ex, TempStr)
@@ -211,11 +229,12 @@ Partial Public Class FormMain
         If InProcess = True Then Exit Sub
         Dim DebugIndex As Short = 0
         Dim WriteOption As Short
+        Dim TimeOutTemp As Single = CmdTimeout
         Try
             InProcess = True
             StopPressed = False
             StopRowColChecking = True   'Don't check for Col/Row lost focus when in this subroutine
-            Dim TimeOutTemp As Single = CmdTimeout
+            TimeOutTemp = CmdTimeout
             CmdTimeout = 30
             AnsGeneral = CType(CommP2KPtr.SetCmdTimeout(CmdTimeout), Short)
             ' The two options share one group box, so exactly one of them sets WriteOption: 0 to
@@ -273,6 +292,13 @@ Partial Public Class FormMain
             InProcess = False
         Catch ex As Exception
             InProcess = False
+            CmdTimeout = TimeOutTemp
+            StopRowColChecking = False
+            Try
+                AnsGeneral = CType(CommP2KPtr.SetCmdTimeout(CmdTimeout), Short)
+            Catch ex2 As Exception
+                Call ErrorHandler(ex2)
+            End Try
             Dim TempStr As String = ""
             TempStr = String.Format("DebugIndex= {1}{0}WriteOption= {2}", ChrW(219), DebugIndex, WriteOption)
             Call ErrorHandler(ex, TempStr)
@@ -479,6 +505,7 @@ Partial Public Class FormMain
             InProcess = False
         Catch ex As Exception
             InProcess = False
+            FileClose(1)
             Dim TempStr As String = "" : Call ErrorHandler(ex, TempStr)
         End Try
     End Sub
