@@ -14,7 +14,7 @@ Module ModuleGeneral
 
         Catch Ex As Exception
 
-            ErrorHandler(Ex, "")
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(Ex, "")
 
         End Try
 
@@ -709,11 +709,11 @@ Module ModuleGeneral
             End1 = InStr(1, DataIn, ",", CompareMethod.Binary) 'aug16,2006
 
             Try 'aug16,2006
-                ' The start value is read as hex and the stop value as decimal, and the first
+                ' Both values are read as decimal, and the first
                 ' character is skipped. Example: for "(1-500),..." Start2 is 3 and End1 is 8, so
                 ' Start1 = 1 and Stop = 500; the length 8 - 3 - 2 = 3 leaves out the character
                 ' before the comma.
-                Start1 = CInt(Val("&H" & Mid(DataIn, 2, Start2 - 2) & "&"))
+                Start1 = CInt(Val(Mid(DataIn, 2, Start2 - 2)))
             Catch
                 'An error occurred on the Mid() command, exit this procedure.
                 IntResponse = CInt(MsgBox("Failed to parse AT+MPBRE=? response.", MsgBoxStyle.Critical, "Error"))
@@ -1000,7 +1000,7 @@ Module ModuleGeneral
             'Start writing the phonebook
             Dim Index5 As Integer = 0 'dec9,2006
             For Location = Start1 To [Stop]
-                If DisableResultsDisplay Then FormMainPtr.DataGridPhoneBook.CurrentRowIndex = Index5
+                If Not DisableResultsDisplay Then FormMainPtr.DataGridPhoneBook.CurrentRowIndex = Index5
 
                 FormMainPtr.Label1.Text = "Writing location " & CStr(Location) & " of " & CStr([Stop])
                 Application.DoEvents()
@@ -1818,6 +1818,7 @@ NextEntry:
         Catch Ex As Exception
 
             Dim SupportData As String = ""
+            FileClose(1)
             SupportData = String.Format("Enhanced= {1}{0}TempData= {2}", Chr(219), Enhanced, TempData)
             ErrorHandler(Ex, SupportData)
 
@@ -2695,7 +2696,7 @@ RestoreCursor:
         Dim Wait_Start As Double = DateAndTime.Timer
         Do
             Application.DoEvents()
-        Loop While DateAndTime.Timer - Wait_Start < Seconds
+        Loop While (DateAndTime.Timer - Wait_Start + 86400) Mod 86400 < Seconds
     End Sub
 
     Public Function StripVersion() As String
