@@ -15,15 +15,20 @@ Module ModuleGeneral
     ' Purpose:  Implement error handling for the Camera Tester 
     '           application (we use the ERRORHANDLER object)
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''
+    Private ErrorHandlerResolving As Boolean
+
     Public Function ErrorHandler(ByVal ex As System.Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
         Dim DiagAns As New DialogResult
         Dim AppVersion As String
         Dim Ans As Integer
         Try
+            If ErrorHandlerResolving Then Return (0)
             'Do we have application scope pointers to requisite objects?
             If (ERR_HANDLER Is Nothing) Then
                 'No, so get scope pointers.
+                ErrorHandlerResolving = True
                 InitializeObjects()
+                ErrorHandlerResolving = False
 
                 If (ERR_HANDLER Is Nothing) Then
                     'Set return value to an error number (positive values allowed).
@@ -41,7 +46,9 @@ Module ModuleGeneral
                 End If
             End If
 
+            ErrorHandlerResolving = True
             AppVersion = StripVersion()
+            ErrorHandlerResolving = False
 
             ' App details and e-mail state are set again on every call, so the report always
             ' carries the current RunAs prefix.
@@ -382,6 +389,7 @@ Wait_Loop:
             Application.DoEvents()
 
             Elapsed_Time = DateAndTime.Timer - Wait_Start
+            If Elapsed_Time < 0 Then Elapsed_Time = Elapsed_Time + 86400
 
             If Elapsed_Time < Seconds Then GoTo Wait_Loop
 
