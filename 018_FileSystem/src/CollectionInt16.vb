@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Typed list of Int16 values. Each member catches its own exceptions and passes them to
-''' ErrorHandler instead of letting them reach the caller.
+''' ErrorHandler; only OnValidate then rethrows, so a value of another type is not stored.
 ''' </summary>
 Public Class CollectionInt16
     Inherits System.Collections.CollectionBase
@@ -111,6 +111,7 @@ Public Class CollectionInt16
             End If
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
+            Throw
         End Try
     End Sub
 End Class
