@@ -112,6 +112,7 @@ Public Class CollectionString
             End If
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
+            Throw
         End Try
     End Sub
 End Class
