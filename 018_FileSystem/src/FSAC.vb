@@ -133,6 +133,7 @@ Public Class FSAC
             ' Clears the previous search results; entries are filled from index 1, so index 0
             ' stays unused.
             PhoneSearchArray = Nothing
+            PhoneFilesArray = Nothing
 
             ' -----------------------------------------------------
             ' a change was made to allow working with the FSAC P2K_ROM. 
@@ -315,12 +316,13 @@ Public Class FSAC
             Instruction = ""
             ' The FileSize shown is from the entry being built when the exception occurred; when
             ' the array is Nothing an empty string is used instead. After an exception FileSearch
-            ' still returns 0, because only the count check sets -1.
+            ' returns -1.
             Instruction = String.Format("HexOut= {1}{0}TotalFileCount= {2}{0}PhoneSearchArray" & _
                 "(TotalFileCount).FileSize= {3}", "Û"c, _
                 ModuleGlobalVars.HexOut, Filecnt, _
                 If(PhoneSearchArray Is Nothing, "", PhoneSearchArray(Filecnt).FileSize))
             Call ErrorHandler(ExceptionError, Instruction, Nothing, Nothing)
+            FileSearch = -1
         End Try
 
     End Function
@@ -571,8 +573,8 @@ Public Class FSAC
 
             If (FormFilePropertiesPtr.FormResponse = MsgBoxResult.Ok) Then
 
-                ' The mode chosen in the dialog is sent as four hex digits in the field where
-                ' FileOpen sends FFFFFFFF.
+                ' The mode chosen in the dialog is sent as four bytes (eight hex digits) in the
+                ' field where FileOpen sends FFFFFFFF.
                 Mode = Dec2Hex(FormFilePropertiesPtr.Mode, 4)
 
                 System.Windows.Forms.Application.DoEvents()
@@ -682,7 +684,8 @@ Public Class FSAC
 
                 ' The close is still attempted after a failed read, so the file is not left open.
                 ' A close failure returns at once with the errors collected so far.
-                If ReadData = "" Then
+                If ReadData = "" Or ReadData = CStr(0) Then
+                    ReadData = ""
                     ErrorStr = "FSAC read command failed." & vbCrLf
                 End If
 
