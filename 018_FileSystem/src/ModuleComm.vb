@@ -212,6 +212,9 @@ RestoreTimeout:
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Dim ErrDescriptoin As String = ""
+            Comm_Port_In_Use = False
+            Cursor.Current = Cursors.Default
+            ErrorHandler(ex)
         End Try
     End Sub
     '-----------------------------------
@@ -341,8 +344,8 @@ RestoreTimeout:
                 ElseIf ReturnStatus = "0001" Then '''add 1 byte of data length
                 End If
             Else
-                ReturnStatus = Mid(BinData, PointNumber, 4)
-                ' The four bits read here are turned back into a hex code before being matched
+                ReturnStatus = Mid(BinData, PointNumber, 8)
+                ' The eight bits read here are turned back into a hex code before being matched
                 ' against the listed codes.
                 Select Case DEC2Hex(BIN2DEC(ReturnStatus), 1)
                     Case "00"
@@ -681,6 +684,9 @@ RestoreTimeout:
                     PrintStatus(ex.Message, 0)
                 End Try
 
+                If ReturnedBytes = 0 Then
+                    Throw New System.IO.IOException("Connection closed before all data was received.")
+                End If
                 InComingData.CopyTo(RxData, OffSet)
                 BytesToRead = BytesToRead - ReturnedBytes
                 OffSet = OffSet + ReturnedBytes
