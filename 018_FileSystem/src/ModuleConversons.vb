@@ -84,7 +84,7 @@ Module ModuleConversons
 
     End Function
     Public Function Dec2Bin(ByRef DecNum As Long) As String
-        Dim Remainder As Long, DecNum2 As Long
+        Dim Remainder As Long, DecNum2 As Decimal
         Dim Str1 As String, BinNum As String, NumOfBits As Integer
 
         Try
@@ -97,7 +97,7 @@ Module ModuleConversons
                     Case Is >= -2147483648 ' 32-bit signed integer
                         DecNum2 = (2 ^ 32) + DecNum
                     Case Is >= Long.MinValue ' 64-bit signed integer
-                        DecNum2 = (2 ^ 64) + DecNum
+                        DecNum2 = 18446744073709551616D + DecNum
                 End Select
             End If
 
@@ -319,7 +319,7 @@ Module ModuleConversons
                 ' so their handlers can run in the middle of the caller's work. The loop body runs
                 ' at least once, even for zero seconds.
                 System.Windows.Forms.Application.DoEvents()
-            Loop While Microsoft.VisualBasic.Timer - Begin < Seconds
+            Loop While (Microsoft.VisualBasic.Timer - Begin + 86400) Mod 86400 < Seconds
         Catch ex As Exception
             TempString = ""
 
@@ -332,11 +332,11 @@ Module ModuleConversons
     Public Function Bin2Dec(ByRef BinNum As String) As Integer
         Dim BinNumBitLen As Short
 
-        Dim DecNum As Long
+        Dim DecNum As Decimal
 
         Dim i As Integer
         Dim NegNum As Short
-        Dim PowOf2 As Long
+        Dim PowOf2 As Decimal
 
         Try
             BinNumBitLen = Len(BinNum)        ' Length of binary number
@@ -355,6 +355,7 @@ Module ModuleConversons
                     PowOf2 = 4294967296L
                 Case Else
                     BinNum = New String("0"c, 64 - BinNumBitLen) & BinNum
+                    PowOf2 = 18446744073709551616D
             End Select
 
             BinNumBitLen = CShort(Len(BinNum)) ' Length of potentially changed value
@@ -364,7 +365,7 @@ Module ModuleConversons
 
             DecNum = 0                        ' Initialize variable
             For i = 1 To BinNumBitLen
-                DecNum = DecNum + (CDbl(Mid(BinNum, i, 1)) * 2 ^ (BinNumBitLen - i))
+                DecNum = DecNum * 2 + CDec(Mid(BinNum, i, 1))
             Next i
 
             ' Convert unsigned number to signed number if necessary
@@ -411,6 +412,9 @@ Module ModuleConversons
             End If
             If Len(BinNum) < 16 Then
                 BinNum = BinNum.PadLeft(16, CType("0", Char))
+            End If
+            If Len(BinNum) > 16 Then
+                BinNum = Microsoft.VisualBasic.Right(BinNum, 16)
             End If
 
             ' In the 16-digit string, position 16 is bit 0 and position 10 is bit 6. For example
