@@ -327,16 +327,16 @@ ProgramError:
                     Result = Hex2Dec(TempValue)
                 Case "1s COMPLEMENT"
                     INTVal = Hex2Dec(TempValue)
-                    ' The limit of 127 does not change with the width. For one byte (CharCount 2),
+                    ' The limit is half the range of the field width. For one byte (CharCount 2),
                     ' a value of 255 gives 255 - 256 = -1 here, and 0 in the 1s case.
-                    If INTVal > 127 Then
+                    If INTVal > 16 ^ CharCount / 2 - 1 Then
                         Result = INTVal - 16 ^ CharCount + 1
                     Else
                         Result = INTVal
                     End If
                 Case "2s COMPLEMENT"
                     INTVal = Hex2Dec(TempValue)
-                    If INTVal > 127 Then
+                    If INTVal > 16 ^ CharCount / 2 - 1 Then
                         Result = INTVal - 16 ^ CharCount
                     Else
                         Result = INTVal
