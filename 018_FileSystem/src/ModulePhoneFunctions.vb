@@ -26,7 +26,7 @@ Module ModulePhoneFunctions
             ' The BVall value of 6 or "control sub field" translates to the following functionality:
             '  - Go to suspend mode
             If Length <> 6 Then
-                ' This early return leaves the 35 timeout in effect.
+                ' The Finally block restores the default timeout on this early return.
                 Call PrintStatusLocal("Radio failed to Suspend.")
                 Return -1
             End If
@@ -38,6 +38,9 @@ Module ModulePhoneFunctions
             Dim DataIn As String = ""
             ErrorHandler(ex, DataIn)
 
+        Finally
+            ' Change command response timeout back to default on every exit path.
+            IntResponse = CommP2KPtr.SetCmdTimeout(CmdTimeout)
         End Try
     End Function
 
