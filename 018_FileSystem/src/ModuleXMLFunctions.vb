@@ -63,7 +63,8 @@ Module ModuleXMLFunctions
             If strBuffer <> "" Then
                 strTmp = Split(strBuffer, vbCrLf)
                 For intIdx = 1 To strTmp.GetUpperBound(0)
-                    If strTmp(intIdx) <> "" Then
+                    ' Indented lines list an Item's XML attributes and carry no opcodes.
+                    If strTmp(intIdx) <> "" AndAlso Not strTmp(intIdx).StartsWith("   ") Then
                         ' A line "Reset=01,02" adds "OPCODE=01,02" under the name "Reset".
                         strItemKey = String.Format("OPCODE={0}", Split(strTmp(intIdx), "=")(1))
                         strItemName = Split(strTmp(intIdx), "=")(0)
