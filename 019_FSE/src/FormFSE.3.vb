@@ -35,11 +35,11 @@ Partial Public Class FormFSE
 
             ' This replaces each loaded image with a 20 by 20 pixel thumbnail, so later users of
             ' these variables only ever see the small version.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            ImageBlue = ToThumbnail(ImageBlue)
+            ImageRed = ToThumbnail(ImageRed)
+            ImageGreen = ToThumbnail(ImageGreen)
+            ImagePink = ToThumbnail(ImagePink)
+            ImageYellow = ToThumbnail(ImageYellow)
 
             ''//Initiliaze The Dlls
             ClassStartUpPtr = LoadDll(FSEAppPath, "FileSystem.dll", "ClassStartUp")
@@ -148,6 +148,14 @@ Partial Public Class FormFSE
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
+
+    Private Function ToThumbnail(ByVal FullImage As Image) As Image
+        Try
+            Return FullImage.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Finally
+            FullImage.Dispose()
+        End Try
+    End Function
 
 #End Region
 
@@ -439,9 +447,12 @@ Partial Public Class FormFSE
             If MessageBox.Show(message, "Confirm file delete", MessageBoxButtons.OKCancel, MessageBoxIcon.Asterisk) _
             = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
+            Dim Deleted As Boolean = False
+
             If Regex.Match(SourceProcess, "FSAC").Success Then
 
-                If FSACPtr.FileDelete(SourcePath & SourceFile) Then P2kRefresh()
+                Deleted = FSACPtr.FileDelete(SourcePath & SourceFile)
+                If Deleted Then P2kRefresh()
 
             ElseIf Regex.Match(SourceProcess, "QC").Success Then
 
@@ -450,16 +461,18 @@ Partial Public Class FormFSE
                 ' untrimmed path, and the status line below shows the trimmed one.
                 SourcePath = Mid(SourcePath, 2)
 
-                If QCPtr.FileDelete(SourcePath & SourceFile) Then QCRefresh(False)
+                Deleted = QCPtr.FileDelete(SourcePath & SourceFile)
+                If Deleted Then QCRefresh(False)
 
             ElseIf Regex.Match(SourceProcess, "PC").Success Then
 
                 ' The PC tree is reloaded only when PC_Delete returns nonzero.
-                If PC_Delete(SourcePath & SourceFile, True) <> 0 Then LoadTreeViewPC()
+                Deleted = (PC_Delete(SourcePath & SourceFile, True) <> 0)
+                If Deleted Then LoadTreeViewPC()
 
             End If
 
-            PrintStatus("Successful Deletion of " & SourcePath & SourceFile, 1)
+            If Deleted Then PrintStatus("Successful Deletion of " & SourcePath & SourceFile, 1)
 
         Catch ex As Exception
 
