@@ -348,7 +348,7 @@ Partial Public Class FormFSE
             FilePath = TreeViewPC.SelectedNode.FullPath
             ' Errors from Shell are swallowed so the folder navigation below still runs.
             Try
-                tmpActive = Shell(FilePath, AppWinStyle.NormalFocus)
+                If System.IO.File.Exists(FilePath) Then tmpActive = Shell("""" & FilePath & """", AppWinStyle.NormalFocus)
             Catch
             End Try
 
