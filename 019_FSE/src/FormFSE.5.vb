@@ -98,11 +98,11 @@ Partial Public Class FormFSE
     End Sub
 
     ''' <summary>
-    ''' Despite its name this handler is wired to MouseMove, so MouseButton, TVMouseSelection and
-    ''' the source info are refreshed on every pointer move. During a drag e.Button is the button
+    ''' This handler is wired to MouseDown, so MouseButton, TVMouseSelection and the source info
+    ''' are set once when a button is pressed. During a drag e.Button is the button
     ''' being held.
     ''' </summary>
-    Private Sub TreeViewPhone_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeViewPhone.MouseMove
+    Private Sub TreeViewPhone_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeViewPhone.MouseDown
         Dim A As System.Exception, CustomErrorMessage As String
 
         Try
