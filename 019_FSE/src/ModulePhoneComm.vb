@@ -239,7 +239,7 @@ SaveSettings:
 				End If
 			Loop 
 			
-			If (Cmd = "FSAC") And HexIn = "0000000600" Then
+			If (Cmd = "FSAC") And (HexIn = "00000006" Or HexIn = "0000000803") Then
 				'reset the timoout
 				IntResponse = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 			End If
@@ -251,6 +251,8 @@ SaveSettings:
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 		Catch ex As Exception
 			'just record the error, don't disrupt the user
+			CommPortInUse = False
+			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 			Dim ErrMsg As String
 			ErrMsg = ""
 			' {0} is the separator character placed between the Cmd and HexIn fields.
@@ -333,6 +335,7 @@ SaveSettings:
 			' Normal mouse pointer
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 		Catch ex As Exception
+			CommPortInUse = False
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
 	End Sub
