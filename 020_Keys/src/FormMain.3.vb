@@ -70,11 +70,11 @@ Partial Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(KSAppPath, "Yellow.gif"))
             ' Each image is shrunk to 20 by 20 to fit the indicator box. The full-size image is
             ' replaced by its thumbnail.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+            ImageBlue = ShrinkImage(ImageBlue)
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
             ' It starts red, the same image a removal shows, until a device message arrives.
             PictureBoxRadioConnection.Image = ImageRed
             ' In RADIOCOMM mode the settings menu, status box, indicator and key-test options are
@@ -158,6 +158,13 @@ Partial Public Class FormMain
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
+
+    'Returns a 20 by 20 thumbnail and disposes the full-size image.
+    Private Function ShrinkImage(ByVal img As Image) As Image
+        Using img
+            Return img.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+        End Using
+    End Function
 #End Region
 
 #Region "WndProc area"
