@@ -362,17 +362,17 @@ Partial Public Class FormMain
         ' This handler is not skipped when Qualcomm commands are selected. Its hold state is kept
         ' in slot 61, which is key code 3D.
         If optPressRelease.Checked Then
-            cmdKeysMessages.BackColor = ButtonColorOrig
+            ButtonBrowser.BackColor = ButtonColorOrig
             CommP2K("KEYS", AnsP2K, "3D", "", True)
         ElseIf optPressOnlyReleaseOnly.Checked Then
             If ButtonArray(61) = "NotPressed" Then
                 CommP2K("KEY_PRESS", AnsP2K, "803D", "", True)
                 ButtonArray(61) = "Pressed"
-                cmdKeysMessages.BackColor = ButtonColorGreen
+                ButtonBrowser.BackColor = ButtonColorGreen
             ElseIf ButtonArray(61) = "Pressed" Then
                 CommP2K("KEY_PRESS", AnsP2K, "003D", "", True)
                 ButtonArray(61) = "NotPressed"
-                cmdKeysMessages.BackColor = ButtonColorOrig
+                ButtonBrowser.BackColor = ButtonColorOrig
             End If
         End If
     End Sub
