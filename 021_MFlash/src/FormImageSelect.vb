@@ -10,8 +10,9 @@ Public Class FormImageSelect
     Private Sub ButtonBrowse1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse1.Click
         ' Filter alternates label and pattern; the first pair, both extensions, is the default.
         OpenFlashFileDialog.Filter = "sbf or shx files (*.sbf;*.shx)|*.sbf;*.shx|sbf Files (*.sbf)|*.sbf|shx Files (*.shx)|*.shx|All files|*.*"
-        OpenFlashFileDialog.ShowDialog()
-        TextBoxImage1.Text = OpenFlashFileDialog.FileName
+        If OpenFlashFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            TextBoxImage1.Text = OpenFlashFileDialog.FileName
+        End If
     End Sub
 
     ''' <summary>
@@ -19,8 +20,9 @@ Public Class FormImageSelect
     ''' </summary>
     Private Sub ButtonBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse2.Click
         OpenFlashFileDialog.Filter = "sbf or shx files (*.sbf;*.shx)|*.sbf;*.shx|sbf Files (*.sbf)|*.sbf|shx Files (*.shx)|*.shx|All files|*.*"
-        OpenFlashFileDialog.ShowDialog()
-        TextBoxImage2.Text = OpenFlashFileDialog.FileName
+        If OpenFlashFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            TextBoxImage2.Text = OpenFlashFileDialog.FileName
+        End If
     End Sub
 
     Private Sub FormImageSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
