@@ -93,11 +93,13 @@ Partial Public Class FormMFlash
             For Each skModuleName In regKey.GetSubKeyNames()
                 newKey = regKey.OpenSubKey(skModuleName)
                 OpVersion = newKey.GetValue("DisplayName")
+                newKey.Close()
                 If (OpVersion = "Microsoft Visual J# 2.0 Redistributable Package") Then
                     MSJSharpRedistFound = True
                     Exit For
                 End If
             Next
+            regKey.Close()
             End If
 
             'Evaluate the Command Line options that have been used to open the application
@@ -233,7 +235,7 @@ Partial Public Class FormMFlash
 
                 'Initialize the MFlash Object
                 'Kill the logging abilities now
-                mFlashOpts = 1
+                If (CmdLineMode <> 1) Then mFlashOpts = 1
                 MFlashInit()
                 MFlashSetOptions(mFlashOpts)
                 ' Setting Checked also raises CheckedChanged, which calls
@@ -471,7 +473,7 @@ Partial Public Class FormMFlash
                 RichTextBoxFileInfo.AppendText( _
                     CurAttrDesc)
 
-                RichTextBoxFileInfo.SelectionStart = PosIdx
+                RichTextBoxFileInfo.SelectionStart = RichTextBoxFileInfo.TextLength - CurAttrDesc.Length
                 RichTextBoxFileInfo.SelectionLength = CurAttrDesc.Length
                 PosIdx += CurAttrDesc.Length
 
@@ -759,7 +761,7 @@ Partial Public Class FormMFlash
                             'Set Box Status to Green
                             SetPictBox1Safe(Color.LawnGreen)
                             tmpDevID = Mid(DeviceInfo, _
-                            DeviceInfo.IndexOf("DEVPRODSTRDESC"), 0)
+                            Math.Max(DeviceInfo.IndexOf("DEVPRODSTRDESC") + 1, 1), 0)
                             SetStatus1TextSafe("Device Connected.")
 
                             'Perform a single device init
@@ -1138,7 +1140,9 @@ Partial Public Class FormMFlash
             MFlashGetDevTranspInfo(DeviceInfo)
 
             SetDevInfoButtonSafe(True)
-            SetFlashButtonSafe(True)
+            If Not (FlashFile = Nothing) AndAlso Not (FileProcThread Is Nothing) AndAlso Not (FileProcThread.IsAlive) Then
+                SetFlashButtonSafe(True)
+            End If
 
             Dim tempBuf As String
 
@@ -1218,8 +1222,8 @@ Partial Public Class FormMFlash
                         TmpStr = Mid(flashPrgrs, temp, boxlen)
                         If (TmpStr.Length > 0) Then
                             boxlen = TmpStr.IndexOf("|")
-                            If (boxlen < 1) Then boxlen = 1
-                            TmpStr = Mid(TmpStr, 1, TmpStr.IndexOf("|"))
+                            If (boxlen < 0) Then boxlen = TmpStr.Length
+                            TmpStr = Mid(TmpStr, 1, boxlen)
                         End If
 
                         'Put the null terminated flash error in a status state box
@@ -1266,7 +1270,7 @@ Partial Public Class FormMFlash
                                     ' example that is "Erasing".
                                     TmpStr = TmpStr.Remove(flashPos, TmpStr.Length - flashPos)
                                 Else
-                                    TmpStr = Nothing
+                                    TmpStr = ""
                                 End If
                                 If (TmpStr.Length <> 0) Then
 
