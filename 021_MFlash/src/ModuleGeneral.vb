@@ -76,7 +76,7 @@ Module ModuleGeneral
 
         Catch Ex As Exception
         End Try
-        Return Nothing
+        Return GetTokenValue
 
     End Function
 
@@ -131,7 +131,7 @@ Module ModuleGeneral
         Catch ex As Exception
             ErrorHandler(ex, "")
         End Try
-        Return Nothing
+        Return StripVersion
 
     End Function
 
@@ -140,9 +140,12 @@ Module ModuleGeneral
         UncompressFile = "ERROR"
 
         If Filename.EndsWith(".gz") = True Then
+            Dim inFile As System.IO.FileStream = Nothing
+            Dim outFile As System.IO.FileStream = Nothing
+            Dim decompressor As GZipStream = Nothing
             Try
-                Dim inFile As System.IO.FileStream = New System.IO.FileStream(Filename, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
-                Dim outFile As System.IO.FileStream = New System.IO.FileStream(Mid(inFile.Name, 1, Len(inFile.Name) - 3), System.IO.FileMode.Create)
+                inFile = New System.IO.FileStream(Filename, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+                outFile = New System.IO.FileStream(Mid(inFile.Name, 1, Len(inFile.Name) - 3), System.IO.FileMode.Create)
 
                 Dim rawLength(3) As Byte
                 Dim length As Integer = 0
@@ -154,7 +157,7 @@ Module ModuleGeneral
 
                 length = BitConverter.ToInt32(rawLength, 0)
 
-                Dim decompressor As GZipStream = New GZipStream(inFile, CompressionMode.Decompress)
+                decompressor = New GZipStream(inFile, CompressionMode.Decompress)
 
                 Dim buffer(length + 100) As Byte
                 Dim numRead As Integer = ReadAllBytesFromStream(decompressor, buffer)
@@ -169,13 +172,20 @@ Module ModuleGeneral
 
             Catch ex As Exception
                 UncompressFile = "ERROR"
+            Finally
+                If Not decompressor Is Nothing Then decompressor.Close()
+                If Not inFile Is Nothing Then inFile.Close()
+                If Not outFile Is Nothing Then outFile.Close()
             End Try
 
         ElseIf Filename.EndsWith(".zip") = True Then
+            Dim fis As java.io.FileInputStream = Nothing
+            Dim zis As java.util.zip.ZipInputStream = Nothing
+            Dim fos As java.io.FileOutputStream = Nothing
             Try
 
-                Dim fis As java.io.FileInputStream = New java.io.FileInputStream(Filename)
-                Dim zis As java.util.zip.ZipInputStream = New java.util.zip.ZipInputStream(fis)
+                fis = New java.io.FileInputStream(Filename)
+                zis = New java.util.zip.ZipInputStream(fis)
                 Dim buffer(1024) As SByte
                 Dim entry As java.util.zip.ZipEntry
                 Dim path As String
@@ -200,7 +210,7 @@ Module ModuleGeneral
                     End If
 
                     'Write file
-                    Dim fos As java.io.FileOutputStream = New java.io.FileOutputStream(path & entry.getName)
+                    fos = New java.io.FileOutputStream(path & entry.getName)
                     UncompressFile = (path & entry.getName)
 
                     Dim numRead As Integer
@@ -225,6 +235,10 @@ Module ModuleGeneral
 
             Catch ex As Exception
                 UncompressFile = "ERROR"
+            Finally
+                If Not fos Is Nothing Then fos.close()
+                If Not zis Is Nothing Then zis.close()
+                If Not fis Is Nothing Then fis.close()
             End Try
 
         Else
