@@ -129,68 +129,68 @@ Module ModuleGlobalVariables
     ' New line chars used in text information Boxes
     Public Const NEWLINE As String = vbNewLine
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetVersion", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetVersion", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetVersion(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef strVers As String) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashInitFlashFiles", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashInitFlashFiles", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashInitFiles(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef strName As String, ByVal fileIndex As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashClose", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashClose", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashClose() As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashInit", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashInit", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashInit() As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashSetOptions", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashSetOptions", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashSetOptions(ByVal mfOpts As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashFileInfo", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashFileInfo", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashFileInfo(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef FlashInfo As String, ByVal fIndex As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetDevTranspInfo", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetDevTranspInfo", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetDevTranspInfo(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef DevString As String) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetDeviceConfig", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetDeviceConfig", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetDevConfig(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef DevString As String, ByVal devID As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashStartFlash", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashStartFlash", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashStartFlash(ByVal devId As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashStatus", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashStatus", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetFlashStatus(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef retBuf As String, ByVal devId As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetCodeGroupStats", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetCodeGroupStats", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetCodeGroupStats(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef retBuf As String, ByVal fIndex As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetErrStr", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetErrStr", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetErrStr(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef retBuf As String, ByVal errCode As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashData", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashData", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
         Public Function MFlashGetFlashData(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef dataOut As String, ByVal codeGroup As Integer, ByVal startAddr As Integer, ByVal endAddr As Integer, _
                                              ByVal datMode As Integer, ByVal devId1 As Integer, ByVal devLoc As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashInitDevMode", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashInitDevMode", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
     Public Function MFlashInitDevs(ByVal devId As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashTime", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashGetFlashTime", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
     Public Function MFlashGetFlashTime(ByVal devId As Integer, ByRef time As Integer) As Integer
     End Function
 
-    <DllImport(".\\M-FlashAPI.dll", EntryPoint:="M_FlashSetLoggerState", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
+    <DllImport("M-FlashAPI.dll", EntryPoint:="M_FlashSetLoggerState", ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True)> _
     Public Function MFlashSetLogger(ByVal state As Integer) As Integer
     End Function
 
