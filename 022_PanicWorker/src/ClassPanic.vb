@@ -99,7 +99,7 @@ Public Class ClassPanic
                             ' With MULTI_PROCESSOR=YES the loop runs twice. Each pass restarts the
                             ' subtotal at 0, so its indexes count from the start.
                             If iMulti = 2 Then
-                                szPanicCountStart = "0002"
+                                If iPanicType = 2 Then szPanicCountStart = "0002"
                                 SubTotalPanicCount = 0
                             End If
 
@@ -155,7 +155,7 @@ Public Class ClassPanic
 
                         For iPanicType = 1 To iMulti
                             If iMulti = 2 Then
-                                szPanicCountStart = "0002"
+                                If iPanicType = 2 Then szPanicCountStart = "0002"
                                 SubTotalPanicCount = 0
                             End If
 
@@ -382,16 +382,16 @@ Public Class ClassPanic
                         ' SIZE is the total number of bytes to read, and INTERVAL is the number of
                         ' bytes per request.
                         Size = Int(GetTokenValue(CtrlStringIn, "SIZE", "|", "", "="))
-                        iExtraBytes = Int((GetTokenValue(CtrlStringIn, "INTERVAL", "|", "", "=")))
+                        iExtraBytes = Int((GetTokenValue(CtrlStringIn, "INTERVAL", "|", "0", "=")))
                         szProcessor_Select = UCase(GetTokenValue(CtrlStringIn, "PROCESSOR_SELECT", "|", "", "="))
                         If iExtraBytes <> 0 Then
                             ' Whole intervals are read first: SIZE 1000 with INTERVAL 300 gives
                             ' three 300-byte requests at offsets 0, 300 and 600.
                             Timer_End = CInt(Int(Size / iExtraBytes))
+                            ' The remainder (100 in that example) is read by one extra request after
+                            ' the loop.
+                            iOffset = Size Mod iExtraBytes
                         End If
-                        ' The remainder (100 in that example) is read by one extra request after
-                        ' the loop.
-                        iOffset = Size Mod iExtraBytes
                         'Data Requests
                         For iCount = 0 To Timer_End - 1
                             'Example Panic Count
@@ -553,7 +553,8 @@ Public Class ClassPanic
                         sz2Byte_Extra = ""
 
                         i2Byte_Size = Int(GetTokenValue(CtrlStringIn, "SIZE", "|", "", "="))
-                        i2Byte_Interval = Int(GetTokenValue(CtrlStringIn, "INTERVAL", "|", "", "="))
+                        i2Byte_Interval = Int(GetTokenValue(CtrlStringIn, "INTERVAL", "|", "0", "="))
+                        If i2Byte_Interval = 0 Then Return "ANS=0|Unable to obtain panic data"
                         sz2Byte_Processor_Select = UCase(GetTokenValue(CtrlStringIn, "PROCESSOR_SELECT", "|", "", "="))
 
                         'Number of times we need to issue the GET_PANIC 000E opcode (size/interval)
