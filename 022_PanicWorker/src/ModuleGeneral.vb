@@ -383,7 +383,7 @@ Comm_Exit:
 
             Else
 
-                Retcode = Dec2Hex(Bin2Dec(Mid(BinStr, Istart, 4)), 1)
+                Retcode = Dec2Hex(Bin2Dec(Mid(BinStr, Istart, 8)), 1)
                 Select Case Retcode
                     Case "00"   'No error
                     Case "01"   'Too many items in list
@@ -634,6 +634,10 @@ Comm_Exit:
                     PrintStatus(ex.Message, 0)
                 End Try
 
+                If c = 0 Then
+                    Throw New System.IO.IOException("Connection closed before all data was received.")
+                End If
+
                 'Copy to main buffer
                 tmpBuf.CopyTo(RxData, l)
 
@@ -660,13 +664,14 @@ Comm_Exit:
             'Clean up
             TcpClntA.Close()
 
-            ' OutputString is set only here. On any failure, or the early exit, the caller's value
-            ' stays as it was, so CommP2K parses no fields.
+            ' OutputString is set only here. On the early exit the caller's value stays as it was,
+            ' so CommP2K parses no fields. Other failures are passed on to the caller.
             OutputString = Response
 
         Catch ex As System.Exception
 
             TcpClntA.Close()
+            Throw
 
         End Try
 
