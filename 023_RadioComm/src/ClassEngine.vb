@@ -40,8 +40,10 @@ Public Class ClassEngine
 					ErrorHandlerPtr = EnginePtr.LoadDll(RCAppPath, "ErrorHandler.dll", "ClassErrorHandler")
 				End If
 				GetObjectReference = ErrorHandlerPtr
-				' Initialize runs on every ERRORHANDLER request, not only after the first load.
-				AnsGeneral = ErrorHandlerPtr.Initialize("AppName=" & "RadioComm " & Compile.ToString & "|RecipientList=testuser01", "")
+				' Initialize runs on every ERRORHANDLER request that has a loaded handler, not only after the first load.
+				If ErrorHandlerPtr IsNot Nothing Then
+					AnsGeneral = ErrorHandlerPtr.Initialize("AppName=" & "RadioComm " & Compile.ToString & "|RecipientList=testuser01", "")
+				End If
 				Found = 1
 			Case "UTILITIES"
 				GetObjectReference = UtilitiesPtr
