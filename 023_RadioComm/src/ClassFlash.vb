@@ -23,9 +23,9 @@ Public Class ClassFlash
 				' i3GSM gets -t 45 and every other type gets -t 15. The other arguments are the
 				' same.
 				Case MAType.i3GSM
-					rcvP.StartInfo.Arguments = String.Concat("-f ", FlashFile, " -t 45 -s -c -h 6 -x 1")
+					rcvP.StartInfo.Arguments = String.Concat("-f """, FlashFile, """ -t 45 -s -c -h 6 -x 1")
 				Case Else
-					rcvP.StartInfo.Arguments = String.Concat("-f ", FlashFile, " -t 15 -s -c -h 6 -x 1")
+					rcvP.StartInfo.Arguments = String.Concat("-f """, FlashFile, """ -t 15 -s -c -h 6 -x 1")
 			End Select
 			' Redirecting standard output requires UseShellExecute to be False.
 			rcvP.StartInfo.UseShellExecute = False
@@ -43,6 +43,9 @@ Public Class ClassFlash
 			
 		Catch excep As Exception
 			Answer = 0
+			ReturnString = String.Empty
+		Finally
+			rcvP.Dispose()
 		End Try
 		InProcess = False
 	End Sub
