@@ -140,6 +140,11 @@ Module Comm_P2K
                     Call PrintStatus("LINEFEED", 2)
                     IntResponse = MsgBox("There is no serial port open to send the test command.  Please select a com port in " & _
                         "the RS232 settings menu and try again.", MsgBoxStyle.Critical, "Error")
+                    If Cmd = "FSAC" And HexIn = "0000000600" Then
+                        'Reset cmd timeout value
+                        IntResponse = CommP2KPtr.SetCmdTimeout(CmdTimeout)
+                        FormMDIMainPtr.StatusBarCT.Text = " CT: " & CmdTimeout & " "
+                    End If
                     Comm_Port_In_Use = False
                     Exit Sub
                 End If
@@ -392,11 +397,14 @@ ConnectionError:
             If (Cans = 6 Or Cans = 8) And Poll_After_Command Then
                 Call PrintStatus("Polling started...")
                 Serial_Polling_State = True
-                TCStatus = CommP2KPtr.Port_Polling(PollingData)
-                Call PrintStatus("Polling Data: " & PollingData & Chr(13) & Chr(10), 1)
-                Call PrintStatus("Polling completed..." & Chr(13) & Chr(10), 1)
-                PollingHexData = PollingData
-                Serial_Polling_State = False
+                Try
+                    TCStatus = CommP2KPtr.Port_Polling(PollingData)
+                    Call PrintStatus("Polling Data: " & PollingData & Chr(13) & Chr(10), 1)
+                    Call PrintStatus("Polling completed..." & Chr(13) & Chr(10), 1)
+                    PollingHexData = PollingData
+                Finally
+                    Serial_Polling_State = False
+                End Try
             End If
 
             ' The port is released only after polling, so both flags cover the whole exchange.
