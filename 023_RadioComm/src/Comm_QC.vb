@@ -13,6 +13,7 @@ Module Comm_QC
         Dim AnswerQC As TCStatusQC
         Dim Data As String
         Dim retries As Short
+        Dim lockTaken As Boolean = False
 
         Try
             Data = ""
@@ -61,6 +62,7 @@ Module Comm_QC
                 ' From here every exit must clear Comm_Port_In_Use, or later commands are refused
                 ' as still in progress.
                 Comm_Port_In_Use = True
+                lockTaken = True
             End If
 
             If WritePort Then PrintStatus("NEW", 0)
@@ -172,6 +174,11 @@ RETURN_NOW:
             Cursor.Current = System.Windows.Forms.Cursors.Default
 
         Catch ex As Exception
+            If lockTaken Then
+                Serial_Polling_State = False
+                Comm_Port_In_Use = False
+                Cursor.Current = System.Windows.Forms.Cursors.Default
+            End If
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
 
