@@ -10,12 +10,12 @@ Module Conversions
         Dim temp As String
         Dim Answer As String
         Dim length As Integer
-        Dim BinNum As Long
+        Dim BinNum As ULong
 
         Try
             ' Negative inputs become their two's-complement value in 16, 32 or 64 bits by adding
             ' 2^n, so -1 becomes 65535.
-            BinNum = DecNum
+            BinNum = DecNum And Long.MaxValue
             If DecNum < 0 Then
                 Select Case DecNum
                     Case Is >= -32768
@@ -23,20 +23,20 @@ Module Conversions
                     Case Is >= -2147483648
                         BinNum = 4294967296.0# + DecNum
                     Case Is >= Long.MinValue
-                        BinNum = 1.8446744073709552E+19 + DecNum
+                        BinNum = BinNum Or &H8000000000000000UL
                 End Select
 
             End If
 
             Answer = ""
             Do
-                temp = Str(BinNum / 2)
+                temp = Str(BinNum Mod 2)
                 left_chunk = 0
-                ' Halving an odd number leaves ".5", which gives the next low bit. Bits are
+                ' The remainder of halving gives the next low bit. Bits are
                 ' gathered lowest first and reversed afterwards.
-                If InStr(temp, ".5") Then left_chunk = 1
+                If Val(temp) = 1 Then left_chunk = 1
                 Answer = Answer & Trim(Str(left_chunk))
-                BinNum = Int(BinNum / 2)
+                BinNum = BinNum \ 2
             Loop While BinNum > 0
             Answer = StrReverse(Answer)
 
