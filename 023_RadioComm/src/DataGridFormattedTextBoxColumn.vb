@@ -48,11 +48,11 @@ Public Class DataGridFormattedTextBoxColumn
                 ' A row past the array's first bound throws. The empty catch swallows it, and
                 ' Finally paints with the grid's brush, as it also does after Exit Try.
                 If GridCellArray(RowNum, totalCol) = DataGridCellBackcolor.Normal Then
-                    BackBrush = New SolidBrush(Color.White)
+                    BackBrush = Brushes.White
                 ElseIf GridCellArray(RowNum, totalCol) = DataGridCellBackcolor.Red Then
-                    BackBrush = New SolidBrush(Color.Red)
+                    BackBrush = Brushes.Red
                 ElseIf GridCellArray(RowNum, totalCol) = DataGridCellBackcolor.Green Then
-                    BackBrush = New SolidBrush(Color.Green)
+                    BackBrush = Brushes.Green
                 End If
 
 
