@@ -562,9 +562,12 @@ Friend Class Form3GSM_CIT_2
 
             ' Poll_After_Command is raised only for this exchange and cleared straight after it.
             Poll_After_Command = True
-            'Read ADC
-            CommP2K("AUDIO", AnsP2K, "0004" & InputPathString & "0000" & ProcessorString & Dec2Hex(Val(TextBoxAUDIOSampleAudioNumSegments.Text), 1), HexOut, True)
-            Poll_After_Command = False
+            Try
+                'Read ADC
+                CommP2K("AUDIO", AnsP2K, "0004" & InputPathString & "0000" & ProcessorString & Dec2Hex(Val(TextBoxAUDIOSampleAudioNumSegments.Text), 1), HexOut, True)
+            Finally
+                Poll_After_Command = False
+            End Try
 
             If HexOut <> "" Then
 
@@ -657,6 +660,7 @@ Friend Class Form3GSM_CIT_2
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
                 If AnsP2K <> 6 Then
+                    CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     Exit Sub
                 Else
                     System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -695,6 +699,7 @@ Friend Class Form3GSM_CIT_2
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
                 If AnsP2K <> 6 Then
+                    CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     Exit Sub
                 Else
                     System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -737,6 +742,7 @@ Friend Class Form3GSM_CIT_2
 
                 If AnsP2K <> 6 Then
                     Resource = ""
+                    CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     GoTo Skip
                 Else
                     System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -774,6 +780,7 @@ Friend Class Form3GSM_CIT_2
 
                 If AnsP2K <> 6 Then
                     SecureSetup = ""
+                    CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     GoTo Skip
                 Else
                     System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
