@@ -631,7 +631,7 @@ OptionGPRS_WRITEDA99:
 
             ' -------------------------------------------------------------------
 
-            If RadioButtonGPRS_LPBUplinkMultislotOn.Checked = True Then
+            If RadioButtonGPRS_LPBUplinkAccessOn.Checked = True Then
                 UplinkTypeTemp = TextBoxGPRS_LPBUplinkType.Text
 
                 If Len(UplinkTypeTemp) <> 8 Then
@@ -652,7 +652,7 @@ OptionGPRS_WRITEDA99:
                 AccessTypeTemp = Dec2Hex(Bin2Dec(AccessTypeTemp), 1)
 
                 ' Field order fixes each value's position in the GPRS_LPB payload. Only with
-                ' multislot on are the uplink type and access type masks placed between the
+                ' uplink access on are the uplink type and access type masks placed between the
                 ' channel measurement and the coding schemes.
                 HexIn = ChanHex & TSCHex & TAHex & CodingHex & DownlinkHex & UplinkHex & AlphaHex & GammaTN0Hex & GammaTN1Hex & GammaTN2Hex & GammaTN3Hex & GammaTN4Hex & GammaTN5Hex & GammaTN6Hex & GammaTN7Hex & TavgHex & ChanMeasHex & UplinkTypeTemp & AccessTypeTemp & CodingSchemeTN0Hex & CodingSchemeTN1Hex & CodingSchemeTN2Hex & CodingSchemeTN3Hex
             Else
