@@ -135,7 +135,7 @@ Partial Public Class Form3GSM_GSM_4
 					Exit Sub
 				End If
 			Catch
-				MessageBox.Show("Error while attempting to open output file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+				MessageBox.Show("Error while attempting to open output file or suspend radio.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 				Exit Sub
 			End Try
 			
@@ -333,6 +333,7 @@ NextNumber:
 			FileClose(1)
 			
 		Catch exc As Exception
+			FileClose(1)
 			ErrorHandler(exc, "", Nothing, Nothing)
 		End Try
 	End Sub
