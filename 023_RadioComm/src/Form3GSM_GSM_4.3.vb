@@ -245,7 +245,7 @@ Partial Public Class Form3GSM_GSM_4
 
             End Select
 
-            ' Set only for the length of this batch command, and cleared once the reply is shown.
+            ' Set only for the length of this batch command, and cleared once the command ends.
             Poll_After_Command = True
             Call CommP2K("BATCH", AnsP2K, batchAction & batchLogging & batchRepeatCount_Hex & batchData & inputData, HexOut, True)
 
@@ -254,6 +254,7 @@ Partial Public Class Form3GSM_GSM_4
 
         Catch ex As Exception
 
+            Poll_After_Command = False
             ErrorHandler(ex, "")
 
         End Try
