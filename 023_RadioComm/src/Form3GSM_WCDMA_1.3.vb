@@ -24,7 +24,7 @@ Partial Friend Class Form3GSM_WCDMA_1
 
                 ' This is a string comparison of hex text. It orders values numerically only when
                 ' both sides are four uppercase hex digits.
-                If strFreq < "0000" Or strFreq > "3FFF" Then
+                If Val(TextBoxWSCMPFreq.Text) > &H3FFF Or strFreq < "0000" Or strFreq > "3FFF" Then
                     IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Else
 
@@ -155,7 +155,7 @@ Partial Friend Class Form3GSM_WCDMA_1
                     strAttick = Dec2Hex(Val(TextBoxWUPD_TXUARFCN.Text), 2)
 
                     'IDLE Frequency = 0xFFFF therefore 0xFFFE = 65534 (3FFF = 16383 for lo range)
-                    If strAttick < "0000" Or strAttick > "3FFF" Then
+                    If Val(TextBoxWUPD_TXUARFCN.Text) > &H3FFF Or strAttick < "0000" Or strAttick > "3FFF" Then
                         IntResponse = MsgBox("Not a Valid Entry for TX UARFCN for WUPD_COMP", MsgBoxStyle.Critical, "Error")
                         Exit Sub
                     End If
@@ -407,7 +407,7 @@ Partial Friend Class Form3GSM_WCDMA_1
 
             strFreq = Dec2Hex(Val(TextBoxWOPCHANFreq.Text), 2)
 
-            If strFreq < "0000" Or strFreq > "3FFF" Then
+            If Val(TextBoxWOPCHANFreq.Text) > &H3FFF Or strFreq < "0000" Or strFreq > "3FFF" Then
                 IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
@@ -543,6 +543,10 @@ Partial Friend Class Form3GSM_WCDMA_1
                 ' removes the first one it finds and rescans from the start, until a full pass
                 ' finds none. This lets the spaced, multi-line read output below be pasted back in
                 ' as write data.
+                If Len(strData) Mod 2 <> 0 Then
+                    IntResponse = MsgBox("Invalid Data Length", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                End If
                 strLength = Dec2Hex(Len(strData) / 2, 2)
                 ' The length is a byte count, half the number of hex characters. It is sent as two
                 ' bytes and shown in decimal.
