@@ -51,7 +51,7 @@ Partial Friend Class Form3GSM_WCDMA_1
                 LabelWPC_VARReadValues.Enabled = True
                 TextBoxWPC_VARReadValues.Enabled = True
                 'reset controls
-                TextBoxWPC_VARWriteMask.Text = ""
+                TextBoxWPC_VARReadMask.Text = ""
                 TextBoxWPC_VARWriteMask.Text = ""
                 TextBoxWPC_VARForceValue.Text = ""
                 TextBoxWPC_VARReadValues.Text = ""
@@ -108,7 +108,7 @@ Partial Friend Class Form3GSM_WCDMA_1
             sFreq = Dec2Hex(Val(TextBoxW_CARRIERFreq.Text), 2)
             ' This comparison is textual, not numeric, so it only bounds the value when sFreq is
             ' exactly four uppercase hex digits.
-            If sFreq < "0000" Or sFreq > "3FFF" Then
+            If Val(TextBoxW_CARRIERFreq.Text) > &H3FFF Or sFreq < "0000" Or sFreq > "3FFF" Then
                 IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
@@ -118,19 +118,19 @@ Partial Friend Class Form3GSM_WCDMA_1
             If RadioButtonW_CARRIERActionDisable.Checked = True Then sAction = "01"
 
             'processing data
-            If Val(TextBoxW_CARRIERTransPower.Text) >= 127 Or Val(TextBoxW_CARRIERTransPower.Text) <= -128 Then
+            If Val(TextBoxW_CARRIERTransPower.Text) > 127 Or Val(TextBoxW_CARRIERTransPower.Text) < -128 Then
                 IntResponse = MsgBox("Invalid Transmit Power value", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             sTransPower = Dec2Hex(Val(TextBoxW_CARRIERTransPower.Text), 1)
 
-            If Val(TextBoxW_CARRIERMaxPower.Text) >= 127 Or Val(TextBoxW_CARRIERMaxPower.Text) <= -128 Then
+            If Val(TextBoxW_CARRIERMaxPower.Text) > 127 Or Val(TextBoxW_CARRIERMaxPower.Text) < -128 Then
                 IntResponse = MsgBox("Invalid Max Power value", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             sMaxPower = Dec2Hex(Val(TextBoxW_CARRIERMaxPower.Text), 1)
 
-            If Val(TextBoxW_CARRIERMinPower.Text) >= 127 Or Val(TextBoxW_CARRIERMinPower.Text) <= -128 Then
+            If Val(TextBoxW_CARRIERMinPower.Text) > 127 Or Val(TextBoxW_CARRIERMinPower.Text) < -128 Then
                 IntResponse = MsgBox("Invalid Min Power value", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
