@@ -134,7 +134,7 @@ Partial Friend Class Form3G_3
 			WCARR_ChannelID = Dec2Hex(Val(txtW_CARRIERChannel.Text), 2)
 			' This is a string comparison, so it relies on the ID coming back as four upper-case
 			' hex digits.
-			If (WCARR_ChannelID < "0000") Or (WCARR_ChannelID > "3FFF") Then
+			If Val(txtW_CARRIERChannel.Text) > &H3FFF Or (WCARR_ChannelID < "0000") Or (WCARR_ChannelID > "3FFF") Then
 				
 				IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
 				Exit Sub
@@ -346,7 +346,7 @@ Partial Friend Class Form3G_3
 			
 			
 			WOPCHAN_FreqID = Dec2Hex(Val(txtWOPCHANChannel.Text), 2)
-			If (WOPCHAN_FreqID < "0000") Or (WOPCHAN_FreqID > "3FFF") Then
+			If Val(txtWOPCHANChannel.Text) > &H3FFF Or (WOPCHAN_FreqID < "0000") Or (WOPCHAN_FreqID > "3FFF") Then
 				
 				IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
 				Exit Sub
@@ -411,14 +411,14 @@ Partial Friend Class Form3G_3
 			HexIn = New String("0", 2 - Len(HexIn)) & HexIn
 			
 			' Code 00 always sends 0000 and ignores the data box. Any other code appends the box
-			' text, so the box must hold exactly two characters.
+			' text, so the box must hold exactly four characters.
 			Select Case HexIn
 				Case "00"
 					HexIn = HexIn & "0000"
 					CommP2K("WPC_DTAR", AnsP2K, HexIn, "", True)
 				Case Else
 					HexIn = HexIn & txtWPC_DTAR.Text
-					If Len(HexIn) <> 4 Then
+					If Len(HexIn) <> 6 Then
 						
 						IntResponse = MsgBox("Invalid WPC_DTAR Data.  Data must be 2 bytes, in Hex format.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
 						Exit Sub
