@@ -39,15 +39,20 @@ Partial Friend Class Form3G_6
                     CommP2K("RDELEM", AnsP2K, "043A000100000017", HexOut, True)
                     ' Replies of two characters or fewer are left unchanged.
                     If Len(HexOut) > 2 Then
-                        ' With no "00" after the first two characters, everything after them is
+                        ' Only a "00" starting on a byte boundary (odd position) ends the text.
+                        Dim TermPos As Integer = InStr(3, HexOut, "00")
+                        Do While TermPos > 0 AndAlso TermPos Mod 2 = 0
+                            TermPos = InStr(TermPos + 1, HexOut, "00")
+                        Loop
+                        ' With no such "00" after the first two characters, everything after them is
                         ' kept.
-                        If InStr(3, HexOut, "00") = 0 Then
+                        If TermPos = 0 Then
                             HexOut = Mid(HexOut, 3)
                         Else
                             ' Keeps the text after the first two characters, up to the first "00"
-                            ' found from position 3; e.g. "0141420043" gives InStr 7, so Mid(…, 3,
+                            ' on a byte boundary from position 3; e.g. "0141420043" gives 7, so Mid(…, 3,
                             ' 4) = "4142".
-                            HexOut = Mid(HexOut, 3, InStr(3, HexOut, "00") - 3)
+                            HexOut = Mid(HexOut, 3, TermPos - 3)
                         End If
                     End If
                     ' Cleared first so an empty reply leaves no earlier version shown.
