@@ -8,6 +8,9 @@ Option Explicit On
 Public Class Form3G_6246_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' Despite its name, this runs on SelectedIndexChanged, so it fires on every tab change,
     ''' whether by mouse, keyboard or code. It also fires when SelectedIndex is set, which means
@@ -20,10 +23,12 @@ Public Class Form3G_6246_Tab
             TabSelection = ""
             ' The twenty memory addresses are saved on every tab change, before any panel is
             ' hidden. That way edits in the Diag Memory panel are stored whichever tab comes next.
-            ' The stored values become whatever the boxes hold at that moment, including empty
-            ' text for boxes never filled. SaveSetting keeps them in the user's registry under
+            ' The save runs only after the Diag Memory case has loaded the boxes from settings,
+            ' and the stored values become whatever the boxes hold at that moment. SaveSetting
+            ' keeps them in the user's registry under
             ' RadioComm\Settings. The key names MEMORYADDRESS1 to MEMORYADDRESS20 must match the
             ' GetSetting calls in the Diag Memory case.
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -44,6 +49,7 @@ Public Class Form3G_6246_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
 
             ' sender is late bound (Option Strict Off) and is expected to be the TabControl. If no
@@ -545,7 +551,7 @@ Public Class Form3G_6246_Tab
                     FormRCUpdatesPtr.Hide()
 
                     ' The addresses are reloaded from settings each time this tab is opened.
-                    ' Because the save above ran first in this same call, the boxes come back with
+                    ' When the save above ran first in this same call, the boxes come back with
                     ' the values they held a moment ago. A key never saved comes back as empty
                     ' text, because "" is the default.
                     FormCDMA1X_Diag3Ptr.txtAddress1.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS1", "")
@@ -568,6 +574,7 @@ Public Class Form3G_6246_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
                     ' The reload happens before Show, so the panel never appears with stale
                     ' address text.
                     FormCDMA1X_Diag3Ptr.Top = Form3G_6246_TabPtr.Top + 28
