@@ -50,7 +50,10 @@ Partial Friend Class FormCDMA1X_4G_P2K3
                 StrMEMACSAddress = txtMemacsAddress.Text
                 StrMEMACSData = txtMemacsData.Text
                 Dim intNumDataBytes As Integer = Val(txtMemacsNumberDataBytes.Text)
-                If optMemacsRead.Checked = True Then StrMEMACSReadWrite = "0"
+                If optMemacsRead.Checked = True Then
+                    StrMEMACSReadWrite = "0"
+                    StrMEMACSData = ""
+                End If
                 If optMemacsWrite.Checked = True Then
                     StrMEMACSReadWrite = "1"
                     StrMEMACSData = Trim(UCase(txtMemacsData.Text))
