@@ -1,5 +1,7 @@
 Public Class FormCDMA1X_60x5_Tab
 
+    Private MemoryAddressesFilled As Boolean = False
+
     ''' <summary>
     ''' Handles both Click and SelectedIndexChanged, so one tab change usually runs this twice, and
     ''' clicking the tab that is already selected runs it again. Every step must therefore be safe
@@ -13,10 +15,11 @@ Public Class FormCDMA1X_60x5_Tab
             ' The twenty memory address boxes are written to settings on every tab event, before
             ' the Select Case. That order matters for Diag Memory: its case reads the same keys
             ' back, so saving first keeps what was typed. The text is written as it stands, empty
-            ' text included, whether or not the Diag Memory screen has been shown.
+            ' text included, once the Diag Memory case has filled the boxes from settings.
             Dim TabMainSelected As String = ""
 
             'Save edit screen selections.
+            If MemoryAddressesFilled Then
             SaveSetting(AppName:="RadioComm", Section:="Settings", Key:="MEMORYADDRESS1", _
             setting:=FormCDMA1X_Diag3Ptr.txtAddress1.Text)
 
@@ -76,6 +79,7 @@ Public Class FormCDMA1X_60x5_Tab
 
             SaveSetting(AppName:="RadioComm", Section:="Settings", Key:="MEMORYADDRESS20", _
             setting:=FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' Dispatch uses the tab caption, not the index or page. Renaming a TabPage's Text in
             ' the designer without changing the matching Case means no case matches. Then no
@@ -466,8 +470,8 @@ Public Class FormCDMA1X_60x5_Tab
                     FormCDMA1X_FTM16Ptr.Hide()
                     FormRCUpdatesPtr.Hide()
 
-                    ' The keys were written from these same boxes at the top of this method, so
-                    ' this reload returns the text the boxes already held. A key that does not
+                    ' Once filled, the keys are written from these same boxes at the top of this
+                    ' method, so a later reload returns the text the boxes already held. A key that does not
                     ' exist yields an empty box through the empty Default.
                     FormCDMA1X_Diag3Ptr.txtAddress1.Text = GetSetting(AppName:="RadioComm", Section:="Settings", _
                                                          Key:="MEMORYADDRESS1", Default:="")
@@ -509,6 +513,7 @@ Public Class FormCDMA1X_60x5_Tab
                                                          Key:="MEMORYADDRESS19", Default:="")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting(AppName:="RadioComm", Section:="Settings", _
                                                          Key:="MEMORYADDRESS20", Default:="")
+                    MemoryAddressesFilled = True
 
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_60x5_TabPtr.Top + 28
                     FormCDMA1X_Diag3Ptr.Left = FormCDMA1X_60x5_TabPtr.Left + 3
