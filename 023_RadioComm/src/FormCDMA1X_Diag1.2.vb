@@ -164,6 +164,7 @@ Partial Friend Class FormCDMA1X_Diag1
             HexIn = TempNumDigits & TempDigits & TempServiceOption
         Catch ex
             Call General.ErrorHandler(ex, "", Nothing, Nothing)
+            Exit Sub
         End Try
         ' This call sits outside the Try, so an exception from CommQC is not passed to
         ' ErrorHandler here.
