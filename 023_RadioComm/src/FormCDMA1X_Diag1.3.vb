@@ -26,6 +26,7 @@ Partial Friend Class FormCDMA1X_Diag1
             Dim Pos As Integer
             Dim ii As Integer
             Dim TimeStamp As Date
+            Dim CallActive As Boolean = False
 
             ' Keeps the caller's timeout so it can be restored after the short timeout used for
             ' the serial read.
@@ -149,6 +150,7 @@ Partial Friend Class FormCDMA1X_Diag1
                 IntResponse = MsgBox("Could not place call.", MsgBoxStyle.Critical, "Error")
                 GoTo EndGPSSensTest
             End If
+            CallActive = True
             '******
 
 
@@ -220,6 +222,7 @@ Partial Friend Class FormCDMA1X_Diag1
 
             '*****End call
             CommQC("CallEnd", AnsQC, "", "", True)
+            CallActive = False
 
             If AnsQC = False Then
                 IntResponse = MsgBox("Could not end call.", MsgBoxStyle.Critical, "Error")
@@ -257,9 +260,8 @@ Partial Friend Class FormCDMA1X_Diag1
                 FileOpen(1, RCAppPath & "\gps_logs\" & ESN & ".rgd", OpenMode.Append)
             Catch
                 IntResponse = MsgBox("Error while attempting to open file.", MsgBoxStyle.Critical, "Error")
-                ' Exit Sub skips the end block, so the buttons, the buffer clear state and the
-                ' port flag stay as set during the test.
-                Exit Sub
+                ' The end block restores the buttons, the buffer clear state and the port flag.
+                GoTo EndGPSSensTest
             End Try
             ' Each run appends a blank line and its timestamp, so repeated tests of one serial
             ' stay separate. .rgd holds the raw frames, .cgd the payloads and .agd the payload
@@ -311,7 +313,7 @@ GotAll:
                 FileOpen(1, RCAppPath & "\gps_logs\" & ESN & ".cgd", OpenMode.Append)
             Catch
                 IntResponse = MsgBox("Error while attempting to open file.", MsgBoxStyle.Critical, "Error")
-                Exit Sub
+                GoTo EndGPSSensTest
             End Try
 
             PrintLine(1, "")
@@ -347,7 +349,7 @@ GotAll:
                 FileOpen(1, RCAppPath & "\gps_logs\" & ESN & ".agd", OpenMode.Append)
             Catch
                 IntResponse = MsgBox("Error while attempting to open file.", MsgBoxStyle.Critical, "Error")
-                Exit Sub
+                GoTo EndGPSSensTest
             End Try
             PrintLine(1, "")
             PrintLine(1, TimeStamp)
@@ -379,6 +381,11 @@ GotAll:
 ' The status message checks abort first, then pass. GPSSensTestPass starts False, so early exits
 ' that are not aborts report "failed".
 EndGPSSensTest:
+
+            If CallActive Then
+                CommQC("CallEnd", AnsQC, "", "", True)
+                CallActive = False
+            End If
 
             '******
 
