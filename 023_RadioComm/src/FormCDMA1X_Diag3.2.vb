@@ -401,6 +401,12 @@ Exit_cmdMemoryViewer_Click:
 
         Catch ex As Exception
 760:    Call ErrorHandler(ex, "", Nothing, Nothing)
+        If CheckBoxDisableIndividualResults.Checked = True Then
+            DisableResultsDisplay = False
+        End If
+        cmdDataSave.Enabled = True
+        ButtonOpenFile.Enabled = True
+        cmdMemoryViewerSet.Enabled = True
         End Try
     End Sub
 	
