@@ -5,6 +5,8 @@ Partial Public Class FormCDMA1X_Diag3
 	Inherits System.Windows.Forms.Form
 
 #Region "Memory Viewer"
+	Private MemoryViewerLogOpen As Boolean
+	
 	''' <summary>
 	''' Runs the whole polling loop on the UI thread inside this click handler. The loop ends only
 	''' when the Poll Off click sets PollingMemoryViewer to False, and that click can only be
@@ -29,7 +31,12 @@ Partial Public Class FormCDMA1X_Diag3
 					' OpenMode.Output truncates an existing file, so each Poll On starts the log
 					' empty.
 					FileOpen(1, PollingFileName, OpenMode.Output)
+					MemoryViewerLogOpen = True
 				Catch exc As Exception
+					PollingMemoryViewer = False
+					cmdMemoryViewerPollOn.BackColor = ButtonColorOrig
+					cmdDataSave.Enabled = True
+					ButtonOpenFile.Enabled = True
 					MessageBox.Show("Error while attempting to open output file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 					Exit Sub
 				End Try
@@ -43,7 +50,7 @@ Partial Public Class FormCDMA1X_Diag3
 				
 				' Tested on every pass, so unchecking all save boxes during polling clears the
 				' name and stops further log writes.
-				If PollingFileName <> "" Then
+				If MemoryViewerLogOpen And PollingFileName <> "" Then
 					' Each pass writes one timestamp line, then one "address,data,ascii" line per
 					' checked box, in box order 1 to 20.
 					PrintLine(1, "Time of poll: " & Now.ToString)
@@ -160,6 +167,14 @@ Partial Public Class FormCDMA1X_Diag3
 			ButtonOpenFile.Enabled = True
 			
 		Catch excep As Exception
+			PollingMemoryViewer = False
+			cmdMemoryViewerPollOn.BackColor = ButtonColorOrig
+			cmdDataSave.Enabled = True
+			ButtonOpenFile.Enabled = True
+			If MemoryViewerLogOpen Then
+				MemoryViewerLogOpen = False
+				FileClose(1)
+			End If
 			ErrorHandler(excep, "", Nothing, Nothing)
 		End Try
 	End Sub
@@ -173,8 +188,9 @@ Partial Public Class FormCDMA1X_Diag3
 			' current pass.
 			PollingMemoryViewer = False
 			
-			' Closes only under the same condition the file was opened under.
-			If PollingFileName <> "" Then
+			' Closes only if the poll opened the log file.
+			If MemoryViewerLogOpen Then
+				MemoryViewerLogOpen = False
 				FileClose(1)
 			End If
 			
