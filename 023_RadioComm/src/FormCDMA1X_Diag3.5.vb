@@ -61,6 +61,9 @@ Partial Public Class FormCDMA1X_Diag3
             'loop through the lines
             For i = 0 To UBound(strLines)
 
+                ' An empty last line, left by a trailing newline, fills no row.
+                If i = UBound(strLines) AndAlso strLines(i) = "" Then Exit For
+
                 'Split the string of each line into an array per comma
                 strItems = Split(strLines(i), ",")
 
@@ -69,10 +72,9 @@ Partial Public Class FormCDMA1X_Diag3
                 ' rows. Any fields past the third are ignored.
                 Select Case i
                     Case 0
-                        ' A line with fewer than three fields throws at the missing index. This
-                        ' includes the empty last line left by a trailing newline in a file of
-                        ' under twenty rows. The outer handler reports it, and the boxes filled
-                        ' before the throw keep their new text.
+                        ' A line with fewer than three fields throws at the missing index. The
+                        ' outer handler reports it, and the boxes filled before the throw keep
+                        ' their new text.
                         txtAddress1.Text = strItems(0)
                         txtData1.Text = strItems(1)
                         txtAscii1.Text = strItems(2)
