@@ -497,13 +497,15 @@ Partial Public Class FormCDMA1X_Diag3
                 Next
             End If
 
-            ' Reached only when nothing above threw. The Catch path goes to ErrorHandler without
-            ' re-enabling these buttons.
+            ' Reached only when nothing above threw. The Catch path re-enables these buttons
+            ' itself before going to ErrorHandler.
             cmdDataSave.Enabled = True
             ButtonOpenFile.Enabled = True
         Catch ex As Exception
             ' Pokes already sent for earlier lines or words stay written. Nothing after the
             ' failing point is sent.
+            cmdDataSave.Enabled = True
+            ButtonOpenFile.Enabled = True
             RadioComm.General.ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
