@@ -58,9 +58,9 @@ Partial Public Class FormCDMA1X_Diag4
                         RichTextBoxResults.AppendText("Trans Mode: LAY QPSK 2/3 ER 4")
                     Case "09"
                         RichTextBoxResults.AppendText("Trans Mode: LAY QPSK 1/3 ER 6 25")
-                    Case "10"
+                    Case "0A"
                         RichTextBoxResults.AppendText("Trans Mode: LAY QPSK 1/2 ER 6 25")
-                    Case "11"
+                    Case "0B"
                         RichTextBoxResults.AppendText("Trans Mode: LAY QPSK 2/3 ER 6 25")
                     Case Else
                         RichTextBoxResults.AppendText("Trans Mode: ????")
