@@ -43,6 +43,7 @@ Public Class FormCDMA1X_FTM10
         Dim num_chs As Integer
         Dim num_steps As Integer
         Dim cnt As Integer
+        Dim logEnabled As Boolean = False
 
 
         Try
@@ -136,6 +137,7 @@ Public Class FormCDMA1X_FTM10
 
 
             'Enable Log
+            logEnabled = True
             CommQC("FTM_LOG_ENABLE", AnsQC, "0B0014000000" + _len, HexOut, True)
             ' The log enabled just above is sized 18 + 8*steps + 2*channels + 4*steps*channels
             ' bytes; with the defaults that is 18 + 40 + 32 + 320 = 410. The 4*steps*channels term
@@ -366,6 +368,13 @@ Public Class FormCDMA1X_FTM10
             CommQC("FTM_LOG_DISABLE", AnsQC, "0B00", HexOut, True)
 
         Catch ex As Exception
+            If logEnabled Then
+                Poll_After_Command = False
+                Try
+                    CommQC("FTM_LOG_DISABLE", AnsQC, "0B00", HexOut, True)
+                Catch
+                End Try
+            End If
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
 
