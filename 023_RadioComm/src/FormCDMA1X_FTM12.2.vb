@@ -388,7 +388,11 @@ GetOut:
             ' The HDET index is sent low byte first, followed by two zero bytes.
             Call CommQC("FTM_WCDMA_GET_HDET_FROM_TX_CAL_SWEEP", AnsQC, ByteSwap(Dec2Hex(CDbl(txtHDETIndex.Text), 2)) & "0000", HexOut, True)
             ' The HDET value is in the third and fourth response bytes, low byte first.
-            txtHDETValue.Text = Hex2Dec(ByteSwap(Mid(HexOut, 5, 4)), False)
+            If AnsQC = True Then
+                txtHDETValue.Text = Hex2Dec(ByteSwap(Mid(HexOut, 5, 4)), False)
+            Else
+                txtHDETValue.Text = ""
+            End If
         Catch ex As Exception
             Call ErrorHandler(ex, "", Nothing, Nothing)
         End Try
