@@ -50,8 +50,8 @@ Public Class FormCDMA1X_FTM17
         Try
             CommQC("FTM_AGPS_SELF_TEST", AnsQC, "", HexOut, True)
             If AnsQC Then
-                ' A code not listed here, such as a combination like "03", leaves the previous
-                ' text in the box.
+                ' A code not listed here, such as a combination like "03", is shown as a failure
+                ' with its code.
                 Select Case HexOut
                     Case "00"
                         TextBoxAGPSSelfTest.Text = "All tests passed"
@@ -61,6 +61,8 @@ Public Class FormCDMA1X_FTM17
                         TextBoxAGPSSelfTest.Text = "Signal test failed"
                     Case "04"
                         TextBoxAGPSSelfTest.Text = "Bootcode chksum failed"
+                    Case Else
+                        TextBoxAGPSSelfTest.Text = "Self test failed, code " & HexOut
                 End Select
             Else
                 TextBoxAGPSSelfTest.Text = "Command failed"
