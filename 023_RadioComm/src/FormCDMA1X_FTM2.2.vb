@@ -27,10 +27,10 @@ Partial Friend Class FormCDMA1X_FTM2
             Dim n As Short = 0 'column
             Dim i As Short = 0 'row
 
+            Try
             While Not EOF(1)
-                ' Input reads one comma- or newline-delimited field, not a whole line, so a line
-                ' containing commas fills several rows.
-                Input(1, LineIn)
+                ' LineInput reads one whole line, commas and quotes included, into one row.
+                LineIn = LineInput(1)
                 LineSplit = Mid(LineIn, 1, 2)
 
                 If LineSplit = "NV" Or LineSplit = "MO" Then
@@ -77,6 +77,10 @@ Partial Friend Class FormCDMA1X_FTM2
                 DataArray(i, n) = LineIn  'assign line to array
 
             End While
+            Catch
+                FileClose(1)
+                Throw
+            End Try
             FileClose(1) ' close file.
             Err = 0
             ' Column 0 is counted even though lead lines start at column 1, so two lead lines give
@@ -221,6 +225,7 @@ Partial Friend Class FormCDMA1X_FTM2
                 txtGpioPinValues.Enabled = True
 
                 lblGpioPortData.Enabled = False
+                txtGpioPortData.Enabled = True
 
             End If
         End Sub
@@ -800,7 +805,7 @@ GpioEntryPort:
                     strNVNum = New String("0", 4 - Len(strNVNum)) & strNVNum
                     strData = ""
                     For i = 2 To UBound(DataArray, 1)
-                        strData = strData & Replace(Trim(DataArray(i, n)), " ", "")
+                        strData = strData & Replace(Replace(Trim(DataArray(i, n)), " ", ""), ",", "")
                     Next i
                     If Len(strData) > 256 Then strData = Mid(strData, 1, 256)
                     HexIn = Mid(strNVNum, 3, 2) & Mid(strNVNum, 1, 2) & strData & New String("0", 256 - Len(strData)) & "0000"
