@@ -68,10 +68,10 @@ Friend Class FormCDMA1X_FTM21
             ' original colour rather than the previous result.
             ButtonGSMTXENVDCCSSWEEP.BackColor = ButtonColorOrig
 
-            ' VB "/" divides as Double, so this rejects any text whose length is not a multiple of
-            ' 4. For example, 8 chars gives 4 Mod 2 = 0 and is sent, 10 chars gives 5 Mod 2 = 1,
-            ' and 9 chars gives 4.5 Mod 2 = 0.5, so both are rejected.
-            If ((Len(RichTextBoxGSMTXENVDCAMAMSWEEP.Text) / 2) Mod 2) <> 0 Then
+            ' Each step is a 4-char duration and a 4-char dc value, so this rejects any text whose
+            ' length is not a multiple of 8. For example, 16 chars is sent, while 12 chars (one
+            ' unpaired duration) and 9 chars are both rejected.
+            If (Len(RichTextBoxGSMTXENVDCAMAMSWEEP.Text) Mod 8) <> 0 Then
                 IntResponse = MsgBox("There is an odd number of parameters specified.  There should be a duration and dc value for each step you want to set.", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
