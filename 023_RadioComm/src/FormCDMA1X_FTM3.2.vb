@@ -203,8 +203,11 @@ Partial Friend Class FormCDMA1X_FTM3
             End Try
             ' Input reads a single field, so the whole table must sit in the file as one unbroken
             ' hex string with no commas or line breaks.
-            Input(1, HexIn)
-            FileClose(1)
+            Try
+                Input(1, HexIn)
+            Finally
+                FileClose(1)
+            End Try
 
             ' The table is 258 bytes, which is 129 two-byte entries. At two hex characters per
             ' byte that is 516 characters.
