@@ -170,7 +170,7 @@ FindBegFrameAgain:
                 If Len(ModuleGlobalVariables.HexOut) < 2239 Then
                     GoTo NoMoreData
                 End If
-            ElseIf InStr(PosChar + 3, ModuleGlobalVariables.HexOut, "1000140514059211") < 2258 Then
+            ElseIf InStr(PosChar + 3, ModuleGlobalVariables.HexOut, "1000140514059211") - PosChar + 1 < 2258 Then
                 ModuleGlobalVariables.HexOut = Mid(ModuleGlobalVariables.HexOut, InStr(PosChar + 3, ModuleGlobalVariables.HexOut, "1000140514059211"))
                 GoTo FindBegFrameAgain
             End If
@@ -179,7 +179,7 @@ FindBegFrameAgain:
             ' there are not read.
             ModuleGlobalVariables.HexOut = Mid(ModuleGlobalVariables.HexOut, PosChar + 16)
             ' The last field read starts at position 2233 and is 8 characters long.
-            If Len(ModuleGlobalVariables.HexOut) < 2239 Then
+            If Len(ModuleGlobalVariables.HexOut) < 2240 Then
                 GoTo NoMoreData
             End If
 
