@@ -128,16 +128,24 @@ Partial Public Class FormCDMA1X_FTM6
             Else
                 ' Write failures are reported here with a message and end the handler. Only errors
                 ' outside this block reach ErrorHandler.
+                Dim FileIsOpen As Boolean = False
                 Try 'to open the file for writing 
                     ' This uses legacy file number 1. FileOpen raises an error if that number is
                     ' already open, and that lands in the Catch below. PrintLine adds its own line
                     ' end after the last CRLF, so the file ends with one extra blank line.
                     FileOpen(1, Filename, OpenMode.Output)
+                    FileIsOpen = True
                     'Write File Contents
                     PrintLine(1, ResultsString)
                     'Close file
                     FileClose(1)
                 Catch
+                    If FileIsOpen Then
+                        Try
+                            FileClose(1)
+                        Catch
+                        End Try
+                    End If
                     IntResponse = MsgBox("Error while saving data to file.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
                     Exit Sub
                 End Try
