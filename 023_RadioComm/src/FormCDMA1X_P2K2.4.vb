@@ -320,6 +320,7 @@ Partial Friend Class FormCDMA1X_P2K2
 
 			FileClose(1)
 		Catch ex As Exception
+			FileClose(1)
 			Call ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
 	End Sub
