@@ -216,7 +216,7 @@ Partial Public Class FormCDMA1X_P2K4
 
     Private Sub ButtonWLANGetAttributes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWLANGetAttributes.Click
 
-        Dim Channel, Power As Integer
+        Dim Channel As Integer, Power As Double
         Try
 
             Comm_P2K.CommP2K("WLAN", AnsP2K, "0006", HexOut, True)
@@ -231,9 +231,8 @@ Partial Public Class FormCDMA1X_P2K4
             End Select
             Channel = Hex2Dec(Mid(HexOut, 9, 8), False)
             LabelWLANGetAttrChannel.Text = "Channel: " & Channel
-            ' Division gives a Double, and assigning it to an Integer rounds to a whole number. A
-            ' raw value of 123 tenths shows as "Power: 12", and 125 also shows 12 because halves
-            ' round to even.
+            ' Division gives a Double, so the tenths are kept. A raw value of 123 tenths shows as
+            ' "Power: 12.3".
             Power = Hex2Dec(Mid(HexOut, 17, 8), False) / 10
             LabelWLANGetAttrOutputPower.Text = "Power: " & Power
             ' A rate code outside 0 to E leaves the previous data-rate text in place.
