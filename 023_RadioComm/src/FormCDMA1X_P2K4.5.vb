@@ -23,13 +23,17 @@ Partial Public Class FormCDMA1X_P2K4
             ComboBoxWLANSetAttributesWaveform.Items.Clear()
 
             Select Case ComboBoxWLANSetAttributesMode.SelectedIndex
-                ' This branch leaves the offset fields' visibility and label as the previous mode
-                ' set them.
+                ' This branch hides the offset fields, since Normal mode uses no offsets.
                 Case 0 'Normal
                     ComboBoxWLANSetAttributesWaveform.Items.Add("Stop Waveform")
                     ComboBoxWLANSetAttributesWaveform.Items.Add("Start Repeating Modulated")
                     ComboBoxWLANSetAttributesWaveform.Items.Add("Start Cont Unmodulated")
                     ComboBoxWLANSetAttributesWaveform.Items.Add("Start Cont Modulated")
+
+                    LabelWLANAdjCalOff1.Visible = False
+                    TextBoxWLANAdjCalOff1.Visible = False
+                    LabelWLANAdjCalOff2.Visible = False
+                    TextBoxWLANAdjCalOff2.Visible = False
                 Case 1 'Conformance
                     ComboBoxWLANSetAttributesWaveform.Items.Add("Stop Waveform")
                     ' The "N/A" entries are placeholders that hold their positions, so "Stop
