@@ -84,6 +84,16 @@ Partial Public Class FormCDMA1X_P2K5
 		Try
 			'***** ACCEL. Gets and displays the accelerometer's equivalent X,Y,Z Acceleration.
 			Call CommP2K("ACCEL", AnsP2K, "0000", HexOut, True)
+			If Len(HexOut) < 12 Then
+				TextBoxAccelAccelerationY.Text = ""
+				TextBoxAccelAccelerationZ.Text = ""
+				If HexOut = "" Then '** Timed out or invalid command.
+					TextBoxAccelAccelerationX.Text = "No return value from phone"
+				Else
+					TextBoxAccelAccelerationX.Text = "Not enough data from radio: " & HexOut
+				End If
+				Exit Sub
+			End If
 			' Uses the same 4-digit field layout as the light sensors, with X, Y and Z at
 			' positions 1, 5 and 9.
 			TextBoxAccelAccelerationX.Text = "X: " & Hex2Dec(Mid(HexOut, 1, 4), False)
