@@ -5,8 +5,8 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class FormCDMA1X_PhoneT1
 	Inherits System.Windows.Forms.Form
 	''' <summary>
-	''' Set by the poll On button and cleared only by the poll Off button. The polling loop checks
-	''' it on each pass.
+	''' Set by the poll On button and cleared by the poll Off button or by closing the form. The
+	''' polling loop checks it on each pass.
 	''' </summary>
 	Public CAGC_RX_AGCPoll As Boolean
 
@@ -53,6 +53,13 @@ Partial Friend Class FormCDMA1X_PhoneT1
 		
 	End Sub
 	
+	Private Sub StopCAGC_RX_AGCPollOnClose(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+		CAGC_RX_AGCPoll = False
+		'the polling loops of FormCDMA1X_PhoneT1.6 end too
+		TxAGCPoll = False : IOffsetPoll = False : QOffsetPoll = False : RxAGCPoll = False
+		ALLPDMPoll = False : TxCompPoll = False : TRKLoPoll = False : RxCompPoll = False
+	End Sub
+	
 
     Private Sub cmdCAGC_RX_AGCPollOn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCAGC_RX_AGCPollOn.Click
 		
@@ -63,7 +70,7 @@ Partial Friend Class FormCDMA1X_PhoneT1
 			CAGC_RX_AGCPoll = True
 			
 			' This loop runs on the UI thread and ends only when CAGC_RX_AGCPoll turns False,
-			' which the Off button does. This handler does not return until then.
+			' which the Off button or closing the form does. This handler does not return until then.
 			Do While CAGC_RX_AGCPoll
 				
 				

@@ -5,8 +5,8 @@ Partial Friend Class FormCDMA1X_PhoneT1
 	Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each flag keeps one polling loop running. Only its start handler sets it and only its stop
-    ''' handler clears it. It is read once per pass.
+    ''' Each flag keeps one polling loop running. Only its start handler sets it; its stop handler
+    ''' or closing the form clears it. It is read once per pass.
     ''' </summary>
     Public TxAGCPoll As Boolean
     Public IOffsetPoll As Boolean
