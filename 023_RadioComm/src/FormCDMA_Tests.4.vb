@@ -60,7 +60,7 @@ Partial Friend Class FormCDMA_Tests
         If Len(HexOut) = 6 Then
             Me.txtRTCVerify.Text = VB.Mid(HexOut, 3, 4)
         Else
-            Me.txtRTCVerify.Text = "Error" : Exit Sub
+            Me.txtRTCVerify.Text = "Error"
         End If
         ' Writes back the value saved before the test write.
         Call Comm_P2K.CommP2K("ICACS", AnsP2K, "000000040002" & tmpStr, "", True)
@@ -71,13 +71,14 @@ Partial Friend Class FormCDMA_Tests
     ''' Every setup handler builds the synthesizer argument this way: the channel in hex,
     ''' left-padded to four digits, then "00". Channel 991 gives "3DF", then "03DF", then "03DF00".
     ''' An empty box gives Val 0, so the result is "000000". A channel above 65535, or a negative
-    ''' one, yields more than four hex digits, and New String then throws on the negative count.
+    ''' one, yields more than four hex digits, and the handler then ends before anything is sent.
     ''' </summary>
     Private Sub cmdRxDistortion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxDistortion.Click
 
         ' The channel is read here, before the header box is overwritten at the end of the
         ' handler.
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -102,6 +103,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdRxHum_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxHum.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -123,6 +125,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdRxMute1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxMute1.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -151,6 +154,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdRxResponse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxResponse.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -257,6 +261,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSetupDTMFDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupDTMFDev.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -279,6 +284,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSetupMaxDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupMaxDev.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -300,6 +306,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSetupMicAudioDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupMicAudioDev.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
