@@ -359,12 +359,12 @@ AD_CONV_9999Option:
     '***********************************************************************************
     Private Sub ButtonAnswerCall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAnswerCall.Click
         Try
-            ButtonInitiateCall.BackColor = ButtonColorOrig
+            ButtonAnswerCall.BackColor = ButtonColorOrig
             CommP2K("CALL", AnsP2K, "02", HexOut, True)
             If HexOut = "00" Then
-                ButtonInitiateCall.BackColor = ButtonColorGreen
+                ButtonAnswerCall.BackColor = ButtonColorGreen
             Else
-                ButtonInitiateCall.BackColor = ButtonColorRed
+                ButtonAnswerCall.BackColor = ButtonColorRed
             End If
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -375,12 +375,12 @@ AD_CONV_9999Option:
     '***********************************************************************************
     Private Sub ButtonEndCall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEndCall.Click
         Try
-            ButtonInitiateCall.BackColor = ButtonColorOrig
+            ButtonEndCall.BackColor = ButtonColorOrig
             CommP2K("CALL", AnsP2K, "03", HexOut, True)
             If HexOut = "00" Then
-                ButtonInitiateCall.BackColor = ButtonColorGreen
+                ButtonEndCall.BackColor = ButtonColorGreen
             Else
-                ButtonInitiateCall.BackColor = ButtonColorRed
+                ButtonEndCall.BackColor = ButtonColorRed
             End If
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
