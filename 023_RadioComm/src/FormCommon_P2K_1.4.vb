@@ -63,6 +63,10 @@ Exit_Manual_Entry:
 
             ' Val gives 0 for empty or non-numeric text, which addresses record 0.
             RecordNumber = Val(TextBoxPHASERecordNumber.Text)
+            If RecordNumber > 15 Then
+                IntResponse = MsgBox("Invalid PHASE Record Number.  Must be between 0 and 15.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
             ' Characters 14 to 16 of the Dec2Bin string go between the two-character get/set flag
             ' and a three-character tail: "000" for records up to 7, "100" above. With a 16-digit
             ' Dec2Bin string, Get of record 5 builds "01" & "101" & "000", and record 13 builds
