@@ -272,7 +272,7 @@ Partial Friend Class FormCommon_P2K_2
 				Me.RichTextBoxE_BLER.AppendText("Good TBs: " & Hex2Dec(Mid(HexOut, 9, 8), False) & VbCrLf)
 				' BLER is the share of blocks not counted as good, as a percent. For example 1000
 				' total and 990 good shows 1. The divisor is the total count from the reply.
-				Me.RichTextBoxE_BLER.AppendText("BLER: " & (Hex2Dec(Mid(HexOut, 1, 8), False) - Hex2Dec(Mid(HexOut, 9, 8), False)) / Hex2Dec(Mid(HexOut, 1, 8), False) * 100 & VbCrLf)
+				Me.RichTextBoxE_BLER.AppendText("BLER: " & If(Hex2Dec(Mid(HexOut, 1, 8), False) = 0, 0, (Hex2Dec(Mid(HexOut, 1, 8), False) - Hex2Dec(Mid(HexOut, 9, 8), False)) / Hex2Dec(Mid(HexOut, 1, 8), False) * 100) & VbCrLf)
 				Me.RichTextBoxE_BLER.AppendText("Last WB CQI: " & Hex2Dec(Mid(HexOut, 17, 2), False) & VbCrLf)
 
 				' RSRP and RSRQ use the same signed 16-bit decoding as RSSI but are not divided by
