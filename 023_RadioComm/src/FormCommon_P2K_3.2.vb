@@ -363,8 +363,8 @@ Partial Class FormCommon_P2K_3
             If RadioButtonW_PHASEActionNVMErase.Checked Then ActionFour = "0100"
             'Element returns Values from 00-ff
             Value = Mid(ComboBoxW_PHASE.Text, 1, 2)
-            ' Val reads the element code as a decimal number.
-            Action = Dec2Bin(Val(Value))
+            ' Val reads the element code as a hex number.
+            Action = Dec2Bin(Val("&H" & Value))
             ' Characters 13 to 16 of the binary text become the low nibble, and ActionFour is the
             ' high nibble. For example, NVM Write 0010 with 0101 gives 00100101 = 37.
             Action = Mid(Action, 13, 4)
@@ -398,11 +398,14 @@ Partial Class FormCommon_P2K_3
                         End If
                     End While
                 End While
+                If Len(Data) Mod 2 <> 0 Then
+                    IntResponse = MsgBox("Invalid Data.  Must be whole bytes hex.", MsgBoxStyle.Critical, "Error")
+                    Exit Sub
+                End If
                 ' The length is in bytes, one per two hex characters. For example, 64 characters
                 ' gives 32 bytes in a two-byte field.
                 Length = Dec2Hex((Len(Data) / 2), 2)
-                ' The division yields a Double, so an odd character count shows a half here, e.g.
-                ' 7 characters shows 3.5.
+                ' The character count is even here, so the division gives a whole number of bytes.
                 TextBoxW_PHASELength.Text = Len(Data) / 2
             Else
                 ' Read and erase send no length field and no data.
