@@ -497,6 +497,7 @@ Partial Friend Class FormCommon_P2K_5
             End If
 
         Catch ex As Exception
+            Poll_After_Command = False
             General.ErrorHandler(ex)
         End Try
     End Sub
