@@ -153,9 +153,9 @@ Partial Friend Class FormCommon_P2K_5
             ' code matches no case and leaves the text box showing its previous value.
             Select Case HexOut
                 Case Is = "00"
-                    TextBoxCTRL_ADB.Text = "ADB Enabled"
-                Case Is = "01"
                     TextBoxCTRL_ADB.Text = "ADB Disabled"
+                Case Is = "01"
+                    TextBoxCTRL_ADB.Text = "ADB Enabled"
             End Select
         Catch exc As Exception
             Call ErrorHandler(exc, "", Nothing, Nothing)
