@@ -15,6 +15,7 @@ Partial Friend Class FormCommon_P2K_6
                 ' The short timeout and the hidden results apply only while the radio restarts.
                 ' Both are put back after the modem setup.
                 DisableResultsDisplay = True
+                Try
                 AnsGeneral = CommP2KPtr.SetCmdTimeout(1)
                 Comm_P2K.CommP2K("RESTART", AnsP2K, "", "", True)
 
@@ -27,8 +28,10 @@ Partial Friend Class FormCommon_P2K_6
                     SetupUSBMode("MLINKUSBMODEM")
                 End If
 
+                Finally
                 AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
                 DisableResultsDisplay = False
+                End Try
             End If
         Catch ex As System.Exception
             ErrorHandler(ex, "", Nothing, Nothing)
