@@ -171,6 +171,10 @@ Partial Friend Class FormCustomButtons
 			ButtonAddFlexFile.Visible = False
 			ButtonAddFlashFile.Visible = False
 
+			'stop saving testscript commands to the script buffer
+			CommP2KPtr.SetScriptBufferState(False)
+			SaveScript = False
+
 			' Cancel rebuilds the custom buttons without calling SaveTestScript.
 			CreateCustomButtons()
 
