@@ -33,6 +33,7 @@
     Public WithEvents cmdDefFileInfo As System.Windows.Forms.Button
     Friend WithEvents optFromUserDefFile As System.Windows.Forms.RadioButton
    Friend WithEvents optFromPhoneDefFile As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlDefFileSource As System.Windows.Forms.Panel
    'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.
 	'Do not modify it using the code editor.
@@ -52,6 +53,7 @@
         Me.cmdDefFileInfo = New System.Windows.Forms.Button
         Me.optFromUserDefFile = New System.Windows.Forms.RadioButton
         Me.optFromPhoneDefFile = New System.Windows.Forms.RadioButton
+        Me.pnlDefFileSource = New System.Windows.Forms.Panel
         Me.SuspendLayout()
         '
         'checkATMode
@@ -216,7 +218,7 @@
         '
         'optFromUserDefFile
         '
-        Me.optFromUserDefFile.Location = New System.Drawing.Point(536, 64)
+        Me.optFromUserDefFile.Location = New System.Drawing.Point(120, 0)
         Me.optFromUserDefFile.Name = "optFromUserDefFile"
         Me.optFromUserDefFile.Size = New System.Drawing.Size(168, 16)
         Me.optFromUserDefFile.TabIndex = 124
@@ -225,20 +227,28 @@
         'optFromPhoneDefFile
         '
         Me.optFromPhoneDefFile.Checked = True
-        Me.optFromPhoneDefFile.Location = New System.Drawing.Point(416, 64)
+        Me.optFromPhoneDefFile.Location = New System.Drawing.Point(0, 0)
         Me.optFromPhoneDefFile.Name = "optFromPhoneDefFile"
         Me.optFromPhoneDefFile.Size = New System.Drawing.Size(112, 16)
         Me.optFromPhoneDefFile.TabIndex = 123
         Me.optFromPhoneDefFile.TabStop = True
         Me.optFromPhoneDefFile.Text = "From Phone"
         '
+        'pnlDefFileSource
+        '
+        Me.pnlDefFileSource.Controls.Add(Me.optFromUserDefFile)
+        Me.pnlDefFileSource.Controls.Add(Me.optFromPhoneDefFile)
+        Me.pnlDefFileSource.Location = New System.Drawing.Point(416, 64)
+        Me.pnlDefFileSource.Name = "pnlDefFileSource"
+        Me.pnlDefFileSource.Size = New System.Drawing.Size(288, 16)
+        Me.pnlDefFileSource.TabIndex = 123
+        '
         'FormFactoryInfo
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(746, 479)
-        Me.Controls.Add(Me.optFromUserDefFile)
-        Me.Controls.Add(Me.optFromPhoneDefFile)
+        Me.Controls.Add(Me.pnlDefFileSource)
         Me.Controls.Add(Me.lblCDMA1XDefaultFileInfo)
         Me.Controls.Add(Me.txtDefFileData)
         Me.Controls.Add(Me.txtDefFileInfo)
