@@ -490,6 +490,7 @@ NextNumber1:
             FileClose(1)
 
         Catch ex As Exception
+            FileClose(1)
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
 
