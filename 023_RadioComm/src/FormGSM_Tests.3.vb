@@ -430,8 +430,12 @@ Partial Friend Class FormGSM_Tests
 			
 			If optGPRSUplnkAcc.Checked Then
 				UplinkTypeMask = txtGPRSUplinkType.Text
-				' Only the length is checked here, and the characters go to Bin2Dec as typed.
-				If Not Len(UplinkTypeMask) = 8 Then
+				TimeslotAssign = 0
+				For TimeSlotIndex = 1 To Len(UplinkTypeMask)
+					If InStr("01", Mid(UplinkTypeMask, TimeSlotIndex, 1)) = 0 Then TimeslotAssign = 1
+				Next TimeSlotIndex
+				' The length must be eight and every character must be 0 or 1.
+				If Not Len(UplinkTypeMask) = 8 Or TimeslotAssign = 1 Then
 					IntResponse = MsgBox("Not a Valid Uplink Type bitmask", MsgBoxStyle.Critical, "Error")
 					Exit Sub
 				End If
@@ -439,7 +443,11 @@ Partial Friend Class FormGSM_Tests
 				UplinkTypeMask = New String("0", 2 - Len(UplinkTypeMask)) & UplinkTypeMask
 				
 				AccessTypeMask = txtGPRSAccessType.Text
-				If Not Len(AccessTypeMask) = 8 Then
+				TimeslotAssign = 0
+				For TimeSlotIndex = 1 To Len(AccessTypeMask)
+					If InStr("01", Mid(AccessTypeMask, TimeSlotIndex, 1)) = 0 Then TimeslotAssign = 1
+				Next TimeSlotIndex
+				If Not Len(AccessTypeMask) = 8 Or TimeslotAssign = 1 Then
 					IntResponse = MsgBox("Not a Valid Access Type bitmask", MsgBoxStyle.Critical, "Error")
 					Exit Sub
 				End If
