@@ -55,6 +55,8 @@ Partial Friend Class FormSeem
                 FileOpen(1, FileToCompareTo, OpenMode.Input)
             Catch ex As Exception
                 MessageBox.Show("Error while attempting to open file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Cursor.Current = Cursors.Default
+                StopRowColChecking = False
                 Exit Sub
             End Try
 
@@ -88,6 +90,8 @@ Partial Friend Class FormSeem
                         If (InStr(1, "ABCDEFGHIJKLMNOPQRSTUVWXYZ", UCase(Mid(arraySEEMTempData(0, I), 1, 1))) = 0) Then
                             'File error
                             FileClose(1)
+                            Cursor.Current = Cursors.Default
+                            StopRowColChecking = False
                             Exit Sub
                         End If
 
@@ -127,6 +131,8 @@ Partial Friend Class FormSeem
             If X <> NumRows Then
                 MessageBox.Show("The file you are trying to compare to has a different number of rows that is currently loaded in the window.  This might mean you are comparing 2 different file types.  " & _
                     "Cannot continue.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Cursor.Current = Cursors.Default
+                StopRowColChecking = False
                 Exit Sub
             End If
 
@@ -537,7 +543,7 @@ Partial Friend Class FormSeem
                         InputAnswer = InputBox("Graph 1 is " & GraphTitle2 & "." & vbNewLine & _
                             "Graph 2 is " & GraphTitle3 & ".", "Which graph would you like to view?", CStr(1))
                         ' An empty answer from Cancel ends without drawing a graph.
-                        If InputAnswer = "" Then Exit Sub
+                        If InputAnswer = "" Then StopRowColChecking = False : Exit Sub
 
                         Select Case InputAnswer 'ChosenGraph
                             Case 1
@@ -561,7 +567,7 @@ TryAgain1:
                         InputAnswer = InputBox("Graph 1 is " & GraphTitle2 & "." & vbNewLine & _
                             "Graph 2 is " & GraphTitle3 & "." & vbNewLine & _
                             "Graph 3 is " & GraphTitle4 & ".", "Which graph would you like to view?", CStr(2))
-                        If InputAnswer = "" Then Exit Sub
+                        If InputAnswer = "" Then StopRowColChecking = False : Exit Sub
 
                         Select Case InputAnswer 'ChosenGraph
                             Case 1
@@ -607,8 +613,8 @@ TryAgain2:
             FormGraphingPtr.Show()
 
             ' Point count is the data length over the cut width, e.g. 74 hex characters cut 2 at a
-            ' time give 37 points. CShort rounds a fractional result instead of truncating it.
-            TempDec = CShort(Len(Data(ChosenGraph)) / Cutter(ChosenGraph))
+            ' time give 37 points. Integer division drops a trailing partial point.
+            TempDec = CShort(Len(Data(ChosenGraph)) \ Cutter(ChosenGraph))
             ReDim ReadGraphRealData(1, (TempDec - 1))
             For I = 0 To (TempDec - 1)
 
