@@ -72,6 +72,7 @@ Partial Friend Class FormSeem
             StopRowColChecking = False
 
         Catch ex As Exception
+            StopRowColChecking = False
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
 
