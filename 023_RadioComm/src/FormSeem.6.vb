@@ -106,7 +106,7 @@ Partial Friend Class FormSeem
 								SetupCommPort(CommPort, 115200)
 							Else
 								IntResponse = MsgBox("SET_BAUD to 115200 failed.  Power cycle phone then try again.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-								Exit Sub
+								GoTo SEEMWriteDone
 							End If
 						Else
 							SetupCommPort(CommPort, 19200)
@@ -118,7 +118,7 @@ Partial Friend Class FormSeem
 						
 						If AnsP2K <> SEEMDataLengthOffset Then
 							IntResponse = MsgBox("AT+MODE=1 failed.  Power cycle phone then try again.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-							Exit Sub
+							GoTo SEEMWriteDone
 						End If
 					End If
 					
@@ -127,7 +127,7 @@ Partial Friend Class FormSeem
 					' SUSPEND is checked against a fixed 6, not SEEMDataLengthOffset.
 					If AnsP2K <> 6 Then
 						IntResponse = MsgBox("SUSPEND failed.  Power cycle phone then try again.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-						Exit Sub
+						GoTo SEEMWriteDone
 					End If
 					
 					Wait_Monitor(2)
@@ -143,7 +143,7 @@ Partial Friend Class FormSeem
 						AnsPhone = CommP2KPtr.USB_GetInterfaceHandle(False)
 						If AnsPhone <> 1 Then
 							IntResponse = MsgBox("Interface handle to radio not obtained.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-							Exit Sub
+							GoTo SEEMWriteDone
 						End If
 						
 						'Setup modem for Pritatro NDI protocol
@@ -151,7 +151,7 @@ Partial Friend Class FormSeem
 							AnsGeneral = CommP2KPtr.USB_SetupModem
 							If AnsGeneral <> 1 Then
 								IntResponse = MsgBox("Could not initialize modem.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-								Exit Sub
+								GoTo SEEMWriteDone
 							End If
 						End If
 						
@@ -180,7 +180,7 @@ Partial Friend Class FormSeem
 					
 					If AnsQC = False Then
 						IntResponse = MsgBox("Could not change radio to Offline Digital mode.  Power cycle phone then try again.  Check baud rate setting.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-						Exit Sub
+						GoTo SEEMWriteDone
 					End If
 					
 					Wait_Monitor(1)
@@ -192,7 +192,7 @@ Partial Friend Class FormSeem
 						
 					Else
 						IntResponse = MsgBox("Could not unlock the radio using the given SPC code.  Cannot continue.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
-						Exit Sub
+						GoTo SEEMWriteDone
 					End If
 					
 				End If
@@ -238,7 +238,7 @@ Partial Friend Class FormSeem
 							AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 							
 							prgSEEM.Visible = False
-							Exit Sub
+							GoTo SEEMWriteDone
 						Else
 							'Not breaking, continue on
 							StopFlag = 0
@@ -289,7 +289,7 @@ Partial Friend Class FormSeem
 						'Beta!
 						If (InStr(1, DataGridSEEM.Item(I, 0), "PRL_0") > 0) Or (InStr(1, DataGridSEEM.Item(I, 0), "PRL_1") > 0) Then
 							MessageBox.Show("It appears you are trying to back/restore a radio using Pritatro P2K commands.  This is currently not supported.  Aborting back/restore.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-							Exit Sub
+							GoTo SEEMWriteDone
 						ElseIf ((SEEMDataStored.Length / 2) = 0) Or (SEEMDataStored = "Not Programmed") Then
 							GoTo NextSEEMP2K
 						ElseIf ((SEEMDataStored.Length / 2) <> (SEEMDataStoredSize)) And (optSEEMStopOnFail.Checked = True) Then
@@ -339,7 +339,7 @@ RetrySEEMWriteP2K:
 											CmdTimeout = CommTimeoutStored
 											AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 											
-											Exit Sub
+											GoTo SEEMWriteDone
 										Else
 											DialogResult = MessageBox.Show("Would you like to turn Continue on fail on?", "Continue on fail?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 											If DialogResult = System.Windows.Forms.DialogResult.Yes Then
@@ -364,7 +364,7 @@ RetrySEEMWriteP2K:
 										CmdTimeout = CommTimeoutStored
 										AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 										
-										Exit Sub
+										GoTo SEEMWriteDone
 									Else
 										DialogResult = MessageBox.Show("Would you like to turn Continue on fail on?", "Continue on fail?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 										If DialogResult = System.Windows.Forms.DialogResult.Yes Then
@@ -402,7 +402,7 @@ NextSEEMP2K:
 										AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 										
 										prgSEEM.Visible = False
-										Exit Sub
+										GoTo SEEMWriteDone
 									Else
 										'Not breaking, continue on
 										StopFlag = 0
@@ -435,7 +435,7 @@ DoPRLWriteLoop:
 												CmdTimeout = CommTimeoutStored
 												AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 												
-												Exit Sub
+												GoTo SEEMWriteDone
 											Else
 												DialogResult = MessageBox.Show("Would you like to turn Continue on fail on?", "Continue on fail?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 												If DialogResult = System.Windows.Forms.DialogResult.Yes Then
@@ -494,7 +494,7 @@ RetrySEEMWrite:
 											AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 											
 											prgSEEM.Visible = False
-											Exit Sub
+											GoTo SEEMWriteDone
 										Else
 											DialogResult = MessageBox.Show("Would you like to turn Continue on fail on?", "Continue on fail?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 											If DialogResult = System.Windows.Forms.DialogResult.Yes Then
@@ -512,14 +512,14 @@ RetrySEEMWrite:
 								GridCellArray(I, 4) = DataGridCellBackcolor.Red
 								
 								If optSEEMStopOnFail.Checked = True Then
-									DialogResult = MessageBox.Show("Error while attempting write data to phone. Error returned from the phone is: " & Mid(HexOut, HexOut.Length - 3, 2) & ".  Press 'Yes' to continue, 'No' to abort.", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Stop)
+									DialogResult = MessageBox.Show("Error while attempting write data to phone. Error returned from the phone is: " & Mid(HexOut, Math.Max(HexOut.Length - 3, 1), 2) & ".  Press 'Yes' to continue, 'No' to abort.", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Stop)
 									If DialogResult = System.Windows.Forms.DialogResult.No Then
 										
 										'Set the timeout back
 										CmdTimeout = CommTimeoutStored
 										AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
 										
-										Exit Sub
+										GoTo SEEMWriteDone
 									Else
 										DialogResult = MessageBox.Show("Would you like to turn Continue on fail on?", "Continue on fail?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 										If DialogResult = System.Windows.Forms.DialogResult.Yes Then
@@ -608,6 +608,7 @@ NextSEEM:
 				System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 			End Try
 			
+SEEMWriteDone: 
 			'Set the timeout back
 			CmdTimeout = CommTimeoutStored
 			AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
@@ -621,6 +622,7 @@ NextSEEM:
 			StopRowColChecking = False
 			CompareDataLoaded = False
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+			CmdSEEMStop.Enabled = False
 			
 		Catch ex As Exception
 			' Catches anything thrown by the setup before the inner Try or by the cleanup after
