@@ -90,17 +90,20 @@ Partial Friend Class FormSeem
 						If Len(LineFromFile) Then
 							DataArray = Split(LineFromFile, ",")
 							arraySEEMTempData(0, RowCount) = DataArray(0)
-							' Any line whose first character is not a letter ends the load at
+							If arraySEEMTempData(0, RowCount) = "-999" Then
+								Exit Do
+							End If
+							' Any other line whose first character is not a letter ends the load at
 							' once. The grid is not rebuilt and ValidTable keeps its old value.
 							If InStr(1, "ABCDEFGHIJKLMNOPQRSTUVWXYZ", UCase(Mid(arraySEEMTempData(0, RowCount), 1, 1))) = 0 Then
 								FileClose(1)
 								Exit Sub
 							End If
-							If arraySEEMTempData(0, RowCount) = "-999" Then
-								Exit Do
-							End If
 							' Lines need at least five fields. Fewer raise an error that the outer
 							' handler reports.
+							If UBound(DataArray) < 4 Then
+								FileClose(1)
+							End If
 							arraySEEMTempData(1, RowCount) = DataArray(1)
 							Status = arraySEEMTempData(1, RowCount)
 							arraySEEMTempData(2, RowCount) = DataArray(2)
