@@ -13,8 +13,9 @@ Partial Friend Class FormTDMA_Tests
         ' loads channel 0. Example: "300" becomes hex 12C, is padded to "012C", and is sent as
         ' "012C00".
         HexIn = Hex(Val(txtAudioChannel.Text))
-        ' A channel above 65535 gives more than four hex digits, so the pad count goes negative
-        ' and New String throws before anything is sent.
+        ' A channel above 65535 or below 0 gives more than four hex digits, so the handler returns
+        ' before anything is sent.
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         ' HexIn is not declared here, so every handler rebuilds it in full before LOAD_SYN and
         ' none relies on an earlier value.
@@ -152,6 +153,7 @@ Partial Friend Class FormTDMA_Tests
         Dim x As String
 
         HexIn = Hex(Val(txtAudioChannel.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00" 'Set the tx orig to just be the audio channel.
         '.. so that set the TX Channel is the same as the audio. We will only change it in the tdmaOn
@@ -172,6 +174,7 @@ Partial Friend Class FormTDMA_Tests
         Dim x As String
 
         HexIn = Hex(Val(txtAudioChannel.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00" 'Set the tx orig to just be the audio channel.
         '.. so that set the TX Channel is the same as the audio. We will only change it in the tdmaOn
@@ -193,6 +196,7 @@ Partial Friend Class FormTDMA_Tests
         Dim x As String
 
         HexIn = Hex(Val(txtAudioChannel.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00" 'Set the tx orig to just be the audio channel.
         '.. so that set the TX Channel is the same as the audio. We will only change it in the tdmaOn
@@ -233,6 +237,7 @@ Partial Friend Class FormTDMA_Tests
 		' The TDMA channel comes from txtTxChan. The audio tests load txtAudioChannel with a fixed
 		' "00" suffix instead.
 		HexIn = Hex(Val(txtTxChan.Text))
+		If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
 		HexIn = HexIn & x
 		
@@ -250,6 +255,7 @@ Partial Friend Class FormTDMA_Tests
         Dim x As String
 
         HexIn = Hex(Val(txtAudioChannel.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00" 'Set the tx orig to just be the audio channel.
         '.. so that set the TX Channel is the same as the audio. We will only change it in the tdmaOn
