@@ -26,9 +26,9 @@ Friend Class FormTestCommandScript
             FormGeneralPtr.OpenFileDialog1.ShowDialog()
             'ScriptPath is the path and file name to open.
 
+            ' An empty name means the dialog was cancelled, so the script chosen before stays.
+            If FormGeneralPtr.OpenFileDialog1.FileName = "" Then Exit Sub
             ScriptPath = FormGeneralPtr.OpenFileDialog1.FileName
-            ' An empty path means the dialog was cancelled, so Run Script is not enabled here.
-            If ScriptPath = "" Then Exit Sub
 		    
 		    I = 0
 		    IPos = 0
