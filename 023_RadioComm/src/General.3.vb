@@ -57,9 +57,15 @@ Partial Module General
                 AnsGeneral = CommP2KPtr.SetCmdTimeout(CmdTimeout)
                 AnsGeneral = CommP2KPtr.SetupComPort(CommPort, BaudRate)
                 ' A result of 1 means the port opened. Anything else marks the port closed (0) and
-                ' leaves the status bar and menus unchanged.
+                ' shows it as closed in the status bar and menus.
                 If AnsGeneral <> 1 Then
                     CommPort = 0
+                    .MenuCOM1.Checked = False
+                    .MenuCOM2.Checked = False
+                    .MenuCOM3.Checked = False
+                    .MenuCOM4.Checked = False
+                    .StatusBarCP.Text = " Port: Closed "
+                    .StatusBarBR.Text = " BR: N/A "
                 Else
                     .StatusBarCM.Text = " Mode: RS232 "
                     .StatusBarCP.Text = " Port: " & Str(CommPort) & " "
