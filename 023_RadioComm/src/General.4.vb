@@ -78,9 +78,9 @@ Partial Module General
                 End Select
 
                 If DisplayResult = True Then
-                    ' The sequence tag is taken from 12 digits starting 5 past the cmd/rsp digit
+                    ' The sequence tag is taken from 12 digits starting 4 past the cmd/rsp digit
                     ' and shown as hex.
-                    FormP2KCommandCalcPtr.RichTextBoxHeaderParsing.AppendText("Sequence Tag: " & Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit + 5, 12)), 2) & vbCrLf)
+                    FormP2KCommandCalcPtr.RichTextBoxHeaderParsing.AppendText("Sequence Tag: " & Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit + 4, 12)), 2) & vbCrLf)
                 End If
 
                 'SECOND BYTE********
