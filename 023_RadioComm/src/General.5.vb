@@ -41,13 +41,16 @@ Partial Module General
                 ' Five seconds; a timeout throws and lands in the inner Catch.
                 objWebRequest.Timeout = 5000
                 objResponse = objWebRequest.GetResponse()
-                ReadStream = objResponse.GetResponseStream()
-                Dim encode As System.Text.Encoding = _
-                    System.Text.Encoding.GetEncoding("utf-8")
-                sr = New StreamReader(ReadStream, encode)
-                Content = sr.ReadToEnd()
-
-                If Not objResponse Is Nothing Then objResponse.Close()
+                Try
+                    ReadStream = objResponse.GetResponseStream()
+                    Dim encode As System.Text.Encoding = _
+                        System.Text.Encoding.GetEncoding("utf-8")
+                    sr = New StreamReader(ReadStream, encode)
+                    Content = sr.ReadToEnd()
+                Finally
+                    If Not sr Is Nothing Then sr.Dispose()
+                    If Not objResponse Is Nothing Then objResponse.Close()
+                End Try
                 Dim splitcontent() As String = Split(Content, vbCrLf)
                 Dim x As Integer
                 For x = 0 To UBound(splitcontent)
