@@ -279,7 +279,7 @@ EnterSPC:
                 Exit Function
             End If
 
-            If Not (Len(InputAnswer) = 6) Then
+            If Not (InputAnswer Like "######") Then
                 GoTo EnterSPC
             End If
         Else
@@ -306,9 +306,11 @@ EnterSPC:
         ErrorDescription = "ERROR"
 
         If Filename.EndsWith(".gz") Then
+            Dim FSTarGz As FileStream = Nothing
+            Dim FSTar As FileStream = Nothing
             Try
-                Dim FSTarGz As FileStream = New FileStream(Filename, FileMode.Open, FileAccess.Read, FileShare.Read)
-                Dim FSTar As FileStream = New FileStream(Mid(FSTarGz.Name, 1, Len(FSTarGz.Name) - 3), FileMode.Create)
+                FSTarGz = New FileStream(Filename, FileMode.Open, FileAccess.Read, FileShare.Read)
+                FSTar = New FileStream(Mid(FSTarGz.Name, 1, Len(FSTarGz.Name) - 3), FileMode.Create)
                 Dim BufferSizeData As Byte() = New Byte(3) {0, 0, 0, 0}
                 FSTarGz.Position = FSTarGz.Length - 4
                 FSTarGz.Read(BufferSizeData, 0, 4)
@@ -327,12 +329,16 @@ EnterSPC:
                 ErrorDescription = FSTar.Name
             Catch ex As Exception
                 ErrorDescription = "ERROR"
+            Finally
+                If FSTar IsNot Nothing Then FSTar.Close()
+                If FSTarGz IsNot Nothing Then FSTarGz.Close()
             End Try
         ElseIf Filename.EndsWith(".zip") Then
+            Dim fis As java.io.FileInputStream = Nothing
+            Dim zis As java.util.zip.ZipInputStream = Nothing
             Try
-                Dim fis As java.io.FileInputStream
                 fis = New java.io.FileInputStream(Filename)
-                Dim zis As New java.util.zip.ZipInputStream(fis)
+                zis = New java.util.zip.ZipInputStream(fis)
                 Dim entry As java.util.zip.ZipEntry
                 Dim buf(1024) As SByte
                 Dim n As Int32
@@ -358,12 +364,15 @@ EnterSPC:
                         End If
                         fos = New java.io.FileOutputStream(Outputfolder & entry.getName())
                         ErrorDescription = Outputfolder & entry.getName()
-                        Do
-                            n = zis.read(buf)
-                            If n < 0 Then Exit Do
-                            fos.write(buf, 0, n)
-                        Loop
-                        fos.close()
+                        Try
+                            Do
+                                n = zis.read(buf)
+                                If n < 0 Then Exit Do
+                                fos.write(buf, 0, n)
+                            Loop
+                        Finally
+                            fos.close()
+                        End Try
                     End If
                 Loop
 
@@ -372,6 +381,9 @@ EnterSPC:
 
             Catch ex As Exception
                 ErrorDescription = "ERROR"
+            Finally
+                If zis IsNot Nothing Then zis.close()
+                If fis IsNot Nothing Then fis.close()
             End Try
         Else
             ErrorDescription = Filename
