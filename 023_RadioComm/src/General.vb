@@ -23,8 +23,11 @@ Partial Module General
         'duration of action may keep going around it wait is positioned
         Try
             Dim StartTime As Double   'Timer value at start of delay. 
+            Dim NowTime As Double
+            Dim LastTime As Double
 
             StartTime = DateAndTime.Timer
+            LastTime = StartTime
 
             Do
                 ' An abort ends the wait early, before the full number of seconds has passed.
@@ -32,7 +35,12 @@ Partial Module General
                 ' Lets the form handle events while waiting, which is how the abort can set
                 ' StopScript.
                 Application.DoEvents()
-            Loop Until DateAndTime.Timer - StartTime >= Seconds
+                NowTime = DateAndTime.Timer
+                ' Timer goes back to zero at midnight, so a day is taken off the start to keep the
+                ' difference right.
+                If NowTime < LastTime Then StartTime = StartTime - 86400
+                LastTime = NowTime
+            Loop Until NowTime - StartTime >= Seconds
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
