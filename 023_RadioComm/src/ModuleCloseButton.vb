@@ -49,13 +49,15 @@ Public Function FormatMessage(ByVal [error] As Integer) As String
 
     ' The size passed below must match this 999-character buffer.
     strBuff = Space(999)
-    flags = &H1000
+    flags = &H1000 Or &H200
     source = CType(0, Object)
     messageID = [error]
     languageID = 0
     size = 999
     arguments = 0
-    FormatMessageA(flags, source, messageID, languageID, strBuff, size, arguments)
+    If FormatMessageA(flags, source, messageID, languageID, strBuff, size, arguments) = 0 Then
+        Return "Error " & [error].ToString()
+    End If
     strBuff = Replace(Replace(strBuff, Chr(13), ""), Chr(10), "")
     ' Only the text before the first null character is kept.
     rtnVal = strBuff.Substring(0, strBuff.IndexOf(Chr(0)))
