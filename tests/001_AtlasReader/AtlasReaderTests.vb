@@ -105,4 +105,15 @@ Public Class AtlasReaderTests
             End Sub)
     End Sub
 
+    ' A hex field drops what is not a hex digit: "0x1F" pasted in the 8-bit Power Cut Timer.
+    <Fact>
+    Public Sub AHexFieldKeepsOnlyItsHexDigits()
+        WhileShown(
+            Sub(F)
+                Dim Box As TextBox = Ctl(GetMember(Register(F, 14), "ElementDisplayList")(0), "ElementValue")
+                Box.Text = "0x1F"
+                Assert.Equal("1F", Box.Text)
+            End Sub)
+    End Sub
+
 End Class
