@@ -44,6 +44,11 @@ Public Class ConversionToolTests
                 Ctl(F, "optTx").Checked = True
                 Click(F, "cmdFreq2Chan")
                 Assert.Equal(" 130", Ctl(F, "txtFreq2ChanResult").Text)
+                ' GSM 1800 channel 512 is 1710.2 TX, so 1711 is channel 516.
+                Band(F, "GSM 1800")
+                Ctl(F, "txtFreq2ChanFreq").Text = "1711"
+                Click(F, "cmdFreq2Chan")
+                Assert.Equal(" 516", Ctl(F, "txtFreq2ChanResult").Text)
                 ' Each band family goes to its own conversion.
                 Band(F, "W850 Band 5")
                 Ctl(F, "txtChan2FreqChan").Text = "4357"
