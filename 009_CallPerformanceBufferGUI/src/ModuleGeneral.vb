@@ -2,12 +2,16 @@
 ' 014_CommonBackupRestoreGUI's ModuleGeneral under this applet's names.
 Module ModuleGeneral
 
+    Private ErrorHandlerActive As Boolean
+
     ''' <summary>
-    ''' Returns the plugin's result, or 0 when no handler could be loaded or this function itself
-    ''' fails.
+    ''' Returns the plugin's result, or 0 when no handler could be loaded, this function itself
+    ''' fails, or it is called again while already running.
     ''' </summary>
     Public Function ErrorHandler(ByVal ex As Exception, ByVal DataIn As Object, Optional ByVal DataIn_2 As Object = Nothing, Optional ByVal Datain_3 As Object = Nothing) As Integer
         Dim tmpAnswer As DialogResult
+        If ErrorHandlerActive Then Return (0)
+        ErrorHandlerActive = True
         Try
             ' -- Begin Edit Here --
 
@@ -43,6 +47,8 @@ Module ModuleGeneral
             ' -- End Edit Here --
         Catch errEx As Exception
             tmpAnswer = MsgBox("Error in ModuleGeneral.ErrorHandler function" & vbNewLine & vbNewLine & If(errEx.InnerException IsNot Nothing, errEx.InnerException.Message, errEx.Message), MsgBoxStyle.Critical, "ClassUtilities.ErrorHandler Function Error")
+        Finally
+            ErrorHandlerActive = False
         End Try
     End Function
 
