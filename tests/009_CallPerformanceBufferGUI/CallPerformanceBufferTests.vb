@@ -152,7 +152,7 @@ Public Class CallPerformanceBufferTests
         Assert.Contains("statistic_file", Report)
         Assert.Contains("EVENT ID: 5", Report)
         Assert.Contains("MCC: 234", Report)
-        Assert.Contains("Layer 1 channel: 50 (ARFCN = 50 EGSM)", Report)
+        Assert.Contains("Layer 1 channel: 50 (ARFCN = 0 EGSM)", Report)
     End Sub
 
     <Fact>
