@@ -203,7 +203,7 @@ Partial Module ModuleGeneral
                 If CPBData.Header.SizeEachRecord > 46 Then
                     Temp = extractData(FileData, CShort(CPBData.Header.SizeEachRecord - 46), "HEX", "NO")
 
-                Else
+                ElseIf CPBData.Header.SizeEachRecord < 46 Then
                     Temp = extractData(FileData, 4, "HEX", "NO")
                 End If
 
