@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holds one layer 1 record as raw text fields plus two enum-typed fields. The lookup functions
+''' Holds one layer 1 record as raw text fields (the hex text the lookup functions read). They
 ''' turn the numeric codes into "code label" strings for display and do not change any field.
 ''' </summary>
 Public Class ClassLJ_Layer1DataV1
@@ -14,9 +14,9 @@ Public Class ClassLJ_Layer1DataV1
     Public PowerLevel As String
     Public PowerLevelBCCH As String
     Public MaxTxPowerOnCCH As String
-    Public TdChanstIsrState As eTdChanstIsrState
+    Public TdChanstIsrState As String
     Public TdChanstIsrSubState As String
-    Public TdChannelMode As eTdChannelMode
+    Public TdChannelMode As String
     Public CellId As String
     Public EstablishmentCode As String
     Public MeasurementReport As String
