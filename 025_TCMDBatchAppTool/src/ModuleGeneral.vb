@@ -642,7 +642,7 @@ CommandComplete:
                     End Select
 
                 Else
-                    Select Case Dec2Hex(Bin2Dec(Mid(BinString, GetBits, 4)), 1)
+                    Select Case Dec2Hex(Bin2Dec(Mid(BinString, GetBits, 8)), 1)
 
                         Case "00"
                             'No Error Response. No error response means success.
@@ -2237,7 +2237,7 @@ CommandComplete:
                 ' returned unchanged.
                 Case "1s COMPLEMENT"
                     N = CInt(Hex2Dec(ByteString))
-                    If N > 127 Then
+                    If N > (16 ^ Half) / 2 - 1 Then
                         temp = CStr(N - (16 ^ Half) + 1)
                     Else
                         temp = CStr(N)
@@ -2246,7 +2246,7 @@ CommandComplete:
                 ' For one byte, 200 gives 200 - 256 = -56.
                 Case "2s COMPLEMENT"
                     N = CInt(Hex2Dec(ByteString))
-                    If N > 127 Then
+                    If N > (16 ^ Half) / 2 - 1 Then
                         temp = CStr(N - 16 ^ Half)
                     Else
                         temp = CStr(N)
