@@ -64,6 +64,27 @@ Public Class CallPerformanceBufferTests
     End Sub
 
     <Fact>
+    Public Sub ConvertsAnLJFileOnDiskRecordByRecord()
+        ' Two records of the 46 bytes the header gives, with ISR state 0C (TCH full rate) and
+        ' channel mode 21 in hex, as the phone writes them.
+        Dim Rec As Func(Of String, String) = Function(Id) "00010203" & Id & "1234" & "32F4" & "F1" & "3412" & "0032" & "07" & "05" & "F6" & "F6" & "0C" & "00" & "21" & "00" & "00" & New String("0"c, 46)
+        Dim Folder As String = NewFolder()
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "stat.cpb"), LJLog.Substring(0, LJLog.IndexOf("2E000000") + 8) & "02000000" & Rec("05") & Rec("06") & vbCrLf)
+        WithForm(Sub(Main)
+                     Ctl(Main, "optViewSingle").Checked = True
+                     Ctl(Main, "txtSource").Text = IO.Path.Combine(Folder, "stat.cpb")
+                     Ctl(Main, "cmdConvertLJ").Enabled = True
+                     Click(Main, "cmdConvertLJ")
+                     Assert.Equal("ANSWER=PASS", Ctl(Main, "TextBoxStatus").Text)
+                 End Sub)
+        Dim Report As String = IO.File.ReadAllText(IO.Path.Combine(Folder, "stat.txt"))
+        Assert.Contains("EVENT ID: 5", Report)
+        Assert.Contains("EVENT ID: 6", Report)
+        Assert.Contains("TD CHANST ISR STATE: 0C ISR_TCH_FULL_RATE", Report)
+        Assert.Contains("TD CHANNEL MODE: STACK_CC_SS_COMMON_TYPE_SPEECH_FULL_RATE_2", Report)
+    End Sub
+
+    <Fact>
     Public Sub BatchConvertPutsEveryFileOfTheFolderInOneCsv()
         Dim Folder As String = NewFolder()
         IO.File.WriteAllText(IO.Path.Combine(Folder, "a.cpb"), P2KLog & vbCrLf)
