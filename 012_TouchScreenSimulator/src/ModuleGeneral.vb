@@ -42,7 +42,7 @@ Module ModuleGeneral
             EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
         Catch ex As Exception
             Dim DataIn As String = ""
-            ErrorHandler(ex, DataIn)
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, DataIn)
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Module ModuleGeneral
             VerBuild = InStr(VerMinor + 1, VersionString, MyDel)
             StripVersion = Mid(VersionString, 1, Len(VersionString) - Len(Mid(VersionString, VerBuild)))
         Catch ex As Exception
-            ErrorHandler(ex, "")
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
         End Try
     End Function
