@@ -52,12 +52,22 @@ Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(CTAppPath, "Yellow.gif"))
 
             'Make the GIF icons the right size.
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            Using imgFull As Image = ImageBlue
+                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
             ' 20 x 20 is the designer size of PictureBoxRadioConnection.
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            Using imgFull As Image = ImageRed
+                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageGreen
+                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImagePink
+                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageYellow
+                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+            End Using
 
             'Initialize icon status to not connected.
             PictureBoxRadioConnection.Image = ImageRed
