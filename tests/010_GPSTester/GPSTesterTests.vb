@@ -117,4 +117,21 @@ Public Class GPSTesterTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub BlankInputIsRefusedWithItsMessage()
+        Run(Sub(F)
+                Dim Boxes As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler Boxes.Tick, Sub() ModalUi.AnswerBoxes()
+                Boxes.Start()
+                ModalUi.Messages.Clear()
+                Ctl(F, "txtGPSLoggingModeUpdateRate").Text = ""
+                Click(F, "cmdGPSLoggingModeMMC")
+                Ctl(F, "txtGPSCNOTrackingFrequency").Text = "x"
+                Click(F, "cmdGPSCNOTrackingTest")
+                Boxes.Dispose()
+                Assert.Equal({"Incorrect Update Rate.", "Incorrect Frequency."}, ModalUi.Messages.ToArray())
+                Assert.Empty(Sent().Where(Function(L) L.StartsWith("P2K|GPS|")))
+            End Sub)
+    End Sub
+
 End Class

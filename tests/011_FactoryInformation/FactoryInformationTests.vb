@@ -93,6 +93,8 @@ Public Class FactoryInformationTests
             Sub(F)
                 SetMember(Globals(F), "MA", 2)
                 Ctl(F, "optFromUser").Checked = True
+                ' The default-file section keeps its own choice.
+                Assert.True(Ctl(F, "optFromPhoneDefFile").Checked)
                 Ctl(F, "txtFactoryInfo").Text = Hex("V001") & New String("0"c, 248)
                 ClearLog()
                 Click(F, "cmdFactoryInfo")

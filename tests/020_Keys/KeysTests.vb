@@ -44,6 +44,12 @@ Public Class KeysTests
                 Assert.Equal(Color.LawnGreen, Ctl(F, "cmdKeysSoftkeyLeft").BackColor)
                 Assert.Equal({"P2K|KEY_PRESS|000E"}, Press(F, "cmdKeysSoftkeyLeft"))
                 Assert.Equal(SystemColors.Control, Ctl(F, "cmdKeysSoftkeyLeft").BackColor)
+                ' The browser key shows its hold on its own button.
+                Assert.Equal({"P2K|KEY_PRESS|803D"}, Press(F, "ButtonBrowser"))
+                Assert.Equal(Color.LawnGreen, Ctl(F, "ButtonBrowser").BackColor)
+                Assert.Equal(SystemColors.Control, Ctl(F, "cmdKeysMessages").BackColor)
+                Assert.Equal({"P2K|KEY_PRESS|003D"}, Press(F, "ButtonBrowser"))
+                Assert.Equal(SystemColors.Control, Ctl(F, "ButtonBrowser").BackColor)
                 Ctl(F, "optPressRelease").Checked = True
                 ' With the QC commands chosen the key goes out as a QC key press.
                 Ctl(F, "optQCCommands").Checked = True
