@@ -57,8 +57,7 @@ Public Class MFlashTests
                                           Dim F As Form = Nothing
                                           Dim Answer As New Timer With {.Interval = 200}
                                           AddHandler Answer.Tick, Sub()
-                                                                      For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(X) X IsNot F AndAlso X.Visible).ToList()
-                                                                          If F IsNot Nothing AndAlso Not Box.GetType().Name.Contains("MessageBox") Then Ctl(F, "OpenFlashFileDialog").FileName = File
+                                                                      For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(X) X IsNot F AndAlso X.Visible AndAlso Not X.GetType.FullName.StartsWith("System.Windows.Forms.CommonDialog")).ToList()
                                                                           Box.Close()
                                                                       Next
                                                                   End Sub
@@ -68,6 +67,7 @@ Public Class MFlashTests
                                               SetMember(ModuleType(Asm, "ModuleGlobalVariables"), "AllDeviceList", Device)
                                               F = Activator.CreateInstance(Asm.GetType("M_Flash.FormImageSelect"))
                                               F.Show()
+                                              AnswerFileDialog(File)
                                               Click(F, "ButtonBrowse1")
                                               Assert.Equal(File, Ctl(F, "TextBoxImage1").Text)
                                               Assert.Equal(Device, Ctl(F, "TextBoxImage2").Text)
