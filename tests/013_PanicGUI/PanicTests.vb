@@ -66,6 +66,27 @@ Public Class PanicTests
                  End Sub)
     End Sub
 
+    ' With a processor chosen, the counts of processor 0000 and then 0002 are read, in both field
+    ' sizes; only 0000 has a panic here.
+    <Fact>
+    Public Sub CountsThePanicsOfBothProcessors()
+        WithForm(Sub(Main)
+                     Reply("OPCODE=000E", "00000000000000020000", 6, "000001")
+                     Reply("OPCODE=000E", "00000001000000020000", 6, "00FFFF")
+                     Reply("OPCODE=000E", "00000000000000020002", 6, "00FFFF")
+                     Reply("OPCODE=000E", "000000020000", 6, "000001")
+                     Reply("OPCODE=000E", "000100020000", 6, "00FFFF")
+                     Reply("OPCODE=000E", "000000020002", 6, "00FFFF")
+                     Ctl(Main, "chkBP").Checked = True
+                     Ctl(Main, "chk42TFormat").Checked = True
+                     Click(Main, "ButtonGetPanicCount")
+                     Assert.Equal("TOTAL_PANIC_COUNT=1", Ctl(Main, "txtScreen").Text)
+                     Ctl(Main, "chk65kFormat").Checked = True
+                     Click(Main, "ButtonGetPanicCount")
+                     Assert.Equal("TOTAL_PANIC_COUNT=1", Ctl(Main, "txtScreen").Text)
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub GetPanicRefusesAnOffsetThatIsNotDecimal()
         WithForm(Sub(Main)
