@@ -110,7 +110,7 @@ Partial Public Class FormCDMA1X_FTM6
             ' Polling stops at the first of three outcomes: "01" turns the button green, a failed
             ' exchange turns it red, or 30 seconds of DateAndTime.Timer pass. On timeout the
             ' button keeps its original colour, neither green nor red.
-            Do While DateAndTime.Timer - SynctimerStart < 30
+            Do While (DateAndTime.Timer - SynctimerStart + 86400) Mod 86400 < 30
                 CommQC("Poll_HDR_Sync", AnsQC, "", HexOut, True)
                 If AnsQC Then
 
