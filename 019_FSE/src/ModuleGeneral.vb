@@ -23,7 +23,7 @@ Module ModuleGeneral
 
                 Application.DoEvents()
 
-            Loop Until DateAndTime.Timer - t >= Seconds
+            Loop Until (DateAndTime.Timer - t + 86400) Mod 86400 >= Seconds
 
 
         Catch ex As Exception
