@@ -247,7 +247,7 @@ Module ModuleConversions
                 ' DoEvents keeps the window handling messages during the wait, so other event
                 ' handlers can run before this returns.
                 System.Windows.Forms.Application.DoEvents()
-            Loop While DateAndTime.Timer - u < Seconds
+            Loop While (DateAndTime.Timer - u + 86400) Mod 86400 < Seconds
         Catch ex As Exception
             Dim identifier As String = ""
             ErrorHandler(ex, identifier)
