@@ -34,6 +34,13 @@ Public Class RadioCommToolTests
         Assert.Contains("QC|RawData|41303030303030", Log())
         Assert.Contains("QC|NVWrite|000012345678", Log())
         Assert.DoesNotContain("QC|NVWrite|5500", Log())
+        ' a write whose set-up fails gives back the command timeout and the grid's checking
+        Dim Timeout As Object = GetMember(G, "CmdTimeout")
+        PhoneQC.AddReply("ChangeMode", "0100", 2, "")
+        OnUi(Sub() Click(F, "cmdSEEMWrite"))
+        PhoneQC.AddReply("ChangeMode", "0100", 8, "")
+        Assert.Contains("Could not change radio to Offline Digital mode.", String.Join("|", Messages))
+        Assert.Equal(Timeout & "|False|False", GetMember(G, "CmdTimeout") & "|" & GetMember(G, "StopRowColChecking") & "|" & UiText(Function() Ctl(F, "CmdSEEMStop").Enabled))
         ' a table of the wrong form loads nothing: reading then asks for a valid table
         OnUi(Sub()
                  Invoke(F, "cmdTableClear_Click", F, EventArgs.Empty)
@@ -42,6 +49,9 @@ Public Class RadioCommToolTests
         Messages.Clear()
         OnUi(Sub() Click(F, "cmdSEEMRead"))
         Assert.Contains("A valid SEEM Table must be chosen first.", String.Join("|", Messages))
+        ' a table that ends with its end-marker line loads up to the marker
+        OnUi(Sub() Invoke(F, "LoadGrid", Temp("end.RBU", "NV_A,5,0,1,07," & vbCrLf & "-999" & vbCrLf), "FromFile"))
+        Assert.Equal("NV_A|07|1", UiText(Function() Grid(0, 0) & "|" & Grid(0, 4) & "|" & GetMember(F, "NumRows")))
         OnUi(Sub() F.Close())
     End Sub
 
