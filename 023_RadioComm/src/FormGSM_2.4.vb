@@ -246,6 +246,7 @@ Partial Class FormGSM_2
 
                 If optMemacsRead.Checked = True Then   'read from radio
                     DataLength = "0"
+                    Data = ""   'a read request carries no data
 
                 End If
                 If optMemacsWrite.Checked = True Then   'write to radio
