@@ -333,6 +333,9 @@ Partial Public Class FormCDMA1X_P2K3
 			If Len(StrData) = 0 Then
 				IntResponse = MsgBox("Must specify data to send to phone", MsgBoxStyle.Critical, "Error")
 				Exit Sub
+			ElseIf Len(StrData) Mod 2 <> 0 Then
+				IntResponse = MsgBox("Incorrect Number of Characters for Data, must be whole bytes hex", MsgBoxStyle.Critical, "Error")
+				Exit Sub
 			Else
 				' The data length counts bytes, two hex characters each, padded to two bytes: 6
 				' characters give "0003".
