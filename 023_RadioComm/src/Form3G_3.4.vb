@@ -111,6 +111,10 @@ Partial Friend Class Form3G_3
 				' The length is a byte count, which is half the number of hex characters. For
 				' example, "0102 0304" becomes "01020304", which is 8 characters and a length of
 				' 4.
+				If Len(DataSend) Mod 2 <> 0 Then
+					IntResponse = MsgBox("Invalid Data Length", MsgBoxStyle.Critical, "Error")
+					Exit Sub
+				End If
 				HexInLength = Dec2Hex((Len(DataSend) / 2), 2)
 				txtLength.Text = CStr(Len(DataSend) / 2)
 			Else
@@ -178,7 +182,7 @@ Partial Friend Class Form3G_3
 			
 			' This is a text comparison, so the range check only holds when HexInFreq has four
 			' uppercase hex digits, like the bounds.
-			If HexInFreq < "0000" Or HexInFreq > "3FFF" Then
+			If Val(txtWSCMPFreq.Text) > &H3FFF Or HexInFreq < "0000" Or HexInFreq > "3FFF" Then
 				IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
 				Exit Sub
 			End If
@@ -212,7 +216,7 @@ Partial Friend Class Form3G_3
 			
 			HexInFreq = Dec2Hex(Val(txtWSCMPFreq.Text), 2)
 			
-			If HexInFreq < "0000" Or HexInFreq > "3FFF" Then
+			If Val(txtWSCMPFreq.Text) > &H3FFF Or HexInFreq < "0000" Or HexInFreq > "3FFF" Then
 				IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
 				Exit Sub
 			End If
@@ -278,7 +282,7 @@ Partial Friend Class Form3G_3
 			' the TX UARFCN checked and appended.
 			If Mid(Dec2Bin(Hex2Dec(HexInBitmask, False)), 16, 1) = "1" Then
 				HexInTXFreq = Dec2Hex(Val(txtWUPD_TXUARFCN.Text), 2)
-				If HexInTXFreq < "0000" Or HexInTXFreq > "3FFF" Then
+				If Val(txtWUPD_TXUARFCN.Text) > &H3FFF Or HexInTXFreq < "0000" Or HexInTXFreq > "3FFF" Then
 					IntResponse = MsgBox("Not a Valid Entry for TX UARFCN for WUPD_COMP", MsgBoxStyle.Critical, "Error")
 					Exit Sub
 				End If
