@@ -80,7 +80,7 @@ Partial Class FormTDMA_CIT
 			
 			' The limit is checked on the upper-cased text before conversion, and the same check
 			' guards enable.
-			If UCase(txtTone.Text) > "7FFF" Then
+			If Hex2Dec(UCase(txtTone.Text), False) > &H7FFF Or Hex2Dec(UCase(txtTone.Text), False) < 0 Then
 				IntResponse = MsgBox("Max Val for Tone is 011F Hex", CInt(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical), "Error")
 				Exit Sub
 			End If
@@ -107,7 +107,7 @@ Partial Class FormTDMA_CIT
 		
 		Try
 			
-			If UCase(txtTone.Text) > "7FFF" Then
+			If Hex2Dec(UCase(txtTone.Text), False) > &H7FFF Or Hex2Dec(UCase(txtTone.Text), False) < 0 Then
 				IntResponse = MsgBox("Max Val for Tone is 011F Hex", CInt(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical), "Error")
 				Exit Sub
 			End If
