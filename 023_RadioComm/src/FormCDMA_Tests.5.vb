@@ -10,9 +10,9 @@ Partial Friend Class FormCDMA_Tests
         ' effect on the next press. Example: 383 gives Hex "17F", padded to "017F", then "017F00"
         ' with the suffix.
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         ' An empty or non-numeric box gives Val 0 and sends "000000". Any value needing more than
-        ' four hex digits, such as above 65535, makes the pad count negative and New String
-        ' throws.
+        ' four hex digits, such as above 65535, ends the handler before anything is sent.
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -43,6 +43,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSetupSATDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupSATDev.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -68,6 +69,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSetupSTDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupSTDev.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -96,6 +98,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdSinad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSinad.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -142,6 +145,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdTxDistortion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxDistortion.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -166,6 +170,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdTxHum_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxHum.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -193,6 +198,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdTxMute1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxMute1.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -223,6 +229,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdTxResponse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTxResponse.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -476,6 +483,7 @@ Partial Friend Class FormCDMA_Tests
     Private Sub cmdClLpPMIN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClLpPMIN800.Click, cmdClLpPMIN1900.Click
 
         HexIn = Hex(Val(FormCDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
