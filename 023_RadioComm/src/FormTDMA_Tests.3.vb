@@ -94,6 +94,7 @@ Partial Class FormTDMA_Tests
         ' The channel is read here, before the header box is overwritten at the end of the
         ' handler.
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -116,6 +117,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdRxHum_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxHum.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -135,6 +137,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdRxResponse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRxResponse.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -153,6 +156,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdSetupMaxDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupMaxDev.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -172,6 +176,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdSetupMicAudioDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupMicAudioDev.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -195,9 +200,9 @@ Partial Class FormTDMA_Tests
         ' effect on the next press. Example: 383 gives Hex "17F", padded to "017F", then "017F00"
         ' with the suffix.
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         ' An empty or non-numeric box gives Val 0 and sends "000000". Any value needing more than
-        ' four hex digits, such as above 65535, makes the pad count negative and New String
-        ' throws.
+        ' four hex digits, such as above 65535, ends the handler before anything is sent.
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -223,6 +228,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdSetupSATDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupSATDev.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
@@ -246,6 +252,7 @@ Partial Class FormTDMA_Tests
     Private Sub cmdSetupSTDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupSTDev.Click
 
         HexIn = Hex(Val(FormTDMA_HeaderPtr.txtLoadSyn.Text))
+        If Len(HexIn) > 4 Then Exit Sub
         HexIn = New String("0", 4 - Len(HexIn)) & HexIn
         HexIn = HexIn & "00"
 
