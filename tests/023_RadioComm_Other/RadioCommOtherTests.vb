@@ -92,6 +92,20 @@ Public Class RadioCommOtherTests
     End Sub
 
     <Fact>
+    Public Sub ThreeGPage2ReadsMemoryWithoutTheLastReply()
+        Dim P As Form = Page(5, "Form3G_Header", "Form3G_2")
+        Ctl(P, "optMEMACSBinary").Checked = True
+        Ctl(P, "comboMemacsDevice").SelectedIndex = 1
+        Ctl(P, "txtMemacsAddress").Text = "00001000"
+        Ctl(P, "txtMemacsNumberDataBytes").Text = "2"
+        Reply("MEMACS", "00001000", 8, "ABCD")
+        Click(P, "cmdMemacsExecute")
+        Click(P, "cmdMemacsExecute")
+        Assert.Equal({"P2K|MEMACS|000010000002", "P2K|MEMACS|000010000002"}, Cmds("MEMACS"))
+        Assert.Equal("ABCD", Ctl(P, "txtMemacsData").Text)
+    End Sub
+
+    <Fact>
     Public Sub CommonPage4ReadsBatteryData()
         Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_4")
         Reply("BATT", "00", 8, "0123")
@@ -185,6 +199,14 @@ Public Class RadioCommOtherTests
         Click(P, "cmdRxResponse")
         Assert.Equal({"P2K|SUSPEND|00", "P2K|LOAD_SYN|03E800", "P2K|CARRIER|01"}, Cmds("SUSPEND", "LOAD_SYN", "CARRIER", "CP_MODE"))
         Assert.Equal("991", Ctl(Header, "txtLoadSyn").Text)
+    End Sub
+
+    <Fact>
+    Public Sub TDMATestsSendNothingForAChannelAbove65535()
+        Dim P As Form = Page(3, "FormTDMA_Header", "FormTDMA_Tests")
+        Ctl(P, "txtAudioChannel").Text = "70000"
+        Click(P, "cmdSinad")
+        Assert.Empty(Cmds("SUSPEND", "LOAD_SYN"))
     End Sub
 
     <Fact>
