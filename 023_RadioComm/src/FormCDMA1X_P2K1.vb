@@ -534,7 +534,7 @@ GpioEntryPort:
                 GpioPinMaskBin = Dec2Bin(Hex2Dec(HexOut, False))
 
                 If Len(GpioPinMaskBin) > 32 Then
-                    GpioPinMaskBin = VB.Mid(GpioPinMaskBin, Len(GpioPinMaskBin) - 33)
+                    GpioPinMaskBin = VB.Mid(GpioPinMaskBin, Len(GpioPinMaskBin) - 31)
                 ElseIf Len(GpioPinMaskBin) < 32 Then
                     ' A short reply is left-padded so the box shows 32 digits. For example, 5
                     ' shows as 29 zeros followed by 101.
