@@ -246,6 +246,10 @@ Public Class RadioCommCdmaATests
         Reply("WLAN", "0003", 8, "0011223344AA")
         Click(P, "ButtonWLANMACAddrRead")
         Assert.Equal("AA", Ctl(P, "TextBoxWLANMacAddr6").Text)
+        ' The output power comes in tenths of a dB.
+        Reply("WLAN", "0006", 8, "00000001" & "00000006" & "0000007B" & "00000000")
+        Click(P, "ButtonWLANGetAttributes")
+        Assert.Equal("Power: 12.3", Ctl(P, "LabelWLANGetAttrOutputPower").Text)
         P = Page("FormCDMA1X_P2K6")
         Ctl(P, "ComboBoxBatchAction").SelectedIndex = 3
         Ctl(P, "TextBoxBatchData").Text = "A"

@@ -80,4 +80,18 @@ Public Class FtmCdma6050PhoneT2Tests
         Assert.Equal(GetMember(G, "ButtonColorGreen"), Ctl(P, "cmdWriteNVData").BackColor)
     End Sub
 
+    ' QSC 60x5: the memory addresses saved in an earlier session are still there when Diag Memory is
+    ' first shown; the family's first tab shown before does not write the empty boxes over them.
+    <Fact>
+    Public Sub QSC60x5DiagMemoryShowsTheAddressesSavedBefore()
+        SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", "00401000")
+        Dim T As Form = Family("FTM1 FTM6 FTM8 FTM10 P2K5 60x5_Tab")
+        Invoke(T, "TabMain_Click", Ctl(T, "TabMain"), EventArgs.Empty)
+        Dim Tabs As TabControl = Ctl(T, "TabMain")
+        Tabs.SelectedTab = Tabs.TabPages.Cast(Of TabPage)().First(Function(Tp) Tp.Text = "Diag Memory")
+        Dim P As Form = GetMember(G, "FormCDMA1X_Diag3Ptr")
+        Assert.True(P.Visible)
+        Assert.Equal("00401000", Ctl(P, "txtAddress1").Text)
+    End Sub
+
 End Class

@@ -212,4 +212,16 @@ Public Class RadioCommCdmaBTests
         Assert.Contains("QC|PhoneT_SetChannel|7F01", Sent())
     End Sub
 
+    ' A self-test code outside the listed ones is shown as a failure, not the last run's text.
+    <Fact>
+    Public Sub FTM17ShowsAFailedSelfTestAfterAPassedOne()
+        Dim P As Form = Page("FTM17")
+        Reply("FTM_AGPS_SELF_TEST", "", 8, "00")
+        Click(P, "ButtonAGPSSelfTest")
+        Assert.Equal("All tests passed", Ctl(P, "TextBoxAGPSSelfTest").Text)
+        Reply("FTM_AGPS_SELF_TEST", "", 8, "03")
+        Click(P, "ButtonAGPSSelfTest")
+        Assert.Equal("Self test failed, code 03", Ctl(P, "TextBoxAGPSSelfTest").Text)
+    End Sub
+
 End Class
