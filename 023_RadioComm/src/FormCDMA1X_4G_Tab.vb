@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class FormCDMA1X_4G_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' This handler is wired to both Click and SelectedIndexChanged, so one click on a new tab runs
     ''' it twice, and clicking the tab that is already selected runs it once more. Every step must
@@ -22,6 +25,7 @@ Public Class FormCDMA1X_4G_Tab
 
             'No screens are merged, do not need to check to see
             'which command was hit, just branch on tab page text.            
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -42,6 +46,7 @@ Public Class FormCDMA1X_4G_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' The branch keys on the tab's visible caption, not on its index or name. Pages can be
             ' reordered freely, but renaming a caption in the designer silently drops that tab out
@@ -488,6 +493,7 @@ Public Class FormCDMA1X_4G_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_4G_TabPtr.Top + 28
                     FormCDMA1X_Diag3Ptr.Left = FormCDMA1X_4G_TabPtr.Left + 3

@@ -4,6 +4,9 @@
 Friend Class FormCDMA1X_6050_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     Friend WithEvents TabMain As System.Windows.Forms.TabControl
 
     Private Sub InitializeComponent()
@@ -30,9 +33,11 @@ Friend Class FormCDMA1X_6050_Tab
         Dim i As Integer
         Try
             'keep the Diag Memory addresses
+            If MemoryAddressesLoaded Then
             For i = 1 To 20
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text)
             Next i
+            End If
             For Each Other In New System.Windows.Forms.Form() {FormCDMA1X_FTM1_6050Ptr, FormCDMA1X_FTM2Ptr, FormCDMA1X_FTM4Ptr, FormCDMA1X_FTM5Ptr, FormCDMA1X_FTM16Ptr, FormCDMA1X_FTM_Tests1Ptr, FormCDMA1X_P2K1Ptr, FormCDMA1X_P2K2Ptr, FormCDMA1X_P2K3Ptr, FormCDMA1X_P2K_Tests1Ptr, FormCDMA1X_Diag1Ptr, FormCDMA1X_Diag3Ptr, FormRCUpdatesPtr}
                 Other.Hide()
             Next
@@ -79,6 +84,7 @@ Friend Class FormCDMA1X_6050_Tab
                     For i = 1 To 20
                         CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, "")
                     Next i
+                    MemoryAddressesLoaded = True
                 Case "Updates"
                     Page = FormRCUpdatesPtr
                     MasterMode = "QC"

@@ -5,6 +5,9 @@
 ''' </summary>
 Public Class FormCDMA1X_60x0_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' Handles both SelectedIndexChanged and Click. Changing tabs with the keyboard or in code
     ''' raises only SelectedIndexChanged. Clicking the tab that is already selected raises only
@@ -23,6 +26,7 @@ Public Class FormCDMA1X_60x0_Tab
             '------------------------------------------------------------
             'Save Memory Locations to Registry
             '------------------------------------------------------------
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             ' This and the twenty saves around it run on every tab change, before the Select Case.
             ' That way the memory-panel addresses are written out even when leaving that panel,
@@ -46,6 +50,7 @@ Public Class FormCDMA1X_60x0_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' sender is late bound as Object, so this only works while sender is TabMain or
             ' another control with a SelectedTab. The tab's visible Text drives the switch below.
@@ -361,6 +366,7 @@ Public Class FormCDMA1X_60x0_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_60x0_TabPtr.Top + 28
                     FormCDMA1X_Diag3Ptr.Left = FormCDMA1X_60x0_TabPtr.Left + 3

@@ -3,6 +3,9 @@ Option Explicit On
 Partial Friend Class FormCDMA1X_6100_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -19,8 +22,9 @@ Partial Friend Class FormCDMA1X_6100_Tab
 
             ' The memory addresses are saved on every tab change, whatever tab was left, so
             ' text typed on the memory panel survives leaving it. This must come before the
-            ' Select below, because the Diag Memory branch reads these same keys back. Empty
-            ' boxes are saved as empty strings.
+            ' Select below, because the Diag Memory branch reads these same keys back. Nothing is
+            ' saved before that branch has first filled the boxes from settings.
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -41,6 +45,7 @@ Partial Friend Class FormCDMA1X_6100_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' Late bound under Option Strict Off, so the sender must expose SelectedTab. The
             ' branch is picked by the tab's caption, so a caption changed in the designer no
@@ -283,6 +288,7 @@ Partial Friend Class FormCDMA1X_6100_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     ' Filled before Show, so the panel never appears with stale or empty
                     ' addresses.

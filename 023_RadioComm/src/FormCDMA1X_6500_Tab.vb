@@ -1,6 +1,9 @@
 Partial Public Class FormCDMA1X_6500_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
 #Region "Code"
 
     ''' <summary>
@@ -18,6 +21,7 @@ Partial Public Class FormCDMA1X_6500_Tab
             Dim temp As String = ""
 
             'save memory locations
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             ' Keys MEMORYADDRESS1..20 pair with txtAddress1..20 by number, and the Diag Memory
             ' case reads the same keys back. Renumbering either side breaks the pairing. These run
@@ -42,6 +46,7 @@ Partial Public Class FormCDMA1X_6500_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' sender is late bound here and must expose SelectedTab. Calling this Public method
             ' with a sender other than the TabControl throws, and the Catch handles it.
@@ -369,6 +374,7 @@ Partial Public Class FormCDMA1X_6500_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
                     ' Placement and Show come after the boxes are filled, so the panel never
                     ' appears with stale addresses.
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_6500_TabPtr.Top + 28

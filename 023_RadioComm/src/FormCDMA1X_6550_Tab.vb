@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class FormCDMA1X_6550_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' Handles Click, so clicking the tab already selected runs everything again: the save, the
     ''' hide, the reposition and the show.
@@ -13,6 +16,7 @@ Public Class FormCDMA1X_6550_Tab
         ' Every click first writes all twenty Diag 3 address boxes to the user's VB settings
         ' store, whatever tab was chosen. This must stay ahead of the Select so the Diag 3 case
         ' below reads back the values just typed; reloading first would drop unsaved edits.
+        If MemoryAddressesLoaded Then
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -33,6 +37,7 @@ Public Class FormCDMA1X_6550_Tab
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
         SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+        End If
 
         ' Keeps the mode from before this click. The "RadioComm Updates" case never assigns
         ' MasterMode, so choosing it leaves the previous mode in force.
@@ -229,6 +234,7 @@ Public Class FormCDMA1X_6550_Tab
                 FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                 FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                 FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                MemoryAddressesLoaded = True
                 FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_6550_TabPtr.Top + 28
                 FormCDMA1X_Diag3Ptr.Left = FormCDMA1X_6550_TabPtr.Left + 3
                 FormCDMA1X_Diag3Ptr.Show()

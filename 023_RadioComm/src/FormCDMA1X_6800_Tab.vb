@@ -6,6 +6,9 @@
 ''' </summary>
 Public Class FormCDMA1X_6800_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' This handler is wired to both Click and SelectedIndexChanged. One click on a new tab runs it
     ''' twice, and a click on the tab that is already selected runs it once more with no change of
@@ -28,6 +31,7 @@ Public Class FormCDMA1X_6800_Tab
             ' current user's registry. The keys MEMORYADDRESS1 to MEMORYADDRESS20 must match the
             ' ones read back in the "Diag Memory" case. A new address box needs a save line here
             ' and a restore line there.
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -48,6 +52,7 @@ Public Class FormCDMA1X_6800_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             '--------------------------------------------
             'Get the text of the tab that was selected...
@@ -692,6 +697,7 @@ Public Class FormCDMA1X_6800_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_6800_TabPtr.Top + 28
                     FormCDMA1X_Diag3Ptr.Left = FormCDMA1X_6800_TabPtr.Left + 3

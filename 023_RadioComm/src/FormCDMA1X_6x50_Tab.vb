@@ -9,6 +9,9 @@ Option Explicit On
 ''' the page forms line up only if they follow its Top and Left.
 ''' </summary>
 Public Class FormCDMA1X_6x50_Tab
+
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
 	
 	
 	
@@ -33,11 +36,12 @@ Public Class FormCDMA1X_6x50_Tab
             ' The twenty address boxes on FormCDMA1X_Diag3Ptr are saved on every tab change,
             ' whichever page was showing, so that form instance must exist before the first tab
             ' change. SaveSetting writes under the per-user registry key for the "RadioComm"
-            ' application, section "Settings". Empty boxes are written as empty strings, so each
-            ' key exists after the first change.
+            ' application, section "Settings", once the Diag Memory case has first filled the
+            ' boxes from settings.
             SelectedTab = ""
 			
 			'Save memory addresses each time a tab selection occurs
+			If MemoryAddressesLoaded Then
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", CStr(FormCDMA1X_Diag3Ptr.txtAddress1.Text))
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", CStr(FormCDMA1X_Diag3Ptr.txtAddress2.Text))
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", CStr(FormCDMA1X_Diag3Ptr.txtAddress3.Text))
@@ -58,6 +62,7 @@ Public Class FormCDMA1X_6x50_Tab
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", CStr(FormCDMA1X_Diag3Ptr.txtAddress18.Text))
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", CStr(FormCDMA1X_Diag3Ptr.txtAddress19.Text))
 			SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", CStr(FormCDMA1X_Diag3Ptr.txtAddress20.Text))
+			End If
 			
             ' SelectedTab is Nothing when the control has no tabs; reading .Text then throws, and
             ' control goes straight to the error handler without any page being switched.
@@ -695,6 +700,7 @@ Public Class FormCDMA1X_6x50_Tab
                         "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", _
                         "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
                     ' The form is placed and shown only after all twenty boxes are filled, so it
                     ' never appears with stale text.
                     FormCDMA1X_Diag3Ptr.Top = FormCDMA1X_6x50_TabPtr.Top + 28

@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class FormCDMA1X_7500_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' This handles both Click and SelectedIndexChanged. A mouse click that changes tabs runs the
     ''' body twice, and a click on the tab already selected runs it once with no change of tab.
@@ -24,6 +27,7 @@ Public Class FormCDMA1X_7500_Tab
             ' with the reads in the Diag Memory case. This runs before the Select, so entering
             ' Diag Memory reloads what was just written rather than older values.
             With FormCDMA1X_Diag3Ptr
+                If MemoryAddressesLoaded Then
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", .txtAddress1.Text)
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", .txtAddress2.Text)
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", .txtAddress3.Text)
@@ -44,6 +48,7 @@ Public Class FormCDMA1X_7500_Tab
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", .txtAddress18.Text)
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", .txtAddress19.Text)
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", .txtAddress20.Text)
+                End If
             End With
 
             ' Dispatch is by tab caption, not by index or TabPage name. If a tab's Text changes in
@@ -774,6 +779,7 @@ Public Class FormCDMA1X_7500_Tab
                         .txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18")
                         .txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19")
                         .txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20")
+                        MemoryAddressesLoaded = True
 
                     End With
 
