@@ -301,7 +301,11 @@ GetManualParameterInput: 'I shudda used a while loop
                     End If
                     'Build
                     HexIn = "0005" & TST_MSDDeviceHex & TextBoxTST_MSDData.Text 'Send parameter, device and data to radio
-                Case Else 'Illegal value
+                Case "0100" 'Write MSD Data
+                    HexIn = "0100" & TextBoxTST_MSDData.Text 'Send parameter and data to radio
+                Case Else 'Get Parameters
+                    'Build
+                    HexIn = Mid(ComboBoxTST_MSDParameter.Text, 1, 4) 'Send parameter to radio
             End Select
 
             Call CommP2K("TST_MSD", AnsP2K, HexIn, HexOut, True)
