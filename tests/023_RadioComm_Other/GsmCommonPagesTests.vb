@@ -64,4 +64,23 @@ Partial Public Class RadioCommOtherTests
         Assert.Contains("AUD_LVL", Status())
     End Sub
 
+    <Fact>
+    Public Sub CommonPage5ShowsTheAdbStateTheRadioReports()
+        Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_5")
+        Reply("CTRL_ADB", "01", 8, "01")
+        Click(P, "ButtonCTRL_ADB_Query")
+        Assert.Equal({"P2K|CTRL_ADB|01"}, Cmds("CTRL_ADB"))
+        Assert.Equal("ADB Enabled", Ctl(P, "TextBoxCTRL_ADB").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ThreeGAnd3GSMPage2SendTheChosenTstMsdGetParameter()
+        For Each Names As String() In {New String() {"5", "Form3G_Header", "Form3G_2"}, New String() {"6", "Form3GSM_Header", "Form3GSM_GSM_2"}}
+            Dim P As Form = Page(CInt(Names(0)), Names(1), Names(2))
+            Ctl(P, "ComboBoxTST_MSDParameter").SelectedIndex = 1
+            Click(P, "ButtonTST_MSD")
+            Assert.Equal({"P2K|TST_MSD|0000"}, Cmds("TST_MSD"))
+        Next
+    End Sub
+
 End Class
