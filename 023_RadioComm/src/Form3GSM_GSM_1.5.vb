@@ -309,6 +309,10 @@ PhaseParameterManualEntry:
             End If
 
             PHASERecordNmbr = CInt(Val(TextBoxPHASERecordNumber.Text))
+            If PHASERecordNmbr > 15 Then
+                IntResponse = MsgBox("Invalid PHASE Record Number.  Must be between 0 and 15.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
 
             If PHASERecordNmbr <= 7 Then
                 ' The record byte is the two action bits, three digits from positions 14 to 16 of
