@@ -136,7 +136,7 @@ Module ModuleGeneral
         Catch ex As Exception
 
             Dim DataIn As String = ""
-            ErrorHandler(ex, DataIn)
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, DataIn)
 
         End Try
     End Sub
@@ -226,8 +226,7 @@ Module ModuleGeneral
 
         Catch ex As Exception
 
-            Dim DataIn As String = ""
-            ErrorHandler(ex, DataIn)
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
 
         End Try

@@ -76,9 +76,8 @@ Module ModuleConversons
             StripVersion = Mid(Ver1, 1, (Len(Ver1) - Len(Mid(Ver1, period3))))
 
         Catch ex As Exception
-            Dim TempString As String = ""
 
-            ErrorHandler(ex, TempString)
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
         End Try
 

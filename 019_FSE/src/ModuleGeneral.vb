@@ -710,7 +710,7 @@ Module ModuleGeneral
             EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
 
         Catch ex As Exception
-            ErrorHandler(ex, "")
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, "")
 
         End Try
     End Sub

@@ -66,7 +66,7 @@ Module ModuleGeneral
             EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
         Catch ex As Exception
             Dim str As String = ""
-            ErrorHandler(ex, str)
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, str)
         End Try
     End Sub
 
@@ -84,8 +84,7 @@ Module ModuleGeneral
             ' that, and the Catch returns an empty string.
             StripVersion = Mid(Version, 1, Len(Version) - Len(Mid(Version, dotloc3)))
         Catch ex As Exception
-            Dim str As String = ""
-            ErrorHandler(ex, str)
+            ' No ErrorHandler here: ErrorHandler calls this function.
             Return ""
         End Try
     End Function

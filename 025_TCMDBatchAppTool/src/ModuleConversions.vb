@@ -60,8 +60,7 @@ Module ModuleConversions
             StripVersion = Mid(v, 1, Len(v) - Len(Mid(v, Dot3)))
 
         Catch ex As Exception
-            Dim identifier As String = ""
-            ErrorHandler(ex, identifier)
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
         End Try
     End Function

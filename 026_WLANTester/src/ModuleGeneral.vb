@@ -65,7 +65,7 @@ Module ModuleGeneral
             EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
         Catch ex As Exception
             Dim DataIn As String = ""
-            ErrorHandler(ex, DataIn)
+            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, DataIn)
         End Try
     End Sub
 
@@ -79,8 +79,7 @@ Module ModuleGeneral
             Dim Dot3 As Integer = InStr(Dot2 + 1, StrVersion, DOT)
             StripVersion = Mid(StrVersion, 1, Len(StrVersion) - Len(Mid(StrVersion, Dot3)))
         Catch ex As Exception
-            Dim DataIn As String = ""
-            ErrorHandler(ex, DataIn)
+            ' No ErrorHandler here: ErrorHandler calls this function.
             StripVersion = ""
         End Try
     End Function
