@@ -113,14 +113,14 @@ Partial Module General
 
                 Else
                     If DisplayResult = True Then
-                        ' The response code shown is the top 4 digits of the second word written
+                        ' The response code shown is the top 8 digits of the second word written
                         ' as hex.
-                        FormP2KCommandCalcPtr.RichTextBoxHeaderParsing.AppendText("Response Code: " & Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit, 4)), 1) & vbCrLf)
+                        FormP2KCommandCalcPtr.RichTextBoxHeaderParsing.AppendText("Response Code: " & Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit, 8)), 1) & vbCrLf)
                     End If
 
                     ' The code is matched as text against the hex strings below. A value with no
                     ' matching case shows "Unknown response code" and leaves the result "".
-                    Select Case Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit, 4)), 1)
+                    Select Case Dec2Hex(Bin2Dec(Mid(originalbinaryvalue, StartingDigit, 8)), 1)
                         Case "00"
                             If DisplayResult = True Then
                                 FormP2KCommandCalcPtr.RichTextBoxHeaderParsing.AppendText("parse error: invalid data length" & vbCrLf)
