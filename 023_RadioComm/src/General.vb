@@ -376,6 +376,10 @@ Partial Module General
             ' The record byte (as on Form3GSM_GSM_1): the action bits (Set 00, Get 01), three bits of
             ' the record number, then 000 for records up to 7 or 100 above; record 3 Get is 58.
             RecordNumber = CInt(Val(FormPtr.txtRecordNumber.Text))
+            If RecordNumber > 15 Then
+                IntResponse = MsgBox("Invalid PHASE Record Number.  Must be between 0 and 15.", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
             RecordBits = Mid(Dec2Bin(RecordNumber), 14, 3) & IIf(RecordNumber <= 7, "000", "100")
             If FormPtr.optPhaseSet.Checked Then
                 TextBoxData = FormPtr.txtPhaseData.Text
