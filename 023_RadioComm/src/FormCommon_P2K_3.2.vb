@@ -67,7 +67,7 @@ Partial Class FormCommon_P2K_3
             FreqID = Dec2Hex(Val(TextBoxWOPCHANFreq.Text), 2)
             ' This is a string comparison. It orders IDs correctly only while Dec2Hex returns four
             ' uppercase hex digits, e.g. "4000" is greater than "3FFF".
-            If FreqID < "0000" Or FreqID > "3FFF" Then
+            If Val(TextBoxWOPCHANFreq.Text) > &H3FFF Or FreqID < "0000" Or FreqID > "3FFF" Then
                 IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
@@ -192,7 +192,7 @@ Partial Class FormCommon_P2K_3
             End If
 
             FreqID = Dec2Hex(Val(TextBoxWSCMPFreq.Text), 2)
-            If FreqID < "0000" Or FreqID > "3FFF" Then
+            If Val(TextBoxWSCMPFreq.Text) > &H3FFF Or FreqID < "0000" Or FreqID > "3FFF" Then
                 IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
@@ -249,7 +249,7 @@ Partial Class FormCommon_P2K_3
 
         Try
             FreqID = Dec2Hex(Val(TextBoxW_CARRIERFreq.Text), 2)
-            If FreqID < "0000" Or FreqID > "3FFF" Then
+            If Val(TextBoxW_CARRIERFreq.Text) > &H3FFF Or FreqID < "0000" Or FreqID > "3FFF" Then
                 IntResponse = MsgBox("Invalid Freq ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
