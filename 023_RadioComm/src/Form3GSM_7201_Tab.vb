@@ -8,6 +8,9 @@ Option Explicit On
 Public Class Form3GSM_7201_Tab
 	Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -24,11 +27,12 @@ Public Class Form3GSM_7201_Tab
 
             Dim MenuSelection As String
             MenuSelection = ""
-            ' These twenty writes run on every tab change, before anything is hidden. So the Diag
-            ' Memory boxes are stored even when that screen was never opened on this switch. The
+            ' These twenty writes run on every tab change, before anything is hidden, once the Diag
+            ' Memory branch has first filled the boxes from settings. The
             ' key names MEMORYADDRESS1 to MEMORYADDRESS20 must stay identical to the ones read
             ' back in the Diag Memory branch. SaveSetting keeps them per user under application
             ' RadioComm, section Settings.
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -49,6 +53,7 @@ Public Class Form3GSM_7201_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' Dispatch goes by the tab caption, read late bound from sender, which is TabMain.
             ' Each Case string must match the Text set in the designer exactly. There is no Case
@@ -825,6 +830,7 @@ Public Class Form3GSM_7201_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     FormCDMA1X_Diag3Ptr.Top = Form3GSM_7201_TabPtr.Top + 28
                     FormCDMA1X_Diag3Ptr.Left = Form3GSM_7201_TabPtr.Left + 3

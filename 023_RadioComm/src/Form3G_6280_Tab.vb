@@ -8,6 +8,9 @@ Imports VB = Microsoft.VisualBasic
 ''' </summary>
 Public Class Form3G_6280_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
 
     ''' <summary>
     ''' This handles both Click and SelectedIndexChanged. One click that changes the tab runs this
@@ -27,6 +30,7 @@ Public Class Form3G_6280_Tab
             strRC = ""
 
             'Save the current address text to GSM registry
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             ' These writes run on every tab pick, whichever tab was left, so text in the Diag
             ' Memory address boxes is stored even while that screen is hidden. The keys
@@ -51,6 +55,7 @@ Public Class Form3G_6280_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' sender is late-bound here (Option Strict Off), so SelectedTab is looked up at run
             ' time. Only TabMain events reach this handler, so sender is always TabMain.
@@ -556,6 +561,7 @@ Public Class Form3G_6280_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     ' The address boxes are filled before the screen is shown, so it first appears
                     ' with the stored addresses.

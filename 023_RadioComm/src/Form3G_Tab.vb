@@ -4,6 +4,9 @@
 Friend Class Form3G_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     Friend WithEvents TabMain As System.Windows.Forms.TabControl
 
     Private Sub InitializeComponent()
@@ -30,9 +33,11 @@ Friend Class Form3G_Tab
         Dim i As Integer
         Try
             'keep the Diag Memory addresses
+            If MemoryAddressesLoaded Then
             For i = 1 To 20
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text)
             Next i
+            End If
             For Each Other In New System.Windows.Forms.Form() {FormCDMA1X_FTM2Ptr, FormCDMA1X_FTM3Ptr, FormCDMA1X_FTM4Ptr, FormCDMA1X_FTM10Ptr, FormCDMA1X_FTM11Ptr, FormCDMA1X_FTM12Ptr, FormCDMA1X_FTM13Ptr, FormCDMA1X_FTM14Ptr, FormCDMA1X_FTM16Ptr, FormCDMA1X_FTM17Ptr, Form3G_1Ptr, Form3G_2Ptr, Form3G_3Ptr, Form3G_4Ptr, Form3G_5Ptr, Form3G_6Ptr, FormCDMA1X_Diag2Ptr, FormCDMA1X_Diag3Ptr, FormRCUpdatesPtr}
                 Other.Hide()
             Next
@@ -95,6 +100,7 @@ Friend Class Form3G_Tab
                     For i = 1 To 20
                         CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, "")
                     Next i
+                    MemoryAddressesLoaded = True
                 Case "Updates"
                     Page = FormRCUpdatesPtr
                     MasterMode = "QC"

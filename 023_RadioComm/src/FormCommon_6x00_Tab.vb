@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class FormCommon_6x00_Tab
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     ''' <summary>
     ''' Handles both Click and SelectedIndexChanged. A mouse pick of a different tab raises both
     ''' events, so the body runs twice for one change, while a keyboard change raises only
@@ -22,6 +25,7 @@ Public Class FormCommon_6x00_Tab
             ' further down, so this save must stay ahead of that read. If the order were swapped,
             ' the text boxes would be refilled with the previous registry values and whatever was
             ' typed since would be lost.
+            If MemoryAddressesLoaded Then
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS1", FormCDMA1X_Diag3Ptr.txtAddress1.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS2", FormCDMA1X_Diag3Ptr.txtAddress2.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS3", FormCDMA1X_Diag3Ptr.txtAddress3.Text)
@@ -42,6 +46,7 @@ Public Class FormCommon_6x00_Tab
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS18", FormCDMA1X_Diag3Ptr.txtAddress18.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS19", FormCDMA1X_Diag3Ptr.txtAddress19.Text)
             SaveSetting("RadioComm", "Settings", "MEMORYADDRESS20", FormCDMA1X_Diag3Ptr.txtAddress20.Text)
+            End If
 
             ' SelectedTab is reached late-bound through sender, so sender must be the TabControl;
             ' both handled events pass TabMain. The string is the tab's Text from the designer.
@@ -1348,6 +1353,7 @@ Public Class FormCommon_6x00_Tab
                     FormCDMA1X_Diag3Ptr.txtAddress18.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS18", "")
                     FormCDMA1X_Diag3Ptr.txtAddress19.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS19", "")
                     FormCDMA1X_Diag3Ptr.txtAddress20.Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS20", "")
+                    MemoryAddressesLoaded = True
 
                     ' Diag3 is placed only after all twenty boxes are refilled, so it never
                     ' appears with stale addresses.

@@ -4,6 +4,9 @@
 Friend Class FormCommon_Tab
     Inherits System.Windows.Forms.Form
 
+    ' Set once the Diag Memory case has filled the address boxes from settings.
+    Private MemoryAddressesLoaded As Boolean = False
+
     Friend WithEvents TabMain As System.Windows.Forms.TabControl
 
     Private Sub InitializeComponent()
@@ -30,9 +33,11 @@ Friend Class FormCommon_Tab
         Dim i As Integer
         Try
             'keep the Diag Memory addresses
+            If MemoryAddressesLoaded Then
             For i = 1 To 20
                 SaveSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text)
             Next i
+            End If
             For Each Other In New System.Windows.Forms.Form() {FormCDMA1X_FTM1Ptr, FormCDMA1X_FTM2Ptr, FormCDMA1X_FTM18Ptr, FormCDMA1X_FTM19Ptr, FormCDMA1X_FTM3Ptr, FormCDMA1X_FTM21Ptr, FormCDMA1X_FTM11Ptr, FormCDMA1X_FTM12Ptr, FormCDMA1X_FTM13Ptr, FormCDMA1X_FTM10Ptr, FormCDMA1X_FTM4Ptr, FormCDMA1X_FTM5Ptr, FormCDMA1X_FTM6Ptr, FormCDMA1X_FTM7Ptr, FormCDMA1X_FTM8Ptr, FormCDMA1X_FTM9Ptr, FormCDMA1X_FTM15Ptr, FormCDMA1X_FTM16Ptr, FormCDMA1X_FTM14Ptr, FormCDMA1X_FTM17Ptr, FormCDMA1X_FTM_Tests1Ptr, FormCommon_P2K_1Ptr, FormCommon_P2K_2Ptr, FormCommon_P2K_3Ptr, FormCommon_P2K_4Ptr, FormCommon_P2K_5Ptr, FormCommon_P2K_6Ptr, FormCommon_NAM_1Ptr, FormCommon_ETS_1Ptr, FormCDMA1X_Diag1Ptr, FormCDMA1X_Diag2Ptr, FormCDMA1X_Diag3Ptr, FormCDMA1X_Diag4Ptr, FormRCUpdatesPtr}
                 Other.Hide()
             Next
@@ -137,6 +142,7 @@ Friend Class FormCommon_Tab
                     For i = 1 To 20
                         CallByName(FormCDMA1X_Diag3Ptr, "txtAddress" & i, CallType.Get).Text = GetSetting("RadioComm", "Settings", "MEMORYADDRESS" & i, "")
                     Next i
+                    MemoryAddressesLoaded = True
                 Case "Diag MediaFlo"
                     Page = FormCDMA1X_Diag4Ptr
                     MasterMode = "QC"
