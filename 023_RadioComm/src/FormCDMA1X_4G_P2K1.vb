@@ -508,9 +508,10 @@ Partial Class FormCDMA1X_4G_P2K1
                     HexIn = TST_MSDParameterHex & TST_MSDDeviceHex & TextBoxTST_MSDData.Text
                 Case "0003" 'Set Parameter, no data
                     HexIn = "0003" & TST_MSDDeviceHex
-                Case Else
-                    ' The other parameters of this list go out with the data box, as a manual one.
+                Case "0100" 'Write MSD Data, with the data box as a manual one
                     HexIn = TST_MSDParameterHex & TextBoxTST_MSDData.Text
+                Case Else 'Get Parameters: the data box holds the last reply
+                    HexIn = TST_MSDParameterHex
             End Select
 
             Call CommP2K("TST_MSD", AnsP2K, HexIn, HexOut, True)
