@@ -182,7 +182,7 @@ Module ModuleGeneral
                     ' later parts are joined back with "=".
                     For j = 1 To UBound(aString1)
                         If j = 1 Then
-                            TokenValue &= Trim(aString1(j))
+                            TokenValue = Trim(aString1(j))
                         Else
                             TokenValue &= "=" & Trim(aString1(j))
                         End If
