@@ -43,11 +43,21 @@ Public Class FormMain
             ImageYellow = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Yellow.gif"))
 
             ' Need to set the size of the images the same
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            Using imgFull As Image = ImageBlue
+                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageRed
+                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageGreen
+                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImagePink
+                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
+            Using imgFull As Image = ImageYellow
+                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+            End Using
 
             ' 20 by 20 matches PictureBoxRadioConnection in the designer. Red is the start state
             ' until WndProc sees a device arrive.

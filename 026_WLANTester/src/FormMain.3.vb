@@ -45,18 +45,28 @@ Partial Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Yellow.gif"))
 
             'resize them to thumbnails
-            ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, _
+            Using imgFull As Image = ImageBlue
+                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
                                                         IntPtr.Zero)
+            End Using
             ' Each loaded image is replaced by its 20 x 20 thumbnail, and only the thumbnails are
             ' kept.
-            ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, _
+            Using imgFull As Image = ImageRed
+                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
                                                         IntPtr.Zero)
-            ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, _
+            End Using
+            Using imgFull As Image = ImageGreen
+                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
                                                         IntPtr.Zero)
-            ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, _
+            End Using
+            Using imgFull As Image = ImagePink
+                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
                                                         IntPtr.Zero)
-            ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, _
+            End Using
+            Using imgFull As Image = ImageYellow
+                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
                                                         IntPtr.Zero)
+            End Using
 
             'on startup, set image to red
             PictureBoxRadioConnection.Image = ImageRed
