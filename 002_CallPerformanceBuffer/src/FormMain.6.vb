@@ -101,11 +101,21 @@ Partial Public Class FormMain
 			ImageYellow = System.Drawing.Image.FromFile(CPBAppPath & "\Yellow.gif")
 
 			' Icons are shrunk to 20 x 20 for the connection indicator.
-			ImageBlue = ImageBlue.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			ImageRed = ImageRed.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			ImageGreen = ImageGreen.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			ImagePink = ImagePink.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			ImageYellow = ImageYellow.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			Using imgFull As Image = ImageBlue
+				ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			End Using
+			Using imgFull As Image = ImageRed
+				ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			End Using
+			Using imgFull As Image = ImageGreen
+				ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			End Using
+			Using imgFull As Image = ImagePink
+				ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			End Using
+			Using imgFull As Image = ImageYellow
+				ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+			End Using
 
 			PictureBoxRadioConnection.Image = ImageRed
 			' Set Defaults
