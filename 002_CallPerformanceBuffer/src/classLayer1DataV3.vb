@@ -176,37 +176,35 @@ Public Class ClassLayer1DataV3
     End Function
     Public Function TdChannelModeCode(ByRef code As Short) As String
         Try
-            ' The cases are ordinals 0 to 13 following the declaration order of eTdChannelMode,
-            ' not its assigned values. For example, 2 gives TD_DATA_9600, whose enum value is 3,
-            ' and 128 falls to "UNKNOWN".
+            ' The cases are the assigned values of eTdChannelMode (0, 1, 3, 11 ... 133).
             Select Case code
                 Case 0
                     Return "TD_SIGNALLING_ONLY"
                 Case 1
                     Return "TD_SPEECH_FULL_RATE"
-                Case 2
-                    Return "TD_DATA_9600 = 3"
                 Case 3
-                    Return "TD_DATA_4800_FULL_RATE = 11"
-                Case 4
-                    Return "TD_DATA_14400 = 15"
-                Case 5
-                    Return "TD_DATA_2400_FULL_RATE = 19"
-                Case 6
-                    Return "TD_SPEECH_FULL_RATE_2 = 33"
-                Case 7
-                    Return "TD_SPEECH_FULL_RATE_3 = 65"
-                Case 8
-                    Return "TD_SPEECH_HALF_RATE = 128"
-                Case 9
-                    Return "TD_SPEECH_HALF_RATE_2"
-                Case 10
-                    Return "TD_SPEECH_HALF_RATE_3"
+                    Return "TD_DATA_9600 = 3"
                 Case 11
+                    Return "TD_DATA_4800_FULL_RATE = 11"
+                Case 15
+                    Return "TD_DATA_14400 = 15"
+                Case 19
+                    Return "TD_DATA_2400_FULL_RATE = 19"
+                Case 33
+                    Return "TD_SPEECH_FULL_RATE_2 = 33"
+                Case 65
+                    Return "TD_SPEECH_FULL_RATE_3 = 65"
+                Case 128
+                    Return "TD_SPEECH_HALF_RATE = 128"
+                Case 129
+                    Return "TD_SPEECH_HALF_RATE_2"
+                Case 130
+                    Return "TD_SPEECH_HALF_RATE_3"
+                Case 131
                     Return "TD_DATA_4800_HALF_RATE"
-                Case 12
+                Case 132
                     Return "TD_DATA_2400_HALF_RATE"
-                Case 13
+                Case 133
                     Return "TD_SIGNALLING_ONLY_HALF_RATE"
                 Case Else
                     Return "UNKNOWN"
