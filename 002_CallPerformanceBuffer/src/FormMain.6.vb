@@ -101,21 +101,11 @@ Partial Public Class FormMain
 			ImageYellow = System.Drawing.Image.FromFile(CPBAppPath & "\Yellow.gif")
 
 			' Icons are shrunk to 20 x 20 for the connection indicator.
-			Using imgFull As Image = ImageBlue
-				ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			End Using
-			Using imgFull As Image = ImageRed
-				ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			End Using
-			Using imgFull As Image = ImageGreen
-				ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			End Using
-			Using imgFull As Image = ImagePink
-				ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			End Using
-			Using imgFull As Image = ImageYellow
-				ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
-			End Using
+			ImageBlue = ShrinkImage(ImageBlue)
+			ImageRed = ShrinkImage(ImageRed)
+			ImageGreen = ShrinkImage(ImageGreen)
+			ImagePink = ShrinkImage(ImagePink)
+			ImageYellow = ShrinkImage(ImageYellow)
 
 			PictureBoxRadioConnection.Image = ImageRed
 			' Set Defaults
@@ -169,6 +159,14 @@ Partial Public Class FormMain
 			ErrorHandler(ex, "")
 		End Try
 	End Sub
+
+	Private Function ShrinkImage(ByVal Full As Image) As Image
+		Try
+			Return Full.GetThumbnailImage(20, 20, dummyCallBack, New IntPtr)
+		Finally
+			Full.Dispose()
+		End Try
+	End Function
 
 	Private Sub cmdConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConvert.Click
 		' Initialize function variables

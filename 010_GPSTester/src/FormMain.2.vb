@@ -53,22 +53,11 @@ Partial Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(GPSTAppPath, "Yellow.gif"))
             ' The .gif files are scaled to 20x20 so they fit the connection status box, whatever
             ' their size on disk.
-            Dim ImageDisk As Image
-            ImageDisk = ImageBlue
-            ImageBlue = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageDisk.Dispose()
-            ImageDisk = ImageRed
-            ImageRed = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageDisk.Dispose()
-            ImageDisk = ImageGreen
-            ImageGreen = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageDisk.Dispose()
-            ImageDisk = ImagePink
-            ImagePink = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageDisk.Dispose()
-            ImageDisk = ImageYellow
-            ImageYellow = ImageDisk.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            ImageDisk.Dispose()
+            ImageBlue = ShrinkImage(ImageBlue)
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
 
             ' Red means no radio, until WndProc receives an arrival or connect message.
@@ -137,6 +126,14 @@ Partial Public Class FormMain
             ErrorHandler(ex, strModule, Nothing, Nothing)
         End Try
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
     ' Override WndProc from Form
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)

@@ -66,23 +66,13 @@ Public Class FormMain
 
             'set height and width of the above images.
             'do this because the default size of the images is too large.
-            Using imgFull As Image = ImageBlue
-                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
+            ImageBlue = ShrinkImage(ImageBlue)
             ' 20 x 20 matches the size of PictureBoxRadioConnection, so each icon fills the box
             ' exactly.
-            Using imgFull As Image = ImageRed
-                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageGreen
-                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImagePink
-                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageYellow
-                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
             ' Red means no handset. It changes only when WndProc receives one of the device
             ' messages.
@@ -157,6 +147,14 @@ Public Class FormMain
             ErrorHandler(Exp, sCallingFunction)
         End Try
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
     '**************************************************************************
     '  Purpose: 

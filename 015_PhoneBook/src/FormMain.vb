@@ -60,21 +60,11 @@ Partial Public Class FormMain
             ImagePink = Image.FromFile(IO.Path.Combine(PBAppPath, "Pink.gif"))
             ImageYellow = Image.FromFile(IO.Path.Combine(PBAppPath, "Yellow.gif"))
             'Convert it to a thumbnail.
-            Using imgFull As Image = ImageBlue
-                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageRed
-                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageGreen
-                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImagePink
-                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageYellow
-                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
+            ImageBlue = ShrinkImage(ImageBlue)
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
             'Reestablish pointer incase reset loses it
             If RunAs = "RADIOCOMM" Then
@@ -119,6 +109,14 @@ Partial Public Class FormMain
             Call ErrorHandler(ex)
         End Try
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
 #Region "FromFile Drop Down Menu"
     Private Sub cmdPhoneBookRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPhoneBookRead.Click

@@ -52,22 +52,12 @@ Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(CTAppPath, "Yellow.gif"))
 
             'Make the GIF icons the right size.
-            Using imgFull As Image = ImageBlue
-                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
+            ImageBlue = ShrinkImage(ImageBlue)
             ' 20 x 20 is the designer size of PictureBoxRadioConnection.
-            Using imgFull As Image = ImageRed
-                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageGreen
-                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImagePink
-                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageYellow
-                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
-            End Using
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
             'Initialize icon status to not connected.
             PictureBoxRadioConnection.Image = ImageRed
@@ -181,6 +171,14 @@ Public Class FormMain
             ErrorHandler(ex, ErrorString)
         End Try
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, System.IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
     ''' <summary>
     ''' The drivers report device arrival, connection and removal as window messages to this form.

@@ -43,21 +43,11 @@ Public Class FormMain
             ImageYellow = System.Drawing.Image.FromFile(IO.Path.Combine(SBCMAppPath, "Yellow.gif"))
 
             ' Need to set the size of the images the same
-            Using imgFull As Image = ImageBlue
-                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageRed
-                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageGreen
-                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImagePink
-                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageYellow
-                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
-            End Using
+            ImageBlue = ShrinkImage(ImageBlue)
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
             ' 20 by 20 matches PictureBoxRadioConnection in the designer. Red is the start state
             ' until WndProc sees a device arrive.
@@ -127,6 +117,14 @@ Public Class FormMain
         End Try
 
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
 
     Private Sub cmdEnableLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnableLogging.Click
         Dim Zeropadding As Boolean = False

@@ -45,28 +45,13 @@ Partial Public Class FormMain
             ImageYellow = Image.FromFile(IO.Path.Combine(WLANTAppPath, "Yellow.gif"))
 
             'resize them to thumbnails
-            Using imgFull As Image = ImageBlue
-                ImageBlue = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
-                                                        IntPtr.Zero)
-            End Using
+            ImageBlue = ShrinkImage(ImageBlue)
             ' Each loaded image is replaced by its 20 x 20 thumbnail, and only the thumbnails are
             ' kept.
-            Using imgFull As Image = ImageRed
-                ImageRed = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
-                                                        IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageGreen
-                ImageGreen = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
-                                                        IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImagePink
-                ImagePink = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
-                                                        IntPtr.Zero)
-            End Using
-            Using imgFull As Image = ImageYellow
-                ImageYellow = imgFull.GetThumbnailImage(20, 20, dummyCallBack, _
-                                                        IntPtr.Zero)
-            End Using
+            ImageRed = ShrinkImage(ImageRed)
+            ImageGreen = ShrinkImage(ImageGreen)
+            ImagePink = ShrinkImage(ImagePink)
+            ImageYellow = ShrinkImage(ImageYellow)
 
             'on startup, set image to red
             PictureBoxRadioConnection.Image = ImageRed
@@ -186,6 +171,15 @@ Partial Public Class FormMain
         End Try
 
     End Sub
+
+    Private Function ShrinkImage(ByVal Full As Image) As Image
+        Try
+            Return Full.GetThumbnailImage(20, 20, dummyCallBack, IntPtr.Zero)
+        Finally
+            Full.Dispose()
+        End Try
+    End Function
+
     'detect any device attached or removed
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
 
