@@ -71,7 +71,7 @@ Module ModuleGeneral
             EMAILNOTIFIER = Engine.GetObjectReference("EMAILNOTIFIER")
         Catch ex As Exception
             Dim DataIn As String = ""
-            If ERR_HANDLER IsNot Nothing Then ErrorHandler(ex, DataIn)
+            ErrorHandler(ex, DataIn)
         End Try
     End Sub
 
@@ -85,7 +85,8 @@ Module ModuleGeneral
             Dim Dot3 As Integer = InStr(Dot2 + 1, StrVersion, DOT)
             StripVersion = Mid(StrVersion, 1, Len(StrVersion) - Len(Mid(StrVersion, Dot3)))
         Catch ex As Exception
-            ' No ErrorHandler here: ErrorHandler calls this function.
+            Dim DataIn As String = ""
+            ErrorHandler(ex, DataIn)
             StripVersion = ""
         End Try
     End Function
