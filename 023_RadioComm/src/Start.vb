@@ -183,8 +183,8 @@ Module Start
                     CommP2KPtr = GetObject("", "PhoneComm.CommP2K")
                     CommQCPtr = GetObject("", "PhoneComm.CommQC")
                 End If
-            Catch
-                MsgBox("Error in getting the pointer to CommP2K and/or CommQC.  Error number: " & ExceptionError.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
+            Catch ex As Exception
+                MsgBox("Error in getting the pointer to CommP2K and/or CommQC.  Error number: " & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
                 End
             End Try
 
@@ -207,8 +207,8 @@ Module Start
                 End If
                 ' In PTE .NET mode the version shown is the one supplied by the host.
                 RCVersion = RCVersionfromPTE
-            Catch
-                MsgBox("Error in getting the pointer to CommP2K and/or CommQC from PTE .NET.  Error number: " & ExceptionError.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
+            Catch ex As Exception
+                MsgBox("Error in getting the pointer to CommP2K and/or CommQC from PTE .NET.  Error number: " & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
                 End
             End Try
 
@@ -217,10 +217,14 @@ Module Start
             Try
                 PTEEngine = GetObject("", "PTE.Engine")
                 CommQCPtr = PTEEngine.GetObjectReference("CommQC", Found)
+                If Found = 0 Then
+                    MsgBox("Error in getting the pointer to CommQC.  Object was not found.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
+                    End
+                End If
                 CommP2KPtr = PTEEngine.GetObjectReference("CommP2K", Found)
 
-            Catch
-                MsgBox("Error in getting the pointer to CommP2K and/or CommQC.  Error number: " & ExceptionError.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
+            Catch ex As Exception
+                MsgBox("Error in getting the pointer to CommP2K and/or CommQC.  Error number: " & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
                 End
             End Try
             If Found = 0 Then
@@ -285,7 +289,7 @@ Module Start
                             Call SaveSetting("RadioComm", "Settings", "CommMode", InterfaceSelected)
                         End If
                     Case "GNPO"
-                        If InterfaceSelected = "8" Or InterfaceSelected = "8" Then
+                        If InterfaceSelected = "6" Or InterfaceSelected = "8" Then
                             InterfaceSelected = "3"
                             Call SaveSetting("RadioComm", "Settings", "CommMode", InterfaceSelected)
                         ElseIf InterfaceSelected = "5" Or InterfaceSelected = "7" Then
