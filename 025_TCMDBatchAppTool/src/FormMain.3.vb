@@ -87,6 +87,7 @@ Partial Public Class FormMain
             End If
 
         Catch ex As Exception
+            ErrorHandler(ex, "", Nothing, Nothing)
         End Try
     End Sub
 
