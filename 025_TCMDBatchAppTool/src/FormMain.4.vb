@@ -259,8 +259,8 @@ Partial Public Class FormMain
             'does the file name look like it will work? then do so, otherwise show a status message
             Dim CleanFileName As String = FormMainPtr.TextBoxPhoneFileName.Text
             If CleanFileName <> "" Then
-                ' Reset so a failed open cannot parse data left over from an earlier read. The
-                ' grids are still cleared and the label still says the file was loaded.
+                ' Reset so a failed open cannot parse data left over from an earlier read. A
+                ' failed open leaves the grids and the label as they were.
                 ReadData = ""
 
                 ' Close only after a successful open, since FileRead and FileClose need an open
@@ -269,9 +269,12 @@ Partial Public Class FormMain
                     'has file?
                     ReadData = FSACPtr.FileRead()
                     FSACPtr.FileClose()
+                Else
+                    PrintStatus("Unable to open phone file")
+                    Exit Sub
                 End If
 
-                ' Set whether or not FileOpen succeeded.
+                ' Set only after FileOpen succeeded.
                 FormMainPtr.TextBoxFilename.Text = (CleanFileName & " : Loaded from Phone")
 
                 FormMainPtr.DataGridFileContents.Rows.Clear()
