@@ -68,17 +68,18 @@ Module ModuleXMLFunctions
                 FormMainPtr.ComboBoxAppendFunction.Items.Add("")
 
                 For j = 1 To sAllStrFields.GetUpperBound(0)
-                    If sAllStrFields(j) <> "" Then
-                        ' Every nonblank line must contain "=", or index (1) raises and the Catch
-                        ' leaves the lists partly filled. Only text up to the next "=" is kept, so
-                        ' "A=B=C" gives key A and value B.
+                    If sAllStrFields(j) <> "" AndAlso InStr(sAllStrFields(j), "=") > 0 Then
+                        ' Lines without "=", such as attribute lines, are skipped. Only text up to
+                        ' the next "=" is kept, so "A=B=C" gives key A and value B.
                         sVal = Split(sAllStrFields(j), "=")(1)
                         sKey = Split(sAllStrFields(j), "=")(0)
 
-                        FormMainPtr.ComboBoxAppendFunction.Items.Add(sKey)
-                        ' Collection keys are case-insensitive, so a repeated sample name raises
-                        ' here and stops the loop.
-                        XMLFunctions.Add(sVal, sKey)
+                        ' Collection keys are case-insensitive, so a repeated sample name is
+                        ' skipped and the first one kept.
+                        If Not XMLFunctions.Contains(sKey) Then
+                            FormMainPtr.ComboBoxAppendFunction.Items.Add(sKey)
+                            XMLFunctions.Add(sVal, sKey)
+                        End If
                     End If
                 Next
             End If
@@ -197,9 +198,8 @@ Module ModuleXMLFunctions
                                 sLine = sLine & Trim(sAllLines(i)) & ","
                             End If
                         Next
-                        ' If every line was blank, sLine is empty and Mid gets length -1 and
-                        ' raises, so the whole result becomes "".
-                        .WriteLine("{0}={1}", xmlNode.FirstChild.InnerText, Mid(sLine, 1, Len(sLine) - 1))
+                        ' If every line was blank, sLine is empty and the value is written empty.
+                        .WriteLine("{0}={1}", xmlNode.FirstChild.InnerText, If(sLine = "", "", Mid(sLine, 1, Len(sLine) - 1)))
 
                         For Each xmlAttribute As XmlAttribute In xmlNode.Attributes
                             .WriteLine("   {0}: {1}", xmlAttribute.Name, xmlAttribute.Value)
