@@ -214,7 +214,7 @@ Partial Public Class FormMain
             PreambleStr = ""
             ' Preamble and band are optional trailing fields, each 2 hex characters. An empty
             ' string leaves the field out of the command entirely. "FF" (No Preamble) is also left
-            ' out rather than sent.
+            ' out rather than sent, unless a band follows and needs the preamble position filled.
             If Me.ComboBoxSetAttributesPreambleType.SelectedIndex = -1 Then
                 PreambleStr = ""
             ElseIf Mid(Me.ComboBoxSetAttributesPreambleType.Text, 1, 2) = "FF" Then
@@ -229,6 +229,9 @@ Partial Public Class FormMain
                 BandStr = ""
             Else
                 BandStr = Mid(ComboBoxSetAttributesBand.Text, 1, 2)
+            End If
+            If BandStr <> "" And PreambleStr = "" Then
+                PreambleStr = "FF"
             End If
 
             ' Field order: waveform (8 chars), channel, power, duty cycle, data rate (first 4

@@ -166,8 +166,8 @@ Public Class WLANTesterTests
                 Ctl(F, "ComboBoxSetAttributesPreambleType").SelectedIndex = 6
                 Ctl(F, "ComboBoxSetAttributesBand").SelectedIndex = 1
                 SetText(F, "TextBoxSetAttributesChannel", "6", "TextBoxSetAttributesOutputPower", "16", "TextBoxSetAttributesDutyCycle", "50")
-                ' No Preamble (FF) is left out of the command.
-                Assert.Equal(Color.LawnGreen, Press(F, "ButtonSetAttributes", "0005" & "00000001" & "00000006" & "00000010" & "0032" & "0003" & "00000002" & "01"))
+                ' No Preamble (FF) still holds the preamble place when a band follows it.
+                Assert.Equal(Color.LawnGreen, Press(F, "ButtonSetAttributes", "0005" & "00000001" & "00000006" & "00000010" & "0032" & "0003" & "00000002" & "FF" & "01"))
                 SetText(F, "TextBoxRawDataToRadioData", "ABCD")
                 Press(F, "ButtonRawData", "0000ABCD", "0102")
                 Assert.Equal("0102", Ctl(F, "TextBoxRawDataFromRadioData").Text)
