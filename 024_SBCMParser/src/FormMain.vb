@@ -177,6 +177,8 @@ Public Class FormMain
 
             If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
             Else
+                Hex = "FSAC"
+                CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
                 GoTo ErrorHere
             End If
 
@@ -457,13 +459,14 @@ ErrorHere:
         Dim TotalTime As Long
         Dim SBMFilename As String
         Dim sWriter As System.IO.StreamWriter = Nothing
+        Dim PhoneFileOpen As Boolean = False
         Dim Scratch As String
         Dim Hex As String
 
         Try
 
             ' Every control that could start another phone operation or change the mode stays
-            ' disabled for the whole download. Both the success path and ErrorHere enable them
+            ' disabled for the whole download. The success path, ErrorHere and the Catch enable them
             ' again and clear StopDownloading, so the next run does not stop at once.
             MenuSettings.Enabled = False
             cmdEnableLogging.Enabled = False
@@ -519,8 +522,10 @@ ErrorHere:
             If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
                 ' The local file is created, and overwritten, only after the phone file opened, so
                 ' a failed open leaves an existing .SBM untouched.
+                PhoneFileOpen = True
                 sWriter = New System.IO.StreamWriter(SBMFilename, False)
             Else
+                RetVal = -3
                 GoTo ErrorHere
             End If
 
@@ -545,6 +550,7 @@ LoopHere:
                 If HexOut = "08" Then
                     GoTo ExitHere2
                 ElseIf HexOut = "" Then
+                    RetVal = -2
                     GoTo ErrorHere
                 Else
                     System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -552,6 +558,7 @@ LoopHere:
                     GoTo LoopHere
                 End If
             Else
+                RetVal = -2
                 GoTo ErrorHere
             End If
 
@@ -561,12 +568,14 @@ ExitHere2:
             sWriter.Close()
 
             Hex = "FSAC"
-            ' On success the phone file is closed here, and a stop during download sends the same
-            ' close from ErrorHere.
+            ' On success the phone file is closed here, and a stop or failed read during download
+            ' sends the same close from ErrorHere.
             CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
+            PhoneFileOpen = False
 
             If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
             Else
+                RetVal = -3
                 GoTo ErrorHere
             End If
 
@@ -603,12 +612,22 @@ ErrorHere:
             'Take care of the parse error situation
             cmdDownloadandParse.BackColor = ButtonColorRed
 
-            ' RetVal stays 0 unless ParseData or the stop check sets it, so any exit before
-            ' parsing, including a cancelled save dialog, lands in case 0. The codes are 1 success
-            ' (handled above), 0 user abort, -1 stop during download and -5 parse error.
+            ' RetVal stays 0 unless ParseData, the stop check or a failed open, read or close sets
+            ' it, so a cancelled save dialog lands in case 0. The codes are 1 success (handled
+            ' above), 0 user abort, -1 stop during download, -2 read failure, -3 failed open or
+            ' close of the phone file (Case Else) and -5 parse error. Cases -1 and -2 close the
+            ' phone file, so the Catch does not close it again.
+            PhoneFileOpen = False
             Select Case RetVal
                 Case 0
                     lblStatus.Text = "Parsing aborted by user."
+                Case -2
+                    lblStatus.Text = "Error during download and parse of log file."
+
+                    Hex = "FSAC"
+                    CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
+
+                    sWriter.Close()
                 Case -1
                     lblStatus.Text = "Downloading aborted by user."
 
@@ -638,6 +657,29 @@ ErrorHere:
 
             Scratch = ""
             ErrorHandler(ex, Scratch, Nothing, Nothing)
+
+            cmdEnableLogging.Enabled = True
+            cmdDisableLogging.Enabled = True
+            cmdDeleteFile.Enabled = True
+            cmdParsefromComputer.Enabled = True
+            cmdStop.Enabled = False
+            cmdDownloadandParse.Enabled = True
+            ButtonCheckLoggingStatus.Enabled = True
+            StopDownloading = False
+            MenuSettings.Enabled = True
+
+            If PhoneFileOpen Then
+                Hex = "FSAC"
+                CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
+            End If
+
+            If Not sWriter Is Nothing Then
+                Try
+                    sWriter.Close()
+                Catch exClose As Exception
+                    ErrorHandler(exClose, Scratch, Nothing, Nothing)
+                End Try
+            End If
 
         End Try
 

@@ -147,6 +147,34 @@ Public Class SBCMParserTests
     End Sub
 
     <Fact>
+    Public Sub DownloadFailures()
+        Dim File As String = NewLogFile()
+        Dim Boxes As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Boxes.Tick, Sub() AnswerBoxes()
+        Run(Sub(F)
+                ' A failed chunk read closes the phone file and tells of a download error.
+                Reply("FSAC", "0000000100000FA0", -3, "")
+                AnswerFileDialog(File)
+                Click(F, "cmdDownloadandParse")
+                Assert.Equal(FSAC("00000004"), Sent().Last(Function(L) L.StartsWith("P2K|FSAC")))
+                Assert.Equal("Error during download and parse of log file.", Ctl(F, "lblStatus").Text)
+                ' A save file that cannot be written: the phone file is closed, buttons and menu come back.
+                ClearLog()
+                Confirm = True
+                Boxes.Start()
+                Using Busy As New IO.FileStream(File, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+                    AnswerFileDialog(File)
+                    Click(F, "cmdDownloadandParse")
+                End Using
+                Boxes.Stop()
+                Confirm = False
+                Assert.Equal(FSAC("00000004"), Sent().Last(Function(L) L.StartsWith("P2K|FSAC")))
+                Assert.True(Ctl(F, "cmdDownloadandParse").Enabled And Ctl(F, "cmdEnableLogging").Enabled And Ctl(F, "MenuSettings").Enabled)
+            End Sub)
+        Boxes.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub CommModeAndCommandFormatMenus()
         Run(Sub(F)
                 Ctl(F, "MenuGNPOBLAN").PerformClick()
