@@ -1169,7 +1169,7 @@ CommandComplete:
         'Input:     Batch_Filename = full path of the batch file
         'Output:    1 if the file was read, 0 otherwise
 
-        Dim BatchFileVariablex As New BinaryReader(New FileStream(Batch_Filename, FileMode.Open))
+        Dim BatchFileVariablex As New BinaryReader(New FileStream(Batch_Filename, FileMode.Open, FileAccess.Read))
         Dim BinaryReadLength As Integer
 
         Try
@@ -1640,6 +1640,15 @@ CommandComplete:
 
     End Sub
 
+    Private Function FindHexDelimiter(ByVal HexText As String, ByVal Start As Integer) As Integer
+        'Returns the first byte-aligned position of 2C or 29, or one past the end when none is found.
+        Dim Pos As Integer
+        For Pos = Start To Len(HexText) - 1 Step 2
+            If Mid(HexText, Pos, 2) = "2C" Or Mid(HexText, Pos, 2) = "29" Then Return Pos
+        Next
+        Return Len(HexText) + 1
+    End Function
+
     ''' <summary>
     ''' The reverse of AcceptDataGridChanges: decodes row SelectedGridRow and fills the editor for
     ''' its action. The SelectedIndex values set below follow the item order of ComboBoxAction.
@@ -1787,11 +1796,17 @@ CommandComplete:
                     FormMainPtr.ComboBoxAction.SelectedIndex = 6
 
                     'PULL DATA FROM THE LINE SELECTED
-                    temp = Strings.Split(ReadOnlyData, "29")
+                    Dim DelimPos As Integer = FindHexDelimiter(ReadOnlyData, 5)
                     ' temp(0) holds 2824, the buffer name and, when present, 2C followed by offset
                     ' and size. temp(1) is the new name that came after 29. Mid(..., 5) below
                     ' drops the 2824 prefix.
-                    temp3 = Strings.Split(temp(0), "2C")
+                    If Mid(ReadOnlyData, DelimPos, 2) = "2C" Then
+                        temp = New String() {Mid(ReadOnlyData, 1, DelimPos + 9), Mid(ReadOnlyData, DelimPos + 12)}
+                        temp3 = New String() {Mid(ReadOnlyData, 1, DelimPos - 1), Mid(ReadOnlyData, DelimPos + 2, 8)}
+                    Else
+                        temp = New String() {Mid(ReadOnlyData, 1, DelimPos - 1), Mid(ReadOnlyData, DelimPos + 2)}
+                        temp3 = New String() {temp(0)}
+                    End If
 
                     'Make sure that the function does not go looking for bad size and offsets.
                     FormMainPtr.TextBoxBufferASCII.Text = Hex2Ascii(Mid(temp3(0), 5), False)
@@ -2007,6 +2022,7 @@ CommandComplete:
                         Else 'No end delimiter
 
                             'Parse remaining string and add to temp buffer
+                            If CloseParenthesis = 0 Then CloseParenthesis = Len(Data)
                             TempData = TempData & Ascii2Hex(Mid(Data, 1, CloseParenthesis))
 
                             'Increment pointer
@@ -2833,7 +2849,7 @@ CommandComplete:
                             ' 9-15 is shown as Reserved.
                             ControlFlags = Dec2Bin(CLng(Hex2Dec(Mid(ReadOnlyData, 1, 4))))
 
-                            If Mid(ControlFlags, 16, 1) = "1" Then tempTextBox = tempTextBox & "No control flags set, "
+                            If Mid(ControlFlags, 16, 1) = "1" Then tempTextBox = tempTextBox & "Control flag bit 0 set, "
 
 
                             If InStr(Mid(ControlFlags, 9, 7), "1") Then
@@ -2907,10 +2923,15 @@ CommandComplete:
                         'Create Local Variable
                         'The type descriptor is converted on its own, the rest holds the variable data.
                         tempTextBox = Hex2Ascii(Mid(ReadOnlyData, 1, 4), False)
-                        ' The first 4 characters are the 2824 prefix. After the first 2C, 8
-                        ' characters hold offset and size and are shown as hex. The rest, from 29
-                        ' on, is decoded.
-                        temp = Strings.Split(Mid(ReadOnlyData, 5), "2C")
+                        ' The first 4 characters are the 2824 prefix. After the 2C that ends the
+                        ' buffer name, 8 characters hold offset and size and are shown as hex. The
+                        ' rest, from 29 on, is decoded.
+                        Dim DelimPos As Integer = FindHexDelimiter(ReadOnlyData, 5)
+                        If Mid(ReadOnlyData, DelimPos, 2) = "2C" Then
+                            temp = New String() {Mid(ReadOnlyData, 5, DelimPos - 5), Mid(ReadOnlyData, DelimPos + 2)}
+                        Else
+                            temp = New String() {Mid(ReadOnlyData, 5)}
+                        End If
 
 
                         If temp.GetUpperBound(0) > 0 Then
@@ -3122,9 +3143,9 @@ CommandComplete:
 
             'Test if there are any values returned from the loop above
             Xmax = PhoneSearchArray.GetUpperBound(0)
-            ' Xmax is 0 both when no result line was read and when exactly one was. Both cases
-            ' return here before the tree is built.
-            If Xmax = 0 Then Exit Sub
+            ' Xmax is 0 both when no result line was read and when exactly one was, so the
+            ' result count is taken from PathArray before the tree is built.
+            If PathArray.GetUpperBound(0) < 1 Then Exit Sub
 
             'Update Debug Pointer
             i = 2
@@ -3424,7 +3445,7 @@ CommandComplete:
             FormMainPtr.ComboBoxMacroFileName.Items.Add("File List")
             FormMainPtr.ButtonPlayMacro.Enabled = False
 
-            For i = 1 To PhoneSearchArray.GetUpperBound(0)
+            For i = 0 To PhoneSearchArray.GetUpperBound(0)
                 ' For TI Neptune, names without a delimiter are prefixed with Path inside
                 ' PhoneSearchArray itself, so the change remains for later calls.
                 If InStr(PhoneSearchArray(i).FileName, PhoneDelimiter) = Nothing And Model = "TI Neptune" Then PhoneSearchArray(i).FileName = Path & PhoneDelimiter & PhoneSearchArray(i).FileName
@@ -3925,13 +3946,13 @@ CommandComplete:
                         Case "0101"
                             tempData = "0101: Batch log file write error"
                         Case "0102"
-                            tempData = "0103: Batch file close error"
+                            tempData = "0102: Batch file close error"
                         Case "0103"
                             tempData = "0103: Batch log file close error"
                         Case "0104"
                             tempData = "0104: Batch file open error"
                         Case "0105"
-                            tempData = "0105: Batch log file close error"
+                            tempData = "0105: Batch log file open error"
                         Case "0106"
                             tempData = "0106: Batch file read error"
 
