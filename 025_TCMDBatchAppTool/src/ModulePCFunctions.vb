@@ -73,7 +73,7 @@ Module ModulePCFunctions
         Dim BinaryReadData_idx As Integer
 
         ' Create a new stream to read from a file
-        Dim FileStreamReader As New BinaryReader(New FileStream(FileName, FileMode.Open))
+        Dim FileStreamReader As New BinaryReader(New FileStream(FileName, FileMode.Open, FileAccess.Read))
 
         Try
             ReDim BinaryReadData(0)
