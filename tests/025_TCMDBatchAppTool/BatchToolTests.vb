@@ -45,8 +45,35 @@ Public Class BatchToolTests
         Assert.Empty(ModalUi.Messages)
     End Sub
 
+    ' A Create Variable row whose offset and size hold the bytes 29 and 2C (")" and ",") is shown
+    ' and read back into the editor whole; a variable reference left without ")" is kept as text.
     <Fact>
-    Public Sub RefreshPhoneListsThePhoneFilesOfTheChosenFolder()
+    Public Sub CreateVariableAndUnclosedReferenceLinesReadBack()
+        WithTool(Sub(F)
+                     Ctl(F, "ComboBoxAction").Text = "Create Variable"
+                     Ctl(F, "TextBoxBufferASCII").Text = "buf"
+                     Ctl(F, "TextBoxOffsetHex").Text = "29"
+                     Ctl(F, "TextBoxSizeHex").Text = "2C"
+                     Ctl(F, "TextBoxNewVariableNameASCII").Text = "x"
+                     Click(F, "ButtonAcceptChanges")
+                     Assert.Equal({"000E|1008|28246275662C0029002C2978"}, GridRows(F))
+                     Assert.Equal("($buf,0029002C)x", CType(Ctl(F, "DataGridViewConversionContents"), DataGridView).Rows(0).Cells(2).Value)
+                     Ctl(F, "ComboBoxAction").Text = "Add Comment"
+                     Invoke(Ctl(F, "DataGridFileContents"), "OnClick", EventArgs.Empty)
+                     Assert.Equal({"Create Variable", "buf", "0029", "002C", "x"}, {"ComboBoxAction", "TextBoxBufferASCII", "TextBoxOffsetHex", "TextBoxSizeHex", "TextBoxNewVariableNameASCII"}.Select(Function(N) CStr(Ctl(F, N).Text)))
+                     Ctl(F, "ComboBoxAction").Text = "Return"
+                     Ctl(F, "TextBoxReturnData").Text = "01($VAR"
+                     Click(F, "ButtonAcceptChanges")
+                     Assert.Equal({"0008|100B|012824564152"}, GridRows(F))
+                 End Sub)
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
+    ' Also with a single file on the phone (the search's first entry).
+    <Theory>
+    <InlineData("/a/,/a/b/c.bat,/a/b/d.txt", "c.bat,d.txt")>
+    <InlineData("/a/b/c.bat", "c.bat")>
+    Public Sub RefreshPhoneListsThePhoneFilesOfTheChosenFolder(ByVal PhoneFiles As String, ByVal Listed As String)
         Phone.SetCommMode("PSTUSB")
         ModalUi.Answers("FormProductSelection") = Sub(P)
                                                       Ctl(P, "ComboBoxProductSelection").SelectedIndex = 3
@@ -60,10 +87,10 @@ Public Class BatchToolTests
         WithTool(Sub(F)
                      Ctl(F, "TabControlMain").SelectedIndex = 3
                      Dim Item As Func(Of String, String) = Function(N) Hx(N).PadRight(20, "0"c) & New String("0"c, 16) & "00010002" & "00000800"
-                     ReplyFile("OPCODE=004A|000A|8|", "OPCODE=004A|0007|8|0002", "OPCODE=004A|0008|8|00000002" & Item("/a/") & Item("/a/b/c.bat") & Item("/a/b/d.txt"), "OPCODE=004A|0008|8|00")
+                     ReplyFile("OPCODE=004A|000A|8|", "OPCODE=004A|0007|8|0002", "OPCODE=004A|0008|8|00000002" & String.Concat(PhoneFiles.Split(","c).Select(Item)), "OPCODE=004A|0008|8|00")
                      Click(F, "ButtonRefreshPhone")
                      Assert.Equal("a/b", Ctl(F, "TextBoxPhoneDirectory").Text)
-                     Assert.Equal({"c.bat", "d.txt"}, CType(Ctl(F, "ListViewPhoneFileList"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
+                     Assert.Equal(Listed.Split(","c), CType(Ctl(F, "ListViewPhoneFileList"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
                  End Sub)
         Assert.Empty(ModalUi.Messages)
     End Sub
