@@ -5,7 +5,7 @@ Module ModuleGeneral
         shouldReturn = False
         ' Only the text after the first dot is compared, so "a.bin.txt" is treated as binary.
         If UBound(Split(theFile, ".")) > 0 AndAlso Split(theFile, ".")(1).ToUpper() = "BIN" Then
-            Dim fileStream As New System.IO.FileStream(thePath & "\" & theFile, IO.FileMode.Open)
+            Dim fileStream As New System.IO.FileStream(thePath & "\" & theFile, IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader As New System.IO.BinaryReader(fileStream)
             Dim byteValue As Byte
             Cursor.Current = Cursors.WaitCursor

@@ -73,7 +73,7 @@ Module ModulePCFunctions
 
        Function PC_Read(ByVal FileName As String) As Short
            Dim i As Integer
-           Dim Fsi As New BinaryReader(New FileStream(FileName, FileMode.Open))
+           Dim Fsi As New BinaryReader(New FileStream(FileName, FileMode.Open, FileAccess.Read))
 
            Try
                ReDim BinaryReadData(0)
