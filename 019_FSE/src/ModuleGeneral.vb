@@ -113,8 +113,9 @@ Module ModuleGeneral
             Next I
 
             Top = PhoneSearchArray.GetUpperBound(0)
-            ' With fewer than two entries no tree is built, and TotalFilesRead is left unchanged.
-            If Top = 0 Then Exit Sub
+            ' Top is 0 both with no entry and with one, so the count is taken from SearchArray.
+            ' With no entry no tree is built, and TotalFilesRead is left unchanged.
+            If SearchArray.GetUpperBound(0) < 1 Then Exit Sub
             TotalFilesRead = Top + 1
 
             Debug = 2
@@ -220,8 +221,7 @@ Module ModuleGeneral
             Tree.Scrollable = False
             Debug = 0
 
-            ' The loop starts at 1, so the first entry never adds to the tree.
-            For Xx = 1 To PhoneSearchArray.GetUpperBound(0)
+            For Xx = 0 To PhoneSearchArray.GetUpperBound(0)
                 TempFileName = Split(PhoneSearchArray(Xx).FileName, PhoneDelimiter)
 
                 Debug = 1
@@ -477,7 +477,7 @@ Module ModuleGeneral
             ListViewPhoneFileName.Clear()
             FormFSEPtr.ListViewPhone.Items.Clear()
 
-            For I = 1 To PhoneSearchArray.GetUpperBound(0)
+            For I = 0 To PhoneSearchArray.GetUpperBound(0)
                 ' For TI Neptune, names without a delimiter get Path prefixed. This rewrites
                 ' PhoneSearchArray itself, so later calls see the full path.
                 If InStr(PhoneSearchArray(I).FileName, PhoneDelimiter) = 0 And Model = "TI Neptune" Then

@@ -75,6 +75,21 @@ Public Class FseTests
         Assert.Empty(ModalUi.Messages)
     End Sub
 
+    ' A phone that lists one file and not its folder: that file is the search's first and only entry.
+    <Fact>
+    Public Sub ReadFilesListsASingleFile()
+        WithFse(Sub(F)
+                    Phone.SetCommMode("PSTUSB")
+                    Click(F, "RadioButtonP2k")
+                    ReplyFile("OPCODE=004A|000A|8|", "OPCODE=004A|0007|8|0002", "OPCODE=004A|0008|8|" & Listing("/a/b/c.txt"), "OPCODE=004A|0008|8|00")
+                    Click(F, "ButtonReadFiles")
+                    Dim Tree As TreeView = Ctl(F, "TreeViewPhone")
+                    Tree.SelectedNode = Tree.Nodes(0).Nodes(0)
+                    Assert.Equal({"c.txt"}, CType(Ctl(F, "ListViewPhone"), ListView).Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
+                End Sub)
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
     <Fact>
     Public Sub QcModeListsTheQcFileSystem()
         Phone.SetCommMode("PSTUSBMODEM")
