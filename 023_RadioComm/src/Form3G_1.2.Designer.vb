@@ -1,4 +1,0 @@
-Partial Class Form3G_1
-    Inherits System.Windows.Forms.Form
-
-End Class
