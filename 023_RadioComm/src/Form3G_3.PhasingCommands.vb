@@ -30,7 +30,7 @@ Partial Friend Class Form3G_3
 		Dim NumLines As Integer
 		Dim Remainder As Integer
 		
-		Dim HexOut_Renamed As String
+		Dim BinAction As String
 		Dim DataSend As String
 		
 		Try 
@@ -39,7 +39,7 @@ Partial Friend Class Form3G_3
 			HexInCmd = ""
 			HexInElement = ""
 			HexInNumRec = ""
-			HexOut_Renamed = ""
+			BinAction = ""
 			HexInLength = ""
 			BinElement = ""
 			DataSend = ""
@@ -52,22 +52,22 @@ Partial Friend Class Form3G_3
 				Exit Sub
 			End If
 			
-			' HexOut_Renamed holds a 4-bit binary operation code, not hex: 0000 reads NVM, 0001
+			' BinAction holds a 4-bit binary operation code, not hex: 0000 reads NVM, 0001
 			' writes DSP, 0010 writes NVM and 0011 writes the DSP table.
 			If (optReadNVM.Checked) Then
-				HexOut_Renamed = "0000"
+				BinAction = "0000"
 			End If
 			
 			If (optWriteDSP.Checked) Then
-				HexOut_Renamed = "0001"
+				BinAction = "0001"
 			End If
 			
 			If (optWriteNVM.Checked) Then
-				HexOut_Renamed = "0010"
+				BinAction = "0010"
 			End If
 			
 			If (optWriteTableDSP.Checked) Then
-				HexOut_Renamed = "0011"
+				BinAction = "0011"
 			End If
 			
 			' The element number is taken from the first two characters of the selected combo
@@ -78,7 +78,7 @@ Partial Friend Class Form3G_3
 			' make eight bits. For example, writing NVM for element 5 gives 0010 0101, which is 37
 			' or hex 25.
 			BinElement = Mid(BinElement, 13, 4)
-			HexInCmd = Dec2Hex(Bin2Dec(HexOut_Renamed & BinElement), 1)
+			HexInCmd = Dec2Hex(Bin2Dec(BinAction & BinElement), 1)
 			
 			HexInElement = Dec2Hex(Val(txtElementID.Text), 1)
 			HexInRecNum = Dec2Hex(Val(txtRecordNum.Text), 1)
