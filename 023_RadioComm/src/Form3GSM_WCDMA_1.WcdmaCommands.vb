@@ -80,15 +80,15 @@ Partial Friend Class Form3GSM_WCDMA_1
 
         Try
 
-            Dim strAttick As String
+            Dim strUPD As String
 
             If ComboBoxWUPD_COMP.SelectedIndex = -1 Then
                 'Do nothing
             Else
 
-                strAttick = Mid(ComboBoxWUPD_COMP.Text, 1, 2)  'UPD Compute Type
+                strUPD = Mid(ComboBoxWUPD_COMP.Text, 1, 2)  'UPD Compute Type
                 ' Any code other than these four leaves the TX UARFCN field's state unchanged.
-                Select Case strAttick
+                Select Case strUPD
 
                     'Enable TX_UARFCN for Update DPCH Timing Only and Update All Parms
                     Case "01", "FF", "99"
@@ -120,7 +120,7 @@ Partial Friend Class Form3GSM_WCDMA_1
 
         Try
 
-            Dim strAttick As String
+            Dim strTXUARFCN As String
             Dim strUpdateParms As String
             Dim strUPD As String
             Dim intStrLen As Integer
@@ -152,19 +152,19 @@ Partial Friend Class Form3GSM_WCDMA_1
                 If Mid(Dec2Bin(Hex2Dec(strUPD, False)), 16, 1) = "1" Then
 
                     'Bit 7 (Act Dur) = 1, so TX_UARFCN must be entered from TextBoxWUPD_TXUARFCN
-                    strAttick = Dec2Hex(Val(TextBoxWUPD_TXUARFCN.Text), 2)
+                    strTXUARFCN = Dec2Hex(Val(TextBoxWUPD_TXUARFCN.Text), 2)
 
                     'IDLE Frequency = 0xFFFF therefore 0xFFFE = 65534 (3FFF = 16383 for lo range)
-                    If Val(TextBoxWUPD_TXUARFCN.Text) > &H3FFF Or strAttick < "0000" Or strAttick > "3FFF" Then
+                    If Val(TextBoxWUPD_TXUARFCN.Text) > &H3FFF Or strTXUARFCN < "0000" Or strTXUARFCN > "3FFF" Then
                         IntResponse = MsgBox("Not a Valid Entry for TX UARFCN for WUPD_COMP", MsgBoxStyle.Critical, "Error")
                         Exit Sub
                     End If
                 Else
                     ' Without that flag, the payload is only the update byte and a zero byte.
-                    strAttick = ""
+                    strTXUARFCN = ""
                 End If
                 ' Payload order: update byte, "00", then the optional two-byte TX UARFCN.
-                HexIn = strUPD & "00" & strAttick
+                HexIn = strUPD & "00" & strTXUARFCN
                 CommP2K("WUPD_COMP", AnsP2K, HexIn, HexOut, True)
                 TextBoxWUPD_Response.Text = HexOut
             End If
