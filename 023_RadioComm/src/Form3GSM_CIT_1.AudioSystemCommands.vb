@@ -630,7 +630,7 @@ Partial Friend Class Form3GSM_CIT_1
             ' one sample step, not Hz. With a sampling rate of 8000, 1000 Hz gives 32768 *
             ' cos(pi/4), about 23170.5. 2000 Hz gives 0, 0 Hz gives 32768, and tones above a
             ' quarter of the sampling rate give negative values.
-            FreqVal = CDbl(32768 * Math.Cos(2 * Math.PI * (FreqVal / SampleFreq)))
+            FreqVal = 32768 * Math.Cos(2 * Math.PI * (FreqVal / SampleFreq))
             Freq1 = Dec2Hex(FreqVal, 2)
             ' Only the length of the level is checked. The four characters go into the payload
             ' exactly as typed.
@@ -660,7 +660,7 @@ Partial Friend Class Form3GSM_CIT_1
                                     MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
-                Freq2Val = CDbl(32768 * Math.Cos(2 * Math.PI * (Freq2Val / SampleFreq)))
+                Freq2Val = 32768 * Math.Cos(2 * Math.PI * (Freq2Val / SampleFreq))
                 Freq2 = Dec2Hex(Freq2Val, 2)
                 If Len(TextBoxAUD_TN_GENLevel2.Text) <> 4 Then
                     'Incorrect Entry:
@@ -684,7 +684,7 @@ Partial Friend Class Form3GSM_CIT_1
                                     MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
-                Freq3Val = CDbl(32768 * Math.Cos(2 * Math.PI * (Freq3Val / SampleFreq)))
+                Freq3Val = 32768 * Math.Cos(2 * Math.PI * (Freq3Val / SampleFreq))
                 Freq3 = Dec2Hex(Freq3Val, 2)
                 If Len(TextBoxAUD_TN_GENLevel3.Text) <> 4 Then
                     'Incorrect Entry:
@@ -708,7 +708,7 @@ Partial Friend Class Form3GSM_CIT_1
                                     MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
-                Freq4Val = CDbl(32768 * Math.Cos(2 * Math.PI * (Freq4Val / SampleFreq)))
+                Freq4Val = 32768 * Math.Cos(2 * Math.PI * (Freq4Val / SampleFreq))
                 Freq4 = Dec2Hex(Freq4Val, 2)
                 If Len(TextBoxAUD_TN_GENLevel4.Text) <> 4 Then
                     'Incorrect Entry:
