@@ -26,7 +26,7 @@ Partial Public Class FormCDMA1X_Diag3
             ' Qmode is always "Poke" in this method.
             Dim Qmode As String
             Dim QCmd As String
-            Dim MathMe As Boolean
+            Dim WritePort As Boolean
 
             ' The whole-line comparison comes first, so an untouched line skips the per-word
             ' checks and sends nothing.
@@ -57,8 +57,8 @@ Partial Public Class FormCDMA1X_Diag3
                         ' The address is MemAdd + YY, not MemAdd, so each Poke lands on its own
                         ' word only.
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData1.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
 
                     ' ii3 advances on every pass, changed or not, to stay in step with YY.
@@ -82,8 +82,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData2.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -106,8 +106,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData3.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -129,8 +129,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData4.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
 
                     ii3 = ii3 + 8
@@ -153,8 +153,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData5.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -176,8 +176,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData6.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -199,8 +199,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData7.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -222,8 +222,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData8.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -245,8 +245,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData9.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
 
                     ii3 = ii3 + 8
@@ -269,8 +269,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData10.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -291,8 +291,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData11.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -313,8 +313,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData12.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -335,8 +335,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData13.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -357,8 +357,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData14.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -379,8 +379,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData15.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -401,8 +401,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData16.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -423,8 +423,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData17.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -445,8 +445,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData18.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -467,8 +467,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData19.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 
@@ -489,8 +489,8 @@ Partial Public Class FormCDMA1X_Diag3
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData20.Text), ii3, 8)
-                        MathMe = True
-                        CommQC(Qmode, AnsQC, QCmd, HexOut, MathMe)
+                        WritePort = True
+                        CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
                     ii3 = ii3 + 8
 

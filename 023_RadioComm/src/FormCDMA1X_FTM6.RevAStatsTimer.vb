@@ -951,21 +951,21 @@ FindBegFrameAgain:
             ' Row 41 totals columns 1 to 3 over rows 0 to 40; the percentage column is not
             ' totalled. When several rows of one group are non-zero, their shared error count is
             ' added once per row into the column 2 and column 3 totals.
-            Dim TotaLoops27 As Integer = 0
+            Dim ColumnTotal As Integer = 0
             For LoopIndex = 0 To 40
-                TotaLoops27 = TotaLoops27 + DataGridTCStats(LoopIndex, 1)
+                ColumnTotal = ColumnTotal + DataGridTCStats(LoopIndex, 1)
             Next
-            DataGridTCStats(41, 1) = TotaLoops27
-            TotaLoops27 = 0
+            DataGridTCStats(41, 1) = ColumnTotal
+            ColumnTotal = 0
             For LoopIndex = 0 To 40
-                TotaLoops27 = TotaLoops27 + DataGridTCStats(LoopIndex, 2)
+                ColumnTotal = ColumnTotal + DataGridTCStats(LoopIndex, 2)
             Next
-            DataGridTCStats(41, 2) = TotaLoops27
-            TotaLoops27 = 0
+            DataGridTCStats(41, 2) = ColumnTotal
+            ColumnTotal = 0
             For LoopIndex = 0 To 40
-                TotaLoops27 = TotaLoops27 + DataGridTCStats(LoopIndex, 3)
+                ColumnTotal = ColumnTotal + DataGridTCStats(LoopIndex, 3)
             Next
-            DataGridTCStats(41, 3) = TotaLoops27
+            DataGridTCStats(41, 3) = ColumnTotal
 
             ' Row 42 shows the sequence number of the frame just written.
             DataGridTCStats(42, 1) = SequenceNumber
