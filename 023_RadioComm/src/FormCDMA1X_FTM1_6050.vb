@@ -17,7 +17,7 @@ Partial Friend Class FormCDMA1X_FTM1_6050
     Private Sub cmdReadNVData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReadNVData.Click
         Dim I As Integer
         Dim intLen As Short
-        Dim strNVNum, strOSH As String
+        Dim strNVNum As String
         Dim II As Short
         Try
             cmdReadNVData.BackColor = ButtonColorOrig
@@ -59,8 +59,7 @@ Partial Friend Class FormCDMA1X_FTM1_6050
             HexOut = Mid(HexOut, 5)
             txtNVData.Text = ""
             For II = 1 To intLen
-                strOSH = CStr(Mid(HexOut, (II * 2) - 1, 2))
-                txtNVData.Text = txtNVData.Text & strOSH
+                txtNVData.Text = txtNVData.Text & Mid(HexOut, (II * 2) - 1, 2)
             Next II
 
             If HexOut.EndsWith("0000") Then
