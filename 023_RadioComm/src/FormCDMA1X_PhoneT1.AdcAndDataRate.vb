@@ -55,7 +55,7 @@ Partial Friend Class FormCDMA1X_PhoneT1
 	
 	Private Sub StopCAGC_RX_AGCPollOnClose(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 		CAGC_RX_AGCPoll = False
-		'the polling loops of FormCDMA1X_PhoneT1.6 end too
+		'the polling loops of FormCDMA1X_PhoneT1.ReadsAndPolls end too
 		TxAGCPoll = False : IOffsetPoll = False : QOffsetPoll = False : RxAGCPoll = False
 		ALLPDMPoll = False : TxCompPoll = False : TRKLoPoll = False : RxCompPoll = False
 	End Sub
