@@ -196,10 +196,7 @@ Partial Public Class FormCDMA1X_P2K4
 
     Private Sub ButtonWLANGetRSSI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWLANGetRSSI.Click
 
-        Dim Ret, Val As Integer
         Try
-
-            Val = 0 : Ret = 0
 
             Comm_P2K.CommP2K("WLAN", AnsP2K, "000A", HexOut, True)
             ' The reply holds four 8-digit fields in this order: sample count, calculated RSSI,
