@@ -292,59 +292,53 @@ Partial Friend Class FormCDMA_Tests
     End Sub
 
     Private Sub cmdCTSHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCTSHigh.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200100000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100100010000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200100000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100100010000000", "", True)
         cmdCTSHigh.BackColor = ButtonColorGreen
         cmdCTSLow.BackColor = ButtonColorOrig
 
     End Sub
 
     Private Sub cmdCTSLow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCTSLow.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200100000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100100000000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200100000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100100000000000", "", True)
         cmdCTSLow.BackColor = ButtonColorGreen
         cmdCTSHigh.BackColor = ButtonColorOrig
 
     End Sub
 
     Private Sub cmdDCDHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDCDHigh.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200010000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100010001000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200010000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100010001000000", "", True)
         cmdDCDHigh.BackColor = ButtonColorGreen
         cmdDCDLow.BackColor = ButtonColorOrig
 
     End Sub
 
     Private Sub cmdDCDLow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDCDLow.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200010000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100010000000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200010000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100010000000000", "", True)
         cmdDCDLow.BackColor = ButtonColorGreen
         cmdDCDHigh.BackColor = ButtonColorOrig
 
     End Sub
 
     Private Sub cmdDSRHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDSRHigh.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200040000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100040004000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200040000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100040004000000", "", True)
         cmdDSRHigh.BackColor = ButtonColorGreen
         cmdDSRLow.BackColor = ButtonColorOrig
     End Sub
 
     Private Sub cmdDSRLow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDSRLow.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200040000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100040000000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200040000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100040000000000", "", True)
         cmdDSRLow.BackColor = ButtonColorGreen
         cmdDSRHigh.BackColor = ButtonColorOrig
     End Sub
@@ -402,29 +396,26 @@ Partial Friend Class FormCDMA_Tests
     End Sub
 
     Private Sub cmdDTRHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDTRHigh.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200080000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100080008000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200080000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100080008000000", "", True)
         cmdDTRHigh.BackColor = ButtonColorGreen
         cmdDTRLow.BackColor = ButtonColorOrig
     End Sub
 
     Private Sub cmdDTRLow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDTRLow.Click
-        Dim x As String
 
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0200080000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0100080000000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0200080000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0100080000000000", "", True)
         cmdDTRLow.BackColor = ButtonColorGreen
         cmdDTRHigh.BackColor = ButtonColorOrig
     End Sub
 
     Private Sub cmdRIHigh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRIHigh.Click
-        Dim x As String
 
         ' The CDMA CE bus RI line is port 01 bit 8000, as cmdRILow sends it.
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0201800000000100", "", True)
-        x = "GPIO_TEST" : CommP2K(x, AnsP2K, "0101800080000000", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0201800000000100", "", True)
+        CommP2K("GPIO_TEST", AnsP2K, "0101800080000000", "", True)
         cmdRIHigh.BackColor = ButtonColorGreen
         cmdRILow.BackColor = ButtonColorOrig
     End Sub
