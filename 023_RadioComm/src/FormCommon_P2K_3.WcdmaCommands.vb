@@ -3,19 +3,18 @@ Partial Class FormCommon_P2K_3
 
 #Region "Sub ButtonWLOAD_SYN_Click"
     ''' <summary>
-    ''' The payload is the RX ID followed by the TX ID. AFCDAC carries the TX ID here, whatever its
-    ''' name says.
+    ''' The payload is the RX ID followed by the TX ID.
     ''' </summary>
     Private Sub ButtonWLOAD_SYN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonWLOAD_SYN.Click
-        Dim FreqID As String
-        Dim AFCDAC As String
+        Dim RXFreqID As String
+        Dim TXFreqID As String
         Try
-            FreqID = Dec2Hex(Val(TextBoxWLOAD_SYNRXFreqID.Text), 2)
-            AFCDAC = Dec2Hex(Val(TextBoxWLOAD_SYNTXFreqID.Text), 2)
+            RXFreqID = Dec2Hex(Val(TextBoxWLOAD_SYNRXFreqID.Text), 2)
+            TXFreqID = Dec2Hex(Val(TextBoxWLOAD_SYNTXFreqID.Text), 2)
             ' Shows each ID divided by 5 as a frequency. For example, ID 4000 displays as 800.
             TextBoxWLOAD_SYNRXFreq.Text = Val(TextBoxWLOAD_SYNRXFreqID.Text) / 5
             TextBoxWLOAD_SYNTXFreq.Text = Val(TextBoxWLOAD_SYNTXFreqID.Text) / 5
-            CommP2K("WLOAD_SYN", AnsP2K, FreqID & AFCDAC, , True)
+            CommP2K("WLOAD_SYN", AnsP2K, RXFreqID & TXFreqID, , True)
         Catch ex As Exception
             ErrorHandler(ex)
         End Try                             'Error handler
