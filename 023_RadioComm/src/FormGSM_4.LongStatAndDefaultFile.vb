@@ -16,7 +16,7 @@ Partial Friend Class FormGSM_4
         Try
 
             If ComboLongStat.SelectedIndex = -1 Then
-                IntResponse = MsgBox("Not a Valid Selection for LONG_STAT Parameter", CType(MsgBoxStyle.Critical, MsgBoxStyle), "Error")
+                IntResponse = MsgBox("Not a Valid Selection for LONG_STAT Parameter", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
 
@@ -36,7 +36,7 @@ Partial Friend Class FormGSM_4
                             kk = New String("0"c, 2 - Len(InputAnswer)) & InputAnswer
                             Exit Do
                     End Select
-                    IntResponse = MsgBox("Invalid AD Parameter Value", CType(MsgBoxStyle.Critical, MsgBoxStyle), "Error")
+                    IntResponse = MsgBox("Invalid AD Parameter Value", MsgBoxStyle.Critical, "Error")
                 Loop
             Else
                 kk = Mid(ComboLongStat.Text, 1, 2)
