@@ -114,12 +114,8 @@ Partial Friend Class FormCommon_P2K_5
     ''' </summary>
     Private Sub ButtonCONFIG_ID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCONFIG_ID.Click
         Try
-            Dim CP2K As String
-            Dim OpIn As String
-
             If RadioButtonCONFIG_IDRead.Checked Then
-                CP2K = "CONFIG_ID"
-                CommP2K(CP2K, AnsP2K, "", HexOut, True)
+                CommP2K("CONFIG_ID", AnsP2K, "", HexOut, True)
                 '00 result 4 byte CONFIG_ID of current phone.
                 If Mid(HexOut, 1, 2) = "00" Then
                     ' The value after the status byte is read as an unsigned 32-bit number and
@@ -135,10 +131,9 @@ Partial Friend Class FormCommon_P2K_5
                     TextBoxCONFIG_ID.Text = "Error - " & HexOut
                 End If
             ElseIf RadioButtonCONFIG_IDWrite.Checked Then
-                OpIn = "CONFIG_ID"
                 ' Val turns non-numeric text into 0, so an unparsable entry is still sent as a
                 ' write of 0.
-                CommP2K(OpIn, AnsP2K, Dec2Hex(Val(TextBoxCONFIG_ID.Text), 4), HexOut, True)
+                CommP2K("CONFIG_ID", AnsP2K, Dec2Hex(Val(TextBoxCONFIG_ID.Text), 4), HexOut, True)
                 '00 success, phone will reboot.
                 If Mid(HexOut, 1, 2) = "00" Then
                     TextBoxCONFIG_ID.Text = "Success, phone rebooting"

@@ -78,9 +78,7 @@ Partial Friend Class FormCommon_P2K_6
             End If
 
             If chkRawPortPolling.CheckState = 1 Then
-                Dim statusText As String
-                statusText = "Polling Data: " & PollingHexData & vbCrLf
-                PrintStatus(statusText, 1)
+                PrintStatus("Polling Data: " & PollingHexData & vbCrLf, 1)
                 Poll_After_Command = False
             End If
         Catch ex As System.Exception
