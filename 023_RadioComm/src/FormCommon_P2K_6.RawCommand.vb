@@ -41,9 +41,9 @@ Partial Friend Class FormCommon_P2K_6
 	Private Sub cmdExecuteRawCommand_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExecuteRawCommand.Click
         Try
 
-            ' A CheckState of 1 is Checked. The flag is set before sending, and it is cleared
-            ' after the poll output only when the box is still checked.
-            If chkRawPortPolling.CheckState = 1 Then
+            ' The flag is set before sending, and it is cleared after the poll output only when the
+            ' box is still checked.
+            If chkRawPortPolling.CheckState = System.Windows.Forms.CheckState.Checked Then
                 Poll_After_Command = True
             End If
 
@@ -77,7 +77,7 @@ Partial Friend Class FormCommon_P2K_6
                 End If
             End If
 
-            If chkRawPortPolling.CheckState = 1 Then
+            If chkRawPortPolling.CheckState = System.Windows.Forms.CheckState.Checked Then
                 PrintStatus("Polling Data: " & PollingHexData & vbCrLf, 1)
                 Poll_After_Command = False
             End If
