@@ -1,5 +1,5 @@
 ' Stand-in for the J# runtime library vjslib: only the java.io / java.util.zip members that
-' UncompressFile (RadioComm General.7.vb, 021_MFlash ModuleGeneral.vb) calls, handing on to
+' UncompressFile (RadioComm General.CommonFunctions.vb, 021_MFlash ModuleGeneral.vb) calls, handing on to
 ' System.IO and System.IO.Compression.
 Namespace java.io
 
