@@ -1,5 +1,4 @@
-' Written for RadioComm: the 3GSM family header (status window, mode combo), which the first commit
-' names but does not hold; shaped like FormCDMA_Header.
+' The 3GSM family header (status window, mode combo), shaped like FormCDMA_Header.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class Form3GSM_Header
     Inherits System.Windows.Forms.Form

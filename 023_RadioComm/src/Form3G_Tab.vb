@@ -1,5 +1,4 @@
-' Written for RadioComm: the 3G (all others) tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way Form3G_6246_Tab does.
+' The 3G (all others) tab strip; it shows the family's pages the way Form3G_6246_Tab does.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class Form3G_Tab
     Inherits System.Windows.Forms.Form

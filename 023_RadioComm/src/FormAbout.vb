@@ -1,5 +1,4 @@
-' Written for RadioComm: the About box (Help > About RadioComm), which the first commit names but
-' does not hold; shaped like 019_FSE's FormAbout, showing RCVersion.
+' The About box (Help > About RadioComm), shaped like 019_FSE's FormAbout, showing RCVersion.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormAbout
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
-' Written for RadioComm: the CDMA1X MSM 5105/5100 (PhoneT) tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way FormCDMA1X_6100_Tab, with the PhoneT pages does.
+' The CDMA1X MSM 5105/5100 (PhoneT) tab strip; it shows the family's pages the way
+' FormCDMA1X_6100_Tab does, with the PhoneT pages.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCDMA1X_510x_Tab
     Inherits System.Windows.Forms.Form

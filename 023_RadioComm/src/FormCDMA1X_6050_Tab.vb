@@ -1,5 +1,5 @@
-' Written for RadioComm: the CDMA1X MSM 6050 tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way FormCDMA1X_6100_Tab (FTM CDMA: FormCDMA1X_FTM1_6050) does.
+' The CDMA1X MSM 6050 tab strip; it shows the family's pages the way FormCDMA1X_6100_Tab
+' (FTM CDMA: FormCDMA1X_FTM1_6050) does.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCDMA1X_6050_Tab
     Inherits System.Windows.Forms.Form

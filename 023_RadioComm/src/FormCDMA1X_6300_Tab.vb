@@ -1,5 +1,4 @@
-' Written for RadioComm: the CDMA1X MSM 6300 tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way FormCDMA1X_6100_Tab does.
+' The CDMA1X MSM 6300 tab strip; it shows the family's pages the way FormCDMA1X_6100_Tab does.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCDMA1X_6300_Tab
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,4 @@
-' Written for RadioComm: the "Diag GSM" page, which the first commit names (its tabs hide and show it)
-' but does not hold; a plain page with its caption.
+' The "Diag GSM" page, which its tabs hide and show: a plain page with its caption.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCDMA1X_Diag2
     Inherits System.Windows.Forms.Form

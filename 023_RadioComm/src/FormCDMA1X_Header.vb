@@ -1,5 +1,4 @@
-' Written for RadioComm: the CDMA1X family header (status window, mode combo), which the first commit
-' names but does not hold; shaped like FormCDMA_Header.
+' The CDMA1X family header (status window, mode combo), shaped like FormCDMA_Header.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCDMA1X_Header
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,4 @@
-' Written for RadioComm: the Common family header (status window, mode combo), which the first commit
-' names but does not hold; shaped like FormCDMA_Header.
+' The Common family header (status window, mode combo), shaped like FormCDMA_Header.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCommon_Header
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,4 @@
-' Written for RadioComm: the "NAM 1" page, which the first commit names (its tabs hide and show it)
-' but does not hold; a plain page with its caption.
+' The "NAM 1" page, which its tabs hide and show: a plain page with its caption.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCommon_NAM_1
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
-' Written for RadioComm: the Common (all others, Keystone) tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way FormCommon_6x00_Tab, with the NAM and ETS pages does.
+' The Common (all others, Keystone) tab strip; it shows the family's pages the way
+' FormCommon_6x00_Tab does, with the NAM and ETS pages.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormCommon_Tab
     Inherits System.Windows.Forms.Form

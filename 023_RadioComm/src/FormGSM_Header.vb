@@ -1,5 +1,4 @@
-' Written for RadioComm: the GSM family header (status window, mode combo), which the first commit
-' names but does not hold; shaped like FormCDMA_Header.
+' The GSM family header (status window, mode combo), shaped like FormCDMA_Header.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormGSM_Header
     Inherits System.Windows.Forms.Form

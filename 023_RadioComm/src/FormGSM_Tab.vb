@@ -1,5 +1,4 @@
-' Written for RadioComm: the GSM tab strip, which the first commit names but does not hold;
-' it shows the family's pages the way Form3GSM_Tab does.
+' The GSM tab strip; it shows the family's pages the way Form3GSM_Tab does.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormGSM_Tab
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
-' Written for RadioComm: the splash window that Show_Splash shows at start, which the first commit
-' names but does not hold; it shows the name and RCVersion and hides itself after a few seconds.
+' The splash window that Show_Splash shows at start: it shows the name and RCVersion and
+' hides itself after a few seconds.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormSplash
     Inherits System.Windows.Forms.Form

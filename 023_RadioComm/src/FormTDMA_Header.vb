@@ -1,5 +1,4 @@
-' Written for RadioComm: the TDMA family header (status window, mode combo), which the first commit
-' names but does not hold; shaped like FormCDMA_Header.
+' The TDMA family header (status window, mode combo), shaped like FormCDMA_Header.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Friend Class FormTDMA_Header
     Inherits System.Windows.Forms.Form
