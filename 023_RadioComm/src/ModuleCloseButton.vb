@@ -39,7 +39,6 @@ End Sub
 
 Public Function FormatMessage(ByVal [error] As Integer) As String
     Dim strBuff As String
-    Dim rtnVal As String
     Dim flags As Integer
     Dim source As Object
     Dim messageID As Integer
@@ -50,7 +49,7 @@ Public Function FormatMessage(ByVal [error] As Integer) As String
     ' The size passed below must match this 999-character buffer.
     strBuff = Space(999)
     flags = &H1000 Or &H200
-    source = CType(0, Object)
+    source = 0
     messageID = [error]
     languageID = 0
     size = 999
@@ -60,9 +59,7 @@ Public Function FormatMessage(ByVal [error] As Integer) As String
     End If
     strBuff = Replace(Replace(strBuff, Chr(13), ""), Chr(10), "")
     ' Only the text before the first null character is kept.
-    rtnVal = strBuff.Substring(0, strBuff.IndexOf(Chr(0)))
-
-    Return rtnVal
+    Return strBuff.Substring(0, strBuff.IndexOf(Chr(0)))
 End Function
 
 End Module
