@@ -351,14 +351,14 @@ NextStep:
                 Call PrintStatus("LINEFEED", 3)
                 ' Both flagged successes return 6 instead of their own status, so they still
                 ' qualify for polling after the command.
-                Cans = 6
+                Cans = TCStatusP2K.TCSuccess_NoDataP2K
             ElseIf TCStatus = TCStatusP2K.TCSuccess_FailBitSet Then
                 Call PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
                 Call PrintStatus("FailBit is Set", 3)
                 Call PrintStatus("Time to execute command: " & Math.Round(Val(CommP2KPtr.Command_Execution_Time), 3) & " seconds.", 3)
                 Call PrintStatus("Command timeout set to : " & CmdTimeout & " seconds.", 3)
                 Call PrintStatus("LINEFEED", 3)
-                Cans = 6
+                Cans = TCStatusP2K.TCSuccess_NoDataP2K
             Else
                 Call PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
                 Call PrintStatus("Time to execute command: " & Math.Round(Val(CommP2KPtr.Command_Execution_Time), 3) & " seconds.", 1)
@@ -394,7 +394,7 @@ ConnectionError:
             End If
 
             ' If set, poll the serial port after the command.
-            If (Cans = 6 Or Cans = 8) And Poll_After_Command Then
+            If (Cans = TCStatusP2K.TCSuccess_NoDataP2K Or Cans = TCStatusP2K.TCSuccess_DataP2K) And Poll_After_Command Then
                 Call PrintStatus("Polling started...")
                 Serial_Polling_State = True
                 Try
