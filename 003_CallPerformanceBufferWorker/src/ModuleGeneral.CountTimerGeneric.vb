@@ -52,31 +52,31 @@ Partial Module ModuleGeneral
     ''' The timer file holds uptime before the version field, unlike the other two files.
     ''' </summary>
     Public Sub ParceTimerFile_LJ(ByRef CPBData As Object, ByRef cdEvent As Object, ByRef FileData As String)
-        Dim hiii As Long
-        Dim resultttttt As TimeSpan
-        Dim aaaaaaaaaaaa As String
+        Dim WholeHours As Long
+        Dim Duration As TimeSpan
+        Dim FieldValue As String
         Try
 
-            aaaaaaaaaaaa = extractData(FileData, 4)
-            CPBData.Header.CumulativeUptime = String.Format("{0}x(Byte Swapped): {1} Seconds", aaaaaaaaaaaa, Hex2Dec(aaaaaaaaaaaa))
+            FieldValue = extractData(FileData, 4)
+            CPBData.Header.CumulativeUptime = String.Format("{0}x(Byte Swapped): {1} Seconds", FieldValue, Hex2Dec(FieldValue))
 
 
             CPBData.Header.GenericVersion = extractData(FileData, 4)
 
-            aaaaaaaaaaaa = extractData(FileData, 4, "INTEGER")
-            resultttttt = TimeSpan.FromSeconds(aaaaaaaaaaaa)
+            FieldValue = extractData(FileData, 4, "INTEGER")
+            Duration = TimeSpan.FromSeconds(FieldValue)
             ' Whole days are folded into hours. For example, 90061 s gives "25:1:1", with no
             ' zero padding.
-            hiii = (resultttttt.Days * 24) + resultttttt.Hours
+            WholeHours = (Duration.Days * 24) + Duration.Hours
 
-            CPBData.Header.CallDropInServiceTime = String.Format("{0}:{1}:{2}", hiii, resultttttt.Minutes, resultttttt.Seconds)
+            CPBData.Header.CallDropInServiceTime = String.Format("{0}:{1}:{2}", WholeHours, Duration.Minutes, Duration.Seconds)
 
 
-            aaaaaaaaaaaa = extractData(FileData, 4, "INTEGER")
-            resultttttt = TimeSpan.FromSeconds(aaaaaaaaaaaa)
-            hiii = (resultttttt.Days * 24) + resultttttt.Hours
+            FieldValue = extractData(FileData, 4, "INTEGER")
+            Duration = TimeSpan.FromSeconds(FieldValue)
+            WholeHours = (Duration.Days * 24) + Duration.Hours
 
-            CPBData.Header.CallDropOutServiceTime = String.Format("{0}:{1}:{2}", hiii, resultttttt.Minutes, resultttttt.Seconds)
+            CPBData.Header.CallDropOutServiceTime = String.Format("{0}:{1}:{2}", WholeHours, Duration.Minutes, Duration.Seconds)
 
         Catch ex As Exception
 
