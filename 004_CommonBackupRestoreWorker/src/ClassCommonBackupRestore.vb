@@ -1,7 +1,7 @@
-' Written when the part was finished: the class 014_CommonBackupRestoreGUI loads from this
+' The class that 014_CommonBackupRestoreGUI loads from this
 ' library by name (CommonBackupRestoreWorker.ClassCommonBackupRestore) and calls Backup and
-' Restore on. The first commit has no layout for it beyond its callers' tokens, its label's
-' UDD_BACKUP test command and the helpers in ModuleGeneral, so it keeps to the plainest one:
+' Restore on. It keeps to the plainest layout that fits its callers' tokens, its label's
+' UDD_BACKUP test command and the helpers in ModuleGeneral:
 ' UDD_BACKUP with 0000 makes the phone write its backup file, with 0001 it restores the phone
 ' from that file; the file moves through FSAC (DownloadFileFromRadio / UploadFileToRadio) and is
 ' kept as it is in the local .cbf file; the UDD_BACKUP reply lists the elements, each as its
