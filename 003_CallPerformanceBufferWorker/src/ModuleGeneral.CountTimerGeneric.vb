@@ -163,7 +163,7 @@ Partial Module ModuleGeneral
                 ' This compares text, not numbers. Bytes sorting above "F0" give a two-digit
                 ' MNC ("F5" becomes "05"). Others swap digits and append "0" ("21" becomes
                 ' "120").
-                If CStr("&H" & byteSwapped) > "&HF0" Then
+                If ("&H" & byteSwapped) > "&HF0" Then
                     byteSwapped = "0" & Mid(byteSwapped, 2)
                 Else
                     byteSwapped = Mid(byteSwapped, 2, 1) & Mid(byteSwapped, 1, 1) & "0"
