@@ -1,4 +1,0 @@
-Partial Public Class FormMain
-    Inherits System.Windows.Forms.Form
-
-End Class
