@@ -1,7 +1,7 @@
 ''' <summary>
-''' Status window of the file system library (missing from the first commit, written from its
-''' callers): txtStatus and optStatusSingleEntry are written by PrintStatusLocal, Initialize_App is
-''' called by ClassStartUp.Initialize; shown only when the library runs standalone.
+''' Status window of the file system library: txtStatus and optStatusSingleEntry are written by
+''' PrintStatusLocal, Initialize_App is called by ClassStartUp.Initialize; shown only when the
+''' library runs standalone.
 ''' </summary>
 Public Class FormMain
     Inherits System.Windows.Forms.Form

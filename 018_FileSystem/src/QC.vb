@@ -1,6 +1,6 @@
 ''' <summary>
-''' QC (diagnostic-mode) file access, the sibling of FSAC (missing from the first commit, written
-''' from its callers in ClassStartUp and 019). Every call is one CommQC "RawData" request of the
+''' QC (diagnostic-mode) file access, the sibling of FSAC, called from ClassStartUp and 019.
+''' Every call is one CommQC "RawData" request of the
 ''' EFS2 diagnostic subsystem: 4B 13 + subcommand (2 bytes, little endian) + data; numbers in the
 ''' replies are little endian.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Start of the FSE applet (missing from the first commit, shaped like the sibling applets'):
+''' Start of the FSE applet, shaped like the sibling applets':
 ''' RadioComm lists it by GetApplicationDetails and starts it with Initialize(its ClassEngine).
 ''' </summary>
 Public Class ClassStartUp

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Start of this program as a RadioComm applet (missing from the first commit, shaped like the
-''' sibling applets'): RadioComm lists it by GetApplicationDetails and starts it with
+''' Start of this program as a RadioComm applet, shaped like the sibling applets': RadioComm
+''' lists it by GetApplicationDetails and starts it with
 ''' Initialize(its ClassEngine). Standalone, Sub Main starts the same form.
 ''' </summary>
 Public Class ClassStartUp

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Designer code of FormMain (missing from the first commit), in its plainest working form: every
+''' Designer code of FormMain, in its plainest working form: every
 ''' declared control is created, named and placed, the tab captions, action list, grid columns and
 ''' fixed lists as the code reads them. The line editors (GroupBoxTab*) sit below the tabs and the
 ''' status box stays hidden until Load shows it.

@@ -1,7 +1,6 @@
 ''' <summary>
-''' Lists the files of a PC folder and of all its subfolders (missing from the first commit, written
-''' from its callers): full paths, "\"-separated as the list splits them, into PCFilesArray and byte
-''' sizes into PCFilesSize, for PopulateFileListView.
+''' Lists the files of a PC folder and of all its subfolders: full paths, "\"-separated as the list
+''' splits them, into PCFilesArray and byte sizes into PCFilesSize, for PopulateFileListView.
 ''' </summary>
 Public Class RecursiveFileProcessor
     Public Shared Sub ProcessDirectory(ByVal TargetDirectory As String)
