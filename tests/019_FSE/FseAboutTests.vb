@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' FSE's Help > About (issue 30) in FSE as RadioComm starts it.
+' FSE's Help > About in FSE as RadioComm starts it.
 Public Class FseAboutTests
 
     <Fact>

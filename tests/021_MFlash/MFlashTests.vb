@@ -47,7 +47,7 @@ Public Class MFlashTests
         Assert.Equal("ANS=0|ERROR_1=Enumeration Timeout Occured of 10 seconds", RunMFlash("", "-f", FlashFile(), "-cf"))
     End Sub
 
-    ' Job 2 in-process: FormImageSelect as M-Flash opens it. Message boxes met on the way (the test
+    ' In-process: FormImageSelect as M-Flash opens it. Message boxes met on the way (the test
     ' runner is not M-Flash, so its version lookup complains) are closed; the file dialog is answered.
     <Fact>
     Public Sub SelectImagesShowsTheChosenFileAndTheDevices()
