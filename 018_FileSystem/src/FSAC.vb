@@ -363,7 +363,7 @@ Public Class FSAC
             ' The FFFFFFFF mode field is used when opening an existing file; FileCreate sends a
             ' user-chosen mode in this position instead.
             CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & _
-                                        CStr("0000FFFFFFFF") & HexFile, HexOut, True)
+                                        "0000FFFFFFFF" & HexFile, HexOut, True)
             If Ans = 6 Or Ans = 8 And HexOut = "00" Then
                 ' Check for file already exists.
                 If HexOut = "09" Or HexOut = "0B" Then
