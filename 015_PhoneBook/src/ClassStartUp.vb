@@ -30,7 +30,7 @@ Public Class ClassStartUp
                 ' values.
                 RunAs = UCase(Engine.RunningAs) 'You can use this variable to determine if you are
                 'running as STANDALONE, COMMAND LINE, or FROM ENGINE
-                Utilities = CType(Engine.GetObjectReference("Utilities"), Object)
+                Utilities = Engine.GetObjectReference("Utilities")
                 PBAppPath = CType(Engine.GetEngineAppPath(), String)
 
 

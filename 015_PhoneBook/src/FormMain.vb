@@ -43,7 +43,7 @@ Partial Public Class FormMain
             FormMainPtr.StartPosition = FormStartPosition.CenterScreen
 
             'Dont want to complain about P2K being on at this point
-            CommP2KPtr = CType(Engine.GetObjectReference("COMMP2K", Found), Object)
+            CommP2KPtr = Engine.GetObjectReference("COMMP2K", Found)
             ' Found stays 0 when the driver reference is not obtained. The form closes, and both
             ' close handlers then skip all driver calls.
             If Found = 0 Then
@@ -70,7 +70,7 @@ Partial Public Class FormMain
             If RunAs = "RADIOCOMM" Then
                 ' In RADIOCOMM mode the reference is looked up a second time before any driver
                 ' call.
-                CommP2KPtr = CType(Engine.GetObjectReference("COMMP2K", Found), Object)
+                CommP2KPtr = Engine.GetObjectReference("COMMP2K", Found)
                 If Found = 0 Then
                     IntResponse = CInt(MsgBox("Could not find COMMP2K pointer.  Check settings and retry.  Cannot continue.", vbCritical Or vbOKOnly, "Error"))
                     FormMainPtr.Close()
@@ -319,7 +319,7 @@ Partial Public Class FormMain
                 SaveFileDialog1.Title = "Save to File"
                 SaveFileDialog1.OverwritePrompt = True
                 SaveFileDialog1.ShowDialog()
-                Filename = CType(SaveFileDialog1.FileName, String)
+                Filename = SaveFileDialog1.FileName
                 ' FileName was set to "" before the dialog, so a cancelled dialog lands here.
                 If Filename = "" Then
                     InProcess = False
@@ -393,7 +393,7 @@ Partial Public Class FormMain
             OpenFileDialog1.FileName = ""
             OpenFileDialog1.Title = "Browse for File"
             OpenFileDialog1.ShowDialog()
-            Dim Filename As String = CType(OpenFileDialog1.FileName, String)
+            Dim Filename As String = OpenFileDialog1.FileName
             If Filename = "" Then
                 InProcess = False
                 Exit Sub
@@ -456,7 +456,7 @@ Partial Public Class FormMain
             SaveFileDialog1.Title = "Save to File"
             SaveFileDialog1.OverwritePrompt = True
             SaveFileDialog1.ShowDialog()
-            Filename = CType(SaveFileDialog1.FileName, String)
+            Filename = SaveFileDialog1.FileName
             If Filename = "" Then
                 InProcess = False
                 Exit Sub
@@ -473,7 +473,7 @@ Partial Public Class FormMain
             For x = 1 To NumberofRows
                 ' Rows with an empty column 1, 2 or 3 are left out. Column 2 is written before
                 ' column 1. For example, the row 3 / Ann / 5551234 / Home gives 3,5551234,Ann,1;
-                If (DataGridPhoneBook.Item(x - 1, 1) <> CType("", String)) And (DataGridPhoneBook.Item(x - 1, 2) <> CType("", String)) And (DataGridPhoneBook.Item(x - 1, 3) <> CType("", String)) Then
+                If (DataGridPhoneBook.Item(x - 1, 1) <> "") And (DataGridPhoneBook.Item(x - 1, 2) <> "") And (DataGridPhoneBook.Item(x - 1, 3) <> "") Then
                     Dim t As String = DataGridPhoneBook.Item(x - 1, 0) & ","
                     t = t & DataGridPhoneBook.Item(x - 1, 2) & ","
                     t = t & DataGridPhoneBook.Item(x - 1, 1) & ","
