@@ -1,4 +1,4 @@
-' Written when the part was finished: the applet's start, which RadioComm's loader creates as
+' The applet's start, which RadioComm's loader creates as
 ' PanicGUI.ClassStartUp; shaped like 014_CommonBackupRestoreGUI's ClassStartUp.
 Option Explicit On
 Imports System

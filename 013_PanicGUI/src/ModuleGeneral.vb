@@ -1,4 +1,4 @@
-' Written when the part was finished: the routines that FormMain uses, taken from
+' The routines that FormMain uses, taken from
 ' 014_CommonBackupRestoreGUI's ModuleGeneral under this applet's names.
 Module ModuleGeneral
 

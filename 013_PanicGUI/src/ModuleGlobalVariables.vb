@@ -1,4 +1,4 @@
-' Written when the part was finished: the globals that FormMain uses, taken from
+' The globals that FormMain uses, taken from
 ' 014_CommonBackupRestoreGUI's ModuleGlobalVariables under this applet's names.
 Module ModuleGlobalVariables
 
