@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' 023's NV/SEEM screen (Features > NV / SEEM) and the virtual port setting (issue 30), through the
+' 023's NV/SEEM screen (Features > NV / SEEM) and the virtual port setting, through the
 ' running program (Start.Main) and the PhoneComm stand-in.
 Public Class NvTableAndVirtualPortTests
 

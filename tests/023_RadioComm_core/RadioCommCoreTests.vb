@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' 023's program core (issue 4): the start, the main window's menus and the engine, each through
+' 023's program core: the start, the main window's menus and the engine, each through
 ' the running program (Start.Main) and the PhoneComm stand-in.
 Public Class RadioCommCoreTests
 

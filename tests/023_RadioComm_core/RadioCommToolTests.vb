@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' 023's tool screens (issue 8), opened from the running program's menus as its users open them.
+' 023's tool screens, opened from the running program's menus as its users open them.
 Public Class RadioCommToolTests
 
     Private Shared Function Temp(ByVal Name As String, ByVal Text As String) As String

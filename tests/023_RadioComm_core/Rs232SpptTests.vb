@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Settings > RS232 with SPPT included (issue 38): a page's command goes out and its frames print,
+' Settings > RS232 with SPPT included: a page's command goes out and its frames print,
 ' through the running program (Start.Main) and the PhoneComm stand-in.
 Public Class Rs232SpptTests
 
