@@ -104,7 +104,7 @@ Friend Class Register
         CommP2K("RDWR_SPI", AnsP2K, PHZero, HexOut)
 
         ' Reads accept 8 or 6, while WriteReg accepts only 6.
-        If AnsP2K = 8 Or AnsP2K = 6 Then ' No preesure
+        If AnsP2K = TCStatusP2K.TCSuccess_DataP2K Or AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then ' No preesure
             If Profile._P2K And HexOut.StartsWith("0020") Then 'check if result is good
                 ' The first four characters of the answer are dropped and the rest is kept as the
                 ' hex register value.
@@ -173,7 +173,7 @@ Friend Class Register
         CommP2K("RDWR_SPI", AnsP2K, PHZero, HexOut)
 
         ' A successful write leaves _ValueInPhone unchanged; only a later read refreshes it.
-        If AnsP2K = 6 Then
+        If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
             WriteReg = 0
         Else
             WriteReg = -1

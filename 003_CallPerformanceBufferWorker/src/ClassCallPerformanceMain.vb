@@ -85,7 +85,7 @@ Public Class ClassCallPerformanceMain
             CommP2K("OPCODE=004A", AnsP2K, HexIn, HexOut, True)
             ' Open counts as successful on answer 6, or on answer 8 with a "00" payload. ExitClean
             ' makes the Finally block send a close even if a later step fails.
-            If AnsP2K = 6 Or (AnsP2K = 8 And HexOut = "00") Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
                 ExitClean = True
             Else
                 ReturnString = "FSAC Open File command failed."
@@ -126,7 +126,7 @@ Public Class ClassCallPerformanceMain
             HexIn = String.Format("{0}0004", PreOption)
             CommP2K("OPCODE=004A", AnsP2K, HexIn, HexOut, True)
             ' Uses the same success rule as the open. Once closed, Finally needs no second close.
-            If AnsP2K = 6 Or (AnsP2K = 8 And HexOut = "00") Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
                 ExitClean = False
             Else
                 ReturnString = "FSAC command to Close File failed."
@@ -211,7 +211,7 @@ ExitWithError:
             If ExitClean Then
                 HexIn = String.Format("{0}0004", PreOption)
                 CommP2K("OPCODE=004A", AnsP2K, HexIn, HexOut, True)
-                If AnsP2K = 6 Or (AnsP2K = 8 And HexOut = "00") Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
                     ExitClean = False
                 End If
             End If

@@ -284,14 +284,14 @@ Partial Module ModuleGeneral
                     PrintStatus("Time to execute command: " & TCTime & " seconds.", 3)
                     PrintStatus("Command timeout set to : " & CmdTimeout & " seconds.", 3)
                     PrintStatus("LINEFEED", 3)
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 ElseIf TCStatus = TCStatusP2K.TCSuccess_FailBitSet Then
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
                     PrintStatus("FailBit is Set", 3)
                     PrintStatus("Time to execute command: " & TCTime & " seconds.", 3)
                     PrintStatus("Command timeout set to : " & CmdTimeout & " seconds.", 3)
                     PrintStatus("LINEFEED", 3)
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 Else
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
                     PrintStatus("Time to execute command: " & TCTime & " seconds.", 1)
@@ -312,7 +312,7 @@ CommandDone:
 
                 ' Polling depends on Cans. With WritePort False that is the caller's incoming
                 ' value, since it was not set above.
-                If (((Cans = 6) Or (Cans = 8)) And Poll_After_Command = True) Then
+                If (((Cans = TCStatusP2K.TCSuccess_NoDataP2K) Or (Cans = TCStatusP2K.TCSuccess_DataP2K)) And Poll_After_Command = True) Then
                     PrintStatus("Polling started...", 0)
 
                     Serial_Polling_State = True

@@ -39,7 +39,7 @@ Public Class ClassCommonBackupRestore
 
             ' 0000 = back up: the phone writes its backup file and lists the elements.
             Call CommP2K("UDD_BACKUP", AnsP2K, "0000", HexOut, True)
-            If AnsP2K <> 6 Then Return "ANS=0|ERROR=UDD_BACKUP backup command failed."
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then Return "ANS=0|ERROR=UDD_BACKUP backup command failed."
             Dim Elements As String = HexOut
 
             ' DownloadFileFromRadio answers with the file as hex, or with an error text.
@@ -89,7 +89,7 @@ Public Class ClassCommonBackupRestore
 
             ' 0001 = restore: the phone restores from the file and lists the elements.
             Call CommP2K("UDD_BACKUP", AnsP2K, "0001", HexOut, True)
-            If AnsP2K <> 6 Then Return "ANS=0|ERROR=UDD_BACKUP restore command failed."
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then Return "ANS=0|ERROR=UDD_BACKUP restore command failed."
 
             Return "ANS=1" & ElementLists(HexOut, "RESTORED_ELEM", "RESTORED_MISSING", "RESTORED_EXTRA", "RESTORED_SECURED")
         Catch ex As Exception

@@ -282,7 +282,7 @@ GetOut:
                     IntResponse = CommP2KPtr.SetCmdTimeout(CmdTimeout)
                 End If
                 'Added for Serial Polling
-                If (Cans = 6 Or Cans = 8) And Poll_After_Command = True Then
+                If (Cans = TCStatusP2K.TCSuccess_NoDataP2K Or Cans = TCStatusP2K.TCSuccess_DataP2K) And Poll_After_Command = True Then
                     PrintStatus("Polling started...")
                     Serial_Polling_State = True
                     StatusP2K = CommP2KPtr.Port_Polling(PollingData)
@@ -329,7 +329,7 @@ GetOut:
 
             CommP2K(cmd, AnsP2K, TestPoint, HexOut)
 
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 StrError = "FSAC Open File command failed."
                 ' The open failed, so there is no file on the handset to close.
                 GoTo CleanOut
@@ -340,7 +340,7 @@ GetOut:
 
                 CommP2K("OPCODE=004A", AnsP2K, "0001000100000400", HexOut)
 
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     StrError = "FSAC read command failed."
                     CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
                     GoTo CleanOut
@@ -362,7 +362,7 @@ GetOut:
             End While
             'Close the EGGFS Files
             CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 StrError = "FSAC command to Close File failed."
                 GoTo CleanOut
             Else
@@ -405,7 +405,7 @@ CleanOut:
             TestPoint = "0001000007070707" & Ascii2Hex(PathFileinAscii) & "00"
             CommP2K(cmd, AnsP2K, TestPoint, HexOut)
 
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 StrError = "FSAC Open File command failed."
                 GoTo CleanOut
             End If
@@ -435,7 +435,7 @@ CleanOut:
                 StrSize = Dec2Hex(CDbl(Len(LocalSegmentData) / 2), 4)
                 TestPoint = "00010002" & StrSize & LocalSegmentData
                 CommP2K("OPCODE=004A", AnsP2K, TestPoint, HexOut)
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     StrError = "FSAC Write File command failed."
                     CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
                     GoTo CleanOut
@@ -444,7 +444,7 @@ CleanOut:
 
             'Close the EGGFS Files
             CommP2K("OPCODE=004A", AnsP2K, "00010004", HexOut)
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 StrError = "FSAC command to Close File failed."
                 GoTo CleanOut
             End If

@@ -86,7 +86,7 @@ Public Class ClassTorlalioInterface
             End If
             
             ' Only 6 and 8 count as success. Any other result replaces the data field with ERROR.
-            If Ans = 6 Or Ans = 8 Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K Then
                 If FormMainPtr.RadioButtonLJMethod.Checked = True Then
                     TempArr(3) = " 0x" & EnsureStringLength(Mid(HexOut, 7), 2, -1)
                 ElseIf FormMainPtr.RadioButtonAndroidMethodFFFFMask.Checked = True Then
@@ -113,7 +113,7 @@ Public Class ClassTorlalioInterface
                 CommP2K("RDWR_SPI", Ans, "000001" & EnsureStringLength(Mid(Trim(TempArr(2)), 3), 2, -1) & MaskToUse & EnsureStringLength(Mid(Trim(TempArr(3)), 3), 2, -1), HexOut, True)
 
             End If
-            If Ans = 6 Or Ans = 8 Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K Then
                 'successful write.  no action needed.
             Else
                 TempArr(3) = "ERROR"

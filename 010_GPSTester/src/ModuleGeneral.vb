@@ -171,7 +171,7 @@ Module ModuleGeneral
 
                     PrintStatus("LINEFEED", 3)
 
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 ElseIf CmdStatus = TCStatusP2K.TCSuccess_FailBitSet Then
 
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
@@ -180,7 +180,7 @@ Module ModuleGeneral
 
                     PrintStatus("LINEFEED", 3)
 
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 Else
 
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 1)

@@ -193,7 +193,7 @@ Module ModuleGeneral
             'commands need to be polled after the call, make sure the command has a 
             'CMDSUCCESS result.  If that is true, then the code needs to poll the port
             'and get the data or timeout.
-            If (Cans = 6 Or Cans = 8) And Poll_After_Command = True Then
+            If (Cans = TCStatusP2K.TCSuccess_NoDataP2K Or Cans = TCStatusP2K.TCSuccess_DataP2K) And Poll_After_Command = True Then
                 ' PST drivers leave here with PollingHexData cleared and Serial_Polling_State
                 ' False, so callers see no poll data. The cursor is reset first because this exit
                 ' skips the reset at the end.
@@ -575,7 +575,7 @@ Module ModuleGeneral
                 CommP2K("SUSPEND", AnsP2K, "00", HexOut)
 
                 'Make sure the suspend command passed
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     ' The phone must accept SUSPEND with status 6 before the element is read.
                     GetDefFileInfo = "Error During Suspend Command"
                     Exit Function
@@ -737,7 +737,7 @@ Module ModuleGeneral
                     CommP2K("SUSPEND", AnsP2K, "00", HexOut)
 
                     'Make sure the suspend command passed in MPP and QXPC
-                    If AnsP2K <> 6 AndAlso AnsP2K <> 6 Then
+                    If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K AndAlso AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                         GetFactoryInfo = "Error During Suspend Command"
                         Exit Function
                     End If

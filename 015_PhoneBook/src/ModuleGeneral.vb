@@ -81,7 +81,7 @@ Module ModuleGeneral
 
             ' Every step compares AnsP2K with 8 and treats any other value as failure. These early
             ' exits skip the mode and timeout reset at the end.
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("ATE0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -91,7 +91,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -144,7 +144,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=phonebooktype failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -154,7 +154,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CSCS=UCS2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -164,7 +164,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MAPV failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -174,7 +174,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MPBR=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -294,7 +294,7 @@ Module ModuleGeneral
 
                 CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-                If AnsP2K <> 8 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                     IntResponse = CInt(MsgBox("AT+MPBR=" & CStr(Offset2) & "," & CStr(Offset3) & " failed.", MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
@@ -363,7 +363,7 @@ Module ModuleGeneral
             ' except when the command fails and the Sub exits.
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -575,7 +575,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("ATE0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -585,7 +585,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CGMR failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -623,7 +623,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -670,7 +670,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=phonebooktype failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -680,7 +680,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CSCS=UCS2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -690,7 +690,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MAPV failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -700,7 +700,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MPBRE=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -779,7 +779,7 @@ Module ModuleGeneral
                 ' an empty batch adds nothing.
                 CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-                If AnsP2K <> 8 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                     IntResponse = CInt(MsgBox("AT+MPBRE=" & CStr(Offset2) & "," & CStr(Offset3) & " failed.", MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
@@ -813,7 +813,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.", MsgBoxStyle.Critical, "Error"))
             End If
 
@@ -852,7 +852,7 @@ Module ModuleGeneral
             HexIn = "41542B4D4F44453D320D0A" 'AT+MODE=2
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -861,7 +861,7 @@ Module ModuleGeneral
             HexIn = "415445300D0A" 'ATE0
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("ATE0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -870,7 +870,7 @@ Module ModuleGeneral
             HexIn = "41542B435042533D3F0D0A" 'AT+CPBS=?
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -894,7 +894,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=phonebooktype failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -904,7 +904,7 @@ Module ModuleGeneral
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CSCS=UCS2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -913,7 +913,7 @@ Module ModuleGeneral
             HexIn = "41542B4D4150560D0A" 'AT+MAPV
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MAPV failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -922,7 +922,7 @@ Module ModuleGeneral
             HexIn = "41542B4D5042523D3F0D0A" 'AT+MPBR=?
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MPBR=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1152,7 +1152,7 @@ Module ModuleGeneral
                 CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
                 ' A failed write stops here; rows already written stay on the phone.
-                If AnsP2K <> 8 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                     IntResponse = CInt(MsgBox("Writing phonebook failed.", MsgBoxStyle.Critical, "Error"))
                     Exit Sub
                 End If
@@ -1177,7 +1177,7 @@ NextLocation:
             HexIn = "41542B4D4F44453D300D0A" 'AT+MODE=0
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1219,7 +1219,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1229,7 +1229,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("ATE0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1239,7 +1239,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1265,7 +1265,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS=phonebooktype failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1275,7 +1275,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CSCS=UCS2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1285,7 +1285,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MAPV failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1295,7 +1295,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MPBR=? failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1378,7 +1378,7 @@ NextLocation:
                 HexIn = "41542B4D5042573D" & Temp & "0D0A"
                 CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-                If AnsP2K <> 8 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                     IntResponse = CInt(MsgBox("Writing phonebook failed.", MsgBoxStyle.Critical, "Error"))
                     Exit Sub 'SaveStartup
                 End If
@@ -1397,7 +1397,7 @@ NextLocation:
 
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1438,7 +1438,7 @@ NextLocation:
             HexIn = "41542B4D4F44453D320D0A" 'AT+MODE=2
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=2 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1449,7 +1449,7 @@ NextLocation:
             ' not consulted here.
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+CPBS='ME' failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -1557,7 +1557,7 @@ NextLocation:
 
                     CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-                    If AnsP2K <> 8 Then
+                    If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                         IntResponse = CInt(MsgBox("AT+MPBWE= failed.", MsgBoxStyle.Critical, "Error"))
                         Exit Sub
                     End If
@@ -1590,7 +1590,7 @@ NextEntry:
             HexIn = "41542B4D4F44453D300D0A" 'AT+MODE=0
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.", MsgBoxStyle.Critical, "Error"))
                 Exit Sub
             End If
@@ -2138,7 +2138,7 @@ NextEntry:
             HexIn = "41542B4D4F44453D300D0A" 'AT+MODE=0
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 IntResponse = CInt(MsgBox("AT+MODE=0 failed.  If using USB mode, ensure the radio is enumerated as a USB modem (USB window MUST be Blue, if Green, it will not work).", MsgBoxStyle.Critical, "Error"))
                 Return -1
             End If
@@ -2149,7 +2149,7 @@ NextEntry:
             HexIn = "41542B4D4F44453D320D0A" 'AT+MODE=2
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 DeterminePhoneBookType = -1
                 Exit Function
             End If
@@ -2164,7 +2164,7 @@ NextEntry:
             CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut)
 
             ' A failed AT+MAID counts as a standard book (0), not as a failure.
-            If AnsP2K <> 8 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                 DeterminePhoneBookType = 0
                 Exit Function
             End If

@@ -63,7 +63,7 @@ Public Class FSAC
             ' Send the Restart Result.
             ' -----------------------------------------------------
             CommP2K("OPCODE=0022", Ans, "", "", True)
-            If Ans = 6 Or Ans = 8 And HexOut = "00" Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 Restart = 1
                 Exit Function
             Else
@@ -179,7 +179,7 @@ Public Class FSAC
 
                 ' The search gives up with -1 only when Ans is neither 6 nor 8 and NumOfFiles also
                 ' returned something other than 1.
-                If (Ans <> 6) And (Ans <> 8) And (IntResponse <> 1) Then
+                If (Ans <> TCStatusP2K.TCSuccess_NoDataP2K) And (Ans <> TCStatusP2K.TCSuccess_DataP2K) And (IntResponse <> 1) Then
                     FileSearch = -1
                     Exit Function
                 End If
@@ -364,7 +364,7 @@ Public Class FSAC
             ' user-chosen mode in this position instead.
             CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & _
                                         "0000FFFFFFFF" & HexFile, HexOut, True)
-            If Ans = 6 Or Ans = 8 And HexOut = "00" Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 ' Check for file already exists.
                 If HexOut = "09" Or HexOut = "0B" Then
                     FileOpen = 0
@@ -408,7 +408,7 @@ Public Class FSAC
             Do
                 CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & "000100000400", HexOut, True)
 
-                If Ans <> 6 And Ans <> 8 And Ans <> 10 Then
+                If Ans <> TCStatusP2K.TCSuccess_NoDataP2K And Ans <> TCStatusP2K.TCSuccess_DataP2K And Ans <> TCStatusP2K.TCSuccess_FailBitSet Then
                     FileRead = CStr(0)
                     Exit Function
                 End If
@@ -476,7 +476,7 @@ Public Class FSAC
 
                 CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & _
                        "0002" & ByteCnt & ByteLines, HexOut, True)
-                If Ans = 6 Or Ans = 8 Then
+                If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K Then
                     ' File write successful.
                     Continue For
                 Else
@@ -519,7 +519,7 @@ Public Class FSAC
         Try
             System.Windows.Forms.Application.DoEvents()
             CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & "0004", HexOut, True)
-            If Ans = 6 Or Ans = 8 And HexOut = "00" Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 FileClose = 1
                 Exit Function
             Else
@@ -580,7 +580,7 @@ Public Class FSAC
                 System.Windows.Forms.Application.DoEvents()
                 ' Open file request
                 CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & "0000" & Mode & HexFile, HexOut, True)
-                If Ans = 6 Or Ans = 8 And HexOut = "00" Then
+                If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                     FileCreate = 1
                     Exit Function
                 Else
@@ -635,7 +635,7 @@ Public Class FSAC
             ' On failure the message goes to PrintStatus; unlike FileCopy and FilePaste, no
             ' message box is shown.
             CommP2K("OPCODE=004A", Ans, ModuleGlobalVars.PreOption & "0005" & HexFile, HexOut, True)
-            If Ans = 6 Or Ans = 8 And HexOut = "00" Then
+            If Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 FileDelete = 1
                 Exit Function
             Else
@@ -888,7 +888,7 @@ Public Class FSAC
             CommP2K("OPCODE=004A", Ans, HexIn, HexOut, True)
             ' Returns 1 only for an accepted reply that carries data. An accepted but empty reply
             ' takes the next branch and prints a status message.
-            If (Ans = 6 Or Ans = 8) And (HexOut <> "") Then
+            If (Ans = TCStatusP2K.TCSuccess_NoDataP2K Or Ans = TCStatusP2K.TCSuccess_DataP2K) And (HexOut <> "") Then
                 Return 1
             ElseIf (HexOut = "") Then
                 ' Both status lines are printed before 0 is returned; an exception also returns 0.

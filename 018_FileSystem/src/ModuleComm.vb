@@ -164,14 +164,14 @@ Module ModuleComm
                     PrintStatus("LINEFEED", 3)
                     ' Both warning outcomes report 6 so that polling below still starts after
                     ' them.
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 ElseIf FullStatusP2K = TCStatusP2K.TCSuccess_FailBitSet Then
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
                     PrintStatus("FailBit is Set", 3)
                     PrintStatus("Time to execute command: " & TCExecutionTime & " seconds.", 3)
                     PrintStatus("Command timeout set to : " & CmdTimeout & " seconds.", 3)
                     PrintStatus("LINEFEED", 3)
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 Else
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
                     PrintStatus("Time to execute command: " & TCExecutionTime & " seconds.", 1)
@@ -197,7 +197,7 @@ RestoreTimeout:
                 End If
                 ' Polling runs only in RADIOCOMM mode. Cans is ByRef and is not reset on entry, so
                 ' when WritePort is False it keeps the caller's value and that decides polling.
-                If (Cans = 6 Or Cans = 8) And Poll_After_Command = True Then  'Start polling if active
+                If (Cans = TCStatusP2K.TCSuccess_NoDataP2K Or Cans = TCStatusP2K.TCSuccess_DataP2K) And Poll_After_Command = True Then  'Start polling if active
                     PrintStatus("Polling started...", 0)
                     Serial_Polling_State = True
                     FullStatusP2K = CommP2KPtr.Port_Polling(PollingData)

@@ -54,7 +54,7 @@ Module ModulePhoneFunctions
             ' Returns phone to user level (normal) mode.
             HexIn = "01"
             Call CommP2K("OPCODE=0036", Ans, HexIn, HexOut, True)
-            If Ans <> 6 Then
+            If Ans <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Call PrintStatusLocal("Radio failed to be put back into Normal Mode.")
                 Return -1
             End If

@@ -21,7 +21,7 @@ Partial Public Class FormMain
             CommP2K("FLIP", AnsP2K, "40", "", True)
             ' Only an answer of 6 counts as confirmed; any other value turns the pressed button
             ' red.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 
                 ButtonFLIPOpen.BackColor = ButtonColorGreen
             Else
@@ -42,7 +42,7 @@ Partial Public Class FormMain
             ButtonFLIPClosed.BackColor = ButtonColorOrig
 
             CommP2K("FLIP", AnsP2K, "00", "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 
                 ButtonFLIPClosed.BackColor = ButtonColorGreen
             Else

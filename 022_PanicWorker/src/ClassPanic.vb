@@ -38,7 +38,7 @@ Public Class ClassPanic
             Case "LJ"
                 'Method = LJ implies panic data retrieval in an earlier version of BP
                 Call CommP2K("OPCODE=006E", AnsP2K, "0000", HexOut, True)
-                If (AnsP2K = 6) Then
+                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                     ' The reply starts with a 4-character total, followed by 8-character pairs of
                     ' panic type and count. For 0002 0000 0001 0002 0001 the total is 2: one panic
                     ' of type 0000 and one of type 0002.
@@ -228,7 +228,7 @@ Public Class ClassPanic
             Case "LJ"
                 'Layer jump to log the system crash and reset device temporarily
                 Call CommP2K("OPCODE=006E", AnsP2K, "0000", HexOut, True)
-                If (AnsP2K = 6) Then
+                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
 
                     szRemainingData = ""
                     Results = ""
@@ -274,7 +274,7 @@ Public Class ClassPanic
                                     Call CommP2K("OPCODE=006E", AnsP2K, "0002" & iPanicType & Dec2Hex(iCount, 2) & Dec2Hex(iOffset, 4) & Dec2Hex(iPanicDataSizeToRequest, 4), HexOut, True)
                                     ' AnsP2K must be 6 and the status 00. Any failure returns at
                                     ' once with ANS=0 and the results gathered so far.
-                                    If (AnsP2K = 6 And (Mid(HexOut, 1, 2) = "00")) Then
+                                    If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K And (Mid(HexOut, 1, 2) = "00")) Then
                                         'Ignore index bytes
                                         szStartFilename = szStartFilename & Mid(HexOut, 11)
                                         ' The 4-byte field after the status is the number of bytes
@@ -300,7 +300,7 @@ Public Class ClassPanic
                                 ' 0001 marks a file, whose name starts after the 12 characters of
                                 ' structure and size.
                                 Call CommP2K("OPCODE=006E", AnsP2K, "0001" & iPanicType & Dec2Hex(iCount, 2), HexOut, True)
-                                If (AnsP2K = 6) Then
+                                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                                     If (Mid(HexOut, 1, 4) = "0000") Then
                                         'Data Structure = Block so there is no filename
                                     ElseIf (Mid(HexOut, 1, 4) = "0001") Then
@@ -721,7 +721,7 @@ Public Class ClassPanic
         ' Subcommand 0000 lists the total count and the type/count pairs, as GetPanicCount does
         ' with METHOD=LJ.
         Call CommP2K("OPCODE=006E", AnsP2K, "0000", HexOut, True)
-        If (AnsP2K = 6) Then
+        If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
             szPanicData = ""
             Results = ""
             szPanicData = HexOut
@@ -744,7 +744,7 @@ Public Class ClassPanic
                     Call CommP2K("OPCODE=006E", AnsP2K, "0001" & iPanicType & Dec2Hex(iOffset, 2), HexOut, True)
                     ' A failed descriptor adds a failure line and the walk continues, so the call
                     ' still returns ANS=1.
-                    If (AnsP2K = 6) Then
+                    If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
 
                         If (Mid(HexOut, 1, 4) = "0000") Then
                             'Data Structure = Block so there is no filename
@@ -1171,7 +1171,7 @@ Public Class ClassPanic
                 ' Only AnsP2K is checked: 6 gives ANS=1 and anything else ANS=0. No reply data is
                 ' read.
                 Call CommP2K("OPCODE=006E", AnsP2K, "0003FFFF", "", True)
-                If (AnsP2K = 6) Then
+                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                     ErasePanic = "ANS=1"
                 Else
                     ErasePanic = "ANS=0"
@@ -1180,14 +1180,14 @@ Public Class ClassPanic
                 Select Case UCase(GetTokenValue(CtrlStringIn, "PROCESSOR_SELECT", "|", "", "="))
                     Case "BP"
                         Call CommP2K("OPCODE=000C", AnsP2K, "0000", "", True)
-                        If (AnsP2K = 6) Then
+                        If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                             ErasePanic = "ANS=1"
                         Else
                             ErasePanic = "ANS=0"
                         End If
                     Case "AP"
                         Call CommP2K("OPCODE=000C", AnsP2K, "0001", "", True)
-                        If (AnsP2K = 6) Then
+                        If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                             ErasePanic = "ANS=1"
                         Else
                             ErasePanic = "ANS=0"
@@ -1195,7 +1195,7 @@ Public Class ClassPanic
                     Case Else
                         ' No selector is sent when PROCESSOR_SELECT is neither BP nor AP.
                         Call CommP2K("OPCODE=000C", AnsP2K, "", "", True)
-                        If (AnsP2K = 6) Then
+                        If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Then
                             ErasePanic = "ANS=1"
                         Else
                             ErasePanic = "ANS=0"

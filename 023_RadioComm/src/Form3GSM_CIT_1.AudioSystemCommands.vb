@@ -85,7 +85,7 @@ Partial Friend Class Form3GSM_CIT_1
             CommP2K("AUD_TN_LST", AnsP2K, "01" & TextBoxAUD_TN_LSTTone.Text, "", True)
 
             ' Only a response of 6 counts as success. Any other value turns the button red.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonAUD_TN_LSTEnable.BackColor = ButtonColorGreen
             Else
                 ButtonAUD_TN_LSTEnable.BackColor = ButtonColorRed
@@ -128,7 +128,7 @@ Partial Friend Class Form3GSM_CIT_1
             CommP2K("AUD_TN_LST", AnsP2K, "00" & TextBoxAUD_TN_LSTTone.Text, "", True)
 
             ' Only a response of 6 turns the Disable button green.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonAUD_TN_LSTDisable.BackColor = ButtonColorGreen
             Else
                 ButtonAUD_TN_LSTDisable.BackColor = ButtonColorRed
@@ -225,7 +225,7 @@ Partial Friend Class Form3GSM_CIT_1
             ' Setting NumericUpDown.Value outside its Minimum to Maximum range throws
             ' ArgumentOutOfRangeException. That exception ends up in ErrorHandler below, and the
             ' box keeps its old value.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 'COM Port OK:
                 NumericUpDownAUD_LVL.Value = CType(Hex2Dec(HexOut, False), Decimal)
             End If

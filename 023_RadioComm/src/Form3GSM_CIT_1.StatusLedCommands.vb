@@ -59,7 +59,7 @@ Partial Friend Class Form3GSM_CIT_1
             Call CommP2K("FLIP", AnsP2K, "40", "", True)
 
             ' Any answer other than 6 shows red.
-            If AnsP2K = 6 Then       'Command Popul ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ButtonFLIPOpen.BackColor = ButtonColorGreen
             Else
                 ButtonFLIPOpen.BackColor = ButtonColorRed
@@ -76,7 +76,7 @@ Partial Friend Class Form3GSM_CIT_1
 
             Call CommP2K("FLIP", AnsP2K, "00", "", True)
 
-            If AnsP2K = 6 Then       'Command Popul ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ButtonFLIPClosed.BackColor = ButtonColorGreen
             Else
                 ButtonFLIPClosed.BackColor = ButtonColorRed
@@ -115,7 +115,7 @@ Partial Friend Class Form3GSM_CIT_1
 
             ' Only a Get ("01") with an ACK fills the boxes. A Set sends "00" first, so its reply
             ' is never parsed here.
-            If Mid(HexIn, 1, 2) = "01" And AnsP2K = 6 Then       'Command Popul ACK
+            If Mid(HexIn, 1, 2) = "01" And AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ' Each field is read only if the reply is long enough. A short reply leaves that
                 ' box unchanged.
                 If Len(HexOut) >= 4 Then
@@ -168,7 +168,7 @@ TryAgain:
 
             Call CommP2K("VERSION", AnsP2K, HexIn, HexOut, True)
 
-            If AnsP2K = 6 Then       'Command Popul ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ' Decoding goes by the combo text, not by HexIn. A manual "9999" entry therefore
                 ' always falls to Case Else and shows the raw hex reply.
                 Select Case Mid(ComboBoxVERSION.Text, 1, 4)

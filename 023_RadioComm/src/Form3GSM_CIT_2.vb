@@ -644,7 +644,7 @@ Friend Class Form3GSM_CIT_2
 
             ' 6 is the ACK value, as the PROX query also treats it. A failure on the Setup or
             ' Language file ends the handler without printing anything.
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Exit Sub
             End If
 
@@ -659,7 +659,7 @@ Friend Class Form3GSM_CIT_2
                 'Send the Read File Command to the Setup File
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     Exit Sub
                 Else
@@ -680,7 +680,7 @@ Friend Class Form3GSM_CIT_2
             CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Exit Sub
             End If
 
@@ -688,7 +688,7 @@ Friend Class Form3GSM_CIT_2
             CommP2K("FSAC", AnsP2K, "0001001204040404002F007500730072002F006C0061006E00670075006100670065002F0065007A0078005F006C0061006E00670075006100670065005F00760065007200730069006F006E002E0074007800740000", HexOut, True)
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Exit Sub
             End If
 
@@ -698,7 +698,7 @@ Friend Class Form3GSM_CIT_2
                 'Send the Read File Command to the Language File
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     Exit Sub
                 Else
@@ -719,7 +719,7 @@ Friend Class Form3GSM_CIT_2
             CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Exit Sub
             End If
 
@@ -729,7 +729,7 @@ Friend Class Form3GSM_CIT_2
 
             ' From here on a failure jumps to Skip, so Setup and Language are still printed. A
             ' Resource failure skips the Secure Setup file entirely.
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 Resource = ""
                 GoTo Skip
             End If
@@ -740,7 +740,7 @@ Friend Class Form3GSM_CIT_2
                 'Send the Read File Command to the Resource File
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     Resource = ""
                     CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     GoTo Skip
@@ -767,7 +767,7 @@ Friend Class Form3GSM_CIT_2
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
             ' A failure here keeps Resource, so Skip prints it together with an empty SecureSetup.
-            If AnsP2K <> 6 Then
+            If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                 SecureSetup = ""
                 GoTo Skip
             End If
@@ -778,7 +778,7 @@ Friend Class Form3GSM_CIT_2
                 'Send the Read File Command to the Secure Setup File
                 CommP2K("FSAC", AnsP2K, "0001000100000400", HexOut, True)
 
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     SecureSetup = ""
                     CommP2K("FSAC", AnsP2K, "00010004", HexOut, True)
                     GoTo Skip
@@ -907,7 +907,7 @@ Skip:
 
             CommP2K("PROX", AnsP2K, "01", HexOut, True)
 
-            If AnsP2K = 6 Then 'ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then 'ACK
                 ' The first reply byte is the status. 00 means disabled, 01 means enabled, and any
                 ' other value is shown as Unknown.
                 If Mid(HexOut, 1, 2) = "00" Then

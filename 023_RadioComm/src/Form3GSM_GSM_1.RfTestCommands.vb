@@ -28,7 +28,7 @@ Partial Friend Class Form3GSM_GSM_1
             Call CommP2K("AD_CONV", AnsP2K, P2KParam, HexOut, True)
             ' AnsP2K of 6 is treated as success throughout this form; any other value clears the
             ' reading.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ' Parameter 00FF shows the reply as raw hex; every other parameter shows it
                 ' converted to decimal.
                 If P2KParam = "00FF" Then
@@ -531,7 +531,7 @@ PhaseParameterManualEntry:
             ' time-slot byte, so 4 or 5 bytes.
             Call CommP2K("TLPB", AnsP2K, "40" & tlpb_channel & tlpb_pa_level & tlpb_timeslot, "", True)
 
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 Me.ButtonTLPBStart.BackColor = ButtonColorGreen
             Else
                 Me.ButtonTLPBStart.BackColor = ButtonColorRed
@@ -561,7 +561,7 @@ PhaseParameterManualEntry:
 
             Call CommP2K("TLPB", AnsP2K, HexIn, "", True)
 
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 Me.ButtonTLPBStop.BackColor = ButtonColorGreen
             Else
                 Me.ButtonTLPBStop.BackColor = ButtonColorRed
@@ -588,7 +588,7 @@ PhaseParameterManualEntry:
             ' Init sends 00 plus the channel as two bytes. Stop sends 01 with a zero channel, so
             ' both payloads are three bytes.
             Call CommP2K("SCMP", AnsP2K, "00" & Str2KParams, "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 Me.ButtonSCMPInit.BackColor = ButtonColorGreen
             Else
                 Me.ButtonSCMPInit.BackColor = ButtonColorRed
@@ -609,7 +609,7 @@ PhaseParameterManualEntry:
             Me.ButtonSCMPStop.BackColor = ButtonColorOrig
 
             Call CommP2K("SCMP", AnsP2K, "010000", "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 Me.ButtonSCMPStop.BackColor = ButtonColorGreen
             Else
                 Me.ButtonSCMPStop.BackColor = ButtonColorRed

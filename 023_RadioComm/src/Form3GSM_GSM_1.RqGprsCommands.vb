@@ -63,7 +63,7 @@ OptionGPRS_RQ99:
             CommP2K("RQ", AnsP2K, HexIn, HexOut, True)
 
             ' Any other AnsP2K value leaves the data box as it was.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 TextBoxRQData.Text = HexOut
             End If
 

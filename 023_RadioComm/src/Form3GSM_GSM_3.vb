@@ -36,7 +36,7 @@ Partial Class Form3GSM_GSM_3
             ButtonRetrieveHOBList.BackColor = ButtonColorOrig
             CommP2K("HOB", AnsP2K, "05", HexOut)
             ' A list reply is accepted only if its length is 8 or 6 and it is not empty.
-            If (AnsP2K <> 8 And AnsP2K <> 6) Or HexOut = "" Then
+            If (AnsP2K <> TCStatusP2K.TCSuccess_DataP2K And AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K) Or HexOut = "" Then
                 ButtonRetrieveHOBList.BackColor = ButtonColorRed
                 Exit Sub
             End If

@@ -129,7 +129,7 @@ Partial Public Class Form3GSM_GSM_4
 				Call CommP2K("SUSPEND", AnsP2K, "00", HexOut, True)
 				' A reply code other than 6 is treated as a failed suspend, and no ranges are
 				' read.
-				If AnsP2K <> 6 Then
+				If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
 					FileClose(1)
 					MessageBox.Show("Radio failed to suspend.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 					Exit Sub

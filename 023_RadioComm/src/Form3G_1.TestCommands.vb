@@ -165,7 +165,7 @@ Partial Class Form3G_1
     Private Sub cmdTLPBStart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTLPBStart.Click
         Try
             Call CommP2K("TLPB", AnsP2K, "40" & Dec2Hex(Val(txtTLPBChannel.Text), 2) & Dec2Hex(Val(UpDownTLPB.Value), 1), "", True)
-            If AnsP2K = 6 Then cmdTLPBStart.BackColor = ButtonColorGreen Else cmdTLPBStart.BackColor = ButtonColorRed
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then cmdTLPBStart.BackColor = ButtonColorGreen Else cmdTLPBStart.BackColor = ButtonColorRed
             cmdTLPBStop.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -175,7 +175,7 @@ Partial Class Form3G_1
     Private Sub cmdTLPBStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTLPBStop.Click
         Try
             Call CommP2K("TLPB", AnsP2K, "00000000", "", True)
-            If AnsP2K = 6 Then cmdTLPBStop.BackColor = ButtonColorGreen Else cmdTLPBStop.BackColor = ButtonColorRed
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then cmdTLPBStop.BackColor = ButtonColorGreen Else cmdTLPBStop.BackColor = ButtonColorRed
             cmdTLPBStart.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)

@@ -352,7 +352,7 @@ Partial Class FormCDMA1X_4G_P2K1
                 Position.BackColor = ButtonColorOrig
             Next
             Call CommP2K("SLIDER", AnsP2K, Dec2Hex(System.Array.IndexOf(Positions, sender), 1), "", True)
-            sender.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+            sender.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try

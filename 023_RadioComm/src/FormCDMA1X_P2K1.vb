@@ -867,7 +867,7 @@ GpioEntryPort:
                 Exit Sub
             End If
             CommP2K("LEDS", AnsP2K, Mid(ComboBoxLEDS.Text, 1, 2) & Dec2Hex(Val(TextBoxLEDSBrightness.Text), 1), "", True)
-            ButtonLEDSOn.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+            ButtonLEDSOn.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
             ButtonLEDSOff.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -881,7 +881,7 @@ GpioEntryPort:
                 Exit Sub
             End If
             CommP2K("LEDS", AnsP2K, Mid(ComboBoxLEDS.Text, 1, 2) & "00", "", True)
-            ButtonLEDSOff.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+            ButtonLEDSOff.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
             ButtonLEDSOn.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -1065,7 +1065,7 @@ GpioEntryPort:
     Private Sub cmdSetFlipOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipOpen.Click
         Try
             Call CommP2K("FLIP", AnsP2K, "40", "", True)
-            cmdSetFlipOpen.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+            cmdSetFlipOpen.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
             cmdSetFlipClosed.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -1075,7 +1075,7 @@ GpioEntryPort:
     Private Sub cmdSetFlipClosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipClosed.Click
         Try
             Call CommP2K("FLIP", AnsP2K, "00", "", True)
-            cmdSetFlipClosed.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+            cmdSetFlipClosed.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
             cmdSetFlipOpen.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)

@@ -32,7 +32,7 @@ Partial Friend Class FormCDMA1X_P2K2
 			' after "00". Any other value leaves all three buttons in the original colour.
 			Call CommP2K("MASWITCH", AnsP2K, "0100", HexOut, True)
 			' Only AnsP2K = 6 is taken as a valid answer here.
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				If Mid(HexOut, 3, 2) = "01" Then
 					'UPGRADE_WARNING: Couldn't resolve default property of object cmdPrefModeGSM.BackColor. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					cmdPrefModeGSM.BackColor = ButtonColorGreen
@@ -63,7 +63,7 @@ Partial Friend Class FormCDMA1X_P2K2
 			' "0001" selects GSM, matching the "01" the read handler looks for. The reply is not
 			' kept; AnsP2K = 6 alone marks success.
 			Call CommP2K("MASWITCH", AnsP2K, "0001", "", True)
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				'UPGRADE_WARNING: Couldn't resolve default property of object cmdPrefModeGSM.BackColor. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				cmdPrefModeGSM.BackColor = ButtonColorGreen
 			End If
@@ -348,7 +348,7 @@ Partial Friend Class FormCDMA1X_P2K2
 
 			' Answer codes 6 and 8 are both accepted, but only with a non-empty reply, since the
 			' item count is read from its first four hex characters.
-			If ((AnsP2K = 8) Or (AnsP2K = 6)) And (HexOut <> "") Then
+			If ((AnsP2K = TCStatusP2K.TCSuccess_DataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K)) And (HexOut <> "") Then
 				ButtonRetrieveHOBList.BackColor = ButtonColorGreen
 
 				'first data is number of items
@@ -465,7 +465,7 @@ Partial Friend Class FormCDMA1X_P2K2
 			cmdPrefModeGLOBAL.BackColor = ButtonColorOrig
 			' "0003" selects GLOBAL, matching the "03" the read handler looks for.
 			Call CommP2K("MASWITCH", AnsP2K, "0003", "", True)
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				'UPGRADE_WARNING: Couldn't resolve default property of object cmdPrefModeGLOBAL.BackColor. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				cmdPrefModeGLOBAL.BackColor = ButtonColorGreen
 			End If
@@ -720,7 +720,7 @@ GetAnotherBTParm:
 			        Dec2Hex(Len(txtWR_PBKNumber.Text), 1) & Ascii2Hex(txtWR_PBKNumber.Text) & _
 			        Dec2Hex(Len(txtWR_PBKName.Text), 1) & Ascii2Hex(txtWR_PBKName.Text)
 			Call CommP2K("WR_PBK", AnsP2K, HexIn, "", True)
-			cmdWR_PBK.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+			cmdWR_PBK.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 		Catch ex As Exception
 			ErrorHandler(ex, "", Nothing, Nothing)
 		End Try
@@ -734,7 +734,7 @@ GetAnotherBTParm:
 			cmdPrefModeGLOBAL.BackColor = ButtonColorOrig
 			' "0002" selects CDMA, matching the "02" the read handler looks for.
 			Call CommP2K("MASWITCH", AnsP2K, "0002", "", True)
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				cmdPrefModeCDMA.BackColor = ButtonColorGreen
 			End If
 		Catch ex As Exception

@@ -269,7 +269,7 @@ Partial Public Class FormCDMA1X_P2K5
                 Other.BackColor = ButtonColorOrig
             Next
             CommP2K(Cmd, AnsP2K, Data, HexOut, True)
-            Button.BackColor = IIf(AnsP2K = 6 Or AnsP2K = 8, ButtonColorGreen, ButtonColorRed)
+            Button.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K, ButtonColorGreen, ButtonColorRed)
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try

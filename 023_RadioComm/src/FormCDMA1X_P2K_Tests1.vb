@@ -301,14 +301,14 @@ Partial Friend Class FormCDMA1X_P2K_Tests1
 	Private Sub cmdInitHarness_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdInitHarness.Click
 		' Configures every CE bus line of port 00 as an output.
 		CommP2K("GPIO_TEST", AnsP2K, "020000FF00000100", "", True)
-		cmdInitHarness.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+		cmdInitHarness.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 		cmdUninitHarness.BackColor = ButtonColorOrig
 	End Sub
 
 	Private Sub cmdUninitHarness_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUninitHarness.Click
 		' Returns the CE bus lines of port 00 to inputs.
 		CommP2K("GPIO_TEST", AnsP2K, "020000FF00000000", "", True)
-		cmdUninitHarness.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+		cmdUninitHarness.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 		cmdInitHarness.BackColor = ButtonColorOrig
 	End Sub
 
@@ -336,7 +336,7 @@ Partial Friend Class FormCDMA1X_P2K_Tests1
 					Case Else : Pressed.Text = "Get Status"
 				End Select
 			Else
-				Pressed.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+				Pressed.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 			End If
 		Catch ex As Exception
 			ErrorHandler(ex, "", Nothing, Nothing)

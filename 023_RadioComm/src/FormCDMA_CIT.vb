@@ -566,7 +566,7 @@ Partial Friend Class FormCDMA_CIT
 	Private Sub cmdSetFlipOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipOpen.Click
 		Try
 			Call CommP2K("FLIP", AnsP2K, "40", "", True)
-			cmdSetFlipOpen.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+			cmdSetFlipOpen.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 			cmdSetFlipClosed.BackColor = ButtonColorOrig
 		Catch ex As Exception
 			ErrorHandler(ex, "", Nothing, Nothing)
@@ -576,7 +576,7 @@ Partial Friend Class FormCDMA_CIT
 	Private Sub cmdSetFlipClosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipClosed.Click
 		Try
 			Call CommP2K("FLIP", AnsP2K, "00", "", True)
-			cmdSetFlipClosed.BackColor = IIf(AnsP2K = 6, ButtonColorGreen, ButtonColorRed)
+			cmdSetFlipClosed.BackColor = IIf(AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K, ButtonColorGreen, ButtonColorRed)
 			cmdSetFlipOpen.BackColor = ButtonColorOrig
 		Catch ex As Exception
 			ErrorHandler(ex, "", Nothing, Nothing)

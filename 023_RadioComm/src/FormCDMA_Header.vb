@@ -25,10 +25,10 @@ Partial Friend Class FormCDMA_Header
     Private Sub cmdDataMode_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDataMode.Click
         Dim Ans As Integer
         'Expected answer
-        Ans = 8
+        Ans = TCStatusP2K.TCSuccess_DataP2K
         ' With the P2K05 command format the expected reply is 6 instead of 8. Any other AnsP2K
         ' counts as failure.
-        If CmdFormat = "P2K05" Then Ans = 6
+        If CmdFormat = "P2K05" Then Ans = TCStatusP2K.TCSuccess_NoDataP2K
         ' HexIn, HexOut and AnsP2K are not locals here, so each call overwrites them.
         HexIn = "41542B4D4F44453D310D0A"
         CommP2K("RAW_DATA", AnsP2K, HexIn, HexOut, True)

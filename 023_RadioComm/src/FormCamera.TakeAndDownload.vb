@@ -217,7 +217,7 @@ Partial Class FormCamera
                 ' An open counts as done when AnsP2K is 6 with any reply, or 8 with a reply of
                 ' exactly 00. Unlike the read, this test does not use ImageCodeStart, so it passes
                 ' under either command format.
-                If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
                 Else
                     ErrorString = "FSAC Open File command failed."
                     GoTo ERRHandler
@@ -226,7 +226,7 @@ Partial Class FormCamera
                 ' The Unicode open always uses the fixed 0001 prefix and ignores the AP/BP choice
                 ' in Resolution_Temp. The path gets an extra 0000 after the 00 already appended.
                 CommP2K("FSAC", AnsP2K, "0001" + "0012" + "0007" + "0707" + PictureString + "0000", HexOut)
-                If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+                If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
                 Else
                     ErrorString = "FSAC Open File command failed."
                     GoTo ERRHandler
@@ -263,7 +263,7 @@ Partial Class FormCamera
             Loop
 
             CommP2K("FSAC", AnsP2K, "" + Resolution_Temp + "0004", HexOut) 'Close file.
-            If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+            If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
             Else
                 ErrorString = "FSAC command to Close File failed."
                 GoTo ERRHandler
@@ -335,7 +335,7 @@ Partial Class FormCamera
                 ' 0013 where the ASCII form sends 0005.
                 CommP2K("FSAC", AnsP2K, "" + Resolution_Temp + "0013" + PictureString + "0000", HexOut) 'Delete file.
             End If
-            If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+            If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
             Else
                 ErrorString = "FSAC command to Delete File failed."
                 GoTo ERRHandler
@@ -544,7 +544,7 @@ ERRHandler:
             System.Windows.Forms.Application.DoEvents()
 
             CommP2K("FSAC", AnsP2K, "" + Resolution_Temp + "000000000000" + PictureString, HexOut)
-            If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+            If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
             Else
                 ErrorString = "FSAC Open File command failed."
                 GoTo ERRHandler
@@ -573,7 +573,7 @@ ERRHandler:
                 End If
             Loop
             CommP2K("FSAC", AnsP2K, "" + Resolution_Temp + "0004", HexOut) 'Close file.
-            If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+            If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
             Else
                 ErrorString = "FSAC command to Close File failed."
                 GoTo ERRHandler
@@ -624,7 +624,7 @@ ERRHandler:
             System.Windows.Forms.Application.DoEvents()
             ' Delete always uses the ASCII form.
             CommP2K("FSAC", AnsP2K, "" + Resolution_Temp + "0005" + PictureString, HexOut) 'Delete file.
-            If (AnsP2K = 6) Or (AnsP2K = 8 And HexOut = "00") Then
+            If (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K) Or (AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00") Then
             Else
                 ErrorString = "FSAC command to Delete File failed."
                 GoTo ERRHandler

@@ -320,7 +320,7 @@ AD_CONV_9999Option:
             CommP2K("AD_CONV", AnsP2K, tmphexin, HexOut, True)
             ' Only an AnsP2K of 6 shows a reading. Any other answer clears the box, so an old
             ' value is not left on screen.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ' For "00FF" the reply is shown as the returned hex. Every other parameter is
                 ' shown as a decimal number.
                 If tmphexin = "00FF" Then

@@ -210,7 +210,7 @@ Exit_Manual_Entry:
             Call CommP2K("RQ", AnsP2K, HexIn, HexOut, True)
             ' Only status 6 copies the reply into the data box; otherwise the box keeps what was
             ' sent.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 'ok
                 TextBoxRQData.Text = HexOut
             End If
@@ -313,7 +313,7 @@ Exit_Manual_Entry:
             ' Init and Stop use the same SCMP command and differ in the first byte: "00" here,
             ' "01" in Stop.
             Call CommP2K("SCMP", AnsP2K, "00" & HexChannel, "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonSCMPInit.BackColor = ButtonColorGreen
             Else
                 ButtonSCMPInit.BackColor = ButtonColorRed
@@ -330,7 +330,7 @@ Exit_Manual_Entry:
             ButtonSCMPStop.BackColor = ButtonColorOrig
 
             Call CommP2K("SCMP", AnsP2K, "010000", "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonSCMPStop.BackColor = ButtonColorGreen
             Else
                 ButtonSCMPStop.BackColor = ButtonColorRed
@@ -420,7 +420,7 @@ Exit_Manual_Entry:
             ' The command is "40", then the channel, the power level, and the optional slot.
             Call CommP2K("TLPB", AnsP2K, "40" & HexChannel & HexRFPowerLevel & HexTimeSlot, "", True)
 
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonTLPBStart.BackColor = ButtonColorGreen
             Else
                 ButtonTLPBStart.BackColor = ButtonColorRed
@@ -445,7 +445,7 @@ Exit_Manual_Entry:
             End If
 
             Call CommP2K("TLPB", AnsP2K, HexIn, "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 ButtonTLPBStop.BackColor = ButtonColorGreen
             Else
                 ButtonTLPBStop.BackColor = ButtonColorRed

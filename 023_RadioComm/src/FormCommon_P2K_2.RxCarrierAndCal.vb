@@ -111,7 +111,7 @@ Partial Friend Class FormCommon_P2K_2
 
 			' Only a status of 6 is decoded. On any other status the box stays empty because it
 			' was cleared above.
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				' The reply is read by fixed offsets: 2 chars path code, then 4 chars main RSSI,
 				' then 4 chars diversity RSSI. Both are signed 16-bit values with 8 fraction bits.
 				Select Case Mid(HexOut, 1, 2)
@@ -264,7 +264,7 @@ Partial Friend Class FormCommon_P2K_2
 			Me.RichTextBoxE_BLER.Clear()
 			Call CommP2K("E_BLER", AnsP2K, "01", HexOut, True)
 
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				' The reply is read by fixed 1-based offsets: 1-8 total, 9-16 good, 17-18 CQI,
 				' 19-22 RSRP, 23-26 RSRQ. Changing the reply layout means moving every offset
 				' below.

@@ -8,7 +8,7 @@ Partial Class FormCommon_P2K_4
 
             Call CommP2K("FLIP", AnsP2K, "00", "", True)
 
-            If AnsP2K = 6 Then       'Command Popul ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ButtonFLIPClosed.BackColor = ButtonColorGreen
             Else
                 ButtonFLIPClosed.BackColor = ButtonColorRed
@@ -53,7 +53,7 @@ Partial Class FormCommon_P2K_4
             Call CommP2K("FLIP", AnsP2K, "40", "", True)
 
             ' Any answer other than 6 shows red.
-            If AnsP2K = 6 Then       'Command Popul ACK
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ButtonFLIPOpen.BackColor = ButtonColorGreen
             Else
                 ButtonFLIPOpen.BackColor = ButtonColorRed
@@ -90,7 +90,7 @@ Partial Class FormCommon_P2K_4
 
             ' Only a Get ("01") with an ACK fills the boxes. A Set sends "00" first, so its reply
             ' is never parsed here.
-            If Mid(HexIn, 1, 2) = "01" And AnsP2K = 6 Then       'Command Popul ACK
+            If Mid(HexIn, 1, 2) = "01" And AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then       'Command Popul ACK
                 ' Each field is read only if the reply is long enough. A short reply leaves that
                 ' box unchanged.
                 If Len(HexOut) >= 4 Then
@@ -333,7 +333,7 @@ TryAgain:
 
             Call CommP2K("VERSION", AnsP2K, HexIn, HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 Then       'ACK, with data or without
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K Then       'ACK, with data or without
                 Select Case Mid(ComboBoxVERSION.Text, 1, 4)
                     Case "0001"
                         TextBoxVERSION.Text = Mid(HexOut, 3)

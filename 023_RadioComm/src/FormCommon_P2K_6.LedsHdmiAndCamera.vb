@@ -505,7 +505,7 @@ GetManualParameterInput: 'I shudda used a while loop
             ' so this splits the first 42 hex characters into three groups of 14 (7 bytes each),
             ' e.g. 42 characters become "1-14 15-28 29-42". A shorter reply gives shorter or empty
             ' groups without error.
-            If AnsP2K = 6 Then TextBoxTST_DISPGetDisplayConfig.Text = Mid(HexOut, 1, 14) & " " & Mid(HexOut, 1 + 14, 14) & " " & Mid(HexOut, 1 + 2 * 14, 14)
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then TextBoxTST_DISPGetDisplayConfig.Text = Mid(HexOut, 1, 14) & " " & Mid(HexOut, 1 + 14, 14) & " " & Mid(HexOut, 1 + 2 * 14, 14)
 
         Catch ex As Exception
             Call ErrorHandler(ex, "", Nothing, Nothing)

@@ -48,7 +48,7 @@ Partial Class FormGSM_1
             ' The command is "40", then the channel, the power level, and the optional slot.
             Call CommP2K("TLPB", AnsP2K, "40" & HexChannel & HexRFPowerLevel & HexTimeSlot, "", True)
 
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 cmdTLPBStart.BackColor = ButtonColorGreen
             Else
                 cmdTLPBStart.BackColor = ButtonColorRed
@@ -72,7 +72,7 @@ Partial Class FormGSM_1
             End If
 
             Call CommP2K("TLPB", AnsP2K, HexIn, "", True)
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 cmdTLPBStop.BackColor = ButtonColorGreen
             Else
                 cmdTLPBStop.BackColor = ButtonColorRed

@@ -21,7 +21,7 @@ Partial Class FormGSM_3
             Comm_P2K.CommP2K("RDELEM", AnsP2K, "0419000100000100", HexOut, True)
 
             ' Nothing is filled in unless AnsP2K is 8.
-            If AnsP2K = 8 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_DataP2K Then
 
                 ' The first 8 characters select the layout. "00000003" puts the counters at 9 and
                 ' 17 and uses 24-character records with two timestamps. Any other value shifts the

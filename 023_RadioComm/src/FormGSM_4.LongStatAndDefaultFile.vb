@@ -292,7 +292,7 @@ Partial Friend Class FormGSM_4
                 CommP2K("SUSPEND", AnsP2K, "00", HexOut, True)
 
                 ' Verify command was entered without error
-                If AnsP2K <> 6 Then
+                If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
                     FileClose(1)
                     MessageBox.Show("Radio failed to suspend.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub

@@ -915,7 +915,7 @@ Partial Class FormGSM_CIT
     Private Sub cmdSetFlipOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipOpen.Click
         Try
             Call CommP2K("FLIP", AnsP2K, "40", "", True)
-            If AnsP2K = 6 Then cmdSetFlipOpen.BackColor = ButtonColorGreen Else cmdSetFlipOpen.BackColor = ButtonColorRed
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then cmdSetFlipOpen.BackColor = ButtonColorGreen Else cmdSetFlipOpen.BackColor = ButtonColorRed
             cmdSetFlipClosed.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
@@ -925,7 +925,7 @@ Partial Class FormGSM_CIT
     Private Sub cmdSetFlipClosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetFlipClosed.Click
         Try
             Call CommP2K("FLIP", AnsP2K, "00", "", True)
-            If AnsP2K = 6 Then cmdSetFlipClosed.BackColor = ButtonColorGreen Else cmdSetFlipClosed.BackColor = ButtonColorRed
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then cmdSetFlipClosed.BackColor = ButtonColorGreen Else cmdSetFlipClosed.BackColor = ButtonColorRed
             cmdSetFlipOpen.BackColor = ButtonColorOrig
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)

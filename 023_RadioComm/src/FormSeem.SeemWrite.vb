@@ -125,7 +125,7 @@ Partial Friend Class FormSeem
 					'Exit Test Mode
 					CommP2K("SUSPEND", AnsP2K, "00", "", True)
 					' SUSPEND is checked against a fixed 6, not SEEMDataLengthOffset.
-					If AnsP2K <> 6 Then
+					If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K Then
 						IntResponse = MsgBox("SUSPEND failed.  Power cycle phone then try again.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Error")
 						GoTo SEEMWriteDone
 					End If

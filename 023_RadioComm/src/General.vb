@@ -438,7 +438,7 @@ Partial Module General
             For i = 0 To UBound(Lines)
                 If Trim(Lines(i)) <> "" Then
                     CommP2K("OPCODE=" & Mid(Trim(Lines(i)), 1, 4), AnsP2K, Mid(Trim(Lines(i)), 5), HexOut, True)
-                    If AnsP2K <> 6 And AnsP2K <> 8 Then
+                    If AnsP2K <> TCStatusP2K.TCSuccess_NoDataP2K And AnsP2K <> TCStatusP2K.TCSuccess_DataP2K Then
                         Flex = False
                         If LogFails And FormFlexPtr IsNot Nothing Then FormFlexPtr.txtFails.AppendText("Line " & (i + 1) & ": " & Lines(i) & vbCrLf)
                         If Not IgnoreFails Then Exit For
@@ -577,7 +577,7 @@ Partial Module General
             Select Case UCase(Trim(Fields(0)))
                 Case "P2K"
                     CommP2K(Fields(1), AnsP2K, Fields(2), HexOut, True)
-                    Pass = (AnsP2K = 6 Or AnsP2K = 8)
+                    Pass = (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K)
                 Case "QC"
                     CommQC(Fields(1), AnsQC, Fields(2), HexOut, True)
                     Pass = AnsQC
@@ -608,7 +608,7 @@ Partial Module General
                     Select Case ScriptType
                         Case "P2K"
                             CommP2K(Trim(Fields(0)), AnsP2K, Fields(1), HexOut, True)
-                            Pass = (AnsP2K = 6 Or AnsP2K = 8)
+                            Pass = (AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K)
                         Case "QC"
                             CommQC(Trim(Fields(0)), AnsQC, Fields(1), HexOut, True)
                             Pass = AnsQC

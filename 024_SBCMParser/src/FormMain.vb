@@ -161,7 +161,7 @@ Public Class FormMain
 
             ' And binds tighter than Or, so an answer of 6 passes whatever HexOut holds, while 8
             ' passes only with HexOut "00". The same test follows every FSAC call in this form.
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
             Else
                 ' Any failed step jumps to ErrorHere and leaves the button red, and the later
                 ' steps are not attempted.
@@ -175,7 +175,7 @@ Public Class FormMain
             CommP2K(Hex, AnsP2K, "000000020000002954686973206973206A757374206120706C616365686F6C64657220616E6420666C7566662064617461", _
                                        HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
             Else
                 Hex = "FSAC"
                 CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
@@ -186,7 +186,7 @@ Public Class FormMain
             Hex = "FSAC"
             CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
             Else
                 GoTo ErrorHere
             End If
@@ -240,7 +240,7 @@ ErrorHere:
             ' uses. The phone only acts on the change after a power cycle.
             CommP2K(Hex, AnsP2K, "00000005" & Scratch, HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
 
                 cmdDisableLogging.BackColor = ButtonColorGreen
                 lblStatus.Text = "Logging is disabled." & "  " & "Phone must be power cycled to stop logging."
@@ -275,7 +275,7 @@ ErrorHere:
             Hex = "FSAC"
             CommP2K(Hex, AnsP2K, "00000005" & Scratch, HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
 
                 cmdDeleteFile.BackColor = ButtonColorGreen
                 lblStatus.Text = "Log file deleted in radio."
@@ -519,7 +519,7 @@ ErrorHere:
             Hex = "FSAC"
             CommP2K(Hex, AnsP2K, "0000000000000000" & Scratch, HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 ' The local file is created, and overwritten, only after the phone file opened, so
                 ' a failed open leaves an existing .SBM untouched.
                 PhoneFileOpen = True
@@ -573,7 +573,7 @@ ExitHere2:
             CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
             PhoneFileOpen = False
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
             Else
                 RetVal = -3
                 GoTo ErrorHere
@@ -853,11 +853,11 @@ ErrorHere:
             ' lblStatus is left as it was.
             CommP2K(Hex, AnsP2K, "0000000000000000" & Scratch, HexOut, True)
 
-            If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                 Hex = "FSAC"
                 CommP2K(Hex, AnsP2K, "00000004", HexOut, True)
 
-                If AnsP2K = 6 Or AnsP2K = 8 And HexOut = "00" Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Or AnsP2K = TCStatusP2K.TCSuccess_DataP2K And HexOut = "00" Then
                     cmdEnableLogging.BackColor = ButtonColorGreen
                 Else
                     ' Exit Try leaves both buttons in their original colour when the close fails.

@@ -359,7 +359,7 @@ Partial Public Class FormMain
 
             ' Results are parsed only when AnsP2K is 6; any other value just prints the failure
             ' text.
-            If AnsP2K = 6 Then
+            If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                 'Number of AP info blocks returned
                 NumAPs = Hex2Dec(Mid(HexOut, 1, 4))
                 ' The first 4 hex characters hold the block count. HexOut is shortened in place,

@@ -23,7 +23,7 @@ Partial Public Class FormMain
                 CommP2K("WLAN", AnsP2K, "00010001", HexOut, True)
                 ' An answer of 6 from CommP2K is the only one treated as a delivered command; any
                 ' other value is red whatever HexOut holds.
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     If HexOut = "00" Then
                         ButtonFWDLNormal.BackColor = ButtonColorGreen
                     Else
@@ -56,7 +56,7 @@ Partial Public Class FormMain
                 End If
 
                 ' Green needs both a good answer and a polled status byte of 00.
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ' The status byte is the 19th byte of the polled hex, characters 37 and 38
                     ' (1-based Mid). Any reply shorter than 38 characters counts as a failure
                     ' rather than raising an error.
@@ -77,7 +77,7 @@ Partial Public Class FormMain
             Else   'Assume that Port Polling is NOT selected
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010001", HexOut, True)
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ButtonFWDLNormal.BackColor = ButtonColorGreen
                 Else
                     ButtonFWDLNormal.BackColor = ButtonColorRed
@@ -109,7 +109,7 @@ Partial Public Class FormMain
                 ' hex digits per character. The text box is not checked, so an empty name sends
                 ' the bare opcode.
                 CommP2K("WLAN", AnsP2K, "00010002" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     If HexOut = "00" Then
                         ButtonFWDLTestFile.BackColor = ButtonColorGreen
                     Else
@@ -136,7 +136,7 @@ Partial Public Class FormMain
                     Next
                 End If
 
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ' Same status-byte rule as the normal download: characters 37 and 38 of the
                     ' polled hex must be 00.
                     If Len(PollingHexData) >= 38 Then
@@ -156,7 +156,7 @@ Partial Public Class FormMain
             Else   'Assume that Port Polling is NOT selected
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010002" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ButtonFWDLTestFile.BackColor = ButtonColorGreen
                 Else
                     ButtonFWDLTestFile.BackColor = ButtonColorRed
@@ -185,7 +185,7 @@ Partial Public Class FormMain
                 ' Normal-file download is opcode 00010003 plus the filename in ASCII hex; the
                 ' polling, timeout and colour rules match the other two download handlers.
                 CommP2K("WLAN", AnsP2K, "00010003" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     If HexOut = "00" Then
                         ButtonFWDLNormalFile.BackColor = ButtonColorGreen
                     Else
@@ -212,7 +212,7 @@ Partial Public Class FormMain
                     Next
                 End If
 
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     If Len(PollingHexData) >= 38 Then
                         If Mid(PollingHexData, 37, 2) = "00" Then
                             ButtonFWDLNormalFile.BackColor = ButtonColorGreen
@@ -230,7 +230,7 @@ Partial Public Class FormMain
             Else   'Assume that Port Polling is NOT selected
                 CmdTimeout = 15
                 CommP2K("WLAN", AnsP2K, "00010003" & Ascii2Hex(TextBoxFWDLFilename.Text), HexOut, True)
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ButtonFWDLNormalFile.BackColor = ButtonColorGreen
                 Else
                     ButtonFWDLNormalFile.BackColor = ButtonColorRed

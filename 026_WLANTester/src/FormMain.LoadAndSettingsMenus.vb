@@ -543,7 +543,7 @@ Partial Public Class FormMain
                 CommP2K("WLAN", AnsP2K, "00010000", HexOut, True)
 
                 'check the answer
-                If AnsP2K = 6 Then
+                If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                     ' In the WLAN submenu path, a pass needs both AnsP2K = 6 and a HexOut of
                     ' exactly "00".
                     If HexOut = "00" Then
@@ -606,7 +606,7 @@ Partial Public Class FormMain
 
 
                     'check the answer
-                    If AnsP2K = 6 Then
+                    If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 
 
                         ' PollingHexData is read as hex text. Mid(PollingHexData, 37, 2) takes
@@ -642,7 +642,7 @@ Partial Public Class FormMain
                     CommP2K("WLAN", AnsP2K, "00010000", HexOut, True)
 
                     'check the answer
-                    If AnsP2K = 6 Then
+                    If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
                         'set the background color to GREEN
                         ButtonFWDLTest.BackColor = ButtonColorGreen
                     Else

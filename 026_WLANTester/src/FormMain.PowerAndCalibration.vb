@@ -275,7 +275,7 @@ Partial Public Class FormMain
 			' Success here depends on the AnsP2K code, not on the first two characters of HexOut.
 			' The whole HexOut string becomes the register value, so a later Write sends it back
 			' unchanged.
-			If AnsP2K = 6 Then
+			If AnsP2K = TCStatusP2K.TCSuccess_NoDataP2K Then
 				ButtonChipRegisterQuery.BackColor = ButtonColorGreen
 				TextBoxChipRegisterValue.Text = HexOut
 			Else

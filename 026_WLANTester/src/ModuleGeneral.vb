@@ -171,7 +171,7 @@ Module ModuleGeneral
 
                     PrintStatus("LINEFEED", 3)
 
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 ElseIf CmdStatus = TCStatusP2K.TCSuccess_FailBitSet Then
 
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 3)
@@ -180,7 +180,7 @@ Module ModuleGeneral
 
                     PrintStatus("LINEFEED", 3)
 
-                    Cans = 6
+                    Cans = TCStatusP2K.TCSuccess_NoDataP2K
                 Else
 
                     PrintStatus(Cmd & " ==>SUCCESSFUL", 1)
@@ -199,7 +199,7 @@ Module ModuleGeneral
             End If
 10:
             ' Polling runs only when Cans is 6 or 8. The flag-bit statuses above map to 6.
-            If (Cans = 6 Or Cans = 8) And Poll_After_Command Then
+            If (Cans = TCStatusP2K.TCSuccess_NoDataP2K Or Cans = TCStatusP2K.TCSuccess_DataP2K) And Poll_After_Command Then
                 If CommMode = CommModeType.PSTTCPIPUSB Or CommMode = CommModeType.PSTUSB Then
                     ' PST modes leave early, but still clear PollingHexData and reset the cursor
                     ' so no stale polled data or wait cursor remains.
