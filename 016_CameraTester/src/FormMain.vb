@@ -513,7 +513,6 @@ Public Class FormMain
         Dim fileSize As Long
         Dim stream As System.IO.FileStream
         Dim ActualPic() As Byte
-        Dim TotalSize As String
         Dim i As Integer
         Dim PictureString As String
         Dim Temp As String = ""
@@ -926,9 +925,7 @@ Public Class FormMain
             intLen = Len(hold) / 2
 
             For p = 1 To intLen ' Use two characters at a time for one byte.
-                TotalSize = Mid(hold, 2 * p - 1, 2)
-
-                ActualPic(z) = Hex2Dec(TotalSize)
+                ActualPic(z) = Hex2Dec(Mid(hold, 2 * p - 1, 2))
                 z = z + 1
             Next p
 
@@ -1043,7 +1040,6 @@ ERRHandler:
         Dim fileSize As Long
         Dim stream As System.IO.FileStream
         Dim ActualPic() As Byte
-        Dim TotalSize As String
         Dim i As Integer
         Dim PictureString As String
         Dim Resolution_Temp As String = ""
@@ -1233,9 +1229,7 @@ ERRHandler:
             intLen = Len(hold) / 2
 
             For p = 1 To intLen ' Use two characters at a time for one byte.
-                TotalSize = Mid(hold, 2 * p - 1, 2)
-
-                ActualPic(z) = Hex2Dec(TotalSize)
+                ActualPic(z) = Hex2Dec(Mid(hold, 2 * p - 1, 2))
                 z = z + 1
 
             Next p

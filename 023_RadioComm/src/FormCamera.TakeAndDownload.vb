@@ -11,7 +11,6 @@ Partial Class FormCamera
         Dim fileSize As Long
         Dim stream As System.IO.FileStream
         Dim ActualPic() As Byte
-        Dim TotalSize As String
         Dim i As Integer
         Dim PictureString As String
         Dim Temp As String = ""
@@ -404,9 +403,7 @@ Partial Class FormCamera
             intLen = Len(hold) / 2
 
             For p = 1 To intLen ' Use two characters at a time for one byte.
-                TotalSize = Mid(hold, 2 * p - 1, 2)
-
-                ActualPic(z) = Hex2Dec(TotalSize)
+                ActualPic(z) = Hex2Dec(Mid(hold, 2 * p - 1, 2))
                 z = z + 1
             Next p
 
@@ -478,7 +475,6 @@ ERRHandler:
         Dim fileSize As Long
         Dim stream As System.IO.FileStream
         Dim ActualPic() As Byte
-        Dim TotalSize As String
         Dim i As Integer
         Dim PictureString As String
         Dim Resolution_Temp As String = ""
@@ -663,9 +659,7 @@ ERRHandler:
             intLen = Len(hold) / 2
 
             For p = 1 To intLen ' Use two characters at a time for one byte.
-                TotalSize = Mid(hold, 2 * p - 1, 2)
-
-                ActualPic(z) = Hex2Dec(TotalSize)
+                ActualPic(z) = Hex2Dec(Mid(hold, 2 * p - 1, 2))
                 z = z + 1
 
             Next p
