@@ -973,7 +973,7 @@ ExitSub:
                             ' The body is nine one-byte fields. Only the first one is decoded to
                             ' text; the rest are shown as raw hex.
                             batt_indicationstring = Mid(thefilecontents, 5, 18)
-                            thefilecontents = Mid(thefilecontents, 25) 'chop the string up so that we don't parse this string again
+                            thefilecontents = Mid(thefilecontents, 23) 'chop the string up so that we don't parse this string again
 
                             Call AddDatatoOutput("-------------") 'add divider before start of new record
                             Call AddDatatoOutput("SBCM_DIAG_RECORD_BATTERY_INDICATION")

@@ -116,10 +116,13 @@ Public Class SBCMParserTests
             End Sub)
     End Sub
 
+    ' A battery indication (type and nine one-byte fields) with a buffer overflow after it.
+    Private Const Battery As String = "0005" & "050102030405060701" & "FFFF"
+
     <Fact>
     Public Sub ParseLogFromComputer()
         Dim File As String = NewLogFile()
-        IO.File.WriteAllLines(File, {Header, Records})
+        IO.File.WriteAllLines(File, {Header, Records, Battery})
         Run(Sub(F)
                 AnswerFileDialog(File)
                 Click(F, "cmdParsefromComputer")
@@ -130,6 +133,10 @@ Public Class SBCMParserTests
                                             "SBCM_DIAG_RECORD_LOG_BUFFER_OVERFLOW", "SBCM_DIAG_RECORD_CHARGER_RESET", "Timestamp:" & vbTab & "0h 2m 0.0s", "Done parsing data at"}
                     Assert.Contains(Line, Report)
                 Next
+                ' The record after the 11-byte battery indication is read from its first byte.
+                Dim Indication As Integer = Report.IndexOf("SBCM_DIAG_RECORD_BATTERY_INDICATION")
+                Assert.Contains("ext pwr present:" & vbTab & "0x01", Report.Substring(Indication))
+                Assert.Contains("SBCM_DIAG_RECORD_LOG_BUFFER_OVERFLOW", Report.Substring(Indication))
             End Sub)
     End Sub
 
