@@ -125,10 +125,12 @@ Public Class ClassStartUp
                 Select Case CommType
                     Case "QC"
 
-                        ' At most two SetupUSBMode attempts per call; after that the loop stops
-                        ' waiting and goes on to the restart step below.
+                        ' At most two SetupUSBMode attempts per call; after that the enumeration
+                        ' has failed and the function returns 0.
                         If QCEnumCount >= 2 Then
-                            Exit Do
+                            PrintStatus("NEW", 2)
+                            PrintStatus("Failed - USB Enumeration", 2)
+                            Return 0
                         End If
 
                         QCEnumCount += 1
@@ -150,7 +152,9 @@ Public Class ClassStartUp
 
                     Case Else
                         If QCEnumCount >= 2 Then
-                            Exit Do
+                            PrintStatus("NEW", 2)
+                            PrintStatus("Failed - USB Enumeration", 2)
+                            Return 0
                         End If
 
                         QCEnumCount += 1
