@@ -1003,7 +1003,7 @@ ExitSub:
                             Call AddDatatoOutput("ext pwr present:" & vbTab & "0x" & Mid(batt_indicationstring, 17, 2))
 
                             Call AddDatatoOutput("-------------") 'add divider at end
-                            NumberofBytesProcessed = NumberofBytesProcessed + 9
+                            NumberofBytesProcessed = NumberofBytesProcessed + 11
 
                         Case "0006"
                             'SBCM_DIAG_RECORD_BRT_DATA
