@@ -49,14 +49,16 @@ Partial Public Class FormCDMA1X_Diag3
                 For YY = 0 To 12 Step 4
                     ' Mid returns a shorter or empty string when the text ends early. A word cut
                     ' short by the edit therefore differs from its baseline and is sent with what
-                    ' remains. Characters past position 32 are never compared or sent.
+                    ' remains, padded after its last digit with "0" to the four bytes the length
+                    ' gives, so each byte left keeps its address. Characters past position 32 are
+                    ' never compared or sent.
                     If Not Mid(General.StripSpaces(Me.txtData1.Text), ii3, 8) = Mid(Line1Data, ii3, 8) Then
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
                         ' The address is MemAdd + YY, not MemAdd, so each Poke lands on its own
                         ' word only.
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData1.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData1.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -81,7 +83,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData2.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData2.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -105,7 +107,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData3.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData3.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -128,7 +130,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData4.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData4.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -152,7 +154,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData5.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData5.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -175,7 +177,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData6.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData6.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -198,7 +200,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData7.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData7.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -221,7 +223,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData8.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData8.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -244,7 +246,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData9.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData9.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -268,7 +270,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData10.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData10.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -290,7 +292,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData11.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData11.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -312,7 +314,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData12.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData12.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -334,7 +336,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData13.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData13.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -356,7 +358,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData14.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData14.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -378,7 +380,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData15.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData15.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -400,7 +402,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData16.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData16.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -422,7 +424,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData17.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData17.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -444,7 +446,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData18.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData18.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -466,7 +468,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData19.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData19.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If
@@ -488,7 +490,7 @@ Partial Public Class FormCDMA1X_Diag3
 
                         'Modify corresponding data address in HexOut and increment address
                         Qmode = "Poke"
-                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(General.StripSpaces(Me.txtData20.Text), ii3, 8)
+                        QCmd = ByteSwap(Dec2Hex(MemAdd + YY, 4)) & "04" & Mid(Mid(General.StripSpaces(Me.txtData20.Text), ii3, 8) & "00000000", 1, 8)
                         WritePort = True
                         CommQC(Qmode, AnsQC, QCmd, HexOut, WritePort)
                     End If

@@ -150,14 +150,18 @@ Public Class RadioCommCdmaBTests
         Assert.Equal("QC|DirectedTest|02001B0100000000", Cmds().Last())
     End Sub
 
+    ' A word cut short on the line is poked as four bytes, its last ones "00".
     <Fact>
-    Public Sub Diag3PeeksTheMemoryViewerAddresses()
+    Public Sub Diag3PeeksTheMemoryViewerAddressesAndPokesAnEditedWord()
         Dim P As Form = Page("Diag3")
         Ctl(P, "txtAddress1").Text = "12345678"
-        Reply("Peek", "78563412", 8, "000000000000414243")
+        Reply("Peek", "78563412", 8, "000000000000" & "4142434445464748494A4B4C4D4E4F50")
         Click(P, "cmdMemoryViewer")
         Assert.Equal("QC|Peek|785634121000", Cmds().First())
         Assert.StartsWith("41 42 43", Ctl(P, "txtData1").Text)
+        Ctl(P, "txtData1").Text = "41 42 43 44 45 46 47 48 49 4A 4B 4C 4D 4E 4F"
+        Click(P, "cmdMemoryViewerSet")
+        Assert.Equal("QC|Poke|84563412044D4E4F00", Cmds().Last())
     End Sub
 
     <Fact>
