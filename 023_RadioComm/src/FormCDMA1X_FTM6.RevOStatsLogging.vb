@@ -114,9 +114,9 @@ LoopBackUp:
 						' unparsed.
 						If Len(ModuleGlobalVariables.HexOut) < 791 Then Exit Do
 					Else
-						' A second marker before character 810 means the current packet is cut
-						' short. Drop everything before that marker and rescan.
-						If InStr(Position + 3, ModuleGlobalVariables.HexOut, "1000900190018410") < 810 Then
+						' A second marker starting less than 809 characters after this one means the
+						' current packet is cut short. Drop everything before that marker and rescan.
+						If InStr(Position + 3, ModuleGlobalVariables.HexOut, "1000900190018410") - Position + 1 < 810 Then
 							ModuleGlobalVariables.HexOut = Mid(ModuleGlobalVariables.HexOut, InStr(Position + 3, ModuleGlobalVariables.HexOut, "1000900190018410"))
 							GoTo LoopBackUp
 						End If

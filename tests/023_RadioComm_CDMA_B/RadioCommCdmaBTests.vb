@@ -136,6 +136,19 @@ Public Class RadioCommCdmaBTests
         Assert.StartsWith("QC|FTM_MOD_RTC|0401", Cmds()(1))
     End Sub
 
+    ' A Rev 0 packet cut short by the next marker is dropped also after leading data, and the
+    ' next whole packet is shown.
+    <Fact>
+    Public Sub FTM6DropsACutShortRevOPacketAfterLeadingData()
+        Dim P As Form = Page("FTM6")
+        Click(P, "cmdEnableLogging")
+        Dim Marker As String = "1000900190018410"
+        Reply("LOG", "", 0, New String("0"c, 800) & Marker & New String("0"c, 400) & Marker & New String("0"c, 48) & "05000000" & New String("0"c, 740))
+        Invoke(P, "Timer1_Tick", P, EventArgs.Empty)
+        Click(P, "cmdDisableLogging")
+        Assert.Equal(5, CInt(Ctl(P, "DataGridTCStats").Item(0, 1)))
+    End Sub
+
     <Fact>
     Public Sub Diag1ShowsThePhoneStatusAndSendsDirectedTestParameters()
         Dim P As Form = Page("Diag1")
