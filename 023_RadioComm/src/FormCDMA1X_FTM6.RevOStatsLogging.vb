@@ -452,7 +452,8 @@ SkipOverStuff:
 
     ''' <summary>
     ''' Pauses the timer for the current mode while the reset command is sent, so a tick can't use
-    ''' HexOut at the same time. An EVDOMode other than "O" or "A" pauses nothing.
+    ''' HexOut at the same time, and starts it again after the Try even when the reset fails. An
+    ''' EVDOMode other than "O" or "A" pauses nothing.
     ''' </summary>
     Private Sub cmdResetTCStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetTCStats.Click
         Try
@@ -472,16 +473,16 @@ SkipOverStuff:
             ' flag before this handler returns.
             StatsResetatSeqNumber = SequenceNumber
 
-            If EVDOMode = "O" Then
-                Timer1.Enabled = True
-            ElseIf EVDOMode = "A" Then
-                Timer2.Enabled = True
-            End If
-
             ResetStats = True
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)
         End Try
+
+        If EVDOMode = "O" Then
+            Timer1.Enabled = True
+        ElseIf EVDOMode = "A" Then
+            Timer2.Enabled = True
+        End If
     End Sub
 	
 
