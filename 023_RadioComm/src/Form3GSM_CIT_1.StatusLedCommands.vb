@@ -214,10 +214,9 @@ TryAgain:
         Try
             If Form3GSM_CIT_1Ptr Is Nothing Then Exit Sub
             If sender.checked = True Then
-                ' Same payloads as the fun-light Red (on) and Black (off) boxes.
-                Call CommP2K("LEDS", AnsP2K, "060701", "", True)
+                Call CommP2K("LEDS", AnsP2K, "0501", "", True)
             Else
-                Call CommP2K("LEDS", AnsP2K, "060700", "", True)
+                Call CommP2K("LEDS", AnsP2K, "0500", "", True)
             End If
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)

@@ -68,7 +68,9 @@ Public Class RadioCommOtherTests
         Dim P As Form = Page(6, "Form3GSM_Header", "Form3GSM_CIT_1")
         Ctl(P, "CheckBoxLEDSFunLightsBlue").Checked = True
         Ctl(P, "CheckBoxLEDSFunLightsBlue").Checked = False
-        Assert.Equal({"P2K|LEDS|1401", "P2K|LEDS|1400"}, Cmds("LEDS"))
+        Ctl(P, "CheckBoxLEDSExtKeypad").Checked = True
+        Ctl(P, "CheckBoxLEDSExtKeypad").Checked = False
+        Assert.Equal({"P2K|LEDS|1401", "P2K|LEDS|1400", "P2K|LEDS|0501", "P2K|LEDS|0500"}, Cmds("LEDS"))
     End Sub
 
     <Fact>
