@@ -236,11 +236,11 @@ Partial Friend Class FormCommon_P2K_5
 
             Select Case HexOut
                 Case Is = "00"
-                    TextBoxDIVERSITY.Text = "None"
+                    TextBoxDOCK.Text = "None"
                 Case Is = "01"
-                    TextBoxDIVERSITY.Text = "Desk"
+                    TextBoxDOCK.Text = "Desk"
                 Case Is = "02"
-                    TextBoxDIVERSITY.Text = "Car"
+                    TextBoxDOCK.Text = "Car"
             End Select
         Catch exc As Exception
             Call ErrorHandler(exc, "", Nothing, Nothing)

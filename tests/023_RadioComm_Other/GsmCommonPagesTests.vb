@@ -74,6 +74,15 @@ Partial Public Class RadioCommOtherTests
     End Sub
 
     <Fact>
+    Public Sub CommonPage5ShowsTheDockStateInItsOwnBox()
+        Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_5")
+        Ctl(P, "TextBoxDIVERSITY").Text = "Main"
+        Reply("DOCK", "00", 8, "02")
+        Click(P, "ButtonDOCK")
+        Assert.Equal({"Car", "Main"}, {Ctl(P, "TextBoxDOCK").Text, Ctl(P, "TextBoxDIVERSITY").Text})
+    End Sub
+
+    <Fact>
     Public Sub ThreeGAnd3GSMPage2SendTheChosenTstMsdGetParameter()
         For Each Names As String() In {New String() {"5", "Form3G_Header", "Form3G_2"}, New String() {"6", "Form3GSM_Header", "Form3GSM_GSM_2"}}
             Dim P As Form = Page(CInt(Names(0)), Names(1), Names(2))
