@@ -60,9 +60,9 @@ Partial Friend Class FormCommon_P2K_5
             Select Case HexOut
                 ' Any other response leaves the previous text in place.
                 Case "00"
-                    TextBoxDIVERSITY.Text = "Disconnected"
+                    TextBoxRF_PROBE.Text = "Disconnected"
                 Case "01"
-                    TextBoxDIVERSITY.Text = "Connected"
+                    TextBoxRF_PROBE.Text = "Connected"
             End Select
         Catch ex As Exception
             ErrorHandler(ex, "", Nothing, Nothing)

@@ -74,12 +74,14 @@ Partial Public Class RadioCommOtherTests
     End Sub
 
     <Fact>
-    Public Sub CommonPage5ShowsTheDockStateInItsOwnBox()
+    Public Sub CommonPage5ShowsTheDockAndRfProbeStatesInTheirOwnBoxes()
         Dim P As Form = Page(7, "FormCommon_Header", "FormCommon_P2K_5")
         Ctl(P, "TextBoxDIVERSITY").Text = "Main"
         Reply("DOCK", "00", 8, "02")
+        Reply("RF_PROBE", "0000", 8, "01")
         Click(P, "ButtonDOCK")
-        Assert.Equal({"Car", "Main"}, {Ctl(P, "TextBoxDOCK").Text, Ctl(P, "TextBoxDIVERSITY").Text})
+        Click(P, "ButtonRF_PROBE")
+        Assert.Equal({"Car", "Connected", "Main"}, {Ctl(P, "TextBoxDOCK").Text, Ctl(P, "TextBoxRF_PROBE").Text, Ctl(P, "TextBoxDIVERSITY").Text})
     End Sub
 
     <Fact>
