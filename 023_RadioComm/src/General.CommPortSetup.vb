@@ -114,9 +114,11 @@ SavePortSettings:
     Sub SetBaudRate(ByRef Baud_Rate As Integer, ByRef DispResults As Boolean)
 
         Try
-            ' Only 38400 and 115200 have a code here; for any other rate HexIn keeps its previous
-            ' value.
+            ' Only 19200, 38400 and 115200 have a code here; for any other rate HexIn keeps its
+            ' previous value.
             Select Case Baud_Rate
+                Case 19200
+                    HexIn = "0200"
                 Case 38400
                     HexIn = "0300"
                 Case 115200

@@ -51,6 +51,13 @@ Public Class RadioCommCoreTests
         Assert.Contains("P2K|SetupComPort|1|19200", Log())
         Assert.Equal(" Mode: RS232 ", Panel("StatusBarCM"))
         Assert.Equal("1", Setting("CommMode"))
+        ' a rate set on the handset, then the port reopened at it (General.SetBaudRate)
+        ClearLog()
+        Dim General As Type = G.Assembly.GetType("RadioComm.General")
+        OnUi(Sub() Invoke(General, "SetBaudRate", 115200, True))
+        OnUi(Sub() Invoke(General, "SetBaudRate", 19200, True))
+        Assert.Equal({"QC|PhoneT_SetBaudRate|0500", "P2K|SetupComPort|1|115200", "QC|PhoneT_SetBaudRate|0200", "P2K|SetupComPort|1|19200"},
+                     Sent().Where(Function(L) L.Contains("BaudRate|") OrElse L.Contains("SetupComPort")).ToArray())
         ClearLog()
         Menu("MenuToggleOnOff")
         Assert.Contains("P2K|ToggleDTRLine|", Log())
