@@ -429,9 +429,11 @@ Partial Friend Class FormCDMA1X_PhoneT2
 
             If AnsQC Then
 
-                ' Only codes "03" and "05" change BaudRate. Any other code reopens the port at the
-                ' current rate.
+                ' Only codes "02", "03" and "05" change BaudRate. Any other code reopens the port at
+                ' the current rate.
                 Select Case Mid(comboSetBaudRate.Text, 1, 2)
+                    Case "02"
+                        BaudRate = 19200
                     Case "03"
                         BaudRate = 38400
                     Case "05"

@@ -51,12 +51,22 @@ Public Class RadioCommCoreTests
         Assert.Contains("P2K|SetupComPort|1|19200", Log())
         Assert.Equal(" Mode: RS232 ", Panel("StatusBarCM"))
         Assert.Equal("1", Setting("CommMode"))
-        ' a rate set on the handset, then the port reopened at it (General.SetBaudRate)
+        ' a rate set on the handset, then the port reopened at it (General.SetBaudRate, PhoneT 2)
         ClearLog()
         Dim General As Type = G.Assembly.GetType("RadioComm.General")
         OnUi(Sub() Invoke(General, "SetBaudRate", 115200, True))
         OnUi(Sub() Invoke(General, "SetBaudRate", 19200, True))
-        Assert.Equal({"QC|PhoneT_SetBaudRate|0500", "P2K|SetupComPort|1|115200", "QC|PhoneT_SetBaudRate|0200", "P2K|SetupComPort|1|19200"},
+        OnUi(Sub()
+                 Dim T2 As Form = CType(Activator.CreateInstance(G.Assembly.GetType("RadioComm.FormCDMA1X_PhoneT2")), Form)
+                 T2.Show()
+                 For Each I As Integer In {5, 2}
+                     Ctl(T2, "comboSetBaudRate").SelectedIndex = I
+                     Click(T2, "cmdSetBaudRate")
+                 Next
+                 T2.Close()
+             End Sub)
+        Assert.Equal({"QC|PhoneT_SetBaudRate|0500", "P2K|SetupComPort|1|115200", "QC|PhoneT_SetBaudRate|0200", "P2K|SetupComPort|1|19200",
+                      "QC|PhoneT_SetBaudRate|0500", "P2K|SetupComPort|1|115200", "QC|PhoneT_SetBaudRate|0200", "P2K|SetupComPort|1|19200"},
                      Sent().Where(Function(L) L.Contains("BaudRate|") OrElse L.Contains("SetupComPort")).ToArray())
         ClearLog()
         Menu("MenuToggleOnOff")
