@@ -69,7 +69,7 @@ Module ModuleConversions
             Dim t As String
             Dim BinStr As String
             Dim b As Long
-            Dim D As Long
+            Dim D As Decimal
             Dim i As Integer
             D = DecNum
             ' Negatives become two's complement in the smallest width that holds them, e.g. -1
@@ -81,7 +81,7 @@ Module ModuleConversions
                     Case Is >= -2147483648
                         D = 2 ^ 32 + DecNum
                     Case Is >= Long.MinValue
-                        D = 2 ^ 64 + DecNum
+                        D = 18446744073709551616D + DecNum
                 End Select
             End If
             BinStr = ""
