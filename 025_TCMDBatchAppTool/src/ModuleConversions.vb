@@ -252,7 +252,7 @@ Module ModuleConversions
             ErrorHandler(ex, identifier)
         End Try
     End Sub
-    Public Function Bin2Dec(ByRef BinNum As String) As Integer
+    Public Function Bin2Dec(ByRef BinNum As String) As Long
         Try
             Dim i As Integer 'loop counter
             Dim RV As Long
@@ -262,8 +262,9 @@ Module ModuleConversions
             BL = Len(BinNum)
             SC = 0
             ' Input is padded to 16, 32 or 64 digits, and a leading 1 means a negative two's
-            ' complement value: sixteen 1s give 65535 - 65536 = -1. BinNum is ByRef, so the
-            ' caller's string is padded too. Errors return 0.
+            ' complement value: sixteen 1s give 65535 - 65536 = -1. At 64 digits the top bit's shift
+            ' gives the sign itself. BinNum is ByRef, so the caller's string is padded too. Errors
+            ' return 0.
             Select Case BL
                 Case Is <= 16
                     BinNum = New String("0", 16 - BL) & BinNum
@@ -280,7 +281,7 @@ Module ModuleConversions
             End If
             RV = 0
             For i = 1 To BL
-                RV = RV + Mid(BinNum, i, 1) * (2 ^ (BL - i))
+                RV = RV + (CLng(Mid(BinNum, i, 1)) << (BL - i))
             Next
             If SC = 1 Then
                 Bin2Dec = RV - CV

@@ -109,4 +109,19 @@ Public Class BatchToolTests
         Assert.Contains(Sent(), Function(L) L.StartsWith("P2K|BATCH|0000") AndAlso L.Contains("0001" & String.Concat("a:/test.bat".Select(Function(C) "00" & Asc(C).ToString("X2"))) & "0000"))
     End Sub
 
+    ' Values beyond 32 bits take 64 binary digits and come back, a negative one as its two's
+    ' complement.
+    <Fact>
+    Public Sub BinaryConversionsKeep64BitValues()
+        WithTool(Sub(F)
+                     Dim Conv As Type = ModuleType(F.GetType().Assembly, "ModuleConversions")
+                     For Each V As Long In {5000000000, -5000000000}
+                         Dim Bits As String = Invoke(Conv, "Dec2Bin", V)
+                         Assert.Equal(Convert.ToString(V, 2).PadLeft(64, "0"c), Bits)
+                         Assert.Equal(V, CLng(Invoke(Conv, "Bin2Dec", Bits)))
+                     Next
+                 End Sub)
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
 End Class
