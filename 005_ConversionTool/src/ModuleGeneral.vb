@@ -593,7 +593,7 @@ Module ModuleGeneral
 
 
             Dim J As Integer
-            Dim i, NegMask, Temp As Long
+            Dim i, NegMask As Long, Temp As Decimal
             Dim Tempstr, Ostr As String
 
             ' Get rid of negative numbers temporarily
@@ -609,7 +609,7 @@ Module ModuleGeneral
                     Case -2147483648 To -1
                         Temp = 4294967296# + DecNum
                     Case Is < -2147483648
-                        Temp = 18446744073709551616# + DecNum
+                        Temp = 18446744073709551616D + DecNum
                 End Select
             End If
 
