@@ -707,7 +707,7 @@ Module ModuleGeneral
     ''' value comes out negative. "1111111111111111" gives 65535 - 65536 = -1, but "11111111" gives
     ''' 255.
     ''' </summary>
-    Public Function Bin2Dec(ByRef BinNum As String) As Integer
+    Public Function Bin2Dec(ByRef BinNum As String) As Long
         ' Takes String BinNum and converts it into an integer
         Try
 
@@ -737,9 +737,9 @@ Module ModuleGeneral
 
             TempVal = 0
 
-            ' Do the binary to decimal conversion
+            ' Do the binary to decimal conversion; at 64 digits the top bit's shift gives the sign
             For i = 1 To LenVal
-                TempVal = TempVal + CDbl(Mid(BinNum, i, 1)) * (2 ^ (LenVal - i))
+                TempVal = TempVal + (CLng(Mid(BinNum, i, 1)) << (LenVal - i))
             Next
 
             'Output data

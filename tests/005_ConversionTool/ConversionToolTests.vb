@@ -133,4 +133,23 @@ Public Class ConversionToolTests
             End Sub)
     End Sub
 
+    ' Values beyond 32 bits take 64 binary digits and come back, a negative one as its two's
+    ' complement.
+    <Fact>
+    Public Sub BaseConversionKeeps64BitValues()
+        ModalUi.Run(Sub() ModalUi.WhileModal(Sub() StartApplet("ConversionTool.dll"),
+                                             Sub()
+                                                 Dim F As Object = Windows.Forms.Application.OpenForms(0)
+                                                 Tab(F, "TabPageStrings")
+                                                 For Each V As Long In {5000000000, -5000000000}
+                                                     Ctl(F, "txtBaseConv").Text = CStr(V)
+                                                     Ctl(F, "optBaseBin").Checked = True
+                                                     Assert.Equal(Convert.ToString(V, 2).PadLeft(64, "0"c), Ctl(F, "txtBaseConv").Text)
+                                                     Ctl(F, "optBaseDec").Checked = True
+                                                     Assert.Equal(CStr(V), Ctl(F, "txtBaseConv").Text)
+                                                 Next
+                                             End Sub))
+        Assert.Empty(ModalUi.Messages)
+    End Sub
+
 End Class
