@@ -1663,10 +1663,10 @@ ExitParse:
             Dim TempData1 As Integer
             Dim i As Integer
             Dim TempValue As String
-            Dim templongnum As Integer
+            Dim templongnum As Decimal
 
             templongnum = DecNum
-            ' Negative inputs are turned into their unsigned 16- or 32-bit form before the bits
+            ' Negative inputs are turned into their unsigned 16-, 32- or 64-bit form before the bits
             ' are extracted. Example: -1 becomes 65535, which gives sixteen 1s.
             Select Case DecNum
                 Case Is < 0
@@ -1676,7 +1676,7 @@ ExitParse:
                         Case Is >= -2147483648
                             templongnum = 4294967296 + DecNum
                         Case Is >= Long.MinValue
-                            templongnum = 1.8446744073709552E+19 + DecNum
+                            templongnum = 18446744073709551616D + DecNum
                     End Select
             End Select
             Ans = ""
