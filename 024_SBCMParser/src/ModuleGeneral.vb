@@ -1717,7 +1717,7 @@ ExitParse:
     ''' Converts a string of 0s and 1s to a number and reads a leading 1 as the sign. Example: "11"
     ''' is padded to 16 characters and gives 3. On failure it returns 0.
     ''' </summary>
-    Function Bin2Dec(ByRef BinNum As String) As Integer
+    Function Bin2Dec(ByRef BinNum As String) As Long
         Try
             Dim TempData1 As Short
             Dim Ans As Long
@@ -1737,8 +1737,8 @@ ExitParse:
                     BinNum = New String("0"c, 32 - TempData1) & BinNum
                     HexValue = 4294967296
                 Case Else
-                    ' Over 32 characters HexValue stays 0, so no sign adjustment is made at this
-                    ' width.
+                    ' Over 32 characters HexValue stays 0: at 64 the top bit's shift gives the sign
+                    ' itself.
                     BinNum = New String("0"c, 64 - TempData1) & BinNum
             End Select
 
@@ -1752,7 +1752,7 @@ ExitParse:
 
             Ans = 0
             For i = 1 To TempData1
-                Ans = Ans + Mid(BinNum, i, 1) * 2 ^ (TempData1 - i)
+                Ans = Ans + (CLng(Mid(BinNum, i, 1)) << (TempData1 - i))
             Next i
 
             If Sign = 1 Then
