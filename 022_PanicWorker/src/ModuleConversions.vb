@@ -63,10 +63,10 @@ Module ModuleConversions
     ''' <summary>
     ''' Pads to 16, 32 or 64 digits and treats a leading 1 as the sign. "1111111111111111" gives
     ''' 65535 - 65536 = -1, while "1" is padded to 16 digits and gives 1. At 64 digits nothing is
-    ''' subtracted. BinNum is ByRef, so the caller's string is padded too. Any exception, including
-    ''' input longer than 64 digits, returns 0.
+    ''' subtracted: the top bit's shift gives the sign itself. BinNum is ByRef, so the caller's
+    ''' string is padded too. Any exception, including input longer than 64 digits, returns 0.
     ''' </summary>
-    Function Bin2Dec(ByRef BinNum As String) As Integer
+    Function Bin2Dec(ByRef BinNum As String) As Long
         'CONVERT A BINARY NUMBER to a dec
         Try
             Dim j As Integer
@@ -94,7 +94,7 @@ Module ModuleConversions
 
             num = 0
             For j = 1 To length
-                num = num + Mid(BinNum, j, 1) * (2 ^ (length - j))
+                num = num + (CLng(Mid(BinNum, j, 1)) << (length - j))
             Next j
             If negative = 1 Then
                 'This handling of negative numbers is not yet verified
