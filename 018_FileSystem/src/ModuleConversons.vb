@@ -328,7 +328,7 @@ Module ModuleConversons
         Exit Sub
         ' ///////////////////////////////////////////////////////////////////////
     End Sub
-    Public Function Bin2Dec(ByRef BinNum As String) As Integer
+    Public Function Bin2Dec(ByRef BinNum As String) As Long
         Dim BinNumBitLen As Short
 
         Dim DecNum As Decimal
