@@ -185,7 +185,8 @@ Module Conversions
 
             Signed = 0
             ' Input is zero-padded to 16, 32 or 64 bits, and a leading 1 means negative. Sixteen
-            ' 1s give 65535 - 65536 = -1, and empty input gives 0.
+            ' 1s give 65535 - 65536 = -1, and empty input gives 0. At 64 bits the top bit's shift
+            ' gives the sign itself; a value beyond the Integer result gives 0.
             Select Case BinLength
                 Case Is <= 16
                     BinNum = New String("0", 16 - BinLength) & BinNum
@@ -202,7 +203,7 @@ Module Conversions
 
             DecNum = 0
             For x = 1 To BinLength
-                DecNum = DecNum + (CDbl(Mid(BinNum, x, 1)) * 2 ^ (BinLength - x))
+                DecNum = DecNum + (CLng(Mid(BinNum, x, 1)) << (BinLength - x))
             Next
 
             If Signed = 1 Then

@@ -161,4 +161,14 @@ Public Class RadioCommCoreTests
         Assert.Equal(Mails + 1, IO.Directory.GetFiles(Outbox).Length)
     End Sub
 
+    ' 64 binary digits are a 64-bit two's complement: sixty-four 1s give -1.
+    <Fact>
+    Public Sub Bin2DecReadsA64DigitNegative()
+        Dim Value As Object = Nothing
+        Messages.Clear()
+        OnUi(Sub() Value = Invoke(G.Assembly.GetType("RadioComm.Conversions"), "Bin2Dec", New String("1"c, 64)))
+        Assert.Equal(-1, Value)
+        Assert.Equal("", String.Join(vbLf, Messages))
+    End Sub
+
 End Class
